@@ -1,0 +1,16 @@
+using System.Data.Entity;
+using System.ComponentModel.DataAnnotations;
+
+namespace cms.Models
+{
+    public class Addsubjectteacher
+    {
+        public int Id { get; set; }
+        public string TeacherName { get; set; }
+        public string subject { get; set; }
+        public string claass { get; set; }
+
+       
+        
+    }
+}

@@ -1,0 +1,23 @@
+using System.Data.Entity;
+using System.Data.Entity.Infrastructure;
+
+namespace cms.Models
+{
+    public partial class Database1Entities6 : DbContext
+    {
+        public Database1Entities6()
+            : base("name=Database1Entities6")
+        {
+        }
+
+        protected override void OnModelCreating(DbModelBuilder modelBuilder)
+        {
+            throw new UnintentionalCodeFirstException();
+        }
+
+        public virtual DbSet<attendance> attendances { get; set; }
+        public virtual DbSet<quize> quizes { get; set; }
+        public virtual DbSet<Student> Students { get; set; }
+        public virtual DbSet<Teacher> Teachers { get; set; }
+    }
+}

@@ -1,0 +1,142 @@
+using System;
+using System.Collections.Generic;
+using System.Linq;
+using System.Web;
+using CMS;
+
+namespace CMS.Models
+{
+    public class TutorialsModel
+    {
+        public int j;
+       public List<submission> submissions;
+       public string conference_name;
+ 
+        public int user_id;
+        
+        public string user_name;
+
+        public string title; 
+        public string description;
+
+        public string[] speakers;
+        public string[] organizers;
+
+        private static int conference_id;
+        public TutorialsModel(int conference_id)
+        {
+            db_CMSEntities d = new db_CMSEntities();
+            submissions = d.submissions.Where(x => x.conference == conference_id && x.subtype==1).ToList();
+
+            setConference_id(conference_id);
+            j = conference_id;
+        }
+
+        public TutorialsModel()
+        { 
+        }
+        public void setConference_id(int i) {
+            conference_id = i;
+            this.j = i;
+        }
+        public int post()
+        {
+            db_CMSEntities d = new db_CMSEntities();
+           d.add_tutorials(this.title, this.description, conference_id);
+            var lastInsertedRow = (from u in d.submissions orderby u.id descending select u).FirstOrDefault();
+            return lastInsertedRow.id;
+        }
+        public void Add_speakers(int sub, string s)
+        {
+            char[] delimiterChars = { ',', ' ',};
+            
+            
+                   
+            db_CMSEntities d = new db_CMSEntities();
+          
+            this.speakers = s.Split(delimiterChars);
+            foreach (string str in speakers)
+            {
+                var speaker = str;
+
+                if (speaker != "")
+                {
+                    try
+                    {
+                        int user = d.tblusers.Single(x => x.email == speaker).id;
+                        d.add_wt_speaker(user, sub);
+                        d.add_speaker(user, conference_id);
+
+
+                    }
+                    catch (Exception e)
+                    {
+                        if (e.Message.Contains("Sequence contains no elements"))
+                        {
+                            Send_email se = new Send_email();
+                            d.store_user(speaker, speaker, "", "", "", "", "", "password");
+                            conference_name = d.tblConferences.Single(x => x.id == conference_id).name;
+                            se.send(speaker, conference_name);
+                        }
+                    }
+                
+                }
+
+            }
+            
+        }
+
+        public void Add_organizers(int sub, string o)
+        {
+            char[] delimiterChars = { ',', ' ', };
+
+            db_CMSEntities d = new db_CMSEntities();
+            this.organizers = o.Split(delimiterChars);
+            foreach (string str in organizers)
+            {
+                var organizer = str;
+
+                if (organizer != "")
+                {
+                    try
+                    {
+
+                        int organize = d.tblusers.Single(x => x.email == organizer).id;
+                        d.add_wt_oragnizer(organize, sub);
+                        try
+                        {
+
+                            d.store_organizer(organize, conference_id);
+
+
+                        }
+                        catch (Exception)
+                        {
+
+
+                        }
+
+
+                    }
+                    catch (Exception e)
+                    {
+                        if (e.Message.Contains("Sequence contains no elements"))
+                        {
+                            Send_email se = new Send_email();
+
+                            d.store_user(organizer, organizer, "", "", "", "", "", "password");
+                            conference_name = d.tblConferences.Single(x => x.id == conference_id).name;
+                            se.send(organizer, conference_name);
+                        }
+                    }
+                    
+
+                }
+            }
+        }
+
+    }
+
+   
+   
+}

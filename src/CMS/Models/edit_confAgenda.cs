@@ -1,0 +1,56 @@
+using System;
+using System.Collections.Generic;
+using System.Linq;
+using System.Web;
+
+namespace CMS.Models
+{
+    public class edit_confAgenda
+    {
+        public int conf_id;
+
+        public String name;
+        public String Sdate;
+        public String Edate;
+        public String country;
+        public String city;
+        public String venue;
+        public String submission_link;
+        public String agenda;
+        public String discipline;
+        public String website;
+
+        private db_CMSEntities context;
+        public List<tblConference> conf;
+
+        /// <summary>
+        /// Copies every conference column; dates become text through string concatenation, and a
+        /// null date gives an empty string. Single throws if the id is missing.
+        /// </summary>
+        public edit_confAgenda(int id)
+        {
+            context= new db_CMSEntities();
+            tblConference conf = context.tblConferences.Single(x => x.id == id);
+            name = conf.name;
+            Sdate = "" + conf.Sdate;
+            Edate = "" + conf.Edate;
+            country = conf.country;
+            city = conf.city;
+            venue = conf.venue;
+            submission_link = conf.submission_link;
+            agenda = conf.agenda;
+            discipline = conf.discipline;
+            website = conf.website;
+            conf_id = conf.id;
+        }
+
+        /// <summary>
+        /// Sends only conf_id and agenda; other edited fields are not saved. Uses the context from
+        /// construction.
+        /// </summary>
+        public void ed_agenda()
+        {
+            context.update_agenda(conf_id, agenda);
+        }
+    }
+}
