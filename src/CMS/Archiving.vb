@@ -90,7 +90,7 @@ Public Class Archiving
             Query = "SELECT * FROM table_documentdestinationlog WHERE LogNo LIKE @logno AND OfficeDestination LIKE @office AND Status = 'SENT' AND LogName = 'EXTERNALLogNo'"
             comm = New MySqlCommand(Query.ToString, CONNECTION)
             comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
-            comm.Parameters.AddWithValue("@office", TextBoxInternalRemarks.Text)
+            comm.Parameters.AddWithValue("@office", item.SubItems(1).Text)
             Reader = comm.ExecuteReader
             If Reader.HasRows Then
                 MessageBox.Show("There are still communications in LOG NUMBER: " & LabelLogNo.Text & " not marked as COMPLETED")
@@ -151,7 +151,7 @@ Public Class Archiving
         Query = "INSERT INTO table_archiving (LogNo, LogName, ShelfNo, DocType, Subject, Encoder, DateStamp, TimeStamp, Remarks) VALUES (@logno, @logname, @shelfno, @doctype, @subject, @encoder, @date, @time, @remarks)"
         comm = New MySqlCommand(Query.ToString, CONNECTION)
         comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
-        comm.Parameters.AddWithValue("@logname", "INTERNALLogNo")
+        comm.Parameters.AddWithValue("@logname", "EXTERNALLogNo")
         comm.Parameters.AddWithValue("@shelfno", TextBoxShelfNo.Text)
         comm.Parameters.AddWithValue("@doctype", LabelOriginatingOffice.Text)
         comm.Parameters.AddWithValue("@subject", LabelSubject.Text)

@@ -132,7 +132,7 @@ Public Class CancelInternalComm
         CONNECTION.Close()
         CONNECTION.Open()
         ' At most five suggestions are loaded, in ascending order, and only when the form loads.
-        Query = "SELECT LetterSubject FROM table_receivedocu WHERE LetterSubject LIKE @search AND LogName = 'INTERNALLogNo' ORDER BY LetterSubject asc LIMIT 5"
+        Query = "SELECT DocuSubject FROM table_receivedinternaldocu WHERE DocuSubject LIKE @search AND LogName = 'INTERNALLogNo' ORDER BY DocuSubject asc LIMIT 5"
         comm = New MySqlCommand(Query, CONNECTION)
         comm.Parameters.AddWithValue("@search", "%" & TextBoxSubject.Text & "%")
         Reader = comm.ExecuteReader
@@ -140,7 +140,7 @@ Public Class CancelInternalComm
         Dim NewSub As List(Of String) = New List(Of String)
 
         Do While (Reader.Read)
-            NewSub.Add(Reader("LetterSubject"))
+            NewSub.Add(Reader("DocuSubject"))
             AutoSub.AddRange(NewSub.ToArray())
         Loop
         With TextBoxSubject
@@ -153,7 +153,7 @@ Public Class CancelInternalComm
     Public Sub FROMOFFICESuggest()
         CONNECTION.Close()
         CONNECTION.Open()
-        Query = "SELECT FromOffice FROM table_receivedocu WHERE FromOffice LIKE @search AND LogName = 'INTERNALLogNo' ORDER BY FromOffice asc LIMIT 5"
+        Query = "SELECT DocuTitle FROM table_receivedinternaldocu WHERE DocuTitle LIKE @search AND LogName = 'INTERNALLogNo' ORDER BY DocuTitle asc LIMIT 5"
         comm = New MySqlCommand(Query, CONNECTION)
         comm.Parameters.AddWithValue("@search", "%" & TextBoxSubject.Text & "%")
         Reader = comm.ExecuteReader
@@ -161,7 +161,7 @@ Public Class CancelInternalComm
         Dim NewSub As List(Of String) = New List(Of String)
 
         Do While (Reader.Read)
-            NewSub.Add(Reader("FromOffice"))
+            NewSub.Add(Reader("DocuTitle"))
             AutoSub.AddRange(NewSub.ToArray())
         Loop
         With TextBoxFromOffice
@@ -174,7 +174,7 @@ Public Class CancelInternalComm
     Public Sub LogSuggest()
         CONNECTION.Close()
         CONNECTION.Open()
-        Query = "SELECT LogNo FROM table_receivedocu WHERE LogNo LIKE @search AND LogName = 'INTERNALLogNo' ORDER BY LogNo asc LIMIT 5"
+        Query = "SELECT LogNo FROM table_receivedinternaldocu WHERE LogNo LIKE @search AND LogName = 'INTERNALLogNo' ORDER BY LogNo asc LIMIT 5"
         comm = New MySqlCommand(Query, CONNECTION)
         comm.Parameters.AddWithValue("@search", "%" & TextBoxSubject.Text & "%")
         Reader = comm.ExecuteReader

@@ -2,7 +2,7 @@ Imports MySql.Data.MySqlClient
 Namespace CMS
 Module ConnString
 
-    Public Conn As String = "server=203.0.113.10;user id=app_user;password=<password>;port=5607;database=recordsdb"
+    Public Conn As String = My.Settings.recordsdb
     ''' <summary>
     ''' One connection shared across all forms; callers close and reopen it themselves.
     ''' </summary>

@@ -37,5 +37,37 @@ namespace cms.Controllers
 
 
         }
+
+        // Uploads a notice of one of the teacher's subjects; students read it in ViewNotice1.
+        [HttpPost]
+        public ActionResult Index1(Notice u1, HttpPostedFileBase file)
+        {
+            var chk1 = Session["id"];
+            if (chk1 == null)
+            {
+                return Redirect("~/Home/Index");
+            }
+            string chk2 = (string)Session["status"];
+            if (chk2 != "teacher   ")
+            {
+                return Redirect("~/Home/Index");
+            }
+            if (file == null || file.ContentLength == 0)
+            {
+                return Redirect("~/Notice/Index");
+            }
+            string fileName = System.IO.Path.GetFileName(file.FileName);
+            string path = "~/Notices/" + DateTime.Now.Ticks + "-" + fileName;
+            System.IO.Directory.CreateDirectory(Server.MapPath("~/Notices"));
+            file.SaveAs(Server.MapPath(path));
+            u1.TeacherName = (string)Session["name"];
+            u1.filePath = path;
+            u1.fileName = fileName;
+            u1.fieType = file.ContentType;
+            db1.Notices.Add(u1);
+            db1.SaveChanges();
+            Session["notice"] = "notice";
+            return Redirect("~/Teacher/Teacher");
+        }
     }
 }

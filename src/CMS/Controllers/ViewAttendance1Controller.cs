@@ -45,7 +45,7 @@ namespace cms.Controllers
                     count0++;
                     n = "value" + count1;
                     Session[n] = item.datee;
-                    n = (string)Session[count1];
+                    n = Session[count1] as string;
                     count1++;
                    
                    

@@ -15,7 +15,7 @@ using System.Text;
 using System.Threading.Tasks;
 using System.Xml;
 using System.Xml.Linq;
-using Telerik.ReportViewer.Common;
+using CMS.Core.Extensions;
 using Telerik.Windows.Controls;
 
 namespace CMS.Core
@@ -283,7 +283,7 @@ namespace CMS.Core
                 // Only entities already in the local cache are matched, and rows not loaded are
                 // skipped. The key is compared as int, so an entity whose key is not an int never
                 // matches.
-                currow = Set<T>().Local.Find(m => m.GetType().GetProperty(KeyPropertyName) != null ? (m.GetType().GetProperty(KeyPropertyName).GetValue(m) as int?) == Convert.ToInt32(currow1[KeyPropertyName]) : false);
+                currow = Set<T>().Local.FirstOrDefault(m => m.GetType().GetProperty(KeyPropertyName) != null ? (m.GetType().GetProperty(KeyPropertyName).GetValue(m) as int?) == Convert.ToInt32(currow1[KeyPropertyName]) : false);
                 if (currow != null)
                 {
                     Type t = typeof(T);

@@ -1,5 +1,3 @@
-using CMS.Models.Repositories;
-using CredentialManagement;
 using FluentFTP;
 using System;
 using System.Collections.Generic;
@@ -15,8 +13,6 @@ using System.Threading;
 using System.Threading.Tasks;
 using System.Windows.Controls;
 using System.Windows.Threading;
-using CMS.View;
-using CMSDB.Model;
 using Telerik.Windows.Controls;
 using Telerik.Windows.Controls.GridView;
 

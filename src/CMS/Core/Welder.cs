@@ -1,6 +1,5 @@
 namespace CMS.Core
 {
-    using CMS.Services;
     using System;
     using System.Collections.Generic;
     using System.ComponentModel.DataAnnotations;

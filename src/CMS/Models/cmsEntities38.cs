@@ -12,7 +12,7 @@ namespace cms.Models
 
         protected override void OnModelCreating(DbModelBuilder modelBuilder)
         {
-            throw new UnintentionalCodeFirstException();
+            modelBuilder.Entity<Login>().HasKey(l => l.name);
         }
 
         public DbSet<Addsubjectteacher> Addsubjectteachers { get; set; }

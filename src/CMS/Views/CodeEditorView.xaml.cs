@@ -1,4 +1,3 @@
-using CMS.Classes;
 using Telerik.Windows.Controls.SyntaxEditor.Tagging.Taggers;
 
 namespace CMS.Views

@@ -1,4 +1,3 @@
-using CMS.Classes;
 using System.Dynamic;
 using System.Windows;
 using System.Windows.Controls;

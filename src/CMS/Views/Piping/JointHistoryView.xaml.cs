@@ -30,10 +30,7 @@ namespace CMS.Views.Piping {
     using CMS.Core;
     using CMS.Core.Extensions;
     using CMS.Core.Control;
-    using CMS.ViewModelScripts;
-    using CMS.ViewModelScripts.Core;
-    using Ar = CMS.Properties.Resources;
-    using Satis = CMS.ViewModelScripts.MultiCommandController;
+    using DataForm = Telerik.Windows.Controls.Data.DataForm;
 
     
     /// <summary>

@@ -1,7 +1,5 @@
 using CMS.Core;
-using CMS.Core.Piping.BindingHelper;
 using CMS.Properties;
-using Defines;
 using System;
 using System.Data;
 using System.IO;

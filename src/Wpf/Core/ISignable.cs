@@ -1,0 +1,5 @@
+namespace CMS.Core {
+    public interface ISignable {
+        void Signature();
+    }
+}

@@ -1,0 +1,32 @@
+// Stand-in for Telerik Reporting and its WPF report viewer: a viewer that holds a report source and its parameters (no report renderer).
+using System.Collections.Generic;
+using System.Windows.Controls;
+
+namespace Telerik.Reporting
+{
+    public class Parameter
+    {
+        public Parameter(string name, object value) { Name = name; Value = value; }
+        public string Name { get; set; }
+        public object Value { get; set; }
+    }
+
+    public class ReportSource
+    {
+        public IList<Parameter> Parameters { get; } = new List<Parameter>();
+    }
+
+    /// <summary>A report source naming a report class by its assembly-qualified type name.</summary>
+    public class TypeReportSource : ReportSource
+    {
+        public string TypeName { get; set; }
+    }
+}
+
+namespace Telerik.ReportViewer.Wpf
+{
+    public class ReportViewer : ContentControl
+    {
+        public Telerik.Reporting.ReportSource ReportSource { get; set; }
+    }
+}
