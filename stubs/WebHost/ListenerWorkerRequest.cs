@@ -33,7 +33,8 @@ namespace WebHost
         public override string GetQueryString() { return context.Request.Url.Query.TrimStart('?'); }
         public override string GetRawUrl() { return context.Request.RawUrl; }
         public override string GetHttpVerbName() { return context.Request.HttpMethod; }
-        public override string GetHttpVersion() { return "HTTP/" + context.Request.ProtocolVersion; }
+        // HttpListener frames the response itself; HTTP/1.0 keeps HttpResponse from chunking it a second time.
+        public override string GetHttpVersion() { return "HTTP/1.0"; }
         public override string GetRemoteAddress() { return context.Request.RemoteEndPoint.Address.ToString(); }
         public override int GetRemotePort() { return context.Request.RemoteEndPoint.Port; }
         public override string GetLocalAddress() { return context.Request.LocalEndPoint.Address.ToString(); }

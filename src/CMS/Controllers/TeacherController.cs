@@ -126,6 +126,7 @@ namespace CMS.Controllers
             string path = "~/Content/Files";             
             path = System.IO.Path.Combine(path,courseId.ToString());
             path = System.IO.Path.Combine(path,tid.ToString());
+            System.IO.Directory.CreateDirectory(Server.MapPath(path));
             path = System.IO.Path.Combine(path,fileName);
 
             attachment.SaveAs(Server.MapPath(path));
@@ -186,7 +187,7 @@ namespace CMS.Controllers
             {
                 a = db.Attendances.Where(x => x.StudentId == student.StudentId &&x.CourseId == courseId && x.TeacherId == teacherId && x.Date.Equals(date)).First();
                 a.Status = Request["chk_" + student.StudentId] == "on" ? true : false;
-                db.Entry(a).State = System.Data.EntityState.Modified;
+                db.Entry(a).State = System.Data.Entity.EntityState.Modified;
             }
             db.SaveChanges();
             return RedirectToAction("Attendance", new { courseId = courseId });

@@ -159,7 +159,7 @@ namespace CMS.Models
 
         public void UpdateSessional(Sessional obj)
         {
-            db.Entry(obj).State = System.Data.EntityState.Modified;
+            db.Entry(obj).State = System.Data.Entity.EntityState.Modified;
             db.SaveChanges();
         }
 
@@ -207,7 +207,7 @@ namespace CMS.Models
         {
             foreach (var mark in marks)
             {
-                db.Entry(mark).State = System.Data.EntityState.Modified;
+                db.Entry(mark).State = System.Data.Entity.EntityState.Modified;
             }
             db.SaveChanges();
         }

@@ -1,0 +1,18 @@
+namespace CMS.Models
+{
+    using System;
+
+    public partial class Attendance
+    {
+        public int Id { get; set; }
+        public int StudentId { get; set; }
+        public int CourseId { get; set; }
+        public int TeacherId { get; set; }
+        public DateTime Date { get; set; }
+        public bool Status { get; set; }
+
+        public virtual Course Course { get; set; }
+        public virtual Student Student { get; set; }
+        public virtual Teacher Teacher { get; set; }
+    }
+}
