@@ -189,7 +189,7 @@ namespace CMS.Controllers
         {
             db_CMSEntities db = new db_CMSEntities();
             db.store_organizer(u_id, con_id);
-            return RedirectToAction("add_organizers", "Dashboard", new { con_id = con_id });
+            return RedirectToAction("add_organizers", "DashBoard", new { id = con_id });
         }
 
         //Edit Conference Name.......................
@@ -663,7 +663,7 @@ namespace CMS.Controllers
         {
             db_CMSEntities db=new db_CMSEntities();
             db.delete_suser(suser,sub_id);
-            return RedirectToAction("Edit_Workshop", "Dashboard", new { id = sub_id,con_id = conf_id});
+            return RedirectToAction("Edit_Workshop", "DashBoard", new { id = sub_id,con_id = conf_id});
         }
 
         public ActionResult Delete_Workshop(int id)
@@ -762,7 +762,7 @@ namespace CMS.Controllers
         {
             db_CMSEntities db=new db_CMSEntities();
             db.delete_suser(suser,sub_id);
-            return RedirectToAction("Edit_Tutorials", "Dashboard", new { id = sub_id,con_id = conf_id});
+            return RedirectToAction("Edit_Tutorials", "DashBoard", new { id = sub_id,con_id = conf_id});
         }
 
         //..........................List of Participants

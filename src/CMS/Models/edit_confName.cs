@@ -44,11 +44,9 @@ namespace CMS.Models
             conf_id = conf.id;
         }
 
-        /// <summary>
-        /// Has an empty body, so calling it writes nothing to the database.
-        /// </summary>
         public void ed_name()
         {
+            context.update_name(conf_id, name);
         }
     }
 }
