@@ -2,8 +2,8 @@ using System;
 using System.Linq;
 using System.Windows.Forms;
 using Infragistics.Win.UltraWinGrid;
-using UACI.ServerData;
-using UACI.Services;
+using SELRADEX.ServerData;
+using SELRADEX.Services;
 
 namespace CMS
 {

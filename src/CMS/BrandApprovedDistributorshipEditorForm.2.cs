@@ -10,7 +10,6 @@ using System.Net;
 using System.IO;
 using System.Text;
 using SELRADEX.Utils;
-using CMS.Handlers;
 using System.Net.Mail;
 using System.Text.RegularExpressions;
 using Newtonsoft.Json;
@@ -171,9 +170,9 @@ namespace CMS
                     SendMail(distributor.OrganizationName, lastInformations);
                 }
 
-                // The opener is assumed to be the distributorship view form; its grid is refreshed
-                // before this form closes.
-                if (this.Opener != null) ((ApprovedDistributorshipViewForm)this.Opener).BindGridView();
+                // The opener is the approved customers view form; its grid is refreshed before this
+                // form closes.
+                if (this.Opener != null) ((ApprovedCustomerViewForm)this.Opener).BindGridView();
 
                 this.Close();
             }

@@ -9,7 +9,6 @@ using System.Windows.Forms;
 using SELRADEX.Services;
 using SELRADEX.ServerData;
 using SELRADEX.Utils;
-using SELRADEX.Utils.Controls;
 
 namespace CMS
 {
@@ -74,7 +73,7 @@ namespace CMS
                             uTxtPesticideIssuedBy.Text,
                             uTxtMicronutrientLicenseNo.Text,
                             SELRADEX.Utils.Common.ConvertToDate(uTxtMicronutrientValidUpto.Text),
-                            uTxtMicronutrientLicenseNo.Text,
+                            uTxtMicronutrientIssuedBy.Text,
                             EmployeeId,
                             CurrentDateTime);
 

@@ -1,7 +1,6 @@
 using System.Windows.Forms;
 #region User Namespaces
 
-using CMS.UserControls;
 using Infragistics.Win.UltraWinTabControl;
 using CMS.Properties;
 

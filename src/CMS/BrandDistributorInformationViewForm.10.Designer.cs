@@ -285,7 +285,7 @@ namespace CMS
             this.ultraLabel44.Name = "ultraLabel44";
             this.ultraLabel44.Size = new System.Drawing.Size(89, 16);
             this.ultraLabel44.TabIndex = 125;
-            this.ultraLabel44.Tag = "SELRADEX_COMPLETE_FORM";
+            this.ultraLabel44.Tag = "SELRADEX_FULL_FORM";
             this.ultraLabel44.Text = "View File";
             this.ultraLabel44.Click += new System.EventHandler(this.ulblViewImage_Click);
             //
@@ -746,7 +746,7 @@ namespace CMS
             this.ultraLabel47.Name = "ultraLabel47";
             this.ultraLabel47.Size = new System.Drawing.Size(89, 16);
             this.ultraLabel47.TabIndex = 157;
-            this.ultraLabel47.Tag = "ELVOVEL_COMPLETE_FORM";
+            this.ultraLabel47.Tag = "ELVOVEL_FULL_FORM";
             this.ultraLabel47.Text = "View File";
             this.ultraLabel47.Click += new System.EventHandler(this.ulblViewImage_Click);
             //

@@ -9,13 +9,8 @@ using Infragistics.Win;
 using Infragistics.Win.UltraWinTabControl;
 using Infragistics.Win.UltraWinEditors;
 using Infragistics.Win.UltraWinGrid;
-using UACUIMessage = LORRENIA.UI.Message;
 using Infragistics.Win.Misc;
 using Microsoft.Reporting.WinForms;
-using LORRENIA.BusinessLogic;
-using LORRENIA.Data;
-using LORRENIA.Helper;
-using LORRENIA.Utility;
 
 #endregion Using Directives
 

@@ -1,14 +1,8 @@
 using System.Drawing;
 using System.Windows.Forms;
 using Infragistics.Win.UltraWinGrid;
-using SELRADEX.EF;
-using SELRADEX.EF.Models.Custom.v2._0;
-using SELRADEX.EF.Models.v1._0;
 using SELRADEX.ServerData;
 using SELRADEX.Services;
-using SELRADEX.UTL;
-using SELRADEX.UTL.Common;
-using ErrorHandler = SELRADEX.Services.ErrorHandler;
 using Image = System.Drawing.Image;
 
 namespace CMS

@@ -1458,7 +1458,7 @@ namespace CMS
             this.ultraLabel23.Name = "ultraLabel23";
             this.ultraLabel23.Size = new System.Drawing.Size(53, 16);
             this.ultraLabel23.TabIndex = 15;
-            this.ultraLabel23.Tag = "SELRADEX_COMPLETE_FORM";
+            this.ultraLabel23.Tag = "SELRADEX_FULL_FORM";
             this.ultraLabel23.Text = "View File";
             this.ultraLabel23.Click += new System.EventHandler(this.ulblViewImage_Click);
             // 
@@ -1913,7 +1913,7 @@ namespace CMS
             this.ultraLabel22.Name = "ultraLabel22";
             this.ultraLabel22.Size = new System.Drawing.Size(53, 16);
             this.ultraLabel22.TabIndex = 15;
-            this.ultraLabel22.Tag = "ELVOVEL_COMPLETE_FORM";
+            this.ultraLabel22.Tag = "ELVOVEL_FULL_FORM";
             this.ultraLabel22.Text = "View File";
             this.ultraLabel22.Click += new System.EventHandler(this.ulblViewImage_Click);
             // 

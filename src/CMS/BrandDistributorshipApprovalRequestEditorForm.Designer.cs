@@ -12,7 +12,7 @@ namespace CMS
 
 		public BrandDistributorshipApprovalRequestEditorForm()
 		{
-			System.IO.Stream stream = UACI.Utils.StyleLibrary.CMSIsl;
+			System.IO.Stream stream = SELRADEX.Utils.StyleLibrary.CMSIsl;
 			Infragistics.Win.AppStyling.StyleManager.Load(stream);
 			System.Windows.Forms.Application.EnableVisualStyles();
 

@@ -16,8 +16,6 @@ using Infragistics.Win.UltraWinListView;
 using Infragistics.Win.UltraWinSchedule;
 using System.Net;
 using System.IO;
-using CefSharp.WinForms;
-using CefSharp;
 using SELRADEX.ServerData;
 using SELRADEX.Services;
 

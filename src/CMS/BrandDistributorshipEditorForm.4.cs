@@ -8,13 +8,10 @@ using System.Text.RegularExpressions;
 using System.IO;
 using SELRADEX.ServerData;
 using SELRADEX.Utils;
-using SELRADEX.Common;
 using SELRADEX.Services;
 using Infragistics.Win.UltraWinTabControl;
 using Infragistics.Win.UltraWinEditors;
-using SELRADEX.Utils.ReportViewer;
 using Microsoft.Reporting.WinForms;
-using SELRADEX.Services.Utilities;
 using Infragistics.Win;
 
 namespace CMS

@@ -6,7 +6,6 @@ using SELRADEX.Utils;
 using Infragistics.Win.UltraWinMaskedEdit;
 using System.IO;
 using Infragistics.Win;
-using CMS.Helpers;
 using SELRADEX.ServerData;
 using SELRADEX.Services;
 
@@ -57,7 +56,7 @@ namespace CMS
                 Convert.ToString(uOptHasCompositeGST.Value), this.uTxtGSTNo.Text, uTxtPesticideLicenseNo.Text,
                 Common.ConvertToDate(this.uTxtPesticideLicenseValidUpto.Text), uTxtPesticideIssuedBy.Text,
                 this.uTxtMicronutrientLicenseNo.Text, Common.ConvertToDate(uTxtMicronutrientValidUpto.Text),
-                uTxtMicronutrientLicenseNo.Text, Convert.ToString(uOptExistingDistributorOfEvsaroSeeds.Value),
+                uTxtMicronutrientIssuedBy.Text, Convert.ToString(uOptExistingDistributorOfEvsaroSeeds.Value),
                 Convert.ToString(uOptExistingNetworkEffect.Value), uTxtNearestDistributorsName.Text,
                 uTxtNearestDistributorsDistance.Text,
                 EmployeeId, CurrentDateTime);

@@ -1,6 +1,5 @@
 using System.Text;
 using System.Windows.Forms;
-using River.Controls;
 using Infragistics.Win;
 using Infragistics.Win.Misc;
 using Infragistics.Win.UltraWinGrid;
@@ -10,11 +9,8 @@ using Infragistics.Win.UltraWinEditors;
 using Infragistics.Win.UltraWinMaskedEdit;
 using System.Drawing.Imaging;
 using Infragistics.Win.UltraWinToolbars;
-using SELRADEX.Controls;
 using SELRADEX.Utils;
 using SELRADEX.ServerData;
-using CMS.BReference;
-using CMS.BData;
 
 namespace CMS
 {

@@ -5,9 +5,9 @@ using System.Collections.Generic;
 using System.ComponentModel;
 using System.Linq;
 using System.Windows.Forms;
-using UACI.ServerData;
-using UACI.Services;
-using UACI.Utils;
+using SELRADEX.ServerData;
+using SELRADEX.Services;
+using SELRADEX.Utils;
 
 namespace CMS
 {
@@ -25,7 +25,7 @@ namespace CMS
 
             // State
             var states = StateService.GetAllActive();
-            states.Insert(0, new uaci_state_master { ID = 0, Name = "--Please Select--" });
+            states.Insert(0, new selradex_state_master { ID = 0, Name = "--Please Select--" });
             uCmbState.DataSource = states;
             uCmbState.DisplayMember = "Name";
             uCmbState.ValueMember = "ID";
@@ -108,7 +108,7 @@ namespace CMS
 
         private void ugDistributors_ClickCell(object sender, ClickCellEventArgs e)
         {
-            if (e.Cell.StyleResolved == ColumnStyle.CheckBox)
+            if (e.Cell.StyleResolved == Infragistics.Win.UltraWinGrid.ColumnStyle.CheckBox)
             {
                 var selectedValue = (bool)e.Cell.Value;
                 if (selectedValue == true)

@@ -1,8 +1,8 @@
 using System;
 using System.Windows.Forms;
 using CMS.Properties;
-using UACI.Services;
-using UACI.Utils;
+using SELRADEX.Services;
+using SELRADEX.Utils;
 using Infragistics.Win.UltraWinEditors;
 
 namespace CMS
@@ -55,11 +55,11 @@ namespace CMS
                 uTxtAmountOfChange.Text = entity?.AmountOfChnage?.ToString("#0.00");
                 uTxtProposedCreditLimit.Text = entity?.ProposedLimit?.ToString("#0.00");
                 uTxtProposedBusinessPlan.Text = entity?.ProposedBusinessPlan?.ToString("#0.00");
-                uTxtRequestedBy.Text = entity?.uaci_employee_master_requester?.Name;
+                uTxtRequestedBy.Text = entity?.selradex_employee_master_requester?.Name;
                 uTxtRequesterJustification.Text = entity?.RequesterJustification;
                 // In a custom format "/" is the culture's date separator, not always a slash.
                 uTxtRequestedOn.Text = entity?.RequestedOn?.ToString("dd/MM/yyyy");
-                uTxtVerifiedBy.Text = entity?.uaci_employee_master_verifier?.Name;
+                uTxtVerifiedBy.Text = entity?.selradex_employee_master_verifier?.Name;
                 uTxtVerifireJustification.Text = entity?.VerifierJustification;
                 uTxtVerifiedOn.Text = entity?.VerifiedOn?.ToString("dd/MM/yyyy");
                 uTxtApprovedLimit.Text = entity?.ApprovedLimit?.ToString("#0.00");

@@ -158,7 +158,7 @@ namespace CMS
         {
             // The grid has AllowUpdate False and CellClickAction RowSelect, so a click never edits
             // the checkbox itself. It is toggled here in code instead.
-            if (e.Cell.StyleResolved == ColumnStyle.CheckBox)
+            if (e.Cell.StyleResolved == Infragistics.Win.UltraWinGrid.ColumnStyle.CheckBox)
             {
                 var old = (bool)e.Cell.Value;
                 if (old) { e.Cell.SetValue(false, true); }
@@ -176,7 +176,7 @@ namespace CMS
 
         private void ugColumns_ClickCell(object sender, ClickCellEventArgs e)
         {
-            if (e.Cell.StyleResolved == ColumnStyle.CheckBox)
+            if (e.Cell.StyleResolved == Infragistics.Win.UltraWinGrid.ColumnStyle.CheckBox)
             {
                 var old = (bool)e.Cell.Value;
                 if (old) { e.Cell.SetValue(false, true); }

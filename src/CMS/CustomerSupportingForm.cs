@@ -3,9 +3,9 @@ using Infragistics.Win.UltraWinGrid;
 using Microsoft.Reporting.WinForms;
 using System.Windows.Forms;
 using System.ComponentModel;
-using UACI.Services;
-using UACI.ServerData;
-using UACI.Utils;
+using SELRADEX.Services;
+using SELRADEX.ServerData;
+using SELRADEX.Utils;
 using System.Collections.Generic;
 using System.Linq;
 using System.Collections;
@@ -22,7 +22,7 @@ namespace CMS
         private void CustomerSupportingForm_Load(object sender, EventArgs e)
         {
             var states = StateService.GetAllActive();
-            states.Insert(0, new uaci_state_master() { ID = 0, Name = "--Please Select--" });
+            states.Insert(0, new selradex_state_master() { ID = 0, Name = "--Please Select--" });
             uCmbState.DataSource = states;
             uCmbState.DisplayMember = "Name";
             uCmbState.ValueMember = "ID";
@@ -115,7 +115,7 @@ namespace CMS
         {
             // The grid has AllowUpdate False and CellClickAction RowSelect, so the check cell is
             // toggled here in code.
-            if (e.Cell.StyleResolved == ColumnStyle.CheckBox)
+            if (e.Cell.StyleResolved == Infragistics.Win.UltraWinGrid.ColumnStyle.CheckBox)
             {
                 var checkValue = (bool)e.Cell.Value;
                 if (checkValue)

@@ -6,10 +6,9 @@ using System.Drawing;
 using System.Linq;
 using System.Windows.Forms;
 using Microsoft.Reporting.WinForms;
-using UACI.ServerData;
-using UACI.Services;
-using UACI.Utils;
-using Infragistics.Shared;
+using SELRADEX.ServerData;
+using SELRADEX.Services;
+using SELRADEX.Utils;
 using Infragistics.Win;
 using Infragistics.Win.UltraWinGrid;
 
@@ -41,7 +40,7 @@ namespace CMS
                 {
                     r.ID,
                     r.OrganizationName,
-                    RepresentativeName = r.uaci_employee_master_junior?.Name,
+                    RepresentativeName = r.selradex_employee_master_junior?.Name,
                     r.JuniorRepresentativeID,
                     r.LastUpdatedBy,
                     r.LastUpdatedOn,

@@ -90,11 +90,13 @@ namespace CMS
 
         private void uBtnClose_Click(object sender, EventArgs e)
         {
-            // Closing the owner as well ends the application.
+            // Closing the owner as well ends the application. The owner is still being shown (this
+            // dialog runs inside its OnLoad), so it is closed once it is shown; under Mono closing
+            // it at once disposes it while it is being made visible.
             this.Close();
             MDIForm frm = (MDIForm)this.Owner;
             
-            frm.Close();
+            frm.Shown += (s, a) => frm.Close();
         }
     }
 }

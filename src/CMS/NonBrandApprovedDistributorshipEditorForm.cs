@@ -274,9 +274,9 @@ namespace CMS
                     {
                         SendMail(oDistributor.OrganizationName, changes);
                     }
-                    // The opener is assumed to be an ApprovedDistributorshipViewForm, and its grid
-                    // is refreshed to show the saved values.
-                    if (Opener != null) ((ApprovedDistributorshipViewForm)Opener).BindGridView();
+                    // The opener is the ApprovedCustomerViewForm, and its grid is refreshed to show
+                    // the saved values.
+                    if (Opener != null) ((ApprovedCustomerViewForm)Opener).BindGridView();
                     Close();
                 }
                 else
