@@ -8,6 +8,7 @@ using System.Data.Entity.Core.Metadata.Edm;
 using System.Data.Entity.Core.Objects;
 using System.Data.Entity.Infrastructure;
 using System.Data.SqlClient;
+using SqlParameter = System.Data.SQLite.SQLiteParameter;
 using System.Globalization;
 using System.Linq;
 using System.Reflection;
@@ -50,9 +51,8 @@ namespace CMS.Core
         }
         protected override void OnModelCreating(DbModelBuilder modelBuilder)
         {
-            // The model comes from the EDMX metadata named in the connection string. Throwing here
-            // keeps Code First from building one.
-            throw new UnintentionalCodeFirstException();
+            // Code First mapping to the existing tables.
+            CMSDBModel.Build(modelBuilder);
         }
 
         public virtual DbSet<Result> Results { get; set; }

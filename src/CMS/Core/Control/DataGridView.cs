@@ -604,7 +604,7 @@ namespace CMS.Core.Control
                         string Command = $"Delete from {enName}" + " Where " + Primary + "=@" + Primary;
                         object keyValue = Item.GetType().GetProperty(Primary).GetValue(Item);
 
-                        int DeleteResult = this.InstantRowSaver.Database.ExecuteSqlCommand(Command, new SqlParameter("@" + Primary, keyValue ?? DBNull.Value));
+                        int DeleteResult = this.InstantRowSaver.Database.ExecuteSqlCommand(Command, new System.Data.SQLite.SQLiteParameter("@" + Primary, keyValue ?? DBNull.Value));
                         if (!(returnVal = (DeleteResult != 0)))
                         {
                             throw new Exception("Delete not Done");

@@ -11,6 +11,7 @@ namespace CMS.Views.Piping {
     using System.Data.Entity.Core.Objects;
     using System.Data.Entity.Infrastructure;
     using System.Data.SqlClient;
+    using SqlParameter = System.Data.SQLite.SQLiteParameter;
     using System.IO;
     using System.Linq;
     using System.Reflection;
