@@ -56,7 +56,7 @@ namespace cms.Controllers
             for(int i=0; i<Request.Files.Count; i++)
             {
                 HttpPostedFileBase f = Request.Files[i];
-                f.SaveAs(Server.MapPath("~\\Files\\" + Path.GetFileName(f.FileName)));
+                f.SaveAs(Server.MapPath("~/Files/" + Path.GetFileName(f.FileName)));
             }
             return View();
         }

@@ -12,7 +12,9 @@ namespace cms.Models
 
         protected override void OnModelCreating(DbModelBuilder modelBuilder)
         {
-            throw new UnintentionalCodeFirstException();
+            modelBuilder.Entity<quize>().HasKey(q => q.quizId);
+            modelBuilder.Entity<Student>().HasKey(s => s.roll_no);
+            modelBuilder.Entity<Teacher>().HasKey(t => t.name);
         }
 
         public virtual DbSet<attendance> attendances { get; set; }
