@@ -1,6 +1,7 @@
 using System.Net.Http;
 using System.Text;
 using System.Text.RegularExpressions;
+using WebShared;
 using Xunit;
 
 namespace WebC.Tests

@@ -7,7 +7,7 @@ using System.Net.Sockets;
 using System.Text;
 using System.Threading;
 
-namespace WebD.Tests
+namespace WebShared
 {
     public class SmtpCatcher : IDisposable
     {
