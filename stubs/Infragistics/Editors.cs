@@ -52,36 +52,26 @@ namespace Infragistics.Win.UltraWinEditors
     {
         public SpinButtonClickEventArgs(SpinButtonItem buttonType) { ButtonType = buttonType; }
         public SpinButtonItem ButtonType { get; }
-        public bool Cancel { get; set; }
     }
 
     /// <summary>A button shown at the right of a text editor; clicking it raises the editor's EditorButtonClick.</summary>
     public class EditorButton
     {
-        public EditorButton() { }
-
         public EditorButton(string key) { Key = key; }
 
         public string Key { get; set; }
 
         public Appearance Appearance { get; set; }
-
-        public string Text { get; set; }
-
-        public object Tag { get; set; }
     }
 
     public class EditorButtonEventArgs : EventArgs
     {
-        public EditorButtonEventArgs(EditorButton button, object context)
+        public EditorButtonEventArgs(EditorButton button)
         {
             Button = button;
-            Context = context;
         }
 
         public EditorButton Button { get; }
-
-        public object Context { get; }
     }
 
     public delegate void EditorButtonEventHandler(object sender, EditorButtonEventArgs e);
@@ -91,8 +81,6 @@ namespace Infragistics.Win.UltraWinEditors
         internal event EventHandler Changed;
 
         public new void Add(EditorButton button) { base.Add(button); Changed?.Invoke(this, EventArgs.Empty); }
-
-        public EditorButton this[string key] { get { return this.FirstOrDefault(b => b.Key == key); } }
     }
 
     /// <summary>
@@ -124,7 +112,7 @@ namespace Infragistics.Win.UltraWinEditors
             Controls.Add(_box);
             Controls.Add(_buttonPanel);
             Size = new Size(100, 21);
-            _box.TextChanged += (s, e) => { base.Text = _box.Text; OnTextChanged(e); OnValueChanged(e); };
+            _box.TextChanged += (s, e) => { OnTextChanged(e); OnValueChanged(e); };
             _box.KeyPress += (s, e) => OnKeyPress(e);
             _box.KeyDown += (s, e) => OnKeyDown(e);
             _box.KeyUp += (s, e) => OnKeyUp(e);
@@ -138,8 +126,6 @@ namespace Infragistics.Win.UltraWinEditors
         public event EventHandler ValueChanged;
 
         public event EditorButtonEventHandler EditorButtonClick;
-
-        public event EventHandler<SpinButtonClickEventArgs> EditorSpinButtonClick;
 
         protected virtual void OnValueChanged(EventArgs e) { ValueChanged?.Invoke(this, e); }
 
@@ -184,8 +170,6 @@ namespace Infragistics.Win.UltraWinEditors
             _box.Focus();
         }
 
-        public void SelectAll() { _box.SelectAll(); }
-
         protected override void OnGotFocus(EventArgs e)
         {
             base.OnGotFocus(e);
@@ -200,11 +184,11 @@ namespace Infragistics.Win.UltraWinEditors
                 var button = new Button { Width = 24, Height = Math.Max(18, Height - 2), Margin = Padding.Empty, Tag = editorButton, FlatStyle = FlatStyle.Flat };
                 var image = editorButton.Appearance == null ? null : editorButton.Appearance.ImageResolved;
                 if (image != null) button.Image = image;
-                else button.Text = editorButton.Text ?? (editorButton.Key == null ? "..." : editorButton.Key.Substring(0, 1));
+                else button.Text = string.IsNullOrEmpty(editorButton.Key) ? "..." : editorButton.Key.Substring(0, 1);
                 button.Click += (s, e) =>
                 {
                     if (!Enabled) return;
-                    EditorButtonClick?.Invoke(this, new EditorButtonEventArgs((EditorButton)((Control)s).Tag, null));
+                    EditorButtonClick?.Invoke(this, new EditorButtonEventArgs((EditorButton)((Control)s).Tag));
                 };
                 _buttonPanel.Controls.Add(button);
             }
@@ -232,19 +216,6 @@ namespace Infragistics.Win.UltraWinEditors
             base.OnFontChanged(e);
             _box.Font = Font;
         }
-
-        /// <summary>Raises EditorButtonClick as a click on the button with this key would.</summary>
-        internal void PerformEditorButtonClick(string key)
-        {
-            var button = ButtonsRight[key];
-            if (button != null) EditorButtonClick?.Invoke(this, new EditorButtonEventArgs(button, null));
-        }
-
-        /// <summary>Raises EditorSpinButtonClick as the spin buttons would.</summary>
-        internal void PerformSpin(SpinButtonItem item)
-        {
-            EditorSpinButtonClick?.Invoke(this, new SpinButtonClickEventArgs(item));
-        }
     }
 
     /// <summary>
@@ -265,13 +236,11 @@ namespace Infragistics.Win.UltraWinEditors
         private DropDownStyle _dropDownStyle;
         private bool _readOnly;
         private bool _filling;
-        private readonly AppearanceHolder _appearance;
 
         public UltraComboEditor()
         {
             base.DropDownStyle = ComboBoxStyle.DropDown;
             _items.Changed += (s, e) => FillBase();
-            _appearance = new AppearanceHolder(() => { if (_appearance.HasValue) _appearance.Value.ApplyTo(this); });
         }
 
         public event EventHandler ValueChanged;
@@ -279,8 +248,6 @@ namespace Infragistics.Win.UltraWinEditors
         protected virtual void OnValueChanged(EventArgs e) { ValueChanged?.Invoke(this, e); }
 
         public new ValueListItemsCollection Items { get { return _items; } }
-
-        public Appearance Appearance { get { return _appearance.Value; } set { _appearance.Value = value; } }
 
         public new object DataSource
         {
@@ -421,7 +388,7 @@ namespace Infragistics.Win.UltraWinEditors
             _appearance = new AppearanceHolder(ApplyAppearance);
         }
 
-        public Appearance Appearance { get { return _appearance.Value; } set { _appearance.Value = value; } }
+        public new Appearance Appearance { get { return _appearance.Value; } set { _appearance.Value = value; } }
 
         private void ApplyAppearance()
         {
@@ -446,15 +413,15 @@ namespace Infragistics.Win.UltraWinEditors
         private readonly ValueListItemsCollection _items = new ValueListItemsCollection();
         private readonly List<RadioButton> _radios = new List<RadioButton>();
         private int _checkedIndex = -1;
+        private int _pendingIndex = -1;
+        private string _pendingText;
         private int _spacingH, _spacingV;
         private UIElementBorderStyle _borderStyle;
-        private readonly AppearanceHolder _appearance;
 
         public UltraOptionSet()
         {
             WrapContents = true;
             _items.Changed += (s, e) => Build();
-            _appearance = new AppearanceHolder(() => { if (_appearance.HasValue) _appearance.Value.ApplyTo(this); });
         }
 
         public event EventHandler ValueChanged;
@@ -462,8 +429,6 @@ namespace Infragistics.Win.UltraWinEditors
         protected virtual void OnValueChanged(EventArgs e) { ValueChanged?.Invoke(this, e); }
 
         public ValueListItemsCollection Items { get { return _items; } }
-
-        public Appearance Appearance { get { return _appearance.Value; } set { _appearance.Value = value; } }
 
         public GlyphInfoBase GlyphInfo { get; set; }
 
@@ -482,6 +447,8 @@ namespace Infragistics.Win.UltraWinEditors
             get { return _checkedIndex; }
             set
             {
+                // An index given before the items are there (as the designer does) is kept for them.
+                if (_items.Count == 0 && value >= 0) { _pendingIndex = value; return; }
                 if (value < -1 || value >= _items.Count) value = -1;
                 if (_checkedIndex == value) return;
                 _checkedIndex = value;
@@ -490,10 +457,9 @@ namespace Infragistics.Win.UltraWinEditors
             }
         }
 
-        public ValueListItem CheckedItem
+        private ValueListItem CheckedItem
         {
             get { return _checkedIndex >= 0 && _checkedIndex < _items.Count ? _items[_checkedIndex] : null; }
-            set { CheckedIndex = value == null ? -1 : _items.IndexOf(value); }
         }
 
         public object Value
@@ -508,7 +474,7 @@ namespace Infragistics.Win.UltraWinEditors
             get { var item = CheckedItem; return item == null ? string.Empty : item.DisplayText; }
             set
             {
-                if (_items.Count == 0) return;
+                if (_items.Count == 0) { _pendingText = value; return; }
                 CheckedIndex = value == null ? -1 : _items.FindIndex(i => i.DisplayText == value);
             }
         }
@@ -544,7 +510,32 @@ namespace Infragistics.Win.UltraWinEditors
                 Controls.Add(radio);
             }
             if (_checkedIndex >= _items.Count) _checkedIndex = -1;
+            if (_items.Count > 0 && (_pendingIndex >= 0 || _pendingText != null))
+            {
+                var index = _pendingText != null ? _items.FindIndex(i => i.DisplayText == _pendingText) : _pendingIndex;
+                _pendingIndex = -1;
+                _pendingText = null;
+                if (index >= 0 && index < _items.Count)
+                {
+                    _checkedIndex = index;
+                    _radios[index].Checked = true;
+                }
+            }
+            FitRows();
             ResumeLayout();
+        }
+
+        /// <summary>Items wrap to further rows only where the set is tall enough for more than one.</summary>
+        private void FitRows()
+        {
+            var rowHeight = _radios.Count == 0 ? 20 : _radios.Max(r => r.PreferredSize.Height) + _spacingV;
+            WrapContents = Height >= 2 * rowHeight - _spacingV;
+        }
+
+        protected override void OnSizeChanged(EventArgs e)
+        {
+            base.OnSizeChanged(e);
+            FitRows();
         }
     }
 

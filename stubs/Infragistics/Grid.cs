@@ -102,7 +102,7 @@ namespace Infragistics.Win.UltraWinGrid
         public ColumnStyle Style { get; set; }
         public ButtonDisplayStyle ButtonDisplayStyle { get; set; }
         public DefaultableBoolean AllowRowFiltering { get; set; }
-        public SortIndicator SortIndicator { get; set; }
+        internal SortIndicator SortIndicator { get; set; }
         public ColumnHeader Header { get; } = new ColumnHeader();
         public RowLayoutColumnInfo RowLayoutColumnInfo { get; } = new RowLayoutColumnInfo();
         public Appearance CellAppearance { get; set; }
@@ -161,8 +161,6 @@ namespace Infragistics.Win.UltraWinGrid
 
     public class UltraGridGroup
     {
-        public UltraGridGroup() { }
-
         public UltraGridGroup(string key, int id) { Key = key; }
 
         public string Key { get; set; }
@@ -180,32 +178,10 @@ namespace Infragistics.Win.UltraWinGrid
             foreach (var c in columns.OfType<UltraGridColumn>()) Add(c);
         }
 
-        public UltraGridColumn Add(UltraGridColumn column)
+        internal void Add(UltraGridColumn column)
         {
             _columns.Add(column);
-            return column;
         }
-
-        public UltraGridColumn Add(string key)
-        {
-            return Add(new UltraGridColumn(key, 0));
-        }
-
-        public int Count { get { return _columns.Count; } }
-
-        public UltraGridColumn this[int index] { get { return _columns[index]; } }
-
-        public UltraGridColumn this[string key]
-        {
-            get
-            {
-                var column = Find(key);
-                if (column == null) throw new ArgumentException("Key not found: " + key, "key");
-                return column;
-            }
-        }
-
-        public bool Exists(string key) { return Find(key) != null; }
 
         internal UltraGridColumn Find(string key)
         {
@@ -322,17 +298,6 @@ namespace Infragistics.Win.UltraWinGrid
             set { SetValue(value, false); }
         }
 
-        public string Text
-        {
-            get
-            {
-                var value = Value;
-                if (value == null || value == DBNull.Value) return string.Empty;
-                var formattable = value as IFormattable;
-                return formattable != null && !string.IsNullOrEmpty(Column.Format) ? formattable.ToString(Column.Format, null) : value.ToString();
-            }
-        }
-
         /// <summary>Sets the value (brought to the column's type) in the row's data object or the unbound store, and shows it.</summary>
         public void SetValue(object value, bool storeInUndo)
         {
@@ -362,8 +327,6 @@ namespace Infragistics.Win.UltraWinGrid
         }
 
         internal bool HasAppearance { get { return _appearance != null; } }
-
-        public void Activate() { Row.Grid.ActivateCell(this); }
     }
 
     public class CellsCollection : IEnumerable<UltraGridCell>
@@ -371,10 +334,6 @@ namespace Infragistics.Win.UltraWinGrid
         private readonly List<UltraGridCell> _cells = new List<UltraGridCell>();
 
         internal void Add(UltraGridCell cell) { _cells.Add(cell); }
-
-        public int Count { get { return _cells.Count; } }
-
-        public UltraGridCell this[int index] { get { return _cells[index]; } }
 
         public UltraGridCell this[string key]
         {
@@ -386,7 +345,7 @@ namespace Infragistics.Win.UltraWinGrid
             }
         }
 
-        public UltraGridCell this[UltraGridColumn column] { get { return _cells.First(c => c.Column == column); } }
+        internal UltraGridCell this[UltraGridColumn column] { get { return _cells.First(c => c.Column == column); } }
 
         public bool Exists(string key) { return Find(key) != null; }
 
@@ -404,7 +363,7 @@ namespace Infragistics.Win.UltraWinGrid
     public class UltraGridRow
     {
         private bool _hidden;
-        private Appearance _appearance, _cellAppearance;
+        private Appearance _cellAppearance;
 
         internal UltraGridRow(UltraGrid grid, object listObject, int index)
         {
@@ -435,19 +394,6 @@ namespace Infragistics.Win.UltraWinGrid
             set { Grid.SelectRow(this, value); }
         }
 
-        public Appearance Appearance
-        {
-            get
-            {
-                if (_appearance == null)
-                {
-                    _appearance = new Appearance();
-                    _appearance.Changed += (s, e) => Grid.ShowRowLook(this);
-                }
-                return _appearance;
-            }
-        }
-
         public Appearance CellAppearance
         {
             get
@@ -461,16 +407,7 @@ namespace Infragistics.Win.UltraWinGrid
             }
         }
 
-        internal IEnumerable<Appearance> Looks
-        {
-            get
-            {
-                if (_appearance != null) yield return _appearance;
-                if (_cellAppearance != null) yield return _cellAppearance;
-            }
-        }
-
-        public void Activate() { Grid.ActivateRow(this); }
+        internal Appearance Look { get { return _cellAppearance; } }
     }
 
     public class RowsCollection : IEnumerable<UltraGridRow>
@@ -514,15 +451,12 @@ namespace Infragistics.Win.UltraWinGrid
 
     public class InitializeRowEventArgs : EventArgs
     {
-        public InitializeRowEventArgs(UltraGridRow row, bool reInitialize)
+        public InitializeRowEventArgs(UltraGridRow row)
         {
             Row = row;
-            ReInitialize = reInitialize;
         }
 
         public UltraGridRow Row { get; }
-
-        public bool ReInitialize { get; }
     }
 
     public delegate void InitializeRowEventHandler(object sender, InitializeRowEventArgs e);
@@ -611,17 +545,6 @@ namespace Infragistics.Win.UltraWinGrid
         public RowsCollection Rows { get; }
 
         public Selected Selected { get; }
-
-        /// <summary>The rows the user (or the code) has made the current one.</summary>
-        public UltraGridRow ActiveRow
-        {
-            get
-            {
-                if (!_selectionArmed || _view.CurrentRow == null) return null;
-                return _view.CurrentRow.Tag as UltraGridRow;
-            }
-            set { if (value != null) ActivateRow(value); }
-        }
 
         public override string Text
         {
@@ -768,7 +691,7 @@ namespace Infragistics.Win.UltraWinGrid
             }
             finally { _syncing = false; }
 
-            foreach (var row in _rows.ToList()) OnInitializeRow(new InitializeRowEventArgs(row, false));
+            foreach (var row in _rows.ToList()) OnInitializeRow(new InitializeRowEventArgs(row));
             _view.ClearSelection();
         }
 
@@ -801,7 +724,7 @@ namespace Infragistics.Win.UltraWinGrid
             _view.RowHeadersVisible = o.RowSelectors != DefaultableBoolean.False;
             _view.ReadOnly = o.AllowUpdate == DefaultableBoolean.False || o.CellClickAction == CellClickAction.RowSelect;
             _view.AutoSizeColumnsMode = layout.AutoFitStyle == AutoFitStyle.ResizeAllColumns ? DataGridViewAutoSizeColumnsMode.Fill : DataGridViewAutoSizeColumnsMode.None;
-            if (layout.Appearance != null && !layout.Appearance.BackColor.IsEmpty) _view.BackgroundColor = layout.Appearance.BackColor;
+            if (layout.Appearance != null && layout.Appearance.BackColor.A == 255) _view.BackgroundColor = layout.Appearance.BackColor;
             if (o.CellAppearance != null) o.CellAppearance.ApplyTo(_view.DefaultCellStyle);
             if (o.RowAppearance != null) o.RowAppearance.ApplyTo(_view.RowsDefaultCellStyle);
             if (o.HeaderAppearance != null)
@@ -811,7 +734,7 @@ namespace Infragistics.Win.UltraWinGrid
             }
             if (o.ActiveRowAppearance != null)
             {
-                if (!o.ActiveRowAppearance.BackColor.IsEmpty) _view.DefaultCellStyle.SelectionBackColor = o.ActiveRowAppearance.BackColor;
+                if (o.ActiveRowAppearance.BackColor.A == 255) _view.DefaultCellStyle.SelectionBackColor = o.ActiveRowAppearance.BackColor;
                 if (!o.ActiveRowAppearance.ForeColor.IsEmpty) _view.DefaultCellStyle.SelectionForeColor = o.ActiveRowAppearance.ForeColor;
             }
             ShowCaption();
@@ -850,8 +773,8 @@ namespace Infragistics.Win.UltraWinGrid
 
         internal void ShowRowLook(UltraGridRow row)
         {
-            if (row.GridRow == null) return;
-            foreach (var look in row.Looks) look.ApplyTo(row.GridRow.DefaultCellStyle);
+            if (row.GridRow == null || row.Look == null) return;
+            row.Look.ApplyTo(row.GridRow.DefaultCellStyle);
         }
 
         internal void ShowRowVisibility(UltraGridRow row)
@@ -869,23 +792,10 @@ namespace Infragistics.Win.UltraWinGrid
         internal void SelectRow(UltraGridRow row, bool selected)
         {
             if (row.GridRow == null) return;
+            // The first selection made by the code drops whatever the view chose on its own.
+            if (!_selectionArmed) _view.ClearSelection();
             _selectionArmed = true;
             row.GridRow.Selected = selected;
-        }
-
-        internal void ActivateRow(UltraGridRow row)
-        {
-            if (row.GridRow == null || !row.GridRow.Visible) return;
-            _selectionArmed = true;
-            var column = _view.Columns.Cast<DataGridViewColumn>().FirstOrDefault(c => c.Visible);
-            if (column != null) _view.CurrentCell = row.GridRow.Cells[column.Index];
-        }
-
-        internal void ActivateCell(UltraGridCell cell)
-        {
-            if (cell.Row.GridRow == null || cell.Column.GridColumn == null || !cell.Column.GridColumn.Visible) return;
-            _selectionArmed = true;
-            _view.CurrentCell = cell.Row.GridRow.Cells[cell.Column.GridColumn.Index];
         }
 
         private List<UltraGridRow> SelectedRows()
@@ -926,7 +836,7 @@ namespace Infragistics.Win.UltraWinGrid
             if (cell == null) return;
             var value = _view.Rows[e.RowIndex].Cells[e.ColumnIndex].Value;
             cell.SetValue(value == DBNull.Value ? null : value, true);
-            OnInitializeRow(new InitializeRowEventArgs(cell.Row, true));
+            OnInitializeRow(new InitializeRowEventArgs(cell.Row));
         }
 
         private void View_CellPainting(object sender, DataGridViewCellPaintingEventArgs e)
@@ -953,13 +863,5 @@ namespace Infragistics.Win.UltraWinGrid
         protected virtual void OnClickCell(ClickCellEventArgs e) { ClickCell?.Invoke(this, e); }
 
         protected virtual void OnClickCellButton(CellEventArgs e) { ClickCellButton?.Invoke(this, e); }
-
-        /// <summary>Clicks a cell as the user would (the row becomes the selected one).</summary>
-        internal void PerformClick(UltraGridCell cell)
-        {
-            SelectRow(cell.Row, true);
-            OnClickCell(new ClickCellEventArgs(cell));
-            if (cell.Column.Style == ColumnStyle.Button) OnClickCellButton(new CellEventArgs(cell));
-        }
     }
 }

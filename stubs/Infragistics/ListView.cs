@@ -14,10 +14,7 @@ namespace Infragistics.Win.UltraWinListView
 
     public enum CheckBoxStyle { None, CheckBox, TriStateCheckBox, RadioButton }
 
-    public class UltraListViewSubItem
-    {
-        public object Value { get; set; }
-    }
+    public class UltraListViewSubItem { }
 
     /// <summary>One item: a key, the value it shows, its check state and a Tag.</summary>
     public class UltraListViewItem
@@ -27,11 +24,6 @@ namespace Infragistics.Win.UltraWinListView
         public UltraListViewItem() { }
 
         public UltraListViewItem(object value, UltraListViewSubItem[] subItems, Appearance appearance)
-        {
-            Value = value;
-        }
-
-        public UltraListViewItem(object value, object[] subItemValues)
         {
             Value = value;
         }
@@ -69,12 +61,6 @@ namespace Infragistics.Win.UltraWinListView
 
         internal UltraListViewItemsCollection(UltraListView owner) { _owner = owner; }
 
-        public int Count { get { return _items.Count; } }
-
-        public UltraListViewItem this[int index] { get { return _items[index]; } }
-
-        public UltraListViewItem this[string key] { get { return _items.FirstOrDefault(i => i.Key == key); } }
-
         public UltraListViewItem Add(string key, object value)
         {
             var item = new UltraListViewItem { Key = key, Value = value };
@@ -107,8 +93,6 @@ namespace Infragistics.Win.UltraWinListView
         internal CheckedItemsCollection(UltraListView owner) { _owner = owner; }
 
         private IEnumerable<UltraListViewItem> Items { get { return _owner.Items.Where(i => i.CheckState == CheckState.Checked); } }
-
-        public int Count { get { return Items.Count(); } }
 
         public IEnumerator<UltraListViewItem> GetEnumerator() { return Items.ToList().GetEnumerator(); }
 

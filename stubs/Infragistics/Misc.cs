@@ -81,8 +81,6 @@ namespace Infragistics.Win.Misc
             set { _useFlatMode = value; FlatStyle = value == DefaultableBoolean.True ? FlatStyle.Flat : FlatStyle.Standard; }
         }
 
-        public UIElementButtonStyle ButtonStyle { get; set; }
-
         private void ApplyAppearance()
         {
             if (!_appearance.HasValue) return;
@@ -98,23 +96,12 @@ namespace Infragistics.Win.Misc
         }
     }
 
-    public enum UIElementButtonStyle { Default, Flat, Button, Button3D, Borderless }
-
     /// <summary>A group box.</summary>
     public class UltraGroupBox : GroupBox, System.ComponentModel.ISupportInitialize
     {
         public void BeginInit() { }
 
         public void EndInit() { }
-
-        private readonly AppearanceHolder _appearance;
-
-        public UltraGroupBox()
-        {
-            _appearance = new AppearanceHolder(() => { if (_appearance.HasValue) _appearance.Value.ApplyTo(this); });
-        }
-
-        public Appearance Appearance { get { return _appearance.Value; } set { _appearance.Value = value; } }
     }
 
     /// <summary>The inner area of an UltraPanel that holds its child controls.</summary>
@@ -129,19 +116,15 @@ namespace Infragistics.Win.Misc
     /// <summary>A panel whose children live in its ClientArea.</summary>
     public class UltraPanel : Panel
     {
-        private readonly AppearanceHolder _appearance;
         private UIElementBorderStyle _borderStyle;
 
         public UltraPanel()
         {
             ClientArea = new UltraPanelClientArea();
             Controls.Add(ClientArea);
-            _appearance = new AppearanceHolder(() => { if (_appearance.HasValue) _appearance.Value.ApplyTo(this); });
         }
 
         public UltraPanelClientArea ClientArea { get; }
-
-        public Appearance Appearance { get { return _appearance.Value; } set { _appearance.Value = value; } }
 
         public new UIElementBorderStyle BorderStyle
         {

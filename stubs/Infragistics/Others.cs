@@ -14,8 +14,6 @@ namespace Infragistics.Win.UltraWinForm
     /// <summary>Gives its form a styled frame; here the form keeps its own Windows frame.</summary>
     public class UltraFormManager : Component, ISupportInitialize
     {
-        public UltraFormManager() { }
-
         public UltraFormManager(IContainer container)
         {
             if (container != null) container.Add(this);
@@ -103,26 +101,6 @@ namespace Infragistics.Win.UltraWinMaskedEdit
             get { return _borderStyle; }
             set { _borderStyle = value; base.BorderStyle = Borders.ToWinForms(value == UIElementBorderStyle.None ? UIElementBorderStyle.Solid : value); }
         }
-
-        /// <summary>The text as typed; with a date mask, the date it makes (or null).</summary>
-        public object Value
-        {
-            get
-            {
-                if (EditAs == EditAsType.Date || EditAs == EditAsType.DateTime)
-                {
-                    DateTime date;
-                    if (DateTime.TryParseExact(Text, "dd/MM/yyyy", CultureInfo.InvariantCulture, DateTimeStyles.None, out date)) return date;
-                    return null;
-                }
-                return Text;
-            }
-            set
-            {
-                if (value is DateTime) Text = ((DateTime)value).ToString("dd/MM/yyyy", CultureInfo.InvariantCulture);
-                else Text = value == null ? string.Empty : value.ToString();
-            }
-        }
     }
 }
 
@@ -131,14 +109,11 @@ namespace Infragistics.Win.UltraWinSchedule
     namespace CalendarCombo
     {
         /// <summary>A button under the drop-down calendar (e.g. Today).</summary>
-        public class DateButton
-        {
-            public string Caption { get; set; }
-        }
+        public class DateButton { }
     }
 
     /// <summary>
-    /// A date picker. Value is the chosen date (null when cleared); Text is that date in Format.
+    /// A date picker; its Text is the chosen date in Format.
     /// </summary>
     public class UltraCalendarCombo : DateTimePicker, ISupportInitialize
     {
@@ -172,17 +147,17 @@ namespace Infragistics.Win.UltraWinSchedule
 
         public int NonAutoSizeHeight { get; set; }
 
-        public new object Value
+        /// <summary>The chosen date written in Format; setting it takes a date written that way (or in the culture's way).</summary>
+        public override string Text
         {
-            get { return base.Value; }
+            get { return Value.ToString(string.IsNullOrEmpty(_format) ? "d" : _format, string.IsNullOrEmpty(_format) ? CultureInfo.CurrentCulture : CultureInfo.InvariantCulture); }
             set
             {
-                if (value == null || value == DBNull.Value) return;
-                base.Value = Convert.ToDateTime(value);
+                DateTime date;
+                if (!string.IsNullOrEmpty(_format) && DateTime.TryParseExact(value, _format, CultureInfo.InvariantCulture, DateTimeStyles.None, out date)) Value = date;
+                else if (DateTime.TryParse(value, CultureInfo.CurrentCulture, DateTimeStyles.None, out date)) Value = date;
             }
         }
-
-        public DateTime DateValue { get { return base.Value.Date; } }
     }
 }
 
@@ -232,11 +207,6 @@ namespace Infragistics.Win.AppStyling
             if (stream == null) return false;
             using (var copy = new MemoryStream()) stream.CopyTo(copy);
             return true;
-        }
-
-        public static bool Load(string fileName)
-        {
-            using (var stream = File.OpenRead(fileName)) return Load(stream);
         }
     }
 }

@@ -28,7 +28,7 @@ namespace Infragistics.Win.UltraWinTabControl
             Dock = DockStyle.Fill;
         }
 
-        public UltraTab Tab { get; internal set; }
+        internal UltraTab Tab { get; set; }
     }
 
     /// <summary>The panel of controls shown on every tab.</summary>
@@ -47,12 +47,6 @@ namespace Infragistics.Win.UltraWinTabControl
         private UltraTabPageControl _tabPage;
         private bool _visible = true;
 
-        public UltraTab() { }
-
-        public UltraTab(string key) { Key = key; }
-
-        public string Key { get; set; }
-
         public string Text
         {
             get { return _text; }
@@ -67,25 +61,16 @@ namespace Infragistics.Win.UltraWinTabControl
 
         public Appearance Appearance { get; set; }
 
+        /// <summary>A hidden tab keeps its place (and Index) but shows no header.</summary>
         public bool Visible
         {
             get { return _visible; }
             set { _visible = value; TabControl?.RefreshHeaders(); }
         }
 
-        public bool Enabled { get; set; } = true;
-
-        public object Tag { get; set; }
-
         public int Index { get { return TabControl == null ? -1 : TabControl.Tabs.IndexOf(this); } }
 
-        public UltraTabControl TabControl { get; internal set; }
-
-        public bool Selected
-        {
-            get { return TabControl != null && TabControl.SelectedTab == this; }
-            set { if (value && TabControl != null) TabControl.SelectedTab = this; }
-        }
+        internal UltraTabControl TabControl { get; set; }
     }
 
     public class UltraTabsCollection : IEnumerable<UltraTab>
@@ -99,23 +84,7 @@ namespace Infragistics.Win.UltraWinTabControl
 
         public UltraTab this[int index] { get { return _tabs[index]; } }
 
-        public UltraTab this[string key] { get { return _tabs.FirstOrDefault(t => t.Key == key); } }
-
-        public int IndexOf(UltraTab tab) { return _tabs.IndexOf(tab); }
-
-        public void Add(UltraTab tab)
-        {
-            tab.TabControl = _owner;
-            _tabs.Add(tab);
-            _owner.TabsChanged();
-        }
-
-        public UltraTab Add(string key, string text)
-        {
-            var tab = new UltraTab(key) { Text = text };
-            Add(tab);
-            return tab;
-        }
+        internal int IndexOf(UltraTab tab) { return _tabs.IndexOf(tab); }
 
         public void AddRange(UltraTab[] tabs)
         {
@@ -132,18 +101,7 @@ namespace Infragistics.Win.UltraWinTabControl
         IEnumerator IEnumerable.GetEnumerator() { return GetEnumerator(); }
     }
 
-    public class SelectedTabChangedEventArgs : EventArgs
-    {
-        public SelectedTabChangedEventArgs(UltraTab previousSelectedTab, UltraTab tab)
-        {
-            PreviousSelectedTab = previousSelectedTab;
-            Tab = tab;
-        }
-
-        public UltraTab PreviousSelectedTab { get; }
-
-        public UltraTab Tab { get; }
-    }
+    public class SelectedTabChangedEventArgs : EventArgs { }
 
     public delegate void SelectedTabChangedEventHandler(object sender, SelectedTabChangedEventArgs e);
 
@@ -179,8 +137,6 @@ namespace Infragistics.Win.UltraWinTabControl
 
         public UltraTabsCollection Tabs { get; }
 
-        public Appearance Appearance { get; set; }
-
         public UltraTabSharedControlsPage SharedControlsPage
         {
             get { return _shared; }
@@ -207,17 +163,10 @@ namespace Infragistics.Win.UltraWinTabControl
             set
             {
                 if (value == _selected || (value != null && value.TabControl != this)) return;
-                var previous = _selected;
                 _selected = value;
                 ShowSelected();
-                OnSelectedTabChanged(new SelectedTabChangedEventArgs(previous, value));
+                OnSelectedTabChanged(new SelectedTabChangedEventArgs());
             }
-        }
-
-        public UltraTab ActiveTab
-        {
-            get { return _selected; }
-            set { SelectedTab = value; }
         }
 
         public void BeginInit() { }
@@ -298,8 +247,7 @@ namespace Infragistics.Win.UltraWinTabControl
                 if (vertical) header.Size = new Size(120, 28);
                 header.Click += (s, e) =>
                 {
-                    var t = (UltraTab)((Control)s).Tag;
-                    if (t.Enabled) SelectedTab = t;
+                    SelectedTab = (UltraTab)((Control)s).Tag;
                 };
                 _headers.Controls.Add(header);
             }

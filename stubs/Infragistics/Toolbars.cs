@@ -42,7 +42,7 @@ namespace Infragistics.Win.UltraWinToolbars
     public class SharedProps
     {
         private string _caption;
-        private bool _enabled = true, _visible = true;
+        private bool _enabled = true;
         internal event EventHandler Changed;
 
         public SharedProps()
@@ -57,10 +57,6 @@ namespace Infragistics.Win.UltraWinToolbars
 
         public bool Enabled { get { return _enabled; } set { _enabled = value; OnChanged(); } }
 
-        public bool Visible { get { return _visible; } set { _visible = value; OnChanged(); } }
-
-        public string ToolTipText { get; set; }
-
         public AppearancesHolder AppearancesSmall { get; } = new AppearancesHolder();
 
         public AppearancesHolder AppearancesLarge { get; } = new AppearancesHolder();
@@ -72,8 +68,6 @@ namespace Infragistics.Win.UltraWinToolbars
         public bool IsFirstInGroup { get; set; }
 
         public RibbonToolSize PreferredSizeOnRibbon { get; set; }
-
-        public string Caption { get; set; }
     }
 
     /// <summary>
@@ -111,10 +105,10 @@ namespace Infragistics.Win.UltraWinToolbars
 
         public InstanceProps InstanceProps { get; } = new InstanceProps();
 
-        /// <summary>The caption shown: this placement's own, else the shared one.</summary>
+        /// <summary>The caption shown: the one shared by the tools of this key.</summary>
         public string CaptionResolved
         {
-            get { return InstanceProps.Caption ?? SharedProps.Caption ?? string.Empty; }
+            get { return SharedProps.Caption ?? string.Empty; }
         }
 
         private object _tag;
@@ -123,8 +117,6 @@ namespace Infragistics.Win.UltraWinToolbars
             get { var root = Root; return root == this ? _tag : root.Tag; }
             set { var root = Root; if (root == this) _tag = value; else root.Tag = value; }
         }
-
-        public bool EnabledResolved { get { return SharedProps.Enabled; } }
 
         internal event EventHandler ValueChanged;
 
@@ -140,12 +132,9 @@ namespace Infragistics.Win.UltraWinToolbars
             Action refresh = () =>
             {
                 var shared = SharedProps;
-                if (!(item is ToolStripControlHost)) item.Text = CaptionResolved;
+                if (!(item is ToolStripControlHost) && !(item.Tag is TextBoxTool)) item.Text = CaptionResolved;
                 // A disabled text box tool still shows its text: it only can't be changed.
-                if (item is ToolStripTextBox) ((ToolStripTextBox)item).ReadOnly = true;
-                else item.Enabled = shared.Enabled;
-                item.Visible = shared.Visible;
-                item.ToolTipText = shared.ToolTipText;
+                if (!(item.Tag is TextBoxTool)) item.Enabled = shared.Enabled;
                 var image = large ? shared.AppearancesLarge.Image ?? shared.AppearancesSmall.Image : shared.AppearancesSmall.Image ?? shared.AppearancesLarge.Image;
                 if (image != null)
                 {
@@ -230,9 +219,8 @@ namespace Infragistics.Win.UltraWinToolbars
 
         internal override ToolStripItem CreateItem()
         {
-            var item = new ToolStripTextBox { Tag = this, ReadOnly = true, BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle, Width = 160 };
-            // A hosted control left to the finalizer lays out its strip again off the UI thread; it goes with its form instead.
-            GC.SuppressFinalize(item);
+            // The box shows the tool's text; the program sets it, the user only reads it.
+            var item = new ToolStripStatusLabel { Tag = this, AutoSize = false, Width = 160, TextAlign = ContentAlignment.MiddleLeft, BorderSides = ToolStripStatusLabelBorderSides.All, BorderStyle = Border3DStyle.SunkenOuter, BackColor = SystemColors.Window };
             Bind(item, false);
             item.Text = Text;
             SubscribeValueChanged((s, e) => { if (!item.IsDisposed) item.Text = Text; });
@@ -295,7 +283,7 @@ namespace Infragistics.Win.UltraWinToolbars
 
         internal override ToolStripItem CreateItem()
         {
-            var item = new ToolStripComboBox { Tag = this, DropDownStyle = ComboBoxStyle.DropDownList, Width = 160 };
+            var item = new ToolStripComboBox { Tag = this, DropDownStyle = ComboBoxStyle.DropDownList, AutoSize = false, Width = 160 };
             // A hosted control left to the finalizer lays out its strip again off the UI thread; it goes with its form instead.
             GC.SuppressFinalize(item);
             Bind(item, false);
@@ -330,12 +318,6 @@ namespace Infragistics.Win.UltraWinToolbars
 
         public void AddRange(ToolBase[] tools) { _tools.AddRange(tools); }
 
-        public void Add(ToolBase tool) { _tools.Add(tool); }
-
-        public int Count { get { return _tools.Count; } }
-
-        public ToolBase this[int index] { get { return _tools[index]; } }
-
         public ToolBase this[string key]
         {
             get
@@ -345,8 +327,6 @@ namespace Infragistics.Win.UltraWinToolbars
                 return tool;
             }
         }
-
-        public bool Exists(string key) { return Find(key) != null; }
 
         /// <summary>The tool of that key; keys are matched exactly first, then regardless of case.</summary>
         internal ToolBase Find(string key)
@@ -361,9 +341,7 @@ namespace Infragistics.Win.UltraWinToolbars
 
     public class RibbonGroup
     {
-        public RibbonGroup(string key) { Key = key; Caption = key; }
-
-        public string Key { get; }
+        public RibbonGroup(string key) { Caption = key; }
 
         public string Caption { get; set; }
 
@@ -377,13 +355,9 @@ namespace Infragistics.Win.UltraWinToolbars
 
     public class RibbonTab
     {
-        public RibbonTab(string key) { Key = key; Caption = key; }
-
-        public string Key { get; }
+        public RibbonTab(string key) { Caption = key; }
 
         public string Caption { get; set; }
-
-        public bool Visible { get; set; } = true;
 
         public RibbonGroupCollection Groups { get; } = new RibbonGroupCollection();
     }
@@ -431,8 +405,6 @@ namespace Infragistics.Win.UltraWinToolbars
     {
         private readonly List<UltraToolbarsDockArea> _dockAreas = new List<UltraToolbarsDockArea>();
         private bool _initializing;
-
-        public UltraToolbarsManager() { }
 
         public UltraToolbarsManager(IContainer container)
         {
@@ -496,9 +468,8 @@ namespace Infragistics.Win.UltraWinToolbars
             var tabs = new TabControl { Dock = DockStyle.Top, Height = 96 };
             foreach (var ribbonTab in Ribbon.NonInheritedRibbonTabs)
             {
-                if (!ribbonTab.Visible) continue;
                 var page = new TabPage(ribbonTab.Caption) { Tag = ribbonTab };
-                var strip = new ToolStrip { Dock = DockStyle.Fill, GripStyle = ToolStripGripStyle.Hidden, ImageScalingSize = new Size(24, 24), Stretch = true };
+                var strip = new ToolStrip { Dock = DockStyle.Fill, GripStyle = ToolStripGripStyle.Hidden, ImageScalingSize = new Size(24, 24), LayoutStyle = ToolStripLayoutStyle.Flow };
                 bool firstGroup = true;
                 foreach (var group in ribbonTab.Groups)
                 {

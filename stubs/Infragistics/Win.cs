@@ -38,18 +38,13 @@ namespace Infragistics.Win
         internal event EventHandler Changed;
         private string _name;
         private float _size;
-        private DefaultableBoolean _bold;
         public string Name { get { return _name; } set { _name = value; Changed?.Invoke(this, EventArgs.Empty); } }
         public float SizeInPoints { get { return _size; } set { _size = value; Changed?.Invoke(this, EventArgs.Empty); } }
-        public DefaultableBoolean Bold { get { return _bold; } set { _bold = value; Changed?.Invoke(this, EventArgs.Empty); } }
 
         internal Font Resolve(Font baseFont)
         {
-            if (string.IsNullOrEmpty(_name) && _size <= 0 && _bold == DefaultableBoolean.Default) return null;
-            var style = baseFont.Style;
-            if (_bold == DefaultableBoolean.True) style |= FontStyle.Bold;
-            if (_bold == DefaultableBoolean.False) style &= ~FontStyle.Bold;
-            return new Font(string.IsNullOrEmpty(_name) ? baseFont.FontFamily.Name : _name, _size > 0 ? _size : baseFont.SizeInPoints, style);
+            if (string.IsNullOrEmpty(_name) && _size <= 0) return null;
+            return new Font(string.IsNullOrEmpty(_name) ? baseFont.FontFamily.Name : _name, _size > 0 ? _size : baseFont.SizeInPoints, baseFont.Style);
         }
     }
 
@@ -68,8 +63,6 @@ namespace Infragistics.Win
 
         public Appearance() { }
 
-        public Appearance(string key) { }
-
         private void OnChanged() { Changed?.Invoke(this, EventArgs.Empty); }
 
         public Color BackColor { get { return _backColor; } set { _backColor = value; OnChanged(); } }
@@ -81,8 +74,8 @@ namespace Infragistics.Win
         public object Image { get { return _image; } set { _image = value; OnChanged(); } }
         public HAlign ImageHAlign { get { return _imageHAlign; } set { _imageHAlign = value; OnChanged(); } }
         public VAlign ImageVAlign { get { return _imageVAlign; } set { _imageVAlign = value; OnChanged(); } }
-        public HAlign TextHAlign { get { return _textHAlign; } set { _textHAlign = value; OnChanged(); } }
-        public VAlign TextVAlign { get { return _textVAlign; } set { _textVAlign = value; OnChanged(); } }
+        internal HAlign TextHAlign { get { return _textHAlign; } set { _textHAlign = value; OnChanged(); } }
+        internal VAlign TextVAlign { get { return _textVAlign; } set { _textVAlign = value; OnChanged(); } }
         public TextTrimming TextTrimming { get; set; }
 
         public string TextHAlignAsString
@@ -127,7 +120,12 @@ namespace Infragistics.Win
         /// <summary>Copies the set properties onto a Windows Forms control.</summary>
         internal void ApplyTo(Control control)
         {
-            if (!_backColor.IsEmpty) control.BackColor = _backColor;
+            if (!_backColor.IsEmpty)
+            {
+                // Some controls (text boxes, lists) can't be see-through; they keep their own colour.
+                try { control.BackColor = _backColor; }
+                catch (ArgumentException) { }
+            }
             if (!_foreColor.IsEmpty) control.ForeColor = _foreColor;
             if (_fontData != null)
             {
@@ -139,7 +137,7 @@ namespace Infragistics.Win
         /// <summary>Copies the set properties onto a grid cell style.</summary>
         internal void ApplyTo(DataGridViewCellStyle style)
         {
-            if (!_backColor.IsEmpty) style.BackColor = _backColor;
+            if (!_backColor.IsEmpty && _backColor.A == 255) style.BackColor = _backColor;
             if (!_foreColor.IsEmpty) style.ForeColor = _foreColor;
             var align = TextAlign;
             if (align.HasValue) style.Alignment = ToGridAlignment(align.Value);
@@ -185,8 +183,6 @@ namespace Infragistics.Win
     {
         public ValueListItem() { }
 
-        public ValueListItem(object dataValue) { DataValue = dataValue; }
-
         public ValueListItem(object dataValue, string displayText)
         {
             DataValue = dataValue;
@@ -206,8 +202,6 @@ namespace Infragistics.Win
 
         public Appearance Appearance { get; set; }
 
-        public object Tag { get; set; }
-
         /// <summary>The object of the bound data source this item stands for, if any.</summary>
         public object ListObject { get; internal set; }
 
@@ -220,25 +214,9 @@ namespace Infragistics.Win
 
         public new void Add(ValueListItem item) { base.Add(item); Changed?.Invoke(this, EventArgs.Empty); }
 
-        public ValueListItem Add(object dataValue, string displayText)
-        {
-            var item = new ValueListItem(dataValue, displayText);
-            Add(item);
-            return item;
-        }
-
-        public ValueListItem Add(object dataValue)
-        {
-            var item = new ValueListItem(dataValue);
-            Add(item);
-            return item;
-        }
-
         public new void AddRange(IEnumerable<ValueListItem> items) { base.AddRange(items); Changed?.Invoke(this, EventArgs.Empty); }
 
         public new void Clear() { base.Clear(); Changed?.Invoke(this, EventArgs.Empty); }
-
-        public new void RemoveAt(int index) { base.RemoveAt(index); Changed?.Invoke(this, EventArgs.Empty); }
     }
 
     /// <summary>A list of value/text items shared by combos and tools.</summary>
