@@ -136,9 +136,10 @@ namespace Infragistics.Win.UltraWinEditors
             set { _box.Text = value ?? string.Empty; }
         }
 
+        /// <summary>An empty editor has no value.</summary>
         public object Value
         {
-            get { return _box.Text; }
+            get { return _box.Text.Length == 0 ? null : _box.Text; }
             set { _box.Text = value == null || value == DBNull.Value ? string.Empty : value.ToString(); }
         }
 
@@ -283,7 +284,6 @@ namespace Infragistics.Win.UltraWinEditors
 
         private void FillBase()
         {
-            var previous = Value;
             _filling = true;
             try
             {
@@ -293,7 +293,6 @@ namespace Infragistics.Win.UltraWinEditors
                 if (_dropDownStyle != DropDownStyle.DropDownList) base.Text = string.Empty;
             }
             finally { _filling = false; }
-            if (previous != null && !(previous is string && (string)previous == string.Empty)) OnValueChanged(EventArgs.Empty);
         }
 
         public new DropDownStyle DropDownStyle

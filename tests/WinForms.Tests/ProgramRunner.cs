@@ -60,17 +60,49 @@ namespace WinForms.Tests
         /// Runs Program.Main; each step is tried on every tick until it returns true, then the next.
         /// After the last step the program is closed. Rethrows a step's exception.
         /// </summary>
+        private static Exception failure;
+
+        /// <summary>Ends the run with this exception (for actions run outside a step).</summary>
+        public static void Fail(Exception ex)
+        {
+            if (failure == null) failure = ex;
+        }
+
+        // Every run uses one STA thread: Mono's WinForms keeps per-process state (the synchronization
+        // context BackgroundWorker reports through) tied to the first thread that shows a form.
+        private static readonly System.Collections.Concurrent.BlockingCollection<Action> _runs = new System.Collections.Concurrent.BlockingCollection<Action>();
+        private static Thread _uiThread;
+
+        private static void StartUiThread()
+        {
+            lock (_lock)
+            {
+                if (_uiThread != null) return;
+                _uiThread = new Thread(() =>
+                {
+                    // An exception a handler lets out fails the test instead of showing Mono's dialog.
+                    Application.ThreadException += (s, e) => Fail(e.Exception);
+                    foreach (var run in _runs.GetConsumingEnumerable()) run();
+                }) { IsBackground = true };
+                _uiThread.SetApartmentState(ApartmentState.STA);
+                _uiThread.Start();
+            }
+        }
+
         public static void Run(params Func<bool>[] steps)
         {
             EnsureDatabase();
-            Exception failure = null;
-            var thread = new Thread(() =>
+            StartUiThread();
+            failure = null;
+            var done = new ManualResetEventSlim();
+            _runs.Add(() =>
             {
                 int index = 0;
                 var timer = new System.Windows.Forms.Timer { Interval = 100 };
-                DateTime deadline = DateTime.Now.AddSeconds(60);
+                DateTime deadline = DateTime.Now.AddSeconds(30);
                 timer.Tick += (s, e) =>
                 {
+                    if (failure != null) index = steps.Length;
                     if (index >= steps.Length) { CloseNext(); return; }
                     try
                     {
@@ -79,18 +111,24 @@ namespace WinForms.Tests
                     }
                     catch (Exception ex)
                     {
-                        failure = ex;
+                        Fail(ex is TargetInvocationException && ex.InnerException != null ? ex.InnerException : ex);
                         index = steps.Length;
                     }
                 };
                 timer.Start();
-                MethodInfo main = typeof(MDIForm).Assembly.EntryPoint;
-                main.Invoke(null, main.GetParameters().Length == 0 ? null : new object[] { new string[0] });
-                timer.Dispose();
+                try
+                {
+                    MethodInfo main = typeof(MDIForm).Assembly.EntryPoint;
+                    main.Invoke(null, main.GetParameters().Length == 0 ? null : new object[] { new string[0] });
+                }
+                catch (Exception ex) { Fail(ex); }
+                finally
+                {
+                    timer.Dispose();
+                    done.Set();
+                }
             });
-            thread.SetApartmentState(ApartmentState.STA);
-            thread.Start();
-            if (!thread.Join(TimeSpan.FromSeconds(120))) throw new TimeoutException("the program did not end");
+            if (!done.Wait(TimeSpan.FromSeconds(120))) throw new TimeoutException("the program did not end");
             if (failure != null) throw new Exception("step failed: " + failure.Message, failure);
         }
 
@@ -102,6 +140,9 @@ namespace WinForms.Tests
         {
             var box = MessageBox;
             if (box != null) { box.Close(); return; }
+            // Modal dialogs, then windows owned by a form (such as a report preview).
+            var dialog = Application.OpenForms.Cast<Form>().LastOrDefault(f => f.Visible && (f.Modal || f.Owner != null) && !(f is LoginForm));
+            if (dialog != null) { dialog.Close(); return; }
             var login = Login;
             if (login != null) { Field<UltraButton>(login, "uBtnClose").PerformClick(); return; }
             var mdi = Mdi;

@@ -1,0 +1,53 @@
+using System;
+using System.Collections.Generic;
+using System.Linq;
+using CMS;
+using Infragistics.Win.UltraWinEditors;
+using Infragistics.Win.UltraWinGrid;
+using SELRADEX.Services;
+using Xunit;
+
+namespace WinForms.Tests
+{
+    /// <summary>Ribbon "Approved Customers": a customer's distributorship opened from the list, changed and saved.</summary>
+    public class ApprovedCustomerTests
+    {
+        [Fact]
+        public void OpenedDistributorshipShowsItsRecordAndSavesChanges()
+        {
+            Data.Customer("Opened Customer Traders", "OPNCT1234K", 125000m);
+            long id = DistributorService.GetByPANNo("OPNCT1234K").ID;
+            string shownName = null, shownPan = null;
+            object shownLimit = null;
+            var messages = new List<string>();
+            ProgramRunner.Run(Ui.LoginAsAdmin().Concat(new Func<bool>[]
+            {
+                () => Ui.Tool("Approved Customers"),
+                () =>
+                {
+                    var view = Ui.Child<ApprovedCustomerViewForm>();
+                    if (view == null) return false;
+                    var row = ProgramRunner.Field<UltraGrid>(view, "ugResult").Rows.First(r => id.Equals(r.Cells["ID"].Value));
+                    shownLimit = row.Cells["ApprovedCreditLimit"].Value;
+                    row.Selected = true;
+                    return Ui.Click(view, "uBtnEdit");
+                },
+                () =>
+                {
+                    var editor = Ui.Child<BrandApprovedDistributorshipEditorForm>();
+                    if (editor == null) return false;
+                    shownName = ProgramRunner.Field<UltraTextEditor>(editor, "uTxtOrganizationName").Text;
+                    shownPan = ProgramRunner.Field<UltraTextEditor>(editor, "uTxtPANNo").Text;
+                    ProgramRunner.Field<UltraTextEditor>(editor, "uTxtAuthorizedPersonName").Text = "S. Das";
+                    return Ui.Click(editor, "uBtnSave");
+                },
+                () => { var m = Ui.Answer("Yes"); if (m != null) messages.Add(m); return Ui.Child<BrandApprovedDistributorshipEditorForm>() == null && ProgramRunner.MessageBox == null; },
+            }).ToArray());
+            Assert.Equal(125000m, shownLimit);
+            Assert.Equal("Opened Customer Traders", shownName);
+            Assert.Equal("OPNCT1234K", shownPan);
+            Assert.Equal("Information saved successfully.", messages.Last());
+            Assert.Equal("S. Das", DistributorService.GetById(id).AuthorizedPersonName);
+        }
+    }
+}

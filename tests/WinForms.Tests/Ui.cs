@@ -1,0 +1,80 @@
+using System;
+using System.Linq;
+using System.Reflection;
+using System.Windows.Forms;
+using CMS;
+using Infragistics.Win.Misc;
+using Infragistics.Win.UltraWinToolbars;
+
+namespace WinForms.Tests
+{
+    /// <summary>Steps for ProgramRunner.Run that drive the program as a user would.</summary>
+    public static class Ui
+    {
+        /// <summary>Logs in as the seeded administrator and waits for the main window.</summary>
+        public static Func<bool>[] LoginAsAdmin()
+        {
+            return new Func<bool>[]
+            {
+                () => ProgramRunner.SubmitLogin("admin", "admin123"),
+                () => ProgramRunner.Login == null && ProgramRunner.Mdi != null && ProgramRunner.Mdi.Visible
+            };
+        }
+
+        /// <summary>Raises the ribbon's ToolClick for the tool with this caption, as a click on it does.</summary>
+        public static bool Tool(string caption)
+        {
+            var mdi = ProgramRunner.Mdi;
+            var tool = mdi.mainToolBarManager.Tools.OfType<ButtonTool>().First(t => t.CaptionResolved == caption);
+            var handler = typeof(MDIForm).GetMethod("mainToolBarsManager_ToolClick", BindingFlags.Instance | BindingFlags.NonPublic);
+            Invoke(() => handler.Invoke(mdi, new object[] { mdi.mainToolBarManager, new ToolClickEventArgs(tool) }));
+            return true;
+        }
+
+        /// <summary>The open MDI child (or owned form) of this type, if any.</summary>
+        public static T Child<T>() where T : Form
+        {
+            return Application.OpenForms.OfType<T>().FirstOrDefault(f => f.Visible);
+        }
+
+        /// <summary>Clicks a form's button after this tick, so a modal box it shows runs while the timer ticks.</summary>
+        public static bool Click(Form form, string button)
+        {
+            var b = ProgramRunner.Field<UltraButton>(form, button);
+            Invoke(() => b.PerformClick());
+            return true;
+        }
+
+        /// <summary>Runs an action after this tick returns; its exception fails the test.</summary>
+        public static void Invoke(Action action)
+        {
+            ProgramRunner.Mdi.BeginInvoke((Action)(() =>
+            {
+                try { action(); }
+                catch (TargetInvocationException ex) { ProgramRunner.Fail(ex.InnerException); }
+                catch (Exception ex) { ProgramRunner.Fail(ex); }
+            }));
+        }
+
+        /// <summary>Answers the message box shown now with the button of this text; returns its message.</summary>
+        public static string Answer(string button, Action<string> message = null)
+        {
+            var box = ProgramRunner.MessageBox;
+            if (box == null) return null;
+            string text = (string)box.GetType().GetField("msgbox_text", BindingFlags.Instance | BindingFlags.NonPublic).GetValue(box);
+            var b = Descendants(box).OfType<Button>().FirstOrDefault(x => x.Text.Replace("&", "") == button);
+            if (b != null) b.PerformClick(); else box.Close();
+            message?.Invoke(text);
+            return text;
+        }
+
+        public static System.Collections.Generic.IEnumerable<Control> Descendants(Control c)
+        {
+            foreach (Control x in c.Controls)
+            {
+                yield return x;
+                foreach (var y in Descendants(x)) yield return y;
+            }
+        }
+    }
+}
