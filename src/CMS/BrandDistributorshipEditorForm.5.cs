@@ -387,7 +387,7 @@ namespace CMS
                     {
                         _invalidMessage.AppendLine("Please enter the number of 4-wheeler.");
                     }
-                    if (uOptUsedFor2Wheelers.CheckedIndex == -1)
+                    if (uOptUsedFor4Wheelers.CheckedIndex == -1)
                     {
                         _invalidMessage.AppendLine("Please select used for 4-wheeler.");
                     }

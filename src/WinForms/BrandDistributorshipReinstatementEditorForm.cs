@@ -2,7 +2,6 @@ using System;
 using System.Windows.Forms;
 using Infragistics.Win.Misc;
 using Infragistics.Win.UltraWinEditors;
-using SELRADEX.ServerData;
 using SELRADEX.Services;
 using SELRADEX.Utils;
 
@@ -39,25 +38,7 @@ namespace CMS
             DistributorVerifierForm frm = new DistributorVerifierForm();
             if (frm.ShowDialog(this) != DialogResult.OK) return;
 
-            cms_distributor_master lDistributorship = null;
-            using (var db = new SELRADEXEntities())
-            {
-                lDistributorship = db.cms_distributor_master.Find(Id.Value);
-                if (lDistributorship != null && lDistributorship.StatusId == (int)StatusEnum.Approved)
-                {
-                    lDistributorship.IsReinstatement = true;
-                    lDistributorship.CompanyId = (int)Instance.UNIVERSAL_AGRO_CHEMICAL_INDUSTRIES;
-                    lDistributorship.StatusId = (int)StatusEnum.Submitted;
-                    lDistributorship.VerifierID = (long)frm.uCmbVrifier.Value;
-                    lDistributorship.LastUpdatedBy = EmployeeId;
-                    lDistributorship.LastUpdatedOn = DateTime.Now;
-                    db.SaveChanges();
-                }
-                else
-                {
-                    lDistributorship = null;
-                }
-            }
+            var lDistributorship = DistributorService.SaveOrUpdateAsReinstatement(Id.Value, (long)frm.uCmbVrifier.Value, EmployeeId, DateTime.Now);
 
             if (lDistributorship != null)
             {

@@ -49,5 +49,41 @@ namespace WinForms.Tests
             Assert.Equal("Information saved successfully.", messages.Last());
             Assert.Equal("S. Das", DistributorService.GetById(id).AuthorizedPersonName);
         }
+    
+
+        [Fact]
+        public void ReinstatementSendsTheCustomerBackForApprovalWithBothCompanies()
+        {
+            Data.Customer("Reinstated Agro Traders", "RNSTA1234K", 60000m, company: 2);
+            long id = DistributorService.GetByPANNo("RNSTA1234K").ID;
+            string message = null;
+            ProgramRunner.Run(Ui.LoginAsAdmin().Concat(new Func<bool>[]
+            {
+                () => Ui.Tool("Approved Customers"),
+                () =>
+                {
+                    var view = Ui.Child<ApprovedCustomerViewForm>();
+                    if (view == null) return false;
+                    ProgramRunner.Field<UltraGrid>(view, "ugResult").Rows.First(r => id.Equals(r.Cells["ID"].Value)).Selected = true;
+                    return Ui.Click(view, "uBtnAdd");
+                },
+                () => Ui.Child<BrandDistributorshipReinstatementEditorForm>() != null && Ui.Click(Ui.Child<BrandDistributorshipReinstatementEditorForm>(), "uBtnSendForApproval"),
+                () =>
+                {
+                    var verifier = Ui.Child<DistributorVerifierForm>();
+                    if (verifier == null) return false;
+                    verifier.uCmbVrifier.SelectedIndex = 1;
+                    return Ui.Click(verifier, "uBtnSubmit");
+                },
+                () => (message = Ui.Answer("OK")) != null,
+                () => Ui.Child<BrandDistributorshipReinstatementEditorForm>() == null,
+            }).ToArray());
+            Assert.Equal("Information saved successfully.", message);
+            var saved = DistributorService.GetById(id);
+            Assert.Equal((int)StatusEnum.Submitted, saved.StatusId);
+            Assert.True(saved.IsReinstatement);
+            Assert.Equal(1, saved.CompanyId);
+            Assert.Equal(1L, saved.VerifierID);
+        }
     }
 }

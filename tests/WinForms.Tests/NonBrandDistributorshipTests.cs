@@ -1,6 +1,8 @@
 using System;
 using System.Collections.Generic;
+using System.IO;
 using System.Linq;
+using System.Net;
 using CMS;
 using Infragistics.Win.UltraWinEditors;
 using Infragistics.Win.UltraWinGrid;
@@ -46,6 +48,69 @@ namespace WinForms.Tests
             Assert.Equal((int)StatusEnum.Draft, saved.StatusId);
             Assert.Equal("9830099999", saved.cms_distributor_contactinfo.MobileNo);
             Assert.True(listed);
+        }
+    
+
+        [Fact]
+        public void CompleteRequestIsSentToTheChosenVerifierWithItsFiles()
+        {
+            string dir = Path.Combine(Path.GetTempPath(), "winforms-tests-files");
+            Directory.CreateDirectory(dir);
+            var files = new Dictionary<string, string> { { "uTxtPANFile", "pan.pdf" }, { "uTxtGSTCertificateFile", "gst.pdf" }, { "uTxtBlankChequeFile", "cheque.jpg" } };
+            foreach (var file in files) File.WriteAllText(Path.Combine(dir, file.Value), "scan of " + file.Value);
+            var messages = new List<string>();
+            NonBrandDistributorshipEditorForm f = null;
+            var steps = new List<Func<bool>>
+            {
+                () => Ui.Tool("Add Non-Brand Distributor"),
+                () => Ui.Child<NonBrandDistributorshipViewForm>() != null && Ui.Click(Ui.Child<NonBrandDistributorshipViewForm>(), "uBtnAdd"),
+                () =>
+                {
+                    if ((f = Ui.Child<NonBrandDistributorshipEditorForm>()) == null) return false;
+                    var texts = new Dictionary<string, string> { { "uTxtOrganizationName", "Plains Input Store" }, { "uTxtPANNo", "PLNIS1234K" },
+                        { "uTxtRepresentativeName", "B. Roy" }, { "uTxtMobileNo", "9830022222" }, { "uTxtEmail", "broy@example.com" },
+                        { "uTxtPostalAddressStreet", "7 Station Road" }, { "uTxtPostalAddressPO", "Howrah" }, { "uTxtPostalAddressPIN", "711101" },
+                        { "uTxtPlantAddressStreet", "Plot 9" }, { "uTxtPlantAddressPO", "Uluberia" }, { "uTxtPlantAddressPIN", "711316" },
+                        { "uTxtGSTNo", "19PLNIS1234K1Z5" }, { "uTxtPrimaryBankName", "State Bank" }, { "uTxtPrimaryBranchNameWithAddress", "Howrah" },
+                        { "uTxtPrimaryIFSCode", "SBIN0004321" }, { "uTxtPrimaryAccountNo", "9876543210" } };
+                    foreach (var t in texts) ProgramRunner.Field<UltraTextEditor>(f, t.Key).Text = t.Value;
+                    ProgramRunner.Field<UltraOptionSet>(f, "uOptPrimaryAccountType").Value = "Current";
+                    foreach (var c in new[] { "uCmbPostalAddressDistrict", "uCmbPlantAddressDistrict", "uCmbGIC", "uCmbSNR", "uCmbJNR" })
+                        ProgramRunner.Field<UltraComboEditor>(f, c).SelectedIndex = 1;
+                    return true;
+                },
+            };
+            foreach (var file in files)
+            {
+                steps.Add(() => Ui.ClickEditorButton(f, file.Key, "Browse"));
+                steps.Add(() => Ui.ChooseFile(Path.Combine(dir, file.Value)));
+            }
+            steps.AddRange(new Func<bool>[]
+            {
+                () => { Ui.ShowTabOf(f, "uTxtRequiredCreditLimit"); return Ui.Click(f, "uBtnSendForApproval"); },
+                () =>
+                {
+                    var verifier = Ui.Child<DistributorVerifierForm>();
+                    // A warning instead of the verifier dialog means the form found the request incomplete.
+                    if (verifier == null) { var m = Ui.Answer("OK"); if (m != null) throw new Exception(m); return false; }
+                    verifier.uCmbVrifier.SelectedIndex = 1;
+                    return Ui.Click(verifier, "uBtnSubmit");
+                },
+                () => { var m = Ui.Answer("Yes"); if (m != null) messages.Add(m); return Ui.Child<NonBrandDistributorshipEditorForm>() == null && ProgramRunner.MessageBox == null; },
+            });
+            ProgramRunner.Run(Ui.LoginAsAdmin().Concat(steps).ToArray());
+            Assert.Equal("Information saved successfully.", messages.Last());
+            var saved = DistributorService.GetByPANNo("PLNIS1234K");
+            Assert.Equal((int)StatusEnum.Submitted, saved.StatusId);
+            Assert.Equal(1L, saved.VerifierID);
+            Assert.Equal("Plot 9", saved.cms_distributor_addressinfo.PlantAddressStreet);
+            var storage = ConfigurationService.GetValueByKey("CMS_IMAGE_STORAGE");
+            var info = saved.cms_distributor_fileinfo;
+            using (var web = new WebClient())
+            {
+                foreach (var stored in new[] { info.PANFile, info.GSTCertificateFile, info.CancelledChequeFile })
+                    Assert.StartsWith("scan of ", web.DownloadString(storage + stored));
+            }
         }
     }
 }

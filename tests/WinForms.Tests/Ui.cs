@@ -4,6 +4,7 @@ using System.Reflection;
 using System.Windows.Forms;
 using CMS;
 using Infragistics.Win.Misc;
+using Infragistics.Win.UltraWinTabControl;
 using Infragistics.Win.UltraWinToolbars;
 
 namespace WinForms.Tests
@@ -66,6 +67,38 @@ namespace WinForms.Tests
             if (b != null) b.PerformClick(); else box.Close();
             message?.Invoke(text);
             return text;
+        }
+
+        /// <summary>Types this path into the open-file dialog shown now and presses Open; false while none is shown.</summary>
+        public static bool ChooseFile(string path)
+        {
+            var dialog = Application.OpenForms.Cast<Form>().FirstOrDefault(f => f.Visible && f.GetType().Name == "DialogForm");
+            if (dialog == null) return false;
+            // Mono's dialog: the file-name box is the one editable combo box (the folder and type boxes are lists).
+            Descendants(dialog).OfType<ComboBox>().First(c => c.GetType() == typeof(ComboBox) && c.DropDownStyle == ComboBoxStyle.DropDown).Text = path;
+            Descendants(dialog).OfType<Button>().First(b => b.Text.Replace("&", "") == "Open").PerformClick();
+            return true;
+        }
+
+        /// <summary>Brings the tab holding this control of the form to the front, as a user does before using it.</summary>
+        public static void ShowTabOf(Form form, string control)
+        {
+            Control c = ProgramRunner.Field<Control>(form, control);
+            while (c != null && !(c is UltraTabPageControl)) c = c.Parent;
+            if (c == null) return;
+            Control tabs = c.Parent;
+            while (!(tabs is UltraTabControl)) tabs = tabs.Parent;
+            ((UltraTabControl)tabs).SelectedTab = ((UltraTabControl)tabs).Tabs.First(t => t.TabPage == c);
+        }
+
+        /// <summary>Clicks the editor button of this key at the right of a text editor (on its tab).</summary>
+        public static bool ClickEditorButton(Form form, string editor, string key)
+        {
+            ShowTabOf(form, editor);
+            var e = ProgramRunner.Field<Control>(form, editor);
+            var b = Descendants(e).OfType<Button>().First(x => (x.Tag as Infragistics.Win.UltraWinEditors.EditorButton)?.Key == key);
+            Invoke(() => b.PerformClick());
+            return true;
         }
 
         public static System.Collections.Generic.IEnumerable<Control> Descendants(Control c)

@@ -2,6 +2,7 @@ using System;
 using System.Collections.Generic;
 using System.Linq;
 using SELRADEX.ServerData;
+using SELRADEX.Utils;
 
 namespace SELRADEX.Services
 {
@@ -294,6 +295,21 @@ namespace SELRADEX.Services
             d.RejectionReason = reason;
             d.VerifiedBy = employeeId;
             d.VerifiedOn = now;
+            db.SaveChanges();
+            return d;
+        }
+
+        /// <summary>Sends an approved brand customer of company 2 back for approval as a reinstatement with both group companies (CompanyId 1).</summary>
+        public static cms_distributor_master SaveOrUpdateAsReinstatement(long id, long verifierId, long? employeeId, DateTime now)
+        {
+            var db = new SELRADEXEntities();
+            var d = db.cms_distributor_master.Find(id);
+            if (d == null || d.StatusId != (int)StatusEnum.Approved) return null;
+            d.IsReinstatement = true;
+            d.CompanyId = (int)Instance.UNIVERSAL_AGRO_CHEMICAL_INDUSTRIES;
+            d.StatusId = (int)StatusEnum.Submitted;
+            d.VerifierID = verifierId;
+            Touch(d, employeeId, now);
             db.SaveChanges();
             return d;
         }
