@@ -193,6 +193,13 @@ Public NotInheritable Class JobsDriver
         Return DirectCast(forms.GetType().GetProperty(name, Flags).GetValue(forms), Form)
     End Function
 
+    ''' <summary>The form My.Application makes its main form at start (Login).</summary>
+    Public Shared Function MainFormOfApplication() As Form
+        Dim application = App.GetType("My.MyProject").GetProperty("Application", Flags).GetValue(Nothing)
+        application.GetType().GetMethod("OnCreateMainForm", Flags).Invoke(application, Nothing)
+        Return Member(Of Form)(application, "MainForm")
+    End Function
+
     ''' <summary>A designer member of a form (control, menu item, timer) by its name.</summary>
     Public Shared Function Member(Of T)(owner As Object, name As String) As T
         Dim p = owner.GetType().GetProperty(name, Flags)
