@@ -4,26 +4,12 @@ Namespace CMS
 ''' when it loads.
 ''' </summary>
 Public Class SearchCommunication
-    Private Sub SearchCommunication_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        ' CheckedChanged does not fire while the box keeps its state, so the pickers are set here.
+    Private Sub CheckBoxFilterByDate_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckBoxFilterByDate.CheckedChanged, MyBase.Load
+        ' Also on Load: CheckedChanged does not fire while the box keeps its state, so the pickers are set then.
         LabelFROM.Visible = CheckBoxFilterByDate.Checked
         DateTimePickerFROM.Visible = CheckBoxFilterByDate.Checked
         LabelTO.Visible = CheckBoxFilterByDate.Checked
         DateTimePickerTO.Visible = CheckBoxFilterByDate.Checked
-    End Sub
-
-    Private Sub CheckBoxFilterByDate_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckBoxFilterByDate.CheckedChanged
-        If CheckBoxFilterByDate.Checked = True Then
-            LabelFROM.Visible = True
-            DateTimePickerFROM.Visible = True
-            LabelTO.Visible = True
-            DateTimePickerTO.Visible = True
-        Else
-            LabelFROM.Visible = False
-            DateTimePickerFROM.Visible = False
-            LabelTO.Visible = False
-            DateTimePickerTO.Visible = False
-        End If
     End Sub
 
     Private Sub ButtonPrint_Click(sender As System.Object, e As System.EventArgs) Handles ButtonPrint.Click
