@@ -424,7 +424,28 @@ namespace SELRADEX.ServerData
         public DateTime? LastUpdatedOn { get; set; }
     }
 
-    public partial class cms_distributor_selradex
+    /// <summary>The checklist of a group company's own full form and blank cheque, kept alike in cms_distributor_selradex and cms_distributor_elvovel.</summary>
+    public interface IFullFormInfo
+    {
+        string FilledupPage1MandetoryFields { get; set; }
+        string FilledupPage2MandetoryFields { get; set; }
+        string FilledupPage3MandetoryFields { get; set; }
+        string FilledupPage4MandetoryFields { get; set; }
+        string FilledupPage6MandetoryFields { get; set; }
+        string RepresentativeSignatureOnPage1 { get; set; }
+        string RepresentativePhotographOnPage1 { get; set; }
+        string RepresentativeSignatureOnPage6 { get; set; }
+        string BlankCheque3Leaf { get; set; }
+        string BankNameOfBlankCheque { get; set; }
+        string BlankChequeNonCooperativeBank { get; set; }
+        string BlankChequeValidSignature { get; set; }
+        string BlankChequeContainsNoDate { get; set; }
+        string BlankChequeIsNoCrossed { get; set; }
+        long? LastUpdatedBy { get; set; }
+        DateTime? LastUpdatedOn { get; set; }
+    }
+
+    public partial class cms_distributor_selradex : IFullFormInfo
     {
         public long DistributorID { get; set; }
         public string FilledupPage1MandetoryFields { get; set; }
@@ -447,7 +468,7 @@ namespace SELRADEX.ServerData
         public DateTime? LastUpdatedOn { get; set; }
     }
 
-    public partial class cms_distributor_elvovel
+    public partial class cms_distributor_elvovel : IFullFormInfo
     {
         public long DistributorID { get; set; }
         public string FilledupPage1MandetoryFields { get; set; }

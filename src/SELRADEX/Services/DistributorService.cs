@@ -259,25 +259,16 @@ namespace SELRADEX.Services
         public static cms_distributor_master SaveOrUpdateAsApproved(long id, long employeeId, DateTime now)
         {
             var db = new SELRADEXEntities();
-            var d = db.cms_distributor_master.Find(id);
-            if (d == null || d.StatusId != (int)StatusEnum.Submitted) return null;
-            d.StatusId = (int)StatusEnum.Approved;
-            d.RejectionReason = null;
-            d.VerifiedBy = employeeId;
-            d.VerifiedOn = now;
-            db.SaveChanges();
+            var d = Decide(db, id, StatusEnum.Approved, null, employeeId, now);
+            if (d != null) db.SaveChanges();
             return d;
         }
 
         public static cms_distributor_master SaveOrUpdateAsApproved(long id, long employeeId, decimal approvedLimit, string verifierJustification, DateTime now)
         {
             var db = new SELRADEXEntities();
-            var d = db.cms_distributor_master.Find(id);
-            if (d == null || d.StatusId != (int)StatusEnum.Submitted) return null;
-            d.StatusId = (int)StatusEnum.Approved;
-            d.RejectionReason = null;
-            d.VerifiedBy = employeeId;
-            d.VerifiedOn = now;
+            var d = Decide(db, id, StatusEnum.Approved, null, employeeId, now);
+            if (d == null) return null;
             var info = d.cms_distributor_creditlimitinfo;
             if (info == null) d.cms_distributor_creditlimitinfo = info = new cms_distributor_creditlimitinfo { DistributorID = id };
             info.ApprovedLimit = approvedLimit;
@@ -289,13 +280,20 @@ namespace SELRADEX.Services
         public static cms_distributor_master SaveOrUpdateAsRejected(long id, long employeeId, string reason, DateTime now)
         {
             var db = new SELRADEXEntities();
+            var d = Decide(db, id, StatusEnum.Rejected, reason, employeeId, now);
+            if (d != null) db.SaveChanges();
+            return d;
+        }
+
+        /// <summary>The approver's decision on a submitted application (null, unchanged, when it is not submitted); not saved yet.</summary>
+        private static cms_distributor_master Decide(SELRADEXEntities db, long id, StatusEnum status, string rejectionReason, long employeeId, DateTime now)
+        {
             var d = db.cms_distributor_master.Find(id);
             if (d == null || d.StatusId != (int)StatusEnum.Submitted) return null;
-            d.StatusId = (int)StatusEnum.Rejected;
-            d.RejectionReason = reason;
+            d.StatusId = (int)status;
+            d.RejectionReason = rejectionReason;
             d.VerifiedBy = employeeId;
             d.VerifiedOn = now;
-            db.SaveChanges();
             return d;
         }
 
@@ -581,58 +579,54 @@ namespace SELRADEX.Services
 
         public static cms_distributor_selradex SaveOrUpdateSELRADEXInfo(long id, string blankCheque3Leaf, long? employeeId, DateTime now)
         {
-            var db = new SELRADEXEntities();
-            var s = Section(db, id, db.cms_distributor_selradex);
-            if (s == null) return null;
-            s.BlankCheque3Leaf = blankCheque3Leaf;
-            s.LastUpdatedBy = employeeId; s.LastUpdatedOn = now;
-            Save(db, id, employeeId, now);
-            return s;
+            return SaveFullFormInfo(id, db => db.cms_distributor_selradex, s => s.BlankCheque3Leaf = blankCheque3Leaf, employeeId, now);
         }
 
         public static cms_distributor_selradex SaveOrUpdateSELRADEXInfo(long id, string page1, string page2, string page3, string page4, string page6,
             string signatureOnPage1, string photographOnPage1, string signatureOnPage6, string blankCheque3Leaf, string bankNameOfBlankCheque,
             string nonCooperativeBank, string validSignature, string containsNoDate, string isNoCrossed, long? employeeId, DateTime now)
         {
-            var db = new SELRADEXEntities();
-            var s = Section(db, id, db.cms_distributor_selradex);
-            if (s == null) return null;
-            s.FilledupPage1MandetoryFields = page1; s.FilledupPage2MandetoryFields = page2; s.FilledupPage3MandetoryFields = page3;
-            s.FilledupPage4MandetoryFields = page4; s.FilledupPage6MandetoryFields = page6; s.RepresentativeSignatureOnPage1 = signatureOnPage1;
-            s.RepresentativePhotographOnPage1 = photographOnPage1; s.RepresentativeSignatureOnPage6 = signatureOnPage6;
-            s.BlankCheque3Leaf = blankCheque3Leaf; s.BankNameOfBlankCheque = bankNameOfBlankCheque; s.BlankChequeNonCooperativeBank = nonCooperativeBank;
-            s.BlankChequeValidSignature = validSignature; s.BlankChequeContainsNoDate = containsNoDate; s.BlankChequeIsNoCrossed = isNoCrossed;
-            s.LastUpdatedBy = employeeId; s.LastUpdatedOn = now;
-            Save(db, id, employeeId, now);
-            return s;
+            return SaveFullFormInfo(id, db => db.cms_distributor_selradex, s => SetFullFormInfo(s, page1, page2, page3, page4, page6, signatureOnPage1,
+                photographOnPage1, signatureOnPage6, blankCheque3Leaf, bankNameOfBlankCheque, nonCooperativeBank, validSignature, containsNoDate,
+                isNoCrossed), employeeId, now);
         }
 
         public static cms_distributor_elvovel SaveOrUpdateELVOVELInfo(long id, string blankCheque3Leaf, long? employeeId, DateTime now)
         {
-            var db = new SELRADEXEntities();
-            var s = Section(db, id, db.cms_distributor_elvovel);
-            if (s == null) return null;
-            s.BlankCheque3Leaf = blankCheque3Leaf;
-            s.LastUpdatedBy = employeeId; s.LastUpdatedOn = now;
-            Save(db, id, employeeId, now);
-            return s;
+            return SaveFullFormInfo(id, db => db.cms_distributor_elvovel, s => s.BlankCheque3Leaf = blankCheque3Leaf, employeeId, now);
         }
 
         public static cms_distributor_elvovel SaveOrUpdateELVOVELInfo(long id, string page1, string page2, string page3, string page4, string page6,
             string signatureOnPage1, string photographOnPage1, string signatureOnPage6, string blankCheque3Leaf, string bankNameOfBlankCheque,
             string nonCooperativeBank, string validSignature, string containsNoDate, string isNoCrossed, long? employeeId, DateTime now)
         {
+            return SaveFullFormInfo(id, db => db.cms_distributor_elvovel, s => SetFullFormInfo(s, page1, page2, page3, page4, page6, signatureOnPage1,
+                photographOnPage1, signatureOnPage6, blankCheque3Leaf, bankNameOfBlankCheque, nonCooperativeBank, validSignature, containsNoDate,
+                isNoCrossed), employeeId, now);
+        }
+
+        /// <summary>Saves the SELRADEX or ELVOVEL full-form section (set picks which), filled in by fill.</summary>
+        private static T SaveFullFormInfo<T>(long id, Func<SELRADEXEntities, System.Data.Entity.DbSet<T>> set, Action<T> fill, long? employeeId,
+            DateTime now) where T : class, IFullFormInfo, new()
+        {
             var db = new SELRADEXEntities();
-            var s = Section(db, id, db.cms_distributor_elvovel);
+            var s = Section(db, id, set(db));
             if (s == null) return null;
+            fill(s);
+            s.LastUpdatedBy = employeeId; s.LastUpdatedOn = now;
+            Save(db, id, employeeId, now);
+            return s;
+        }
+
+        private static void SetFullFormInfo(IFullFormInfo s, string page1, string page2, string page3, string page4, string page6,
+            string signatureOnPage1, string photographOnPage1, string signatureOnPage6, string blankCheque3Leaf, string bankNameOfBlankCheque,
+            string nonCooperativeBank, string validSignature, string containsNoDate, string isNoCrossed)
+        {
             s.FilledupPage1MandetoryFields = page1; s.FilledupPage2MandetoryFields = page2; s.FilledupPage3MandetoryFields = page3;
             s.FilledupPage4MandetoryFields = page4; s.FilledupPage6MandetoryFields = page6; s.RepresentativeSignatureOnPage1 = signatureOnPage1;
             s.RepresentativePhotographOnPage1 = photographOnPage1; s.RepresentativeSignatureOnPage6 = signatureOnPage6;
             s.BlankCheque3Leaf = blankCheque3Leaf; s.BankNameOfBlankCheque = bankNameOfBlankCheque; s.BlankChequeNonCooperativeBank = nonCooperativeBank;
             s.BlankChequeValidSignature = validSignature; s.BlankChequeContainsNoDate = containsNoDate; s.BlankChequeIsNoCrossed = isNoCrossed;
-            s.LastUpdatedBy = employeeId; s.LastUpdatedOn = now;
-            Save(db, id, employeeId, now);
-            return s;
         }
 
         /// <summary>The uploaded files' names, by slot (0 photo, 1-8 documents, 9-10 SELRADEX, 11-12 ELVOVEL).</summary>
