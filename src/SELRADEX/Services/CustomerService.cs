@@ -55,7 +55,7 @@ namespace SELRADEX.Services
         {
             var db = new SELRADEXEntities();
             var customer = new selradex_customer_master { IsActive = true, CurrentCreditLimit = currentCreditLimit, LastUpdatedOn = DateTime.Now };
-            Fill(customer, name, panNo, mobileNo, address, inventoryId, locationId, juniorId, canHoldOrder, holdReason, holdReasonText);
+            Fill(db, customer, name, panNo, mobileNo, address, inventoryId, locationId, juniorId, canHoldOrder, holdReason, holdReasonText);
             db.selradex_customer_master.Add(customer);
             SetLedgers(db, customer, ledgers);
             db.SaveChanges();
@@ -69,7 +69,7 @@ namespace SELRADEX.Services
             var db = new SELRADEXEntities();
             var customer = db.selradex_customer_master.Find(id);
             if (customer == null) return null;
-            Fill(customer, name, panNo, mobileNo, address, inventoryId, locationId, juniorId, canHoldOrder, holdReason, holdReasonText);
+            Fill(db, customer, name, panNo, mobileNo, address, inventoryId, locationId, juniorId, canHoldOrder, holdReason, holdReasonText);
             customer.LastUpdatedBy = userId;
             customer.LastUpdatedOn = DateTime.Now;
             SetLedgers(db, customer, ledgers);
@@ -105,10 +105,9 @@ namespace SELRADEX.Services
             return employeeIds.ToList();
         }
 
-        private static void Fill(selradex_customer_master customer, string name, string panNo, string mobileNo, string address, long inventoryId,
-            long locationId, long juniorId, bool canHoldOrder, string holdReason, string holdReasonText)
+        private static void Fill(SELRADEXEntities db, selradex_customer_master customer, string name, string panNo, string mobileNo, string address,
+            long inventoryId, long locationId, long juniorId, bool canHoldOrder, string holdReason, string holdReasonText)
         {
-            var db = new SELRADEXEntities();
             var location = db.selradex_location_master.Find(locationId);
             customer.Name = name;
             customer.PANNo = panNo;
