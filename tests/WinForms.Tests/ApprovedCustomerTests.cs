@@ -41,7 +41,7 @@ namespace WinForms.Tests
                     ProgramRunner.Field<UltraTextEditor>(editor, "uTxtAuthorizedPersonName").Text = "S. Das";
                     return Ui.Click(editor, "uBtnSave");
                 },
-                () => { var m = Ui.Answer("Yes"); if (m != null) messages.Add(m); return Ui.Child<BrandApprovedDistributorshipEditorForm>() == null && ProgramRunner.MessageBox == null; },
+                Ui.AnswerUntilClosed<BrandApprovedDistributorshipEditorForm>(messages),
             }).ToArray());
             Assert.Equal(125000m, shownLimit);
             Assert.Equal("Opened Customer Traders", shownName);

@@ -44,7 +44,7 @@ namespace WinForms.Tests
             {
                 () => { Fill("Green Field Agro", "GRNFA1234K"); return Ui.Click(Ui.Child<BrandDistributorshipEditorForm>(), "uBtnSaveAsDraft"); },
                 // "Do you want to save anyway?", then "saved".
-                () => { var m = Ui.Answer("Yes"); if (m != null) messages.Add(m); return Ui.Child<BrandDistributorshipEditorForm>() == null && ProgramRunner.MessageBox == null; },
+                Ui.AnswerUntilClosed<BrandDistributorshipEditorForm>(messages),
                 () =>
                 {
                     var grid = ProgramRunner.Field<UltraGrid>(Ui.Child<BrandDistributorshipViewForm>(), "ugResult");

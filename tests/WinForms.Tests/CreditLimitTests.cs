@@ -21,12 +21,6 @@ namespace WinForms.Tests
             return true;
         }
 
-        /// <summary>Answers every box (Yes to a question) until the form of this type has closed.</summary>
-        private static Func<bool> AnswerUntilClosed<T>(List<string> messages) where T : System.Windows.Forms.Form
-        {
-            return () => { var m = Ui.Answer("Yes"); if (m != null) messages.Add(m); return Ui.Child<T>() == null && ProgramRunner.MessageBox == null; };
-        }
-
         [Fact]
         public void IncreaseRequestIsSavedPendingWithTheProposedLimit()
         {
@@ -53,7 +47,7 @@ namespace WinForms.Tests
                     proposed = ProgramRunner.Field<UltraTextEditor>(editor, "uTxtProposedCreditLimit").Text;
                     return Ui.Click(editor, "uBtnSave");
                 },
-                AnswerUntilClosed<CreditLimitRequestEditorForm>(messages),
+                Ui.AnswerUntilClosed<CreditLimitRequestEditorForm>(messages),
             }).ToArray());
             Assert.Equal("150000.00", proposed);
             Assert.Equal("Information saved successfully.", messages[0]);
@@ -86,7 +80,7 @@ namespace WinForms.Tests
                     ProgramRunner.Field<UltraTextEditor>(editor, "uTxtVerifierJustification").Text = "Checked";
                     return Ui.Click(editor, button);
                 },
-                AnswerUntilClosed<CreditLimitApprovalRequestEditorForm>(messages),
+                Ui.AnswerUntilClosed<CreditLimitApprovalRequestEditorForm>(messages),
             };
             ProgramRunner.Run(Ui.LoginAsAdmin().Concat(new Func<bool>[] { () => Ui.Tool("Credit Limit Approval") })
                 .Concat(decide(approved, "uBtnApprove")).Concat(decide(rejected, "uBtnReject")).ToArray());

@@ -33,7 +33,7 @@ namespace WinForms.Tests
                     return Ui.Click(editor, "uBtnSaveAsDraft");
                 },
                 // "Do you want to save anyway?", then "saved".
-                () => { var m = Ui.Answer("Yes"); if (m != null) messages.Add(m); return Ui.Child<NonBrandDistributorshipEditorForm>() == null && ProgramRunner.MessageBox == null; },
+                Ui.AnswerUntilClosed<NonBrandDistributorshipEditorForm>(messages),
                 () =>
                 {
                     var grid = ProgramRunner.Field<UltraGrid>(Ui.Child<NonBrandDistributorshipViewForm>(), "ugResult");
@@ -96,7 +96,7 @@ namespace WinForms.Tests
                     verifier.uCmbVrifier.SelectedIndex = 1;
                     return Ui.Click(verifier, "uBtnSubmit");
                 },
-                () => { var m = Ui.Answer("Yes"); if (m != null) messages.Add(m); return Ui.Child<NonBrandDistributorshipEditorForm>() == null && ProgramRunner.MessageBox == null; },
+                Ui.AnswerUntilClosed<NonBrandDistributorshipEditorForm>(messages),
             });
             ProgramRunner.Run(Ui.LoginAsAdmin().Concat(steps).ToArray());
             Assert.Equal("Information saved successfully.", messages.Last());

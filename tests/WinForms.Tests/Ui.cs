@@ -69,6 +69,12 @@ namespace WinForms.Tests
             return text;
         }
 
+        /// <summary>Answers every box (Yes to a question), keeping its message, until the form of this type has closed.</summary>
+        public static Func<bool> AnswerUntilClosed<T>(System.Collections.Generic.List<string> messages) where T : Form
+        {
+            return () => { var m = Answer("Yes"); if (m != null) messages.Add(m); return Child<T>() == null && ProgramRunner.MessageBox == null; };
+        }
+
         /// <summary>Types this path into the open-file dialog shown now and presses Open; false while none is shown.</summary>
         public static bool ChooseFile(string path)
         {
