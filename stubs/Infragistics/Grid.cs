@@ -185,7 +185,7 @@ namespace Infragistics.Win.UltraWinGrid
 
         internal UltraGridColumn Find(string key)
         {
-            return _columns.FirstOrDefault(c => c.Key == key) ?? _columns.FirstOrDefault(c => string.Equals(c.Key, key, StringComparison.OrdinalIgnoreCase));
+            return KeyedItems.Find(_columns, c => c.Key, key);
         }
 
         internal void Clear() { _columns.Clear(); }
@@ -195,10 +195,7 @@ namespace Infragistics.Win.UltraWinGrid
         IEnumerator IEnumerable.GetEnumerator() { return GetEnumerator(); }
     }
 
-    public class GroupsCollection : List<UltraGridGroup>
-    {
-        public new void AddRange(IEnumerable<UltraGridGroup> groups) { base.AddRange(groups); }
-    }
+    public class GroupsCollection : List<UltraGridGroup> { }
 
     /// <summary>A band: the column layout of one level of rows.</summary>
     public class UltraGridBand
@@ -351,7 +348,7 @@ namespace Infragistics.Win.UltraWinGrid
 
         private UltraGridCell Find(string key)
         {
-            return _cells.FirstOrDefault(c => c.Column.Key == key) ?? _cells.FirstOrDefault(c => string.Equals(c.Column.Key, key, StringComparison.OrdinalIgnoreCase));
+            return KeyedItems.Find(_cells, c => c.Column.Key, key);
         }
 
         public IEnumerator<UltraGridCell> GetEnumerator() { return _cells.GetEnumerator(); }
@@ -417,8 +414,6 @@ namespace Infragistics.Win.UltraWinGrid
         internal RowsCollection(List<UltraGridRow> rows) { _rows = rows; }
 
         public int Count { get { return _rows.Count; } }
-
-        public UltraGridRow this[int index] { get { return _rows[index]; } }
 
         public IEnumerator<UltraGridRow> GetEnumerator() { return _rows.GetEnumerator(); }
 
@@ -580,15 +575,7 @@ namespace Infragistics.Win.UltraWinGrid
         private void Watch(object source)
         {
             if (_watched != null) _watched.ListChanged -= Source_ListChanged;
-            _watched = null;
-            if (source == null) return;
-            IBindingList list = source as IBindingList;
-            if (list == null)
-            {
-                var listSource = source as IListSource;
-                if (listSource != null) list = listSource.GetList() as IBindingList;
-            }
-            _watched = list;
+            _watched = DataSources.GetList(source) as IBindingList;
             if (_watched != null) _watched.ListChanged += Source_ListChanged;
         }
 

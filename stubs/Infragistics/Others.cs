@@ -1,4 +1,4 @@
-// Stand-in for Infragistics.Win.UltraWinForm, .UltraWinMaskedEdit, .UltraWinSchedule, .UltraActivityIndicator, .AppStyling and .Shared: the form manager, masked and date editors, the busy indicator and the style loader.
+// Stand-in for Infragistics.Win.UltraWinForm, .UltraWinMaskedEdit, .UltraWinSchedule, .UltraActivityIndicator and .AppStyling: the form manager, masked and date editors, the busy indicator and the style loader.
 using System;
 using System.ComponentModel;
 using System.Drawing;
@@ -209,10 +209,4 @@ namespace Infragistics.Win.AppStyling
             return true;
         }
     }
-}
-
-namespace Infragistics.Shared
-{
-    /// <summary>Base of the components of the library (kept for the namespace the code imports).</summary>
-    public abstract class UltraComponentBase : Component { }
 }

@@ -18,24 +18,17 @@ namespace Infragistics.Win.UltraWinToolbars
     /// <summary>Appearance of a tool at one image size.</summary>
     public class AppearancesHolder
     {
-        private Appearance _appearance;
+        private readonly AppearanceHolder _appearance;
         internal event EventHandler Changed;
 
-        public Appearance Appearance
+        public AppearancesHolder()
         {
-            get { return _appearance ?? (Appearance = new Appearance()); }
-            set
-            {
-                if (_appearance != null) _appearance.Changed -= OnChanged;
-                _appearance = value;
-                if (_appearance != null) _appearance.Changed += OnChanged;
-                OnChanged(this, EventArgs.Empty);
-            }
+            _appearance = new AppearanceHolder(() => Changed?.Invoke(this, EventArgs.Empty));
         }
 
-        internal Image Image { get { return _appearance == null ? null : _appearance.ImageResolved; } }
+        public Appearance Appearance { get { return _appearance.Value; } set { _appearance.Value = value; } }
 
-        private void OnChanged(object sender, EventArgs e) { Changed?.Invoke(this, EventArgs.Empty); }
+        internal Image Image { get { return _appearance.HasValue ? _appearance.Value.ImageResolved : null; } }
     }
 
     /// <summary>Properties shared by every instance of a tool (the tool in the manager's Tools and its copies on the ribbon).</summary>
@@ -331,7 +324,7 @@ namespace Infragistics.Win.UltraWinToolbars
         /// <summary>The tool of that key; keys are matched exactly first, then regardless of case.</summary>
         internal ToolBase Find(string key)
         {
-            return _tools.FirstOrDefault(t => t.Key == key) ?? _tools.FirstOrDefault(t => string.Equals(t.Key, key, StringComparison.OrdinalIgnoreCase));
+            return KeyedItems.Find(_tools, t => t.Key, key);
         }
 
         public IEnumerator<ToolBase> GetEnumerator() { return _tools.GetEnumerator(); }
@@ -348,10 +341,7 @@ namespace Infragistics.Win.UltraWinToolbars
         public ToolsCollection Tools { get; } = new ToolsCollection();
     }
 
-    public class RibbonGroupCollection : List<RibbonGroup>
-    {
-        public new void AddRange(IEnumerable<RibbonGroup> groups) { base.AddRange(groups); }
-    }
+    public class RibbonGroupCollection : List<RibbonGroup> { }
 
     public class RibbonTab
     {
@@ -362,10 +352,7 @@ namespace Infragistics.Win.UltraWinToolbars
         public RibbonGroupCollection Groups { get; } = new RibbonGroupCollection();
     }
 
-    public class RibbonTabCollection : List<RibbonTab>
-    {
-        public new void AddRange(IEnumerable<RibbonTab> tabs) { base.AddRange(tabs); }
-    }
+    public class RibbonTabCollection : List<RibbonTab> { }
 
     public class QuickAccessToolbar
     {

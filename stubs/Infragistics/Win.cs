@@ -236,6 +236,15 @@ namespace Infragistics.Win
     using System.ComponentModel;
     using System.Linq;
 
+    /// <summary>Finds the item of a key: matched exactly first, then regardless of case.</summary>
+    internal static class KeyedItems
+    {
+        public static T Find<T>(IEnumerable<T> items, Func<T, string> keyOf, string key) where T : class
+        {
+            return items.FirstOrDefault(i => keyOf(i) == key) ?? items.FirstOrDefault(i => string.Equals(keyOf(i), key, StringComparison.OrdinalIgnoreCase));
+        }
+    }
+
     /// <summary>Reads bound data sources: the items of a list, DataTable/DataView or BindingSource and the fields of its items.</summary>
     internal static class DataSources
     {
