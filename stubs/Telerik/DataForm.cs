@@ -74,8 +74,5 @@ namespace Telerik.Windows.Controls.Data.DataForm
         public EditAction EditAction { get; set; }
     }
 
-    public class AddingNewItemEventArgs : CancelEventArgs
-    {
-        public object DataItem { get; set; }
-    }
+    public class AddingNewItemEventArgs : CancelEventArgs { }
 }

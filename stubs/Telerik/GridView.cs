@@ -75,9 +75,6 @@ namespace Telerik.Windows.Controls
         public event EventHandler<GridViewDeletingEventArgs> Deleting;
         public event EventHandler<GridViewAddingNewEventArgs> AddingNewDataItem;
         public event EventHandler<GridViewBeginningEditRoutedEventArgs> BeginningEdit;
-        public event EventHandler<SelectionChangingEventArgs> SelectionChanging;
-        public event EventHandler<GridViewSearchingEventArgs> Searching;
-        public event EventHandler<GridViewRowDetailsEventArgs> LoadingRowDetails;
         public event EventHandler<EventArgs> ColumnDisplayIndexChanged;
         public event EventHandler<EventArgs> ColumnWidthChanged;
         public event EventHandler<EventArgs> ColumnReordered;
@@ -142,19 +139,14 @@ namespace Telerik.Windows.Controls.GridView
     public class GridViewBeginningEditRoutedEventArgs : RoutedEventArgs
     {
         public GridViewRowItem Row { get; set; }
-        public bool Cancel { get; set; }
     }
 
     public class GridViewRowDetailsEventArgs : EventArgs
     {
         public FrameworkElement DetailsElement { get; set; }
-        public GridViewRow Row { get; set; }
     }
 
-    public class GridViewSearchingEventArgs : CancelEventArgs
-    {
-        public string SearchText { get; set; }
-    }
+    public class GridViewSearchingEventArgs : CancelEventArgs { }
 
     public class GridViewDeletingEventArgs : CancelEventArgs
     {
