@@ -49,8 +49,16 @@ namespace Telerik.Windows.Data
 
     public class FilterDescriptor<T> : IFilterDescriptor
     {
-        public Expression<Func<T, bool>> FilteringExpression { get; set; }
+        private Expression<Func<T, bool>> filteringExpression;
+        private Func<T, bool> predicate;
 
-        public bool SatisfiesFilter(object item) => FilteringExpression == null || (item is T t && FilteringExpression.Compile()(t));
+        // Compiled once here, not for every row the filter tests.
+        public Expression<Func<T, bool>> FilteringExpression
+        {
+            get { return filteringExpression; }
+            set { filteringExpression = value; predicate = value?.Compile(); }
+        }
+
+        public bool SatisfiesFilter(object item) => predicate == null || (item is T t && predicate(t));
     }
 }
