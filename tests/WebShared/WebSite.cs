@@ -19,7 +19,7 @@ namespace WebShared
         public readonly SmtpCatcher Mail;
 
         // name: the site's folder under src; database: App_Data/<database>.sql, made into App_Data/<database>.db; ready: the page that answers once the site is up;
-        // mail: catch the site's mail (Web.config's SmtpPort pointed at Mail); folders: empty folders the site writes into.
+        // mail: catch the site's mail (Web.config's mail port pointed at Mail); folders: empty folders the site writes into.
         protected WebSite(string name, string database, string ready, bool mail, params string[] folders)
         {
             if (mail) Mail = new SmtpCatcher();
@@ -34,7 +34,7 @@ namespace WebShared
             File.Copy(Path.Combine(source, "Global.asax"), Path.Combine(Site, "Global.asax"));
             if (mail)
                 File.WriteAllText(Path.Combine(Site, "Web.config"), File.ReadAllText(Path.Combine(source, "Web.config"))
-                    .Replace("key=\"SmtpPort\" value=\"2525\"", "key=\"SmtpPort\" value=\"" + Mail.Port + "\""));
+                    .Replace("port=\"2525\"", "port=\"" + Mail.Port + "\""));
             else
                 File.Copy(Path.Combine(source, "Web.config"), Path.Combine(Site, "Web.config"));
             Run("/usr/bin/python3", "-c \"import sqlite3, sys; db = sqlite3.connect(sys.argv[1]); db.executescript(open(sys.argv[2]).read()); db.close()\" \""

@@ -32,11 +32,8 @@ namespace cms.Controllers
                     mailMessage.Body = (String)s3;
                     mailMessage.IsBodyHtml = true;
                     SmtpClient smtpClient = new SmtpClient();
-                    smtpClient.Host = System.Configuration.ConfigurationManager.AppSettings["SmtpHost"];
-                    smtpClient.Port = int.Parse(System.Configuration.ConfigurationManager.AppSettings["SmtpPort"]);
                     smtpClient.UseDefaultCredentials = false;
                     smtpClient.Credentials = new NetworkCredential("mailer@school.example", "<SMTP_PASSWORD>");
-                    smtpClient.EnableSsl = bool.Parse(System.Configuration.ConfigurationManager.AppSettings["SmtpEnableSsl"]);
                     smtpClient.Send(mailMessage);
                     System.Web.HttpContext.Current.Session["TeacherForgotPassword"] = "TeacherForgotPassword";
                     return Redirect("~/Home/Index");
@@ -60,11 +57,8 @@ namespace cms.Controllers
                     mailMessage.Body = (String)s3;
                     mailMessage.IsBodyHtml = true;
                     SmtpClient smtpClient = new SmtpClient();
-                    smtpClient.Host = System.Configuration.ConfigurationManager.AppSettings["SmtpHost"];
-                    smtpClient.Port = int.Parse(System.Configuration.ConfigurationManager.AppSettings["SmtpPort"]);
                     smtpClient.UseDefaultCredentials = false;
                     smtpClient.Credentials = new NetworkCredential("mailer@school.example", "<SMTP_PASSWORD>");
-                    smtpClient.EnableSsl = bool.Parse(System.Configuration.ConfigurationManager.AppSettings["SmtpEnableSsl"]);
                     smtpClient.Send(mailMessage);
                     System.Web.HttpContext.Current.Session["StudentForgotPassword"] = "StudentForgotPassword";
                     return Redirect("~/Home/Index");

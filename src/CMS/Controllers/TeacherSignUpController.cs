@@ -68,11 +68,8 @@ namespace cms.Controllers
                 msgObj.Body = msgBody;
                 msgObj.IsBodyHtml = true;
                 SmtpClient smtp = new SmtpClient();
-                smtp.Host = System.Configuration.ConfigurationManager.AppSettings["SmtpHost"];
-                smtp.Port = int.Parse(System.Configuration.ConfigurationManager.AppSettings["SmtpPort"]);
                 smtp.UseDefaultCredentials = false;
                 smtp.Credentials = new NetworkCredential("noreply@college.example", "SMTP_PASSWORD_PLACEHOLDER");// username and  password
-                smtp.EnableSsl = bool.Parse(System.Configuration.ConfigurationManager.AppSettings["SmtpEnableSsl"]);
                 smtp.Send(msgObj);
 
 

@@ -16,13 +16,9 @@ namespace CMS.Models
                 mailMessage.Body = "You have been inveited to the conference " + conf_name;
                 mailMessage.IsBodyHtml = false;
                 SmtpClient smtp = new SmtpClient();
-                smtp.Host = System.Configuration.ConfigurationManager.AppSettings["SmtpHost"]; //Or Your SMTP Server Address 
-                smtp.EnableSsl = true;
                 NetworkCredential networkCredential = new NetworkCredential("invitations@mail.example", "<SMTP_PASSWORD>");
                 smtp.UseDefaultCredentials = false;
                 smtp.Credentials = networkCredential;
-                smtp.Port = int.Parse(System.Configuration.ConfigurationManager.AppSettings["SmtpPort"]);
-                smtp.EnableSsl = bool.Parse(System.Configuration.ConfigurationManager.AppSettings["SmtpEnableSsl"]);
                 smtp.Send(mailMessage);
                 return true;
             }
@@ -36,13 +32,9 @@ namespace CMS.Models
                 mailMessage.Body = "You have been inveited to the conference " + conf_name+".\nWe have created your account you can login by providing your email and the default password is password.\n The link for our website http://conference-site.example/. \n it highly recommeneded that you change your password link to change your password \n http://conference-site.example/Home/ChangePassword \n And donot forget to update your profile \n login to CMS and click on your email to see your profile.";
                 mailMessage.IsBodyHtml = false;
                 SmtpClient smtp = new SmtpClient();
-                smtp.Host = System.Configuration.ConfigurationManager.AppSettings["SmtpHost"]; //Or Your SMTP Server Address 
-                smtp.EnableSsl = true;
                 NetworkCredential networkCredential = new NetworkCredential("team@mail.example", "<SMTP_PASSWORD>");
                 smtp.UseDefaultCredentials = false;
                 smtp.Credentials = networkCredential;
-                smtp.Port = int.Parse(System.Configuration.ConfigurationManager.AppSettings["SmtpPort"]);
-                smtp.EnableSsl = bool.Parse(System.Configuration.ConfigurationManager.AppSettings["SmtpEnableSsl"]);
                 smtp.Send(mailMessage);
                 return true;
             }
@@ -56,13 +48,9 @@ namespace CMS.Models
                 mailMessage.Body = "You Requested to change your password the link to change password \n http://conference-site.example/Home/ChangePassword";
                 mailMessage.IsBodyHtml = false;
                 SmtpClient smtp = new SmtpClient();
-                smtp.Host = System.Configuration.ConfigurationManager.AppSettings["SmtpHost"]; //Or Your SMTP Server Address 
-                smtp.EnableSsl = true;
                 NetworkCredential networkCredential = new NetworkCredential("team@mail.example", "<SMTP_PASSWORD>");
                 smtp.UseDefaultCredentials = false;
                 smtp.Credentials = networkCredential;
-                smtp.Port = int.Parse(System.Configuration.ConfigurationManager.AppSettings["SmtpPort"]);
-                smtp.EnableSsl = bool.Parse(System.Configuration.ConfigurationManager.AppSettings["SmtpEnableSsl"]);
                 smtp.Send(mailMessage);
                 return true;
             }
