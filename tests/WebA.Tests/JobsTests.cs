@@ -1,5 +1,4 @@
 using System.Linq;
-using System.Net.Http;
 using System.Text;
 using Xunit;
 
@@ -204,11 +203,7 @@ namespace WebA.Tests
             site.Enrol(teacher, "Name" + teacher, student, "History", "BS8");
             var browser = site.LogIn(teacher, "123");
             Assert.Contains("value=\"History\"", browser.Get("Notice/Index").Text);
-            var form = new MultipartFormDataContent();
-            form.Add(new StringContent("History"), "subject");
-            form.Add(new StringContent("BS8"), "claass");
-            form.Add(new ByteArrayContent(Encoding.UTF8.GetBytes("Test on Monday")), "file", "notice.txt");
-            Assert.Equal("/Teacher/Teacher", browser.Post("Notice/Index1", form).Location);
+            Assert.Equal("/Teacher/Teacher", browser.Upload("Notice/Index1", "file", "notice.txt", Encoding.UTF8.GetBytes("Test on Monday"), "subject", "History", "claass", "BS8").Location);
             Assert.Contains("The notice has been uploaded", browser.Get("Teacher/Teacher").Text);
 
             var reader = site.LogIn(student, "123");

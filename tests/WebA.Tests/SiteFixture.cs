@@ -12,9 +12,7 @@ namespace WebA.Tests
 
         public Browser Admin()
         {
-            var admin = NewBrowser();
-            admin.Post("Home/Index1", "name", "admin", "password", "admin");
-            return admin;
+            return LogIn("admin", "admin");
         }
 
         public Browser LogIn(string name, string password)

@@ -1,6 +1,5 @@
 using System.IO;
 using System.Net;
-using System.Net.Http;
 using System.Text;
 using Xunit;
 
@@ -75,9 +74,7 @@ namespace WebB.Tests
         public void Admin_uploads_a_file_into_the_sites_Files_folder()
         {
             string name = site.NewId("notes") + ".txt";
-            var form = new MultipartFormDataContent();
-            form.Add(new ByteArrayContent(Encoding.UTF8.GetBytes("timetable")), "file", name);
-            var page = site.NewBrowser().Post("admin/upload", form);
+            var page = site.NewBrowser().Upload("admin/upload", "file", name, Encoding.UTF8.GetBytes("timetable"));
             Assert.Equal(HttpStatusCode.OK, page.Status);
             Assert.Contains("1 file(s) uploaded", page.Text);
             Assert.Equal("timetable", File.ReadAllText(Path.Combine(site.Site, "Files", name)));

@@ -1,4 +1,3 @@
-using System.Net.Http;
 using System.Text;
 using System.Text.RegularExpressions;
 using WebShared;
@@ -130,11 +129,7 @@ namespace WebC.Tests
         public void Teacher_uploads_a_file_the_student_downloads()
         {
             var teacher = site.LogIn("teacher", "teacher");
-            var form = new MultipartFormDataContent();
-            form.Add(new StringContent("1"), "courseId");
-            form.Add(new StringContent("Lecture 1"), "Title");
-            form.Add(new ByteArrayContent(Encoding.UTF8.GetBytes("Variables and loops")), "attachment", "lecture1.txt");
-            Assert.Equal("/Teacher/FileManager?courseId=1", teacher.Post("Teacher/AddFile", form).Location);
+            Assert.Equal("/Teacher/FileManager?courseId=1", teacher.Upload("Teacher/AddFile", "attachment", "lecture1.txt", Encoding.UTF8.GetBytes("Variables and loops"), "courseId", "1", "Title", "Lecture 1").Location);
             Assert.Contains("lecture1.txt", teacher.Get("Teacher/FileManager?courseId=1").Text);
             var student = site.LogIn("student", "student");
             string link = Regex.Match(student.Get("Student/FileManager?courseId=1").Text, "href=\"/(Student/DownloadFile[^\"]*)\">lecture1.txt").Groups[1].Value.Replace("&amp;", "&");
