@@ -499,10 +499,10 @@ namespace CMS
                 // Each company needs its own blank cheque upload, in slot 9 or slot 11 of
                 // lCMSFile.
                 if ((Instance)uCmbCompany.Value == Instance.UNIVERSAL_AGRO_CHEMICAL_INDUSTRIES &&
-                    !lCMSFile[9].HasFile)
+                    !lCMSFile[11].HasFile)
                     _invalidMessage.AppendLine("Please upload blank cheque for Northwind Farm Supplies.");
                 if ((Instance)uCmbCompany.Value == Instance.SELRADEX_CROP_SCIENCE &&
-                    !lCMSFile[11].HasFile)
+                    !lCMSFile[9].HasFile)
                     _invalidMessage.AppendLine("Please upload blank cheque for SELRADEX Crop Science Private Ltd.");
 
                 if (_invalidMessage.ToString().Length > 0) return false;

@@ -49,7 +49,39 @@ namespace WinForms.Tests
             Assert.Equal("Information saved successfully.", messages.Last());
             Assert.Equal("S. Das", DistributorService.GetById(id).AuthorizedPersonName);
         }
-    
+
+        [Fact]
+        public void CustomerOfEachCompanyWithItsChequeStoredSavesWithoutTheChequeWarning()
+        {
+            foreach (int company in new[] { 1, 2 })
+            {
+                string pan = (company == 1 ? "CHQAA" : "CHQAB") + "1234K";
+                Data.Customer("Cheque Stored Traders " + company, pan, 80000m, company);
+                long id = DistributorService.GetByPANNo(pan).ID;
+                string cheque = "distributor/" + pan + "/cheque.pdf";
+                DistributorService.SaveOrUpdateDocumentInfo(id, null, null, null, null, null, null, null, null, null,
+                    company == 2 ? cheque : null, null, company == 1 ? cheque : null, null);
+                var messages = new List<string>();
+                ProgramRunner.Run(Ui.LoginAsAdmin().Concat(new Func<bool>[]
+                {
+                    () => Ui.Tool("Approved Customers"),
+                    ClickOnRow(id, "uBtnEdit"),
+                    () => Ui.Child<BrandApprovedDistributorshipEditorForm>() != null && Ui.Click(Ui.Child<BrandApprovedDistributorshipEditorForm>(), "uBtnSave"),
+                    Ui.AnswerUntilClosed<BrandApprovedDistributorshipEditorForm>(messages),
+                }).ToArray());
+                Assert.DoesNotContain(messages, m => m.Contains("Please upload blank cheque"));
+                Assert.Equal("Information saved successfully.", messages.Last());
+            }
+        }
+
+        /// <summary>Selects the customer's row in the Approved Customers list and clicks the button.</summary>
+        static Func<bool> ClickOnRow(long id, string button) => () =>
+        {
+            var view = Ui.Child<ApprovedCustomerViewForm>();
+            if (view == null) return false;
+            ProgramRunner.Field<UltraGrid>(view, "ugResult").Rows.First(r => id.Equals(r.Cells["ID"].Value)).Selected = true;
+            return Ui.Click(view, button);
+        };
 
         [Fact]
         public void ReinstatementSendsTheCustomerBackForApprovalWithBothCompanies()
@@ -60,13 +92,7 @@ namespace WinForms.Tests
             ProgramRunner.Run(Ui.LoginAsAdmin().Concat(new Func<bool>[]
             {
                 () => Ui.Tool("Approved Customers"),
-                () =>
-                {
-                    var view = Ui.Child<ApprovedCustomerViewForm>();
-                    if (view == null) return false;
-                    ProgramRunner.Field<UltraGrid>(view, "ugResult").Rows.First(r => id.Equals(r.Cells["ID"].Value)).Selected = true;
-                    return Ui.Click(view, "uBtnAdd");
-                },
+                ClickOnRow(id, "uBtnAdd"),
                 () => Ui.Child<BrandDistributorshipReinstatementEditorForm>() != null && Ui.Click(Ui.Child<BrandDistributorshipReinstatementEditorForm>(), "uBtnSendForApproval"),
                 () =>
                 {
