@@ -187,7 +187,7 @@ namespace WebD.Tests
             int id = site.Conference(site.NewId("Paper conference "));
             var organizer = site.NewBrowser();
             organizer.Get("DashBoard/Add_AcceptedPapers/" + id);
-            Assert.Contains("The paper has been added", organizer.Post("DashBoard/Add_AcceptedPapers", "title", "On graphs", "dis", "", "authors", "Ann,Bob").Text);
+            Assert.Contains("The paper has been added", organizer.Post("DashBoard/Add_AcceptedPapers", "title", "On graphs", "authors", "Ann,Bob").Text);
             organizer.Get("DashBoard/AcceptedPapers/" + id);
             organizer.Upload("DashBoard/AcceptedPapers", "file", "papers.xlsx", SiteFixture.Xlsx(new[] { "Paper Title", "Author(s)" }, new[] { "On trees", "Cid" }));
             string list = site.NewBrowser().Get("DashBoard/Accepted_Paper/" + id).Text;
@@ -244,7 +244,9 @@ namespace WebD.Tests
             string fresh = site.NewId("fresh") + "@example.org";
             var organizer = site.NewBrowser();
             organizer.Get("DashBoard/add_organizers/" + id);
-            organizer.Post("DashBoard/add_organizers", "email", fresh);
+            string added = organizer.Post("DashBoard/add_organizers", "email", fresh).Text;
+            Assert.Contains("con_id=" + id + "\">Add as organizer", added);
+            Assert.Contains("DashBoard/DashBoard?conf_id=" + id + "\">Back to the dashboard", added);
             Assert.Contains(site.Mail.Messages, m => m.Contains("<" + fresh + ">") && m.Contains(name));
 
             string other = site.NewId("other") + "@example.org";
@@ -293,6 +295,7 @@ namespace WebD.Tests
             site.SignUp(email);
             var visitor = site.NewBrowser();
             Assert.Contains(name, visitor.Get("Home/Search?name=" + System.Uri.EscapeDataString("Searchable")).Text);
+            Assert.Contains(name, visitor.Get("Home/Search?name=" + System.Uri.EscapeDataString("sEARCHABLE")).Text);
             Assert.DoesNotContain(name, visitor.Get("Home/Search?name=nothing-like-it").Text);
             string users = visitor.Get("Home/Search_User?name=" + System.Uri.EscapeDataString("Name " + email)).Text;
             string user = System.Text.RegularExpressions.Regex.Match(users, "UserProfile\\?con_id=(\\d+)\">Name " + email).Groups[1].Value;

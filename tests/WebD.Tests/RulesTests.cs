@@ -38,8 +38,8 @@ namespace WebD.Tests
         public void The_administrator_s_sign_in_refuses_a_wrong_password()
         {
             var page = site.NewBrowser().Post("Admin/Index", "email", "admin@cms.example", "password", "wrong");
-            Assert.Equal(HttpStatusCode.InternalServerError, page.Status);
-            Assert.Null(page.Location);
+            Assert.Equal(HttpStatusCode.OK, page.Status);
+            Assert.Contains("The user name or password provided is incorrect.", page.Text);
         }
 
         [Fact]
@@ -88,6 +88,23 @@ namespace WebD.Tests
             organizer.Get("DashBoard/UserList?id=" + id + "&n=" + System.Uri.EscapeDataString(name));
             Assert.Contains("Excel file needed", organizer.Upload("DashBoard/UserList", "list", "guests.csv", System.Text.Encoding.ASCII.GetBytes("Email\nx@example.org\n"), "email", "").Text);
             Assert.DoesNotContain("x@example.org", organizer.Get("DashBoard/ListofParticipant/" + id).Text);
+        }
+
+        [Fact]
+        public void An_Excel_list_without_the_expected_column_is_refused()
+        {
+            string name = site.NewId("Column conference ");
+            int id = site.Conference(name);
+            var organizer = site.NewBrowser();
+            byte[] list = SiteFixture.Xlsx(new[] { "Mail" }, new[] { "y@example.org" });
+            organizer.Get("DashBoard/UserList?id=" + id + "&n=" + System.Uri.EscapeDataString(name));
+            Assert.Contains("No emails found", organizer.Upload("DashBoard/UserList", "list", "guests.xlsx", list, "email", "").Text);
+            organizer.Get("DashBoard/SUserList?id=" + id + "&n=" + System.Uri.EscapeDataString(name));
+            Assert.Contains("No emails found", organizer.Upload("DashBoard/SUserList", "list", "speakers.xlsx", list, "email", "").Text);
+            organizer.Get("DashBoard/AcceptedPapers/" + id);
+            Assert.Contains("No authors found", organizer.Upload("DashBoard/AcceptedPapers", "file", "papers.xlsx", SiteFixture.Xlsx(new[] { "Paper Title" }, new[] { "On lists" })).Text);
+            Assert.DoesNotContain("y@example.org", organizer.Get("DashBoard/ListofParticipant/" + id).Text);
+            Assert.DoesNotContain("On lists", organizer.Get("DashBoard/Accepted_Paper/" + id).Text);
         }
     }
 }

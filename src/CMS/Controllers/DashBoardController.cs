@@ -158,6 +158,7 @@ namespace CMS.Controllers
         public ActionResult add_organizers(FormCollection collection)
         {
             UserListMdel a = new UserListMdel();
+            a.conference_id = conf_id;
             db_CMSEntities db = new db_CMSEntities();
             string inputemail = collection["email"];
             try
@@ -352,6 +353,7 @@ namespace CMS.Controllers
                         if (ex.ToString().Contains("Column 'Email' does not belong to table Book1."))
                         {
                             Response.Write("No emails found");
+                            return View(a);
                         }
                     }
                     for (int i = 0; i < dt.Rows.Count; i++)
@@ -485,6 +487,7 @@ namespace CMS.Controllers
                         if (ex.ToString().Contains("Column 'Email' does not belong to table Book1."))
                         {
                             Response.Write("No emails found");
+                            return View(a);
                         }
                     }
                     for (int i = 0; i < dt.Rows.Count; i++)
@@ -972,10 +975,12 @@ namespace CMS.Controllers
                         if (ex.ToString().Contains("Column 'Paper Title' does not belong to table Book1."))
                         {
                             Response.Write("No paper titles found");
+                            return View(ap);
                         }
                         if (ex.ToString().Contains("Column 'Author(s)' does not belong to table Book1."))
                         {
                             Response.Write("No authors found");
+                            return View(ap);
                         }
                     }
                     for (int i = 0; i < dt.Rows.Count; i++)

@@ -12,7 +12,7 @@ namespace CMS.Models
     public class adminModel
     {   
 
-        static bool signedin;
+        bool signedin;
         private db_CMSEntities context = new db_CMSEntities();
         private tbladmin user;
 
@@ -24,7 +24,7 @@ namespace CMS.Models
         public adminModel(string email, string password)
         {
             context = new db_CMSEntities();
-            user = context.tbladmins.Single(x => x.email == email && x.password == password);
+            user = context.tbladmins.SingleOrDefault(x => x.email == email && x.password == password);
             if(user != null)
             {
                 signedin = true;

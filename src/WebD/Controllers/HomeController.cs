@@ -99,7 +99,7 @@ namespace CMS.Controllers
             db_CMSEntities db = new db_CMSEntities();
             name = name ?? "";
             ViewBag.name = name;
-            List<tblConference> conferences = db.tblConferences.Where(x => x.authenticated == true && x.name.Contains(name)).ToList();
+            List<tblConference> conferences = db.tblConferences.Where(x => x.authenticated == true && x.name.ToLower().Contains(name.ToLower())).ToList();
             return View(conferences);
         }
 
