@@ -88,14 +88,16 @@ namespace WebA.Tests
         }
 
         [Fact]
-        public void Attendance_without_a_date_is_refused()
+        public void Attendance_without_a_date_is_refused_and_the_form_comes_back_with_its_students()
         {
             string teacher = site.NewId("t"), student = site.NewId("s");
             site.Enrol(teacher, "Name" + teacher, student, "Dance", "BS13");
             var browser = site.LogIn(teacher, "123");
             browser.Get("MarkAttendance/Index?name=Dance&password=BS13");
-            Assert.Equal("/MarkAttendance/Index", browser.Post("MarkAttendance/Index1", "datee", "mm/dd/yyyy", "subject", "Dance", "claass", "BS13", "Student[0].Id", student).Location);
-            Assert.Contains("Please choose a date", browser.Get("MarkAttendance/Index").Text);
+            Assert.Equal("/MarkAttendance/Index?name=Dance&password=BS13", browser.Post("MarkAttendance/Index1", "datee", "mm/dd/yyyy", "subject", "Dance", "claass", "BS13", "Student[0].Id", student).Location);
+            string form = browser.Get("MarkAttendance/Index?name=Dance&password=BS13").Text;
+            Assert.Contains("Please choose a date", form);
+            Assert.Contains("name=\"Student[0].Id\" value=\"" + student + "\"", form);
             Assert.DoesNotContain("<td>P</td>", site.LogIn(student, "123").Get("ViewAttendanceForStudents1/Index?name=Dance&password=BS13").Text);
         }
 
@@ -111,6 +113,16 @@ namespace WebA.Tests
             Assert.Contains("The name field is required", refused.Text);
             Assert.Equal("/Home/Index", site.NewBrowser().Post("Home/Index1", "name", second, "password", "123").Location);
             Assert.Equal("/Home/Index", site.NewBrowser().Post("Home/Index1", "name", teacher, "password", "123").Location);
+        }
+
+        [Fact]
+        public void The_sign_up_page_checks_the_Id_as_the_user_leaves_it_and_a_taken_Id_is_told()
+        {
+            string student = site.NewId("s");
+            var admin = site.Admin();
+            admin.Post("StudentSignUp/Index", "Id", student, "name", "N", "fname", "F", "cnic", "c" + student, "address", "A", "phoneNo", "1", "email", student + "@example.org");
+            Assert.Contains("onblur=\"check(this, &#39;/StudentSignUp/CheckId?Id=&#39;, &#39;This Id already exists&#39;)\"", admin.Get("StudentSignUp/Index").Text);
+            Assert.Equal("true", admin.Get("StudentSignUp/CheckId?Id=" + student).Text);
         }
 
         [Fact]

@@ -40,7 +40,7 @@ namespace cms.Controllers
             if (u2.datee == "mm/dd/yyyy")
             {
                 System.Web.HttpContext.Current.Session["date"] = "date";
-                return Redirect("~/MarkAttendance/Index");
+                return Redirect(Url.Content("~/MarkAttendance/Index") + "?name=" + Url.Encode(m["subject"]) + "&password=" + Url.Encode(m["claass"]));
             }
             u2.subject = Convert.ToString(m["subject"]);
             u2.ids = Convert.ToString(m["ids"]);
