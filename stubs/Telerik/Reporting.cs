@@ -1,5 +1,7 @@
-// Stand-in for Telerik Reporting and its WPF report viewer: a viewer that holds a report source and its parameters (no report renderer).
+// Stand-in for Telerik Reporting and its WPF report viewer: a viewer that holds a report source and its parameters, and a report that holds its parameters and data (no report renderer).
 using System.Collections.Generic;
+using System.Collections.ObjectModel;
+using System.Linq;
 using System.Windows.Controls;
 
 namespace Telerik.Reporting
@@ -20,6 +22,24 @@ namespace Telerik.Reporting
     public class TypeReportSource : ReportSource
     {
         public string TypeName { get; set; }
+    }
+
+    /// <summary>A report class: its parameters, whose values are given by name, and its data.</summary>
+    public class Report
+    {
+        public ReportParameterCollection ReportParameters { get; } = new ReportParameterCollection();
+        public object DataSource { get; set; }
+    }
+
+    public class ReportParameter
+    {
+        public string Name { get; set; }
+        public object Value { get; set; }
+    }
+
+    public class ReportParameterCollection : Collection<ReportParameter>
+    {
+        public ReportParameter this[string name] => this.First(p => p.Name == name);
     }
 }
 

@@ -2,9 +2,11 @@ using CMS;
 using CMS.Core;
 using System;
 using System.Collections;
+using System.Collections.Generic;
 using System.Data.Entity;
 using System.IO;
 using System.Linq;
+using System.Reflection;
 using Xunit;
 
 namespace Wpf.Tests
@@ -113,6 +115,34 @@ namespace Wpf.Tests
                 Assert.Equal(7, db.GetLastReportNumber(contractor, fitup));
                 Assert.Equal(0, db.GetLastReportNumber(other, weld));
             }
+        }
+
+        [Fact]
+        public void WelderCertificate_HoldsTheChosenWeldersRows()
+        {
+            int welderId;
+            using (var db = new CMSDBEntities())
+            {
+                db.ReportTypes.Load();
+                var chosen = db.Welders.Add(new Welder { Name = "Chosen", Stamp = "C", ContractorID = 1 });
+                var other = db.Welders.Add(new Welder { Name = "Other", Stamp = "O", ContractorID = 1 });
+                foreach (var welder in new[] { chosen, chosen, other })
+                    db.WQTs.Add(new WQT { Welder = welder, Number = db.WQTs.Local.Count + 1, JointTypeID = 1, ClassID = 1, Report = NewReport(db, "WQT") });
+                db.SaveChanges();
+                welderId = chosen.WelderID;
+            }
+            // WelderView's Certificate button: ViewModel.OpenReport finds the project's report class
+            // by name. The part's files are compiled into this assembly, which stands in for CMS.
+            AppDomain.CurrentDomain.AssemblyResolve += (s, e) => new AssemblyName(e.Name).Name == "CMS" ? typeof(ViewModel).Assembly : null;
+            Type type = Type.GetType("CMS.Reports." + new ViewModel(Environment.UserName).ProjectField.Abbreviation + "FitupReport, CMS");
+            Assert.NotNull(type);
+
+            var report = (Telerik.Reporting.Report)Activator.CreateInstance(type);
+            // The viewer hands on the report source's parameter by name.
+            report.ReportParameters["ReportParameter"].Value = welderId;
+            var rows = ((IEnumerable<WQT>)report.DataSource).ToList();
+            Assert.Equal(2, rows.Count);
+            Assert.All(rows, r => Assert.Equal("Chosen", r.Welder.Name));
         }
 
         private static Report NewReport(CMSDBEntities db, string type)

@@ -952,8 +952,8 @@ namespace CMS.Core
                                 int excute = Database.ExecuteSqlCommand("update JointHistory set FrontID=@ReportId where JointID=@JointId", ReportIDParam, JointIDParam);
                                 if (excute > default(int))
                                 {
-                                    joint.WeldReportID = report.ReportID;
-                                    joint.Weld = (Report)report;
+                                    joint.FrontID = report.ReportID;
+                                    joint.Front = (Report)report;
                                     joint.OnPropertyChanged("Front");
                                 }
                                 else throw exception;

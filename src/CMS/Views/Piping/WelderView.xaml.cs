@@ -102,10 +102,10 @@ namespace CMS.Views.Piping
             string reportAddress = "CMS.Reports." + (this.DataContext as ViewModel).ProjectField.Abbreviation + "FitupReport, CMS";
 
             reportViewer = ViewModel.OpenReport(reportAddress);
-            reportViewer.ReportSource.Parameters.Add(new Telerik.Reporting.Parameter("ReportParameter", welder.WelderID));
 
             if (reportViewer != null)
             {
+                reportViewer.ReportSource.Parameters.Add(new Telerik.Reporting.Parameter("ReportParameter", welder.WelderID));
                 RadWindow radWindow = new RadWindow() { Content = reportViewer, Height = 1000 };
                 radWindow.BringToFront();
                 RadWindowInteropHelper.SetShowInTaskbar(radWindow, true);
