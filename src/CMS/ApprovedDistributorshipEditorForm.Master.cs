@@ -336,7 +336,12 @@ namespace CMS
                         using (var resp = req.GetResponse())
                         using (var stream = resp.GetResponseStream())
                         {
-                            uPicAuthorizedPersonPhoto.Image = System.Drawing.Image.FromStream(stream);
+                            // The image keeps reading from its source, so it gets an in-memory
+                            // copy that stays open for the life of the image.
+                            var memoryStream = new System.IO.MemoryStream();
+                            stream.CopyTo(memoryStream);
+                            memoryStream.Position = 0;
+                            uPicAuthorizedPersonPhoto.Image = System.Drawing.Image.FromStream(memoryStream);
                         }
                     }
                 }
