@@ -96,6 +96,11 @@ namespace CMS
                 return;
             }
 
+            if (bgWorker.IsBusy)
+            {
+                return;
+            }
+
             var CustId = (long)ugResult.Selected.Rows[0].Cells["ID"].Value;
 
             // Activate
