@@ -65,7 +65,7 @@ namespace CMS
         private void uBtnAuthorizedPersonPhotoBrowse_Click(object sender, EventArgs e)
         {
             OpenFileDialog fileDialog = new OpenFileDialog();
-            fileDialog.Filter = "Image File (*.jpg,*.jpeg)|*.jpg;*.jpeg|PDF (.pdf)|*.pdf";
+            fileDialog.Filter = "Image File (*.jpg,*.jpeg)|*.jpg;*.jpeg";
 
             if (fileDialog.ShowDialog() != DialogResult.Cancel)
             {
