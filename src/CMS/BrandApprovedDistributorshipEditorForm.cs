@@ -279,9 +279,8 @@ namespace CMS
                 uTxtDOB.Text = model.AuthorizedPersonDateOfBirth.HasValue == true ? model.AuthorizedPersonDateOfBirth.Value.ToString("dd/MM/yyyy") : "__/__/____";
                 uOptAuthorizedPersonRelationship.Value = model.AuthorizedPersonRelationship;
                 
-                // The photo is fetched synchronously over HTTP on the UI thread. Any network or
-                // decode failure throws out of Load, and the fields below this point are then
-                // never filled.
+                // The photo is fetched synchronously over HTTP on the UI thread. A network failure
+                // leaves the photo empty and the fields below this point are still filled.
                 if (string.IsNullOrEmpty(lCMSFile[0].RemoteFileName) == false)
                 {
                     var imgsrc = ConfigurationService.GetValueByKey("CMS_IMAGE_STORAGE");
@@ -290,16 +289,25 @@ namespace CMS
                     // separator, so the prefix must already end with the path delimiter. For
                     // example, a prefix ending in "/" plus "photos/a.jpg" gives
                     // ".../photos/a.jpg".
-                    WebRequest request = WebRequest.Create(imgsrc + "" + lCMSFile[0].RemoteFileName);
-                    using (WebResponse response = request.GetResponse())
+                    try
                     {
-                        using (Stream stream = response.GetResponseStream())
+                        WebRequest request = WebRequest.Create(imgsrc + "" + lCMSFile[0].RemoteFileName);
+                        using (WebResponse response = request.GetResponse())
                         {
-                            // The image is created while the response stream is still open. GDI+
-                            // images created from a stream can need that stream later, and here it
-                            // is disposed as soon as the using blocks close.
-                            uPicAuthorizedPersonPhoto.Image = Image.FromStream(stream);
+                            using (Stream stream = response.GetResponseStream())
+                            {
+                                // The image is copied into a bitmap while the response stream is
+                                // still open, so it does not depend on the stream after it closes.
+                                using (Image img = Image.FromStream(stream))
+                                {
+                                    uPicAuthorizedPersonPhoto.Image = new Bitmap(img);
+                                }
+                            }
                         }
+                    }
+                    catch (WebException)
+                    {
+                        uPicAuthorizedPersonPhoto.Image = null;
                     }
                 }
 
