@@ -171,14 +171,24 @@ namespace CMS
                 {
                     var sPath = ConfigurationService.GetValueByKey("CMS_IMAGE_STORAGE") + lCMSFile[0].RemoteFileName;
                     var request = WebRequest.Create(sPath);
-                    // A network or HTTP error is thrown from GetResponse and is not caught here.
-                    // In that case none of the sections after this region get filled.
-                    using (var response = request.GetResponse())
+                    // A network or HTTP error leaves the photo empty, and the sections after this
+                    // region are still filled.
+                    try
                     {
-                        using (var stream = response.GetResponseStream())
+                        using (var response = request.GetResponse())
                         {
-                            uPicAuthorizedPersonPhoto.Image = Image.FromStream(stream);
+                            using (var stream = response.GetResponseStream())
+                            {
+                                // A copy, as the image read from the stream needs it open.
+                                using (var image = Image.FromStream(stream))
+                                {
+                                    uPicAuthorizedPersonPhoto.Image = new Bitmap(image);
+                                }
+                            }
                         }
+                    }
+                    catch (WebException)
+                    {
                     }
                 }
 
@@ -378,9 +388,10 @@ namespace CMS
 
                 #region SELRADEX
                 
-                // Only the section for the record's own company is read. The controls of the other
-                // company's group are left at their defaults.
-                if (lDistributorship.CompanyId == 2)
+                // Only the section for the record's own company is read, and this one also for a
+                // reinstatement (a company-2 customer sent back as company 1), whose group it shows.
+                // The controls of the other company's group are left at their defaults.
+                if (lDistributorship.CompanyId == 2 || lDistributorship.IsReinstatement)
                 {
                     uOptSELRADEXFilledupPage1MandetoryFields.Value =
                         lDistributorship.cms_distributor_selradex?.FilledupPage1MandetoryFields;
