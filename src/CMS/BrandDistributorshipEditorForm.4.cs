@@ -158,7 +158,7 @@ namespace CMS
         private void uBtnAuthorizedPersonPhotoBrowse_Click(object sender, EventArgs e)
         {
             var ofd = new OpenFileDialog();
-            ofd.Filter = @"Image File (*.jpg,*.jpeg)|*.jpg;*.jpeg|PDF (.pdf)|*.pdf";
+            ofd.Filter = @"Image File (*.jpg,*.jpeg)|*.jpg;*.jpeg";
             if (ofd.ShowDialog() != DialogResult.Cancel)
             {
                 uTxtAuthorizedPersonPhoto.Text = ofd.FileName;
@@ -511,7 +511,7 @@ namespace CMS
                     }
 
                     var listOfCmsUspDistributorInfoResult = CMSReportingService.GetDistributorshipInfo(r.ID);
-                    if (listOfCmsUspDistributorInfoResult.Count > 0)
+                    if (listOfCmsUspDistributorInfoResult.Count > 0 && (r.CompanyId == 1 || r.CompanyId == 2))
                     {
                         var report = new Microsoft.Reporting.WinForms.LocalReport();
                         
@@ -535,9 +535,9 @@ namespace CMS
                         
                         // The PDF is written to the working directory as organization name plus
                         // today's date (e.g. "Acme-20240131.pdf" style), so a second send on the
-                        // same day overwrites the file. The organization name goes into the path
-                        // unchanged.
-                        string tempFileName = Path.Combine(Environment.CurrentDirectory, string.Format("{0}-{1}.pdf", OrganizationName, DateTime.Today.ToString("yyyyMMdd")));
+                        // same day overwrites the file. Characters not allowed in a file name are
+                        // replaced with underscores.
+                        string tempFileName = Path.Combine(Environment.CurrentDirectory, string.Format("{0}-{1}.pdf", string.Join("_", (OrganizationName ?? string.Empty).Split(Path.GetInvalidFileNameChars())), DateTime.Today.ToString("yyyyMMdd")));
                         using (FileStream fs = new FileStream(tempFileName, FileMode.Create))
                         {
                             fs.Write(byteViewer, 0, byteViewer.Length);
