@@ -174,10 +174,10 @@ namespace CMS
                 return;
             }
 
-            // Reached only with non-empty text. Convert.ToInt32 throws a FormatException on
-            // non-numeric input, for example "5y", rather than showing a warning. Zero or a
-            // negative value is rejected.
-            if (Convert.ToInt32(uTxtVintageOfRelationshipPesticidesExp.Text) <= 0)
+            // Reached only with non-empty text. Non-numeric input, for example "5y", zero or a
+            // negative value shows a warning.
+            int tPesticideVintage;
+            if (!Int32.TryParse(uTxtVintageOfRelationshipPesticidesExp.Text, out tPesticideVintage) || tPesticideVintage <= 0)
             {
                 this.ShowWarning("Please enter valid vintage of relationship.");
                 uTxtVintageOfRelationshipPesticidesExp.Focus();
@@ -198,9 +198,10 @@ namespace CMS
                 return;
             }
 
-            // The turnover has to parse as a decimal greater than zero, so "0" and "-10" are
-            // refused. Text that does not parse throws instead of warning.
-            if (Convert.ToDecimal(uTxtApproxTurnoverPesticidesExp.Text) <= 0)
+            // The turnover has to parse as a decimal greater than zero, so "0", "-10" and text
+            // that does not parse are refused.
+            decimal tPesticideTurnover;
+            if (!Decimal.TryParse(uTxtApproxTurnoverPesticidesExp.Text, out tPesticideTurnover) || tPesticideTurnover <= 0)
             {
                 this.ShowWarning("Please enter valid approx. turnover of last year.");
                 uTxtApproxTurnoverPesticidesExp.Focus();
@@ -280,7 +281,8 @@ namespace CMS
                 return;
             }
 
-            if (Convert.ToInt32(uTxtVintageOfRelationshipMicronutrientsExp.Text) <= 0)
+            int tMicronutrientVintage;
+            if (!Int32.TryParse(uTxtVintageOfRelationshipMicronutrientsExp.Text, out tMicronutrientVintage) || tMicronutrientVintage <= 0)
             {
                 this.ShowWarning("Please enter valid vintage of relationship.");
                 uTxtVintageOfRelationshipMicronutrientsExp.Focus();
@@ -301,7 +303,8 @@ namespace CMS
                 return;
             }
 
-            if (Convert.ToDecimal(uTxtApproxTurnoverMicronutrientsExp.Text) <= 0)
+            decimal tMicronutrientTurnover;
+            if (!Decimal.TryParse(uTxtApproxTurnoverMicronutrientsExp.Text, out tMicronutrientTurnover) || tMicronutrientTurnover <= 0)
             {
                 this.ShowWarning("Please enter valid approx. turnover of last year.");
                 uTxtApproxTurnoverMicronutrientsExp.Focus();
@@ -367,8 +370,9 @@ namespace CMS
                 return;
             }
 
-            // A non-numeric turnover throws instead of warning. Only values above zero pass.
-            if (Convert.ToDecimal(uTxtApproxTurnoverMarketExp.Text) <= 0)
+            // Only numeric values above zero pass.
+            decimal tMarketTurnover;
+            if (!Decimal.TryParse(uTxtApproxTurnoverMarketExp.Text, out tMarketTurnover) || tMarketTurnover <= 0)
             {
                 this.ShowWarning("Please enter valid approx. turnover from the market/region.");
                 uTxtApproxTurnoverMarketExp.Focus();
@@ -382,9 +386,10 @@ namespace CMS
                 return;
             }
 
-            // The retailer count must parse as an int above zero. For example, "0" warns, while
-            // "12.5" throws.
-            if (Convert.ToInt32(uTxtRetailersNoMarketExp.Text) <= 0)
+            // The retailer count must parse as an int above zero. For example, "0" and
+            // "12.5" both warn.
+            int tRetailersNo;
+            if (!Int32.TryParse(uTxtRetailersNoMarketExp.Text, out tRetailersNo) || tRetailersNo <= 0)
             {
                 this.ShowWarning("Please enter valid approx. no. of your retailers at the market/region.");
                 uTxtRetailersNoMarketExp.Focus();
