@@ -31,6 +31,7 @@ namespace CMS.Controllers
             if(adminModel.getSignedin())
             {
                 signedin = true;
+                Session["adminSignedin"] = true;
                 return RedirectToAction("UnautheticatedEvents", "Admin");
             }
             else
@@ -46,6 +47,7 @@ namespace CMS.Controllers
         [HttpGet]
         public ActionResult UnautheticatedEvents()
         {
+            if (Session["adminSignedin"] == null) return RedirectToAction("Index", "Admin");
             CMS.Models.unautheticatedEventsModel unauth = new Models.unautheticatedEventsModel();
             return View(unauth);
         }
@@ -53,11 +55,13 @@ namespace CMS.Controllers
         [HttpPost]
         public ActionResult UnautheticatedEvents(FormCollection collection)
         {
+            if (Session["adminSignedin"] == null) return RedirectToAction("Index", "Admin");
             CMS.Models.unautheticatedEventsModel unauth = new Models.unautheticatedEventsModel();
             return View(unauth);
         }
 
         public ActionResult authenticate(int con_id) {
+            if (Session["adminSignedin"] == null) return RedirectToAction("Index", "Admin");
             CMS.db_CMSEntities entity = new db_CMSEntities();
 
            entity.AUTHENTICATE_EVENT(con_id);
