@@ -42,6 +42,11 @@ namespace cms.Controllers
             {
                 return Redirect("~/Home/Index");
             }
+            string status = (string)Session["status"];
+            if (status != "admin     ")
+            {
+                return Redirect("~/Home/Index");
+            }
             if (ModelState.IsValid)
             {
 
@@ -61,7 +66,7 @@ namespace cms.Controllers
                 db.SaveChanges();
                 Login u2 = new Login();
                 u2.name = u1.Id;
-                u2.password = "123";
+                u2.password = TeacherSignUpController.GeneratePassword();
                 u2.status = "student";
                 db.Logins.Add(u2);
                 db.SaveChanges();
@@ -72,7 +77,7 @@ namespace cms.Controllers
                 msgObj.To.Add(email);
                 msgObj.From = new MailAddress("noreply@college.example");
                 msgObj.Subject = "Successfully Signed Up";
-                string msgBody = "Dear respected Student \n Thank You for signed up to our site";
+                string msgBody = "Dear respected Student \n Thank You for signed up to our site \n Your login password is " + u2.password;
                 msgObj.Body = msgBody;
                 msgObj.IsBodyHtml = true;
                 SmtpClient smtp = new SmtpClient();
