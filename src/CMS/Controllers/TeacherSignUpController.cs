@@ -4,6 +4,7 @@ using System.Collections.Generic;
 using System.Linq;
 using System.Net;
 using System.Net.Mail;
+using System.Security.Cryptography;
 using System.Web;
 using System.Web.Mvc;
 
@@ -53,7 +54,7 @@ namespace cms.Controllers
                 db3.SaveChanges();
                 Login u2 = new Login();
                 u2.name = u1.Id;
-                u2.password = "123";
+                u2.password = GeneratePassword();
                 u2.status = "teacher";
                 db3.Logins.Add(u2);
                 db3.SaveChanges();
@@ -64,7 +65,7 @@ namespace cms.Controllers
                 msgObj.To.Add(email);
                 msgObj.From = new MailAddress("noreply@college.example");
                 msgObj.Subject = "Successfully Signed Up";
-                string msgBody = "Dear respected Teacher \n Thank You for signed up to our site";
+                string msgBody = "Dear respected Teacher \n Thank You for signed up to our site \n Your login password is " + u2.password;
                 msgObj.Body = msgBody;
                 msgObj.IsBodyHtml = true;
                 SmtpClient smtp = new SmtpClient();
@@ -78,6 +79,22 @@ namespace cms.Controllers
 
             }
             return View(u1);
+        }
+
+        internal static string GeneratePassword()
+        {
+            const string chars = "abcdefghijkmnpqrstuvwxyzABCDEFGHJKLMNPQRSTUVWXYZ23456789";
+            byte[] data = new byte[8];
+            using (var rng = new RNGCryptoServiceProvider())
+            {
+                rng.GetBytes(data);
+            }
+            var sb = new System.Text.StringBuilder();
+            foreach (byte b in data)
+            {
+                sb.Append(chars[b % chars.Length]);
+            }
+            return sb.ToString();
         }
 
         public JsonResult CheckId()  //Id Exist or not
