@@ -99,6 +99,10 @@ namespace cms.Controllers
         [HttpPost]
         public ActionResult Index3(Student s)
         {
+            if (Session["id"] == null || (string)Session["status"] != "admin     ")
+            {
+                return Redirect("~/Home/Index");
+            }
                 Student st = db2.Students.Find(s.Id);
             if (st != null)
             {
