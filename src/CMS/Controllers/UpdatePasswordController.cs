@@ -30,7 +30,7 @@ namespace cms.Controllers
         
         }
         [HttpPost]
-
+        [ValidateAntiForgeryToken]
         public ActionResult Index1( Login u1)
         {
             string ss = (string)Session["id"];
