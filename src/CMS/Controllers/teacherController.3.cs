@@ -58,6 +58,10 @@ namespace cms.Controllers
 
         public ActionResult attendance1()
         {
+            if (Session["teacher"] == null)
+            {
+                return Redirect("/teacher/teacherLogin");
+            }
             Database1Entities6 db = new Database1Entities6();
             List<Student> l1 = db.Students.ToList();
             String date = Request["date"];
@@ -76,6 +80,7 @@ namespace cms.Controllers
                     }
                     catch
                     {
+                        discardAdded(db);
                     }
                 }
                 else
@@ -91,7 +96,7 @@ namespace cms.Controllers
                     }
                     catch
                     {
-
+                        discardAdded(db);
                     }
                 }
             }
@@ -111,9 +116,18 @@ namespace cms.Controllers
             {
                 return Redirect("/teacher/teacherLogin");
             }
+            Session["teacher"] = e.name;
             return Redirect("/teacher/teacherFun");
 
         }
+        private static void discardAdded(Database1Entities6 db)
+        {
+            foreach (var en in db.ChangeTracker.Entries().Where(x => x.State == System.Data.Entity.EntityState.Added).ToList())
+            {
+                en.State = System.Data.Entity.EntityState.Detached;
+            }
+        }
+
         public ActionResult quiz()
         {
             Database1Entities6 db = new Database1Entities6();
