@@ -221,7 +221,7 @@ namespace CMS.Core.Control
 
                 // The column list is built only once, the first time the CPI item is absent.
                 // Columns added after the first load get no checkbox.
-                if (!this.ControlPanelItems.Contains(CPI))//Add Column Edit.
+                if (this.ControlPanelItems != null && !this.ControlPanelItems.Contains(CPI))//Add Column Edit.
                 {
                     foreach (GridViewColumn col in this.Columns)
                     {
@@ -256,7 +256,7 @@ namespace CMS.Core.Control
                     item.Padding = new Thickness(0, 0, 0, 0);
                 }
                 // Setting ControlPanelItems to null removes the whole tool bar. The column-list
-                // check above then runs against null on a later Loaded event.
+                // check above then skips the null collection on a later Loaded event.
                 if (!IsToolsBoxEnabled)
                     this.ControlPanelItems = null;
 
@@ -394,8 +394,15 @@ namespace CMS.Core.Control
                       
                         XElement element = GridSettingElement.Element(SettingID);
                         // ReadXml can throw on malformed or unexpected settings. Here the
-                        // exception reaches the Loaded handler.
-                        this.ReadXml(element.CreateReader());
+                        // exception is shown in an alert.
+                        try
+                        {
+                            this.ReadXml(element.CreateReader());
+                        }
+                        catch (Exception exp)
+                        {
+                            RadWindow.Alert(exp.Message);
+                        }
 
 
                     }
@@ -518,7 +525,7 @@ namespace CMS.Core.Control
             foreach (GridViewColumn column in Columns)
             {
                 writer.WriteStartElement(column.UniqueName);
-                writer.WriteAttributeString("Width", column.Width.DisplayValue.ToString());
+                writer.WriteAttributeString("Width", column.Width.DisplayValue.ToString(System.Globalization.CultureInfo.InvariantCulture));
                 // Lower-cased because ReadContentAs uses XML conversion, which accepts "true" and
                 // "false" but not "True".
                 writer.WriteAttributeString("IsVisible", column.IsVisible.ToString().ToLower());
@@ -583,8 +590,8 @@ namespace CMS.Core.Control
 
 
         /// <summary>
-        /// EntityCustom mode deletes with a raw SQL statement. The table name is the entity's CLR
-        /// type name, with proxy types unwrapped by GetObjectType, and the key value is passed as a
+        /// EntityCustom mode deletes with a raw SQL statement. The table name is the entity's [Table] or
+        /// CLR type name, with proxy types unwrapped by GetObjectType, and the key value is passed as a
         /// parameter. Other modes use the context's own Delete. A result of false or zero affected
         /// rows is raised as an exception.
         /// </summary>
@@ -596,10 +603,11 @@ namespace CMS.Core.Control
                 if (this.UpdateMode == CMSDataGridUpdateMode.EntityCustom)
                 {
                     string Primary = InstantRowSaver.GetPrimkeyOfentity(Item);
-                    string enName = ObjectContext.GetObjectType(Item.GetType()).Name;
+                    Type enType = ObjectContext.GetObjectType(Item.GetType());
+                    string enName = CMSDBEntities.GetTableName(enType) ?? enType.Name;
                     if (enName != null && Primary != null)
                     {
-                        // For example, entity Order with key ID gives "Delete from Order Where
+                        // For example, table Orders with key ID gives "Delete from Orders Where
                         // ID=@ID".
                         string Command = $"Delete from {enName}" + " Where " + Primary + "=@" + Primary;
                         object keyValue = Item.GetType().GetProperty(Primary).GetValue(Item);
@@ -728,17 +736,17 @@ namespace CMS.Core.Control
                     if (repet) continue;
 
                     object forType = (cell.NewData ?? cell.OldData);
-                    // A cell whose old and new values are both null ends the loop. Edits still on
-                    // the stack remain there for the next call.
+                    // A cell whose old and new values are both null is skipped. The loop goes on
+                    // with the edits still on the stack.
                     if (forType == null)
-                        break;
+                        continue;
                     if (CMSDBEntities.simpleTypes.Contains(forType.GetType()))
                     {
 
                         string paramName = '@' + cell.CollumnName;
                         string paramValue = cell.CollumnName;
 
-                        this.UpdateParameters.Add(new SqlParameter(paramName, cell.NewData));
+                        this.UpdateParameters.Add(new SqlParameter(paramName, cell.NewData ?? DBNull.Value));
                         this.UpdateQurey += paramValue + "=" + paramName + ",";
                     }
                     else
