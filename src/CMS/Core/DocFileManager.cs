@@ -242,20 +242,27 @@ namespace CMS.Core
                 {
                     FTPBussy = true;
                     DownloadOneDocumentFilesAsync(o as FtpResult);
-                    FTPBussy = false;
                 }));
             }
         }
         public async void DownloadOneDocumentFilesAsync(FtpResult item)
         {
-            // Saves into DocPath under the remote name, so CheckLocalFileCopy finds it on the
-            // refresh. A local file that already exists is not overwritten.
-            var results = await Client.DownloadFile(Document.BaseDocument.DocPath + "\\" + item.Name, item.RemotePath, FtpLocalExists.Skip, FtpVerify.None, MyProgress, CancelationTSource.Token);
-            if (results == FtpStatus.Success)
+            CancelationTSource = new CancellationTokenSource();
+            try
             {
-                await UpdateWebFileListAsync();
+                // Saves into DocPath under the remote name, so CheckLocalFileCopy finds it on the
+                // refresh. A local file that already exists is not overwritten.
+                var results = await Client.DownloadFile(Document.BaseDocument.DocPath + "\\" + item.Name, item.RemotePath, FtpLocalExists.Skip, FtpVerify.None, MyProgress, CancelationTSource.Token);
+                if (results == FtpStatus.Success)
+                {
+                    await UpdateWebFileListAsync();
+                }
             }
-
+            catch (Exception e)
+            {
+                FTPProgressContent = e.Message;
+            }
+            FTPBussy = false;
         }
 
         public DelegateCommand DownloadAllDocumentFilesCommand
@@ -266,7 +273,6 @@ namespace CMS.Core
                 {
                     FTPBussy = true;
                     DownloadAllDocumentFilesAsync();
-                    FTPBussy = false;
                 }));
             }
         }
@@ -288,6 +294,7 @@ namespace CMS.Core
 
             // Refreshes even after a failure, so IsDownload reflects whatever reached the disk.
             await UpdateWebFileListAsync();
+            FTPBussy = false;
         }
 
         public DelegateCommand UpdateWebFileListAsyncCommand
