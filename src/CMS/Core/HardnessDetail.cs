@@ -41,6 +41,8 @@ namespace CMS.Core
         /// </summary>
         public void ReadXml(XmlReader reader)
         {
+            int depth = reader.Depth;
+            bool wrapped = reader.NodeType == XmlNodeType.Element && !reader.IsEmptyElement;
             reader.Read();
             if (reader.Name == this.GetType().Name)
             {
@@ -49,7 +51,12 @@ namespace CMS.Core
                 Has = double.Parse(reader.GetAttribute("Has"));
                 Base = double.Parse(reader.GetAttribute("Base"));
             }
-            reader.Close();
+            if (wrapped)
+            {
+                while (reader.Depth > depth)
+                    reader.Skip();
+                reader.ReadEndElement();
+            }
         }
 
         public void WriteXml(XmlWriter writer)
