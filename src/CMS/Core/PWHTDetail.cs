@@ -46,11 +46,16 @@ namespace CMS.Core
         }
         public PWHTDetail(XElement element)
         {
-            ReadXml(element.CreateReader());
+            using (XmlReader reader = element.CreateReader())
+            {
+                ReadXml(reader);
+            }
         }
 
         public void ReadXml(XmlReader reader)
         {
+            int depth = reader.Depth;
+            bool wrapped = reader.NodeType == XmlNodeType.Element && !reader.IsEmptyElement;
             reader.Read();
             if (reader.Name == this.GetType().Name)
             {
@@ -65,7 +70,12 @@ namespace CMS.Core
                 HoldTime = double.Parse(reader.GetAttribute("HoldTime"));
                 CoolingRate = double.Parse(reader.GetAttribute("CoolingRate"));
             }
-            reader.Close();
+            if (wrapped)
+            {
+                while (reader.Depth > depth)
+                    reader.Skip();
+                reader.ReadEndElement();
+            }
         }
 
         public void WriteXml(XmlWriter writer)
