@@ -69,6 +69,9 @@ namespace CMS
             // asked for "0".
             string customerIds = Convert.ToString(CustomerId);
 
+            if (bgWorker.IsBusy)
+                return;
+
             uaiLoader.Visible = true;
             uaiLoader.AnimationEnabled = true;
             uaiLoader.Start();
