@@ -151,6 +151,9 @@ namespace CMS
             // CustomerID must be set before Print or Save is used.
             string ocmbCustomer = Convert.ToString(CustomerID.Value);
 
+            if (bgWorker.IsBusy)
+                return;
+
             uaiLoader.Visible = true;
             uaiLoader.AnimationEnabled = true;
             uaiLoader.Start();
@@ -202,9 +205,10 @@ namespace CMS
                     String[] streamids;
                     byte[] bytes = report.Render("PDF", null, out mimeType, out encoding, out filenameExtension, out streamids, out warnings);
 
-                    // The file name is the customer name plus today's date as yyyyMMdd.
+                    // The file name is the customer name (characters not allowed in file names become
+                    // "_") plus today's date as yyyyMMdd.
                     // FileMode.Create overwrites an earlier file from the same day.
-                    String AttachmentFile = Path.Combine(Environment.CurrentDirectory, String.Format("{0}-{1}.pdf", uTxtName.Text, DateTime.Today.ToString("yyyyMMdd")));
+                    String AttachmentFile = Path.Combine(Environment.CurrentDirectory, String.Format("{0}-{1}.pdf", String.Join("_", uTxtName.Text.Split(Path.GetInvalidFileNameChars())), DateTime.Today.ToString("yyyyMMdd")));
                     using (FileStream fs = new FileStream(AttachmentFile, FileMode.Create))
                     {
                         fs.Write(bytes, 0, bytes.Length);
