@@ -24,11 +24,13 @@ namespace CMS
 
         public byte[] SignData(byte[] data)
         {
-            RSACryptoServiceProvider csp = (RSACryptoServiceProvider)UserCertificate.PrivateKey;
+            RSA csp = UserCertificate?.GetRSAPrivateKey();
+            if (csp == null)
+                throw new InvalidOperationException("No RSA private key is available for the user certificate.");
             byte[] signedData;
             using (MD5 sha512 = MD5.Create())
             {
-                signedData = csp.SignData(data, sha512);
+                signedData = csp.SignData(data, HashAlgorithmName.MD5, RSASignaturePadding.Pkcs1);
             }
             return signedData;
         }
