@@ -249,7 +249,7 @@ namespace CMS
             frmMain.rdlcReportViewer.LocalReport.EnableHyperlinks = true;
             frmMain.rdlcReportViewer.LocalReport.SetParameters(SourceAndParams.ReportParameters);
             // The handler runs for each subreport while rendering, after this method has returned,
-            // and looks at the option again each time.
+            // and picks the datasets from the report definition loaded here.
             frmMain.rdlcReportViewer.LocalReport.SubreportProcessing += new SubreportProcessingEventHandler(SubreportProcessing);
             frmMain.rdlcReportViewer.RefreshReport();
             frmMain.Show(this);
@@ -264,7 +264,11 @@ namespace CMS
         /// </summary>
         private void SubreportProcessing(object sender, SubreportProcessingEventArgs e)
         {
-            switch ((string)uOptReportOption.Value)
+            var LoadedResource = ((LocalReport)sender).ReportEmbeddedResource;
+            switch (LoadedResource == "CMS.Reports.Distributorship.CustomerFormAllReport.rdlc" ? "All Fields"
+                : LoadedResource == "CMS.Reports.Distributorship.CustomerFormMandetoryReport.rdlc" ? "Mandetory Fields"
+                : LoadedResource == "CMS.Reports.Distributorship.CustomerFormOptionalReport.rdlc" ? "Optional Fields"
+                : null)
             {
                 case "All Fields":
                     {
