@@ -129,14 +129,13 @@ namespace CMS
                     uOptIsExistingDistributorOfVegetable.Value = list.IsExistingDistributorOfVegetable;
                     uOptHasOtherAgricultureBusiness.Value = list.HasOtherAgricultureBusiness;
 
-                    // These nullable flags are read with .Value, so a saved application with a
-                    // null dealing flag throws InvalidOperationException here and stops the rest
-                    // of the load.
-                    uChkIsDealingInFartilizer.Checked = list.IsDealingInFartilizer.Value;
+                    // These nullable flags are compared with true, so a saved application with a
+                    // null dealing flag shows the box unchecked.
+                    uChkIsDealingInFartilizer.Checked = list.IsDealingInFartilizer == true;
                     uTxtFartilizerDistributorOf.Text = list.FartilizerDistributorOf;
-                    uChkIsDealingInPesticides.Checked = list.IsDealingInPesticides.Value;
+                    uChkIsDealingInPesticides.Checked = list.IsDealingInPesticides == true;
                     uTxtPesticidesDistributorOf.Text = list.PesticidesDistributorOf;
-                    uChkIsDealingInOthers.Checked = list.IsDealingInOthers.Value;
+                    uChkIsDealingInOthers.Checked = list.IsDealingInOthers == true;
                     uTxtOthersDistributorOf.Text = list.OthersDistributorOf;
 
                     uOptHasNonAgricultureBusiness.Value = list.HasNonAgricultureBusiness;
@@ -305,25 +304,34 @@ namespace CMS
                     }
 
                     // The photo is fetched synchronously on the UI thread while the form loads.
-                    // Any network error or non-image response throws out of Load, so the grids
-                    // bound after this point are never filled.
+                    // A network error or non-image response leaves the photo box empty, and the
+                    // grids bound after this point are still filled.
                     if (!string.IsNullOrEmpty(lCMSFile[0].RemoteFileName))
                     {
                         // The storage base URL is joined to the stored file name by plain
                         // concatenation. Any separator between the two has to come from either the
                         // configured value or the stored name.
                         String url = ConfigurationService.GetValueByKey("CMS_IMAGE_STORAGE");
-                        WebRequest request = WebRequest.Create(url + lCMSFile[0].RemoteFileName);
-                        using (WebResponse response = request.GetResponse())
+                        try
                         {
-                            using (Stream stream = response.GetResponseStream())
+                            WebRequest request = WebRequest.Create(url + lCMSFile[0].RemoteFileName);
+                            using (WebResponse response = request.GetResponse())
                             {
-                                // The bitmap is copied from the decoded image before the response
-                                // stream closes. An Image read by Image.FromStream needs its
-                                // stream to stay open, and the copy keeps working after the using
-                                // blocks dispose it.
-                                uPicAuthorizedPersonPhoto.Image = new Bitmap(Image.FromStream(stream));
+                                using (Stream stream = response.GetResponseStream())
+                                {
+                                    // The bitmap is copied from the decoded image before the response
+                                    // stream closes. An Image read by Image.FromStream needs its
+                                    // stream to stay open, and the copy keeps working after the using
+                                    // blocks dispose it.
+                                    uPicAuthorizedPersonPhoto.Image = new Bitmap(Image.FromStream(stream));
+                                }
                             }
+                        }
+                        catch (WebException)
+                        {
+                        }
+                        catch (ArgumentException)
+                        {
                         }
                     }
 
