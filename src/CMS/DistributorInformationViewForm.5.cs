@@ -158,7 +158,16 @@ namespace CMS
 
                 // Image.FromFile keeps the file open while the image is shown, and a non-image
                 // file throws OutOfMemoryException.
-                this.uPicAuthorizedPersonPhoto.Image = Image.FromFile(this.uTxtAuthorizedPersonPhoto.Text);
+                try
+                {
+                    this.uPicAuthorizedPersonPhoto.Image = Image.FromFile(this.uTxtAuthorizedPersonPhoto.Text);
+                }
+                catch (OutOfMemoryException)
+                {
+                    this.uTxtAuthorizedPersonPhoto.Text = string.Empty;
+                    ShowWarning("Please select a valid image file.");
+                    return;
+                }
 
                 // FirstOrDefault assumes a "AUTHORIZED_PERSON_PHOTO" entry exists in lCMSFile;
                 // without one this throws NullReferenceException.
