@@ -9,6 +9,18 @@ namespace CMS
 {
     public partial class DistributorInformationViewForm : BaseForm
     {
+        private static bool IsPositiveInt32(string text)
+        {
+            int value;
+            return int.TryParse(text, out value) && value > 0;
+        }
+
+        private static bool IsPositiveDecimal(string text)
+        {
+            decimal value;
+            return decimal.TryParse(text, out value) && value > 0;
+        }
+
         #region Fieldcrops Export Form
         /// <summary>
         /// Checks the fields in screen order. The first failure shows a warning and moves focus to
@@ -26,7 +38,7 @@ namespace CMS
                 ShowWarning("Please enter vintage of relationship.");
                 uTxtVintageOfRelationshipFieldcropsExp.Focus();
             }
-            else if (Convert.ToInt32(uTxtVintageOfRelationshipFieldcropsExp.Text) <= 0)
+            else if (!IsPositiveInt32(uTxtVintageOfRelationshipFieldcropsExp.Text))
             {
                 ShowWarning("Please enter valid vintage of relationship.");
                 uTxtVintageOfRelationshipFieldcropsExp.Focus();
@@ -41,7 +53,7 @@ namespace CMS
                 ShowWarning("Please enter approx. turnover of last year.");
                 uTxtApproxTurnoverFieldcropsExp.Focus();
             }
-            else if (Convert.ToDecimal(uTxtApproxTurnoverFieldcropsExp.Text) <= 0)
+            else if (!IsPositiveDecimal(uTxtApproxTurnoverFieldcropsExp.Text))
             {
                 ShowWarning("Please enter valid approx. turnover of last year.");
                 uTxtApproxTurnoverFieldcropsExp.Focus();
@@ -123,7 +135,7 @@ namespace CMS
                 ShowWarning("Please enter vintage of relationship.");
                 uTxtVintageOfRelationshipVegetableExp.Focus();
             }
-            else if (Convert.ToInt32(uTxtVintageOfRelationshipVegetableExp.Text) <= 0)
+            else if (!IsPositiveInt32(uTxtVintageOfRelationshipVegetableExp.Text))
             {
                 ShowWarning("Please enter valid vintage of relationship.");
                 uTxtVintageOfRelationshipVegetableExp.Focus();
@@ -138,7 +150,7 @@ namespace CMS
                 ShowWarning("Please enter approx. turnover of last year.");
                 uTxtApproxTurnoverVegetableExp.Focus();
             }
-            else if (Convert.ToDecimal(uTxtApproxTurnoverVegetableExp.Text) <= 0)
+            else if (!IsPositiveDecimal(uTxtApproxTurnoverVegetableExp.Text))
             {
                 ShowWarning("Please enter valid approx. turnover of last year.");
                 uTxtApproxTurnoverVegetableExp.Focus();
@@ -204,7 +216,7 @@ namespace CMS
                 ShowWarning("Please enter approx. turnover from the market/region.");
                 uTxtApproxTurnoverMarketExp.Focus();
             }
-            else if (Convert.ToDecimal(uTxtApproxTurnoverMarketExp.Text) <= 0)
+            else if (!IsPositiveDecimal(uTxtApproxTurnoverMarketExp.Text))
             {
                 ShowWarning("Please enter valid approx. turnover from the market/region.");
                 uTxtApproxTurnoverMarketExp.Focus();
@@ -214,7 +226,7 @@ namespace CMS
                 ShowWarning("Please enter approx. no. of your retailers at the market/region.");
                 uTxtRetailersNoMarketExp.Focus();
             }
-            else if (Convert.ToInt32(uTxtRetailersNoMarketExp.Text) <= 0)
+            else if (!IsPositiveInt32(uTxtRetailersNoMarketExp.Text))
             {
                 ShowWarning("Please enter valid approx. no. of your retailers at the market/region.");
                 uTxtRetailersNoMarketExp.Focus();
@@ -295,7 +307,7 @@ namespace CMS
                 ShowWarning("Please enter approx. volume.");
                 uTxtApproxVolumePaddy.Focus();
             }
-            else if (Convert.ToDecimal(uTxtApproxVolumePaddy.Text) <= 0)
+            else if (!IsPositiveDecimal(uTxtApproxVolumePaddy.Text))
             {
                 ShowWarning("Please enter valid approx. volume.");
                 uTxtApproxVolumePaddy.Focus();
@@ -374,7 +386,7 @@ namespace CMS
                 ShowWarning("Please enter approx. volume.");
                 uTxtApproxVolumeWheat.Focus();
             }
-            else if (Convert.ToDecimal(uTxtApproxVolumeWheat.Text) <= 0)
+            else if (!IsPositiveDecimal(uTxtApproxVolumeWheat.Text))
             {
                 ShowWarning("Please enter valid approx. volume.");
                 uTxtApproxVolumeWheat.Focus();
@@ -449,7 +461,7 @@ namespace CMS
                 ShowWarning("Please enter approx. volume.");
                 uTxtApproxVolumeMustard.Focus();
             }
-            else if (Convert.ToDecimal(uTxtApproxVolumeMustard.Text) <= 0)
+            else if (!IsPositiveDecimal(uTxtApproxVolumeMustard.Text))
             {
                 ShowWarning("Please enter valid approx. volume.");
                 uTxtApproxVolumeMustard.Focus();
