@@ -39,8 +39,7 @@ namespace CMS
                 return;
             }
 
-            // Empty text is rejected before the numeric check below, because Convert.ToDecimal of
-            // an empty string throws instead of returning zero.
+            // Empty text is rejected before the numeric check below, so it gets its own warning.
             if (string.IsNullOrEmpty(uTxtApproxVolumeMaize.Text))
             {
                 ShowWarning("Please enter approx. volume.");
@@ -48,7 +47,7 @@ namespace CMS
                 return;
             }
 
-            if (Convert.ToDecimal(uTxtApproxVolumeMaize.Text) <= 0)
+            if (!IsPositiveDecimal(uTxtApproxVolumeMaize.Text))
             {
                 ShowWarning("Please enter valid approx. volume.");
                 uTxtApproxVolumeMaize.Focus();
@@ -153,7 +152,7 @@ namespace CMS
                 return;
             }
 
-            if (Convert.ToDecimal(uTxtApproxVolumeVegetablecrops.Text) <= 0)
+            if (!IsPositiveDecimal(uTxtApproxVolumeVegetablecrops.Text))
             {
                 ShowWarning("Please enter valid approx. volume.");
                 uTxtApproxVolumeVegetablecrops.Focus();
@@ -234,7 +233,7 @@ namespace CMS
                 return;
             }
 
-            if (Convert.ToDecimal(uTxtApproxTurnoverCompaniesInArea.Text) <= 0)
+            if (!IsPositiveDecimal(uTxtApproxTurnoverCompaniesInArea.Text))
             {
                 ShowWarning("Please enter valid approx. turnover.");
                 uTxtApproxTurnoverCompaniesInArea.Focus();
@@ -249,7 +248,7 @@ namespace CMS
             }
 
             // Team size is stored as a whole number, and zero or less is refused.
-            if (Convert.ToInt32(uTxtSalesTeamSizeCompaniesInArea.Text) <= 0)
+            if (!IsPositiveInt32(uTxtSalesTeamSizeCompaniesInArea.Text))
             {
                 ShowWarning("Please enter valid sales team size.");
                 uTxtSalesTeamSizeCompaniesInArea.Focus();
@@ -260,13 +259,6 @@ namespace CMS
             {
                 ShowWarning("Please enter mode of work.");
                 uTxtModeOfWorkCompaniesInArea.Focus();
-                return;
-            }
-
-            var oswarna_product_master = (evsaro_product_master)uCmbProducts.SelectedItem.ListObject;
-
-            if (oswarna_product_master == null)
-            {
                 return;
             }
 
@@ -333,16 +325,16 @@ namespace CMS
                 return;
             }
 
-            // The || short-circuits, so Convert.ToDecimal only runs once the text is known to be
+            // The || short-circuits, so the parse only runs once the text is known to be
             // non-empty; empty text and values of zero or below both get the same warning.
-            if (string.IsNullOrEmpty(uTxtQuantityYear1.Text) || Convert.ToDecimal(uTxtQuantityYear1.Text) <= 0)
+            if (string.IsNullOrEmpty(uTxtQuantityYear1.Text) || !IsPositiveDecimal(uTxtQuantityYear1.Text))
             {
                 ShowWarning("Please enter Quantity (Year1).");
                 uTxtQuantityYear1.Focus();
                 return;
             }
 
-            if (string.IsNullOrEmpty(uTxtQuantityYear2.Text) || Convert.ToDecimal(uTxtQuantityYear2.Text) <= 0)
+            if (string.IsNullOrEmpty(uTxtQuantityYear2.Text) || !IsPositiveDecimal(uTxtQuantityYear2.Text))
             {
                 ShowWarning("Please enter Quantity (Year2).");
                 uTxtQuantityYear2.Focus();
