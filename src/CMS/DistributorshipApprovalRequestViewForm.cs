@@ -43,7 +43,7 @@ namespace CMS
                     RepresentativeName = r.selradex_employee_master_junior?.Name,
                     r.JuniorRepresentativeID,
                     r.LastUpdatedBy,
-                    r.LastUpdatedOn,
+                    RequestedOn = r.LastUpdatedOn,
                     r.DistributorType,
                     ApplicationStatus = r.IsReinstatement? "REINSTATEMENT" : "NEW"
                 })
