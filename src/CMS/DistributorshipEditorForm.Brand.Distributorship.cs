@@ -53,10 +53,10 @@ namespace CMS
                 return;
             }
 
-            // Convert.ToDecimal parses with the current culture and throws FormatException on text
-            // that is not a number; the empty check above only rules out empty text. The volume
+            // The text is parsed with the current culture and text that is not a number is
+            // rejected; the empty check above only rules out empty text. The volume
             // must be strictly positive: "0" and "-2" are rejected, "1.5" is accepted.
-            if (Convert.ToDecimal(uTxtApproxVolumeCrop.Text) <= 0)
+            if (!IsPositiveDecimal(uTxtApproxVolumeCrop.Text))
             {
                 ShowWarning("Please enter valid approx. volume.");
 
@@ -173,9 +173,9 @@ namespace CMS
                 return;
             }
 
-            // Same rule as the crop volume: non-numeric text throws, and zero or negative values
+            // Same rule as the crop volume: non-numeric text, zero and negative values
             // are rejected.
-            if (Convert.ToDecimal(uTxtApproxVolumeHerbicides.Text) <= 0)
+            if (!IsPositiveDecimal(uTxtApproxVolumeHerbicides.Text))
             {
                 ShowWarning("Please enter valid approx. volume.");
                 uTxtApproxVolumeHerbicides.Focus();
@@ -262,7 +262,7 @@ namespace CMS
                 return;
             }
 
-            if (Convert.ToDecimal(uTxtApproxVolumeFungicides.Text) <= 0)
+            if (!IsPositiveDecimal(uTxtApproxVolumeFungicides.Text))
             {
                 ShowWarning("Please enter valid approx. volume.");
 
@@ -348,7 +348,7 @@ namespace CMS
                 return;
             }
 
-            if (Convert.ToDecimal(uTxtApproxVolumePesticides.Text) <= 0)
+            if (!IsPositiveDecimal(uTxtApproxVolumePesticides.Text))
             {
                 ShowWarning("Please enter valid approx. volume.");
 
@@ -434,7 +434,7 @@ namespace CMS
                 return;
             }
 
-            if (Convert.ToDecimal(uTxtApproxVolumeMicronutrients.Text) <= 0)
+            if (!IsPositiveDecimal(uTxtApproxVolumeMicronutrients.Text))
             {
                 ShowWarning("Please enter valid approx. volume.");
 
@@ -503,9 +503,9 @@ namespace CMS
                 return;
             }
 
-            // The || short-circuits, so Convert.ToDecimal runs only on non-empty text. "0" and
+            // The || short-circuits, so the parse runs only on non-empty text. "0" and
             // "-5" both fail with the same message as an empty field.
-            if (string.IsNullOrEmpty(uTxtQuantityYear1.Text) || Convert.ToDecimal(uTxtQuantityYear1.Text) <= 0)
+            if (string.IsNullOrEmpty(uTxtQuantityYear1.Text) || !IsPositiveDecimal(uTxtQuantityYear1.Text))
             {
                 ShowWarning("Please enter Quantity (Year1).");
 
@@ -514,7 +514,7 @@ namespace CMS
                 return;
             }
 
-            if (string.IsNullOrEmpty(uTxtQuantityYear2.Text) || Convert.ToDecimal(uTxtQuantityYear2.Text) <= 0)
+            if (string.IsNullOrEmpty(uTxtQuantityYear2.Text) || !IsPositiveDecimal(uTxtQuantityYear2.Text))
             {
                 ShowWarning("Please enter Quantity (Year2).");
 
@@ -582,6 +582,12 @@ namespace CMS
                 e.Row.Cells["Remove"].Column.CellButtonAppearance.Image = Properties.Resources.Delete;
                 e.Row.Cells["Remove"].Value = "Remove";
             }
+        }
+
+        private static bool IsPositiveDecimal(string text)
+        {
+            decimal lValue;
+            return decimal.TryParse(text, out lValue) && lValue > 0;
         }
 
         /// <summary>
