@@ -263,10 +263,13 @@ namespace CMS
                         {
                             using (var stream = response.GetResponseStream())
                             {
-                                // The image is built from the response stream, which is then
-                                // disposed; GDI+ images created from a stream may need that stream
-                                // to remain open for later drawing or saving.
-                                uPicAuthorizedPersonPhoto.Image = System.Drawing.Image.FromStream(stream);
+                                // The image is built from an in-memory copy of the response stream,
+                                // which is left open; GDI+ images created from a stream may need that
+                                // stream to remain open for later drawing or saving.
+                                var imageStream = new MemoryStream();
+                                stream.CopyTo(imageStream);
+                                imageStream.Position = 0;
+                                uPicAuthorizedPersonPhoto.Image = System.Drawing.Image.FromStream(imageStream);
                             }
                         }
                     }
