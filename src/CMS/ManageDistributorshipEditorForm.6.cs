@@ -457,7 +457,7 @@ namespace CMS
                     // in the current working directory. A second submission for the same
                     // organisation on the same day overwrites the earlier file, because
                     // FileMode.Create truncates it.
-                    string fName = Path.Combine(Environment.CurrentDirectory, string.Format("{0}-{1}.pdf", vOrgName, DateTime.Today.ToString("yyyyMMdd")));
+                    string fName = Path.Combine(Environment.CurrentDirectory, string.Format("{0}-{1}.pdf", string.Join("_", (vOrgName ?? string.Empty).Split(Path.GetInvalidFileNameChars())), DateTime.Today.ToString("yyyyMMdd")));
 
                     // The using block disposes the stream even if Write throws. The explicit Close
                     // only flushes it earlier.
