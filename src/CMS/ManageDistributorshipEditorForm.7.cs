@@ -453,6 +453,8 @@ namespace CMS
         /// </summary>
         private void uBtnAddFieldcropsExp_Click(object sender, EventArgs e)
         {
+            int vintage;
+            decimal turnover;
             if (string.IsNullOrEmpty(uTxtCompanyFieldcropsExp.Text))
             {
                 ShowWarning("Please enter company name.");
@@ -463,7 +465,7 @@ namespace CMS
                 ShowWarning("Please enter vintage of relationship.");
                 uTxtVintageOfRelationshipFieldcropsExp.Focus();
             }
-            else if (!(Convert.ToInt32(uTxtVintageOfRelationshipFieldcropsExp.Text) > 0))
+            else if (!int.TryParse(uTxtVintageOfRelationshipFieldcropsExp.Text, out vintage) || !(vintage > 0))
             {
                 ShowWarning("Please enter valid vintage of relationship.");
                 uTxtVintageOfRelationshipFieldcropsExp.Focus();
@@ -478,7 +480,7 @@ namespace CMS
                 ShowWarning("Please enter approx. turnover of last year.");
                 uTxtApproxTurnoverFieldcropsExp.Focus();
             }
-            else if (Convert.ToDecimal(uTxtApproxTurnoverFieldcropsExp.Text) <= 0)
+            else if (!decimal.TryParse(uTxtApproxTurnoverFieldcropsExp.Text, out turnover) || turnover <= 0)
             {
                 ShowWarning("Please enter valid approx. turnover of last year.");
                 uTxtApproxTurnoverFieldcropsExp.Focus();
@@ -536,6 +538,8 @@ namespace CMS
         /// </summary>
         private void uBtnAddVegetableExp_Click(object sender, EventArgs e)
         {
+            int vintage;
+            decimal turnover;
             if (string.IsNullOrEmpty(uTxtCompanyVegetableExp.Text))
             {
                 ShowWarning("Please enter company name.");
@@ -546,7 +550,7 @@ namespace CMS
                 ShowWarning("Please enter vintage of relationship.");
                 uTxtVintageOfRelationshipVegetableExp.Focus();
             }
-            else if (!(Convert.ToInt32(uTxtVintageOfRelationshipVegetableExp.Text) > 0))
+            else if (!int.TryParse(uTxtVintageOfRelationshipVegetableExp.Text, out vintage) || !(vintage > 0))
             {
                 ShowWarning("Please enter valid vintage of relationship.");
                 uTxtVintageOfRelationshipVegetableExp.Focus();
@@ -561,7 +565,7 @@ namespace CMS
                 ShowWarning("Please enter approx. turnover of last year.");
                 uTxtApproxTurnoverVegetableExp.Focus();
             }
-            else if (Convert.ToDecimal(uTxtApproxTurnoverVegetableExp.Text) <= 0)
+            else if (!decimal.TryParse(uTxtApproxTurnoverVegetableExp.Text, out turnover) || turnover <= 0)
             {
                 ShowWarning("Please enter valid approx. turnover of last year.");
                 uTxtApproxTurnoverVegetableExp.Focus();
