@@ -14,6 +14,8 @@ namespace CMS
 
         private void uBtnAddCompaniesInArea_Click(object sender, EventArgs e)
         {
+            decimal turnover;
+            int teamSize;
             #region Validations
 
             if (String.IsNullOrEmpty(uTxtCompanyCompaniesInArea.Text))
@@ -34,7 +36,7 @@ namespace CMS
                 uTxtApproxTurnoverCompaniesInArea.Focus();
                 return;
             }
-            else if (Convert.ToDecimal(uTxtApproxTurnoverCompaniesInArea.Text) <= 0)
+            else if (!decimal.TryParse(uTxtApproxTurnoverCompaniesInArea.Text, out turnover) || turnover <= 0)
             {
                 ShowWarning("Please enter valid approx. turnover.");
                 uTxtApproxTurnoverCompaniesInArea.Focus();
@@ -46,7 +48,7 @@ namespace CMS
                 uTxtSalesTeamSizeCompaniesInArea.Focus();
                 return;
             }
-            else if (Convert.ToInt32(uTxtSalesTeamSizeCompaniesInArea.Text) <= 0)
+            else if (!int.TryParse(uTxtSalesTeamSizeCompaniesInArea.Text, out teamSize) || teamSize <= 0)
             {
                 ShowWarning("Please enter valid sales team size.");
                 uTxtSalesTeamSizeCompaniesInArea.Focus();
@@ -60,10 +62,6 @@ namespace CMS
             }
 
             #endregion
-
-            var v = (evsaro_product_master)uCmbProducts.SelectedItem.ListObject;
-
-            if (v == null) return;
 
             var item = new DistributorshipCompaniesInArea()
             {
@@ -148,13 +146,13 @@ namespace CMS
                 uCmbProducts.Focus();
                 return;
             }
-            else if (Convert.ToDecimal(uTxtQuantityYear1.Text) <= 0)
+            else if (ParseQuantity(uTxtQuantityYear1.Text) <= 0)
             {
                 ShowWarning("Please enter Quantity (Year1).");
                 uTxtQuantityYear1.Focus();
                 return;
             }
-            else if (Convert.ToDecimal(uTxtQuantityYear2.Text) <= 0)
+            else if (ParseQuantity(uTxtQuantityYear2.Text) <= 0)
             {
                 ShowWarning("Please enter Quantity (Year2).");
                 uTxtQuantityYear2.Focus();
@@ -186,6 +184,12 @@ namespace CMS
             // each new plan row needs a fresh product choice.
             uCmbProducts.SelectedIndex = 0;
             uTxtQuantityYear1.Text = uTxtQuantityYear2.Text = string.Empty;
+        }
+
+        private static decimal ParseQuantity(string text)
+        {
+            decimal d;
+            return decimal.TryParse(text, out d) ? d : 0;
         }
 
         private void uBtnCancelSalesPlan_Click(object sender, EventArgs e)
