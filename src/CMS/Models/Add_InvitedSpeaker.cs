@@ -46,7 +46,9 @@ namespace CMS.Models
             }
             catch (Exception ex)
             {
-                ex.Message.Contains("UNIQUE");
+                if (ex.Message.Contains("UNIQUE"))
+                    throw new InvalidOperationException("The speaker is already added to this conference.", ex);
+                throw;
             }
         }
 
