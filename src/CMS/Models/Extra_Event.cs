@@ -13,10 +13,9 @@ namespace CMS.Models
         public int j;
         public List<submission> participants;
         /// <summary>
-        /// Static, so post uses whichever conference was set last in the process, not one tied to
-        /// this instance.
+        /// Conference tied to this instance; post uses it.
         /// </summary>
-        private static int conference_id;
+        private int conference_id;
         public string conference_name;
         public int user_id;
         public string user_name;
