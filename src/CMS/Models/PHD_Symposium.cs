@@ -8,7 +8,7 @@ namespace CMS.Models
     {
         public int j;
         public List<submission> participants;
-        static int conference_id;
+        int conference_id;
         public string conference_name;
         public int user_id;
         public string user_name;
