@@ -12,7 +12,7 @@ namespace CMS.Models
         public string conference_name;
         public int user_id;
         public string user_name;
-        static int conference_id;
+        int conference_id;
         public int start_day;
         public string start_time;
         public string end_time;
