@@ -9,7 +9,7 @@ namespace CMS.Models
         public bool signin;
         public string message;
         public string email;
-        private static int id;
+        private int id;
         public void compare(string email, string password)
         {
             this.email=email;
