@@ -93,7 +93,7 @@ namespace CMS.Models
             List<SessionalMarks> list = new List<SessionalMarks>();
             try
             {
-                var items = db.Marks.Where(x => x.StudentId == sid).ToList();
+                var items = db.Marks.Where(x => x.StudentId == sid && x.Sessional.CourseId == cid).ToList();
                 foreach (var mark in items)
                 {
                     if (mark.Sessional.NotifyStudent == true)
