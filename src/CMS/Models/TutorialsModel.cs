@@ -22,7 +22,7 @@ namespace CMS.Models
         public string[] speakers;
         public string[] organizers;
 
-        private static int conference_id;
+        private int conference_id;
         public TutorialsModel(int conference_id)
         {
             db_CMSEntities d = new db_CMSEntities();
@@ -75,6 +75,9 @@ namespace CMS.Models
                         {
                             Send_email se = new Send_email();
                             d.store_user(speaker, speaker, "", "", "", "", "", "password");
+                            int newUser = d.tblusers.Single(x => x.email == speaker).id;
+                            d.add_wt_speaker(newUser, sub);
+                            d.add_speaker(newUser, conference_id);
                             conference_name = d.tblConferences.Single(x => x.id == conference_id).name;
                             se.send(speaker, conference_name);
                         }
@@ -125,6 +128,9 @@ namespace CMS.Models
                             Send_email se = new Send_email();
 
                             d.store_user(organizer, organizer, "", "", "", "", "", "password");
+                            int newOrganizer = d.tblusers.Single(x => x.email == organizer).id;
+                            d.add_wt_oragnizer(newOrganizer, sub);
+                            d.store_organizer(newOrganizer, conference_id);
                             conference_name = d.tblConferences.Single(x => x.id == conference_id).name;
                             se.send(organizer, conference_name);
                         }
