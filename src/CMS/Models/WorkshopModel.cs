@@ -11,7 +11,7 @@ namespace CMS.Models
         public int j;
         public List<submission> participants;
         public List<attending> att;
-        private static int conference_id;
+        private int conference_id;
         
 
 
@@ -82,6 +82,9 @@ namespace CMS.Models
                             Send_email se = new Send_email();
 
                             d.store_user(speaker, speaker, "", "", "", "", "", "password");
+                            int newUser = d.tblusers.Single(x => x.email == speaker).id;
+                            d.add_wt_speaker(newUser, sub);
+                            d.add_speaker(newUser, conference_id);
                             conference_name = d.tblConferences.Single(x => x.id == conference_id).name;
                             se.send(speaker, conference_name);
                         }
@@ -118,6 +121,9 @@ namespace CMS.Models
                             Send_email se = new Send_email();
 
                             d.store_user(organizer, organizer, "", "", "", "", "", "password");
+                            int newOrganizer = d.tblusers.Single(x => x.email == organizer).id;
+                            d.add_wt_oragnizer(newOrganizer, sub);
+                            d.store_organizer(newOrganizer, conference_id);
                             conference_name = d.tblConferences.Single(x => x.id == conference_id).name;
                             se.send(organizer, conference_name);
                         }
