@@ -5,10 +5,12 @@ namespace CMS.Models
     public class create
     {
         /// <summary>
-        /// Static, so every instance shares the last user set across requests; setting it on one
-        /// instance changes getUser for all.
+        /// Kept in the current user's session when one exists, so instances within that session
+        /// share the last user set; otherwise held per instance.
         /// </summary>
-        static int user;
+        int user;
+
+        private const string UserKey = "CMS.Models.create.user";
 
         public create() { }
 
@@ -19,9 +21,14 @@ namespace CMS.Models
         public void setUser(int user_id)
         {
             user = user_id;
+            if (HttpContext.Current != null && HttpContext.Current.Session != null)
+                HttpContext.Current.Session[UserKey] = user_id;
         }
         public  int getUser()
         {
+            if (HttpContext.Current != null && HttpContext.Current.Session != null
+                && HttpContext.Current.Session[UserKey] is int)
+                return (int)HttpContext.Current.Session[UserKey];
             return user;
         }
     }
