@@ -40,15 +40,15 @@ namespace CMS.Models
 
             // Single throws if no session has this id within this conference, so an id from
             // another conference fails here.
-            tblsession s = context.tblsessions.Single(x => x.id == id && x.conference == conference_id);
+            tblsession s = context.tblsessions.Single(x => x.id == id && x.conference == con_id);
             sess_id = id;
             title = s.title;
             start_day = s.Sday;
             start_time = Convert.ToString(s.Stime);
             end_time = Convert.ToString(s.Etime);
             venue = s.venue;
-            setConference_id(conference_id);
-           j= conference_id;
+            setConference_id(con_id);
+           j= con_id;
 
         }
 
