@@ -37,7 +37,7 @@ namespace CMS.Models
             discription = s.discription;
             workshop_id = id;
             setConference_id(conference_id);
-            j = conference_id;
+            j = con_id;
             // Speakers and organizers are told apart only by the exact dezig strings "speaker" and
             // "organizer".
             speakers = context.susers1.Where(x => x.submission == id && x.dezig == "speaker").ToList();
