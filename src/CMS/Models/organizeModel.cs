@@ -35,6 +35,7 @@ namespace CMS.Models
             }
             catch(Exception)
             {
+                return c_id;
             }
             context.store_organizer(user, c_id);   
             return c_id;
