@@ -165,6 +165,7 @@ namespace CMS
         {
             SelectingDate = tempDate;
             SelectedDate = tempDate;
+            DisplayCalendar(selectingDate);
         }
 
         private void btnPre_Click(object sender, EventArgs e)
@@ -208,6 +209,10 @@ namespace CMS
         {
             if (tablePnl == null)
                 tablePnl = new TableLayoutPanel();
+
+            tablePnl.ColumnCount = 3;
+            tablePnl.RowCount = 4;
+            tablePnl.AutoSize = true;
 
             tablePnl.Controls.Clear();
             this.contentPnl.Controls.Add(tablePnl);
