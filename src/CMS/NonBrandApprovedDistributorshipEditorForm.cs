@@ -266,6 +266,8 @@ namespace CMS
                 if (oDistributor != null)
                 {
                     SaveOtherInformation(oDistributor.ID, oDistributor.PANNo, CurrentDateTime);
+                    if (lCMSFile.Any(r => !string.IsNullOrEmpty(r.LocalFilePath) && string.IsNullOrEmpty(r.RemoteFileName)))
+                        return;
                     ShowInformation(message);
                     // The latest changes are read after SaveOtherInformation, so the e-mail covers
                     // this save's field changes. No mail is sent when nothing changed.
@@ -624,10 +626,17 @@ namespace CMS
                 string boundary = "----------------------------" + DateTime.Now.Ticks.ToString("x");
                 byte[] formData = GetMultipartFormData(postParameters, boundary, newFileName);
                 wc.Headers.Add("Content-Type: multipart/form-data;boundary=" + boundary);
-                byte[] responseBytes = wc.UploadData(url, "POST", formData);
-                string responseString = Encoding.UTF8.GetString(responseBytes);
-                UploadFileResponse o = JsonConvert.DeserializeObject<UploadFileResponse>(responseString);
-                return o;
+                try
+                {
+                    byte[] responseBytes = wc.UploadData(url, "POST", formData);
+                    string responseString = Encoding.UTF8.GetString(responseBytes);
+                    UploadFileResponse o = JsonConvert.DeserializeObject<UploadFileResponse>(responseString);
+                    return o;
+                }
+                catch (WebException ex)
+                {
+                    return new UploadFileResponse { success = false, message = ex.Message };
+                }
             }
         }
 
