@@ -320,9 +320,13 @@ namespace CMS
 
             if (distributor != null)
             {
+                // A new record keeps its id, so saving again after a failed upload updates it.
+                Id = distributor.ID;
                 // The PAN passed on is the one returned by the service, and it becomes the target
                 // path for uploads.
                 SaveOtherInformation(distributor.ID, distributor.PANNo, dateTime);
+                if (lCMSFile.Any(r => !string.IsNullOrEmpty(r.LocalFilePath) && string.IsNullOrEmpty(r.RemoteFileName)))
+                    return;
 
                 ShowInformation(information);
 
@@ -389,7 +393,10 @@ namespace CMS
 
                 if (distributor != null)
                 {
+                    Id = distributor.ID;
                     SaveOtherInformation(distributor.ID, distributor.PANNo, dateTime);
+                    if (lCMSFile.Any(r => !string.IsNullOrEmpty(r.LocalFilePath) && string.IsNullOrEmpty(r.RemoteFileName)))
+                        return;
 
                     ShowInformation(information);
 
@@ -437,7 +444,7 @@ namespace CMS
                         // The file is named "<organization>-<yyyyMMdd>.pdf" in the current
                         // directory. FileMode.Create overwrites a report made for the same
                         // organization earlier that day.
-                        string filePath = Path.Combine(Environment.CurrentDirectory, string.Format("{0}-{1}.pdf", organizationName, DateTime.Today.ToString("yyyyMMdd")));
+                        string filePath = Path.Combine(Environment.CurrentDirectory, string.Format("{0}-{1}.pdf", string.Join("_", organizationName.Split(Path.GetInvalidFileNameChars())), DateTime.Today.ToString("yyyyMMdd")));
                         using (FileStream fs = new FileStream(filePath, FileMode.Create))
                         {
                             fs.Write(content, 0, content.Length);
@@ -808,13 +815,20 @@ namespace CMS
                 byte[] formDataBytes = GetMultipartFormData(formData, boundary, newFileName);
                 webClient.Headers.Add("Content-Type: multipart/form-data;boundary=" + boundary);
 
-                var responseBytes = webClient.UploadData(url, "POST", formDataBytes);
-                var response = System.Text.Encoding.UTF8.GetString(responseBytes);
+                try
+                {
+                    var responseBytes = webClient.UploadData(url, "POST", formDataBytes);
+                    var response = System.Text.Encoding.UTF8.GetString(responseBytes);
 
-                // The response must be JSON carrying success, message and path; a body that is not
-                // JSON throws here.
-                var result = JsonConvert.DeserializeObject<UploadFileResponse>(response);
-                return result;
+                    // The response must be JSON carrying success, message and path; a body that is not
+                    // JSON throws here.
+                    var result = JsonConvert.DeserializeObject<UploadFileResponse>(response);
+                    return result;
+                }
+                catch (WebException ex)
+                {
+                    return new UploadFileResponse { success = false, message = ex.Message };
+                }
             }
         }
 
