@@ -208,7 +208,7 @@ namespace CMS.Views.Engineering
         {
             var objContext = ((IObjectContextAdapter)(this.DataContext as ViewModel).CMSDB).ObjectContext;
             var entityContainer = objContext.MetadataWorkspace.GetEntityContainer(objContext.DefaultContainerName, DataSpace.CSpace);
-            var entitySetObject = entityContainer.BaseEntitySets.FirstOrDefault(es => es.ElementType.Name == typeof(BaseDocument).Name);
+            var entitySetObject = entityContainer.BaseEntitySets.FirstOrDefault(es => es.ElementType.Name == typeof(Document).Name);
             (this.DataContext as ViewModel).CMSDB.Entry(doc).Reload();
             (DocEditPanel.Children[0] as Grid).DataContext = doc;
 
