@@ -63,12 +63,25 @@ namespace CMS.Views.Painting
                             // named "SpoolReleas".
                             if (report != null && report.ReportType.Name == "SpoolReleas")
                                 spool.ReleaseReportID = report.ReportID;
-                            iso.Spools.Add(spool);
-                            // Disabling the button stops the same spool from being added twice
-                            // from this list.
-                            radButton.IsEnabled = false;
-                            model.CMSDB.SaveChanges();
-                            model.CMSDB.Configuration.LazyLoadingEnabled = true;
+                            try
+                            {
+                                iso.Spools.Add(spool);
+                                // Disabling the button stops the same spool from being added twice
+                                // from this list.
+                                radButton.IsEnabled = false;
+                                model.CMSDB.SaveChanges();
+                            }
+                            catch (Exception ex)
+                            {
+                                model.CMSDB.Set<Spool>().Remove(spool);
+                                iso.Spools.Remove(spool);
+                                radButton.IsEnabled = true;
+                                RadWindow.Alert(ex.Message);
+                            }
+                            finally
+                            {
+                                model.CMSDB.Configuration.LazyLoadingEnabled = true;
+                            }
                         };
                         stackPanel.Children.Add(radButton);
                     }
