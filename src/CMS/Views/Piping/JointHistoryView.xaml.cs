@@ -410,8 +410,9 @@ namespace CMS.Views.Piping {
                 }
             };
 
+            RepairWindow.Content = Repairform;
             RadWindowInteropHelper.SetShowInTaskbar(RepairWindow, true);
-            RadWindow.Alert(RepairPanel);
+            RepairWindow.ShowDialog();
             return editaction;
         }
 
@@ -494,7 +495,14 @@ namespace CMS.Views.Piping {
 
         private void split_SizeChanged(object sender, SizeChangedEventArgs e)
         {
-            JointGrid.Height = (this.split.ActualHeight * 0.635) - ControlSp.ActualHeight;
+            if (this.split.ActualHeight > 300)
+            {
+                JointGrid.Height = (this.split.ActualHeight * 0.635) - ControlSp.ActualHeight;
+            }
+            else
+            {
+                JointGrid.Height = 400;
+            }
         }
 
 
