@@ -114,7 +114,7 @@ namespace CMS.Views.Piping
         }
 
         /// <summary>
-        /// Every edit, not only on the new row, sets Number to one above the highest loaded WQT
+        /// Only an edit on the new row sets Number to one above the highest loaded WQT
         /// number, e.g. 3 and 7 give 8. With none loaded it starts at 1.
         /// </summary>
         private void WQTGrid_BeginningEdit(object sender, GridViewBeginningEditRoutedEventArgs e)
@@ -124,9 +124,9 @@ namespace CMS.Views.Piping
             {
                 if (this.ReportCombo.SelectedItem != null)
                     (e.Row.DataContext as WQT).Report = this.ReportCombo.SelectedItem as Report;
-            }
 
-            (e.Row.DataContext as WQT).Number = (this.DataContext as ViewModel).CMSDB.WQTs.Local.Select(m => m.Number).DefaultIfEmpty(0).Max() + 1;
+                (e.Row.DataContext as WQT).Number = (this.DataContext as ViewModel).CMSDB.WQTs.Local.Select(m => m.Number).DefaultIfEmpty(0).Max() + 1;
+            }
         }
     }
 }
