@@ -14,9 +14,10 @@ namespace CMS.Controllers
 {
     public class DashBoardController : Controller
     {
-        private static int conf_id;
-        private static string conf_name;
-        private static int sub_id;
+        // Kept in the user's session, so each user's requests use the conference they opened.
+        private int conf_id { get { return Session["conf_id"] as int? ?? 0; } set { Session["conf_id"] = value; } }
+        private string conf_name { get { return Session["conf_name"] as string; } set { Session["conf_name"] = value; } }
+        private int sub_id { get { return Session["sub_id"] as int? ?? 0; } set { Session["sub_id"] = value; } }
 
         //Redirecting user to Home...................
         public ActionResult Index()

@@ -28,7 +28,7 @@ namespace CMS.Models
             conf_id = id;
             db_CMSEntities context = new db_CMSEntities();
             list = context.vw_accepted_papers.Where(x => x.conference == id).ToList();
-            j = conf_id;
+            j = id;
         }
 
         public Accepted_Paper()
