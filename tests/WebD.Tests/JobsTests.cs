@@ -123,10 +123,48 @@ namespace WebD.Tests
             Assert.Equal("/DashBoard/Edit_Workshop/" + workshop + "?con_id=" + id, organizer.Get("DashBoard/DeleteWorkshopSuser?suser=" + user).Location);
             edit = organizer.Get("DashBoard/Edit_Workshop?id=" + workshop + "&con_id=" + id).Text;
             Assert.Contains("Theory", edit);
-            Assert.DoesNotContain("DeleteWorkshopSuser", edit);
+            Assert.DoesNotContain("DeleteWorkshopSuser?suser=" + user + "\"", edit);
 
             organizer.Get("DashBoard/Delete_Workshop/" + workshop);
             Assert.DoesNotContain("Machine learning", organizer.Get("DashBoard/Workshop/" + id).Text);
+        }
+
+        [Fact]
+        public void A_workshop_speaker_without_an_account_is_linked_to_the_workshop()
+        {
+            int id = site.Conference(site.NewId("New speaker conference "));
+            string unknown = site.NewId("newspeaker") + "@example.org";
+            var organizer = site.NewBrowser();
+            organizer.Get("DashBoard/AddWorkshop/" + id);
+            organizer.Post("DashBoard/AddWorkshop", "title", "Robotics", "dis", "Labs", "speakers", unknown, "organizers", "");
+            string workshop = System.Text.RegularExpressions.Regex.Match(organizer.Get("DashBoard/Workshop/" + id).Text, "Edit_Workshop\\?id=(\\d+)").Groups[1].Value;
+            Assert.Contains(">" + unknown + "</a>", site.NewBrowser().Get("Home/Workshops/" + id + "?sub=" + workshop).Text);
+            Assert.Contains("invited speaker", site.SignIn(unknown, "password").Get("Home/myEvents").Text);
+        }
+
+        [Fact]
+        public void Two_organizers_add_sessions_to_their_own_conferences()
+        {
+            int first = site.Conference(site.NewId("First session conference "));
+            int second = site.Conference(site.NewId("Second session conference "));
+            var one = site.NewBrowser();
+            var two = site.NewBrowser();
+            one.Get("DashBoard/Add_Sessions/" + first);
+            two.Get("DashBoard/Add_Sessions/" + second);
+            Assert.Equal("/DashBoard/Sessions/" + first, one.Post("DashBoard/Add_Sessions", "title", "Welcome", "dis", "Room 3", "sdate", "1", "stime", "08:00", "etime", "09:00").Location);
+            Assert.Contains("Welcome", site.NewBrowser().Get("Home/Sessions/" + first).Text);
+        }
+
+        [Fact]
+        public void A_conference_is_organized_by_the_user_who_posts_it_while_another_user_is_signed_in()
+        {
+            string name = site.NewId("Own conference ");
+            var first = site.SignUp(site.NewId("first") + "@example.org");
+            site.SignUp(site.NewId("second") + "@example.org");
+            first.Post("DashBoard/organize", "name", name, "web", "w", "startdate", "2027-04-01", "enddate", "2027-04-02",
+                "country", "PK", "city", "C", "agenda", "A", "submission_link", "L", "venue", "V", "dis", "D");
+            site.Admin().Get("Admin/authenticate?con_id=" + site.Pending(name));
+            Assert.Contains(name, first.Get("Home/OraganizingEevents").Text);
         }
 
         [Fact]

@@ -43,6 +43,18 @@ namespace WebD.Tests
         }
 
         [Fact]
+        public void A_visitor_who_is_not_the_administrator_can_not_approve_a_conference()
+        {
+            string name = site.NewId("Unapproved conference ");
+            site.SignUp(site.NewId("unapproved") + "@example.org").Post("DashBoard/organize", "name", name, "web", "w", "startdate", "2027-01-01", "enddate", "2027-01-02",
+                "country", "PK", "city", "C", "agenda", "A", "submission_link", "L", "venue", "V", "dis", "D");
+            var visitor = site.NewBrowser();
+            Assert.DoesNotContain(name, visitor.Get("Admin/UnautheticatedEvents").Text);
+            visitor.Get("Admin/authenticate?con_id=" + site.Pending(name));
+            Assert.DoesNotContain(name, site.NewBrowser().Get("Home/Index").Text);
+        }
+
+        [Fact]
         public void A_conference_is_searched_and_listed_only_once_approved()
         {
             string name = site.NewId("Pending conference ");
