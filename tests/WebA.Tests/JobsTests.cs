@@ -1,5 +1,6 @@
 using System.Linq;
 using System.Text;
+using System.Text.RegularExpressions;
 using Xunit;
 
 namespace WebA.Tests
@@ -34,7 +35,7 @@ namespace WebA.Tests
             Assert.Contains("The student has been signed up", admin.Get("Admin/Admin").Text);
             Assert.Contains(site.Mail.Messages, m => m.Contains("<" + id + "@example.org>") && m.Contains("Successfully Signed Up"));
             var student = site.NewBrowser();
-            Assert.Equal("/Student/Student", student.Post("Home/Index1", "name", id, "password", "123").Location);
+            Assert.Equal("/Student/Student", student.Post("Home/Index1", "name", id, "password", site.Password(id)).Location);
             Assert.Contains("Student: Sara", student.Get("Student/Student").Text);
         }
 
@@ -46,7 +47,7 @@ namespace WebA.Tests
             Assert.Equal("/Admin/Admin", admin.Post("TeacherSignUp/Index", "Id", id, "name", "Tariq", "fname", "Fazal", "cnic", "c" + id, "address", "Street 1", "phoneNo", "0300", "email", id + "@example.org").Location);
             Assert.Contains("The teacher has been signed up", admin.Get("Admin/Admin").Text);
             var teacher = site.NewBrowser();
-            Assert.Equal("/Teacher/Teacher", teacher.Post("Home/Index1", "name", id, "password", "123").Location);
+            Assert.Equal("/Teacher/Teacher", teacher.Post("Home/Index1", "name", id, "password", site.Password(id)).Location);
             Assert.Contains("Teacher: Tariq", teacher.Get("Teacher/Teacher").Text);
         }
 
@@ -58,7 +59,7 @@ namespace WebA.Tests
             admin.Post("TeacherSignUp/Index", "Id", id, "name", "Name" + id, "fname", "F", "cnic", "c" + id, "address", "A", "phoneNo", "1", "email", id + "@example.org");
             Assert.Contains("Name" + id, admin.Get("addSubjectToTeacher/Index").Text);
             Assert.Equal("/Admin/Admin", admin.Post("addSubjectToTeacher/Index1", "TeacherName", "Name" + id, "subject", "Physics", "claass", "BS2").Location);
-            Assert.Contains("/MarkAttendance/Index?name=Physics&amp;password=BS2", site.LogIn(id, "123").Get("a/a").Text);
+            Assert.Contains("/MarkAttendance/Index?name=Physics&amp;password=BS2", site.LogIn(id, site.Password(id)).Get("a/a").Text);
         }
 
         [Fact]
@@ -70,7 +71,7 @@ namespace WebA.Tests
             admin.Post("StudentSignUp/Index", "Id", student, "name", "N", "fname", "F", "cnic", "c" + student, "address", "A", "phoneNo", "1", "email", student + "@example.org");
             Assert.Equal("/Admin/Admin", admin.Post("addSubjectToStudent/Index1", "StudentId", student, "subject", "Chemistry", "claass", "BS3", "TeacherName", "Name" + teacher).Location);
             Assert.Contains("The subject has been added to the student", admin.Get("Admin/Admin").Text);
-            Assert.Contains("/ViewAttendanceForStudents1/Index?name=Chemistry&amp;password=BS3", site.LogIn(student, "123").Get("ViewAttendanceForStudents/Index").Text);
+            Assert.Contains("/ViewAttendanceForStudents1/Index?name=Chemistry&amp;password=BS3", site.LogIn(student, site.Password(student)).Get("ViewAttendanceForStudents/Index").Text);
         }
 
         [Fact]
@@ -87,7 +88,7 @@ namespace WebA.Tests
             Assert.Equal("/Admin/Admin", admin.Get("UpdateDeleteStudent/Index2").Location);
             Assert.Equal("/UpdateDeleteStudent/Index", admin.Post("UpdateDeleteStudent/Index", "name", id).Location);
             Assert.Contains("No student has this id", admin.Get("UpdateDeleteStudent/Index").Text);
-            Assert.Equal("/Home/Index", site.NewBrowser().Post("Home/Index1", "name", id, "password", "123").Location);
+            Assert.Equal("/Home/Index", site.NewBrowser().Post("Home/Index1", "name", id, "password", site.Password(id)).Location);
         }
 
         [Fact]
@@ -96,10 +97,11 @@ namespace WebA.Tests
             string id = site.NewId("s");
             var admin = site.Admin();
             admin.Post("StudentSignUp/Index", "Id", id, "name", "N", "fname", "F", "cnic", "c" + id, "address", "A", "phoneNo", "1", "email", id + "@example.org");
-            Assert.Equal("/Admin/Admin", admin.Post("UpdatePassword/Index1", "name", id, "password", "secret").Location);
+            string token = Regex.Match(admin.Get("UpdatePassword/Index").Text, "name=\"__RequestVerificationToken\" type=\"hidden\" value=\"([^\"]+)\"").Groups[1].Value;
+            Assert.Equal("/Admin/Admin", admin.Post("UpdatePassword/Index1", "__RequestVerificationToken", token, "name", id, "password", "secret").Location);
             Assert.Contains("The password has been updated", admin.Get("Admin/Admin").Text);
             Assert.Equal("/Student/Student", site.NewBrowser().Post("Home/Index1", "name", id, "password", "secret").Location);
-            Assert.Equal("/Home/Index", site.NewBrowser().Post("Home/Index1", "name", id, "password", "123").Location);
+            Assert.Equal("/Home/Index", site.NewBrowser().Post("Home/Index1", "name", id, "password", site.Password(id)).Location);
         }
 
         [Fact]
@@ -134,7 +136,7 @@ namespace WebA.Tests
             site.Enrol(teacher, "Name" + teacher, s1, "Math", "BS1");
             site.Admin().Post("StudentSignUp/Index", "Id", s2, "name", "N", "fname", "F", "cnic", "c" + s2, "address", "A", "phoneNo", "1", "email", s2 + "@example.org");
             site.Admin().Post("addSubjectToStudent/Index1", "StudentId", s2, "subject", "Math", "claass", "BS1", "TeacherName", "Name" + teacher);
-            var browser = site.LogIn(teacher, "123");
+            var browser = site.LogIn(teacher, site.Password(teacher));
             Assert.Contains("/MarkAttendance/Index?name=Math&amp;password=BS1", browser.Get("a/a").Text);
             for (int day = 1; day <= 7; day++)
             {
@@ -155,10 +157,10 @@ namespace WebA.Tests
         {
             string teacher = site.NewId("t"), student = site.NewId("s");
             site.Enrol(teacher, "Name" + teacher, student, "Urdu", "BS5");
-            var browser = site.LogIn(teacher, "123");
+            var browser = site.LogIn(teacher, site.Password(teacher));
             browser.Get("MarkAttendance/Index?name=Urdu&password=BS5");
             browser.Post("MarkAttendance/Index1", "datee", "11/30/2026", "subject", "Urdu", "claass", "BS5", "Student[0].Id", student, "Student[0].Attendance", "on");
-            string text = site.LogIn(student, "123").Get("ViewAttendanceForStudents1/Index?name=Urdu&password=BS5").Text;
+            string text = site.LogIn(student, site.Password(student)).Get("ViewAttendanceForStudents1/Index?name=Urdu&password=BS5").Text;
             Assert.Contains("<tr><td>11/30/2026</td><td>P</td></tr>", text);
         }
 
@@ -167,12 +169,12 @@ namespace WebA.Tests
         {
             string teacher = site.NewId("t"), student = site.NewId("s");
             site.Enrol(teacher, "Name" + teacher, student, "Stats", "BS6");
-            var browser = site.LogIn(teacher, "123");
+            var browser = site.LogIn(teacher, site.Password(teacher));
             Assert.Contains("/UpdateMarks1/Index?name=Stats&amp;password=BS6", browser.Get("UpdateMarks/Index").Text);
             Assert.Contains("value=\"" + student + "\"", browser.Get("UpdateMarks1/Index?name=Stats&password=BS6").Text);
             Assert.Equal("/Teacher/Teacher", browser.Post("UpdateMarks1/Index1", "rolNo", student, "activity", "mid", "marks", "30", "totalmarks", "50").Location);
             Assert.Contains("The marks have been saved", browser.Get("Teacher/Teacher").Text);
-            Assert.Contains("<td>Stats</td><td>BS6</td><td>21</td><td>F</td>", site.LogIn(student, "123").Get("ViewResult/Index").Text);
+            Assert.Contains("<td>Stats</td><td>BS6</td><td>21</td><td>F</td>", site.LogIn(student, site.Password(student)).Get("ViewResult/Index").Text);
         }
 
         [Fact]
@@ -183,14 +185,14 @@ namespace WebA.Tests
             var admin = site.Admin();
             admin.Post("addSubjectToTeacher/Index1", "TeacherName", "Name" + teacher, "subject", "Logic", "claass", "BS7");
             admin.Post("addSubjectToStudent/Index1", "StudentId", student, "subject", "Logic", "claass", "BS7", "TeacherName", "Name" + teacher);
-            var browser = site.LogIn(teacher, "123");
+            var browser = site.LogIn(teacher, site.Password(teacher));
             browser.Get("UpdateMarks1/Index?name=Algebra&password=BS7");
             browser.Post("UpdateMarks1/Index1", "rolNo", student, "activity", "final", "marks", "40", "totalmarks", "40");
             browser.Post("UpdateMarks1/Index1", "rolNo", student, "activity", "mid", "marks", "35", "totalmarks", "35");
             browser.Post("UpdateMarks1/Index1", "rolNo", student, "activity", "sessional", "marks", "25", "totalmarks", "25");
             browser.Get("UpdateMarks1/Index?name=Logic&password=BS7");
             browser.Post("UpdateMarks1/Index1", "rolNo", student, "activity", "final", "marks", "40", "totalmarks", "40");
-            string text = site.LogIn(student, "123").Get("ViewResult/Index").Text;
+            string text = site.LogIn(student, site.Password(student)).Get("ViewResult/Index").Text;
             Assert.Contains("<td>Algebra</td><td>BS7</td><td>100</td><td>A</td>", text);
             Assert.Contains("<td>Logic</td><td>BS7</td><td>40</td><td>F</td>", text);
             Assert.Contains("GPA: 2.00", text);
@@ -201,12 +203,12 @@ namespace WebA.Tests
         {
             string teacher = site.NewId("t"), student = site.NewId("s");
             site.Enrol(teacher, "Name" + teacher, student, "History", "BS8");
-            var browser = site.LogIn(teacher, "123");
+            var browser = site.LogIn(teacher, site.Password(teacher));
             Assert.Contains("value=\"History\"", browser.Get("Notice/Index").Text);
             Assert.Equal("/Teacher/Teacher", browser.Upload("Notice/Index1", "file", "notice.txt", Encoding.UTF8.GetBytes("Test on Monday"), "subject", "History", "claass", "BS8").Location);
             Assert.Contains("The notice has been uploaded", browser.Get("Teacher/Teacher").Text);
 
-            var reader = site.LogIn(student, "123");
+            var reader = site.LogIn(student, site.Password(student));
             Assert.Contains("/ViewNotice1/Index?name=History&amp;password=BS8", reader.Get("ViewNotice/Index").Text);
             string list = reader.Get("ViewNotice1/Index?name=History&password=BS8").Text;
             int start = list.IndexOf("href=\"/Notices/") + 6;
@@ -222,7 +224,7 @@ namespace WebA.Tests
             var browser = site.NewBrowser();
             Assert.Equal("/Home/Index", browser.Post("ForgotPassword/Index1", "name", student, "password", "c" + student).Location);
             Assert.Contains("Your password has been sent", browser.Get("Home/Index").Text);
-            Assert.Contains(site.Mail.Messages, m => m.Contains("<" + student + "@example.org>") && m.Contains("Your Password is 123"));
+            Assert.Contains(site.Mail.Messages, m => m.Contains("<" + student + "@example.org>") && m.Contains("Your Password is " + site.Password(student)));
             browser.Post("ForgotPassword/Index1", "name", teacher, "password", "wrong");
             Assert.Contains("The CNIC does not match this user", browser.Get("Home/Index").Text);
             browser.Post("ForgotPassword/Index1", "name", "nobody", "password", "x");

@@ -47,12 +47,26 @@ namespace WebA.Tests
         {
             string teacher = site.NewId("t"), student = site.NewId("s");
             site.Enrol(teacher, "Name" + teacher, student, "Music", "BS10");
-            var asStudent = site.LogIn(student, "123");
+            var asStudent = site.LogIn(student, site.Password(student));
             foreach (string path in new[] { "Admin/Admin", "Teacher/Teacher", "StudentSignUp/Index", "UpdatePassword/Index", "a/a", "UpdateMarks/Index" })
                 Assert.Equal("/Home/Index", asStudent.Get(path).Location);
-            var asTeacher = site.LogIn(teacher, "123");
+            var asTeacher = site.LogIn(teacher, site.Password(teacher));
             foreach (string path in new[] { "Admin/Admin", "Student/Student", "Search/Index", "ViewResult/Index", "ViewNotice/Index" })
                 Assert.Equal("/Home/Index", asTeacher.Get(path).Location);
+        }
+
+        [Fact]
+        public void Only_the_admin_signs_up_students_and_updates_their_records()
+        {
+            string teacher = site.NewId("t"), student = site.NewId("s"), other = site.NewId("s");
+            site.Enrol(teacher, "Name" + teacher, student, "Chess", "BS15");
+            var asStudent = site.LogIn(student, site.Password(student));
+            Assert.Equal("/Home/Index", asStudent.Post("StudentSignUp/Index", "Id", other, "name", "N", "fname", "F", "cnic", "c" + other, "address", "A", "phoneNo", "1", "email", other + "@example.org").Location);
+            Assert.Equal("/Home/Index", site.NewBrowser().Post("UpdateDeleteStudent/Index3", "Id", student, "name", "Changed", "fname", "F", "cnic", "c" + student, "address", "B", "phoneNo", "2", "email", student + "@example.org").Location);
+            var admin = site.Admin();
+            Assert.Equal("/UpdateDeleteStudent/Index", admin.Post("UpdateDeleteStudent/Index", "name", other).Location);
+            admin.Post("UpdateDeleteStudent/Index", "name", student);
+            Assert.Contains("value=\"N" + student + "\"", admin.Get("UpdateDeleteStudent/Index1").Text);
         }
 
         [Theory]
@@ -65,14 +79,14 @@ namespace WebA.Tests
         {
             string teacher = site.NewId("t"), student = site.NewId("s");
             site.Enrol(teacher, "Name" + teacher, student, "Geo", "BS11");
-            var browser = site.LogIn(teacher, "123");
+            var browser = site.LogIn(teacher, site.Password(teacher));
             browser.Get("UpdateMarks1/Index?name=Geo&password=BS11");
             foreach (string entry in entries.Split(','))
             {
                 string[] parts = entry.Split(':', '/');
                 browser.Post("UpdateMarks1/Index1", "rolNo", student, "activity", parts[0], "marks", parts[1], "totalmarks", parts[2]);
             }
-            Assert.Contains("<td>Geo</td><td>BS11</td><td>" + total + "</td><td>" + grade + "</td>", site.LogIn(student, "123").Get("ViewResult/Index").Text);
+            Assert.Contains("<td>Geo</td><td>BS11</td><td>" + total + "</td><td>" + grade + "</td>", site.LogIn(student, site.Password(student)).Get("ViewResult/Index").Text);
         }
 
         [Fact]
@@ -80,11 +94,11 @@ namespace WebA.Tests
         {
             string teacher = site.NewId("t"), student = site.NewId("s");
             site.Enrol(teacher, "Name" + teacher, student, "Drama", "BS12");
-            var browser = site.LogIn(teacher, "123");
+            var browser = site.LogIn(teacher, site.Password(teacher));
             browser.Get("UpdateMarks1/Index?name=Drama&password=BS12");
             Assert.Equal("/UpdateMarks/Index", browser.Post("UpdateMarks1/Index1", "rolNo", student, "activity", "mid", "marks", "60", "totalmarks", "50").Location);
             Assert.Contains("may not be greater than the total", browser.Get("UpdateMarks/Index").Text);
-            Assert.DoesNotContain("<td>Drama</td>", site.LogIn(student, "123").Get("ViewResult/Index").Text);
+            Assert.DoesNotContain("<td>Drama</td>", site.LogIn(student, site.Password(student)).Get("ViewResult/Index").Text);
         }
 
         [Fact]
@@ -92,13 +106,13 @@ namespace WebA.Tests
         {
             string teacher = site.NewId("t"), student = site.NewId("s");
             site.Enrol(teacher, "Name" + teacher, student, "Dance", "BS13");
-            var browser = site.LogIn(teacher, "123");
+            var browser = site.LogIn(teacher, site.Password(teacher));
             browser.Get("MarkAttendance/Index?name=Dance&password=BS13");
             Assert.Equal("/MarkAttendance/Index?name=Dance&password=BS13", browser.Post("MarkAttendance/Index1", "datee", "mm/dd/yyyy", "subject", "Dance", "claass", "BS13", "Student[0].Id", student).Location);
             string form = browser.Get("MarkAttendance/Index?name=Dance&password=BS13").Text;
             Assert.Contains("Please choose a date", form);
             Assert.Contains("name=\"Student[0].Id\" value=\"" + student + "\"", form);
-            Assert.DoesNotContain("<td>P</td>", site.LogIn(student, "123").Get("ViewAttendanceForStudents1/Index?name=Dance&password=BS13").Text);
+            Assert.DoesNotContain("<td>P</td>", site.LogIn(student, site.Password(student)).Get("ViewAttendanceForStudents1/Index?name=Dance&password=BS13").Text);
         }
 
         [Fact]
@@ -111,8 +125,8 @@ namespace WebA.Tests
             Assert.Contains("already exists", admin.Get("StudentSignUp/Index").Text);
             var refused = admin.Post("TeacherSignUp/Index", "Id", teacher, "name", "", "fname", "F", "cnic", "c" + teacher, "address", "A", "phoneNo", "1", "email", teacher + "@example.org");
             Assert.Contains("The name field is required", refused.Text);
-            Assert.Equal("/Home/Index", site.NewBrowser().Post("Home/Index1", "name", second, "password", "123").Location);
-            Assert.Equal("/Home/Index", site.NewBrowser().Post("Home/Index1", "name", teacher, "password", "123").Location);
+            Assert.DoesNotContain(site.Mail.Messages, m => m.Contains("<" + second + "@example.org>"));
+            Assert.DoesNotContain(site.Mail.Messages, m => m.Contains("<" + teacher + "@example.org>"));
         }
 
         [Fact]

@@ -1,4 +1,6 @@
 // Test helper: a copy of web app A's site with a fresh database from App_Data/cms.sql, served by stubs/WebHost on a free loopback port.
+using System.Linq;
+using System.Text.RegularExpressions;
 using WebShared;
 using Xunit;
 
@@ -20,6 +22,12 @@ namespace WebA.Tests
             var browser = NewBrowser();
             browser.Post("Home/Index1", "name", name, "password", password);
             return browser;
+        }
+
+        // The password mailed to a user at sign-up.
+        public string Password(string id)
+        {
+            return Mail.Messages.Where(m => m.Contains("<" + id + "@example.org>")).Select(m => Regex.Match(m, "Your login password is (\\w+)").Groups[1].Value).Last(v => v != "");
         }
 
         // Signs up a teacher and a student through the admin's pages, the teacher teaching the subject to the class and the student taking it.

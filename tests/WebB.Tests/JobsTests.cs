@@ -59,8 +59,10 @@ namespace WebB.Tests
         [Fact]
         public void Teacher_marks_attendance_and_students_see_it()
         {
-            string here = site.NewId("Here"), away = site.NewId("Away"), date = site.NewId("2026-12-");
+            string here = site.NewId("Here"), away = site.NewId("Away"), date = site.NewId("2026-12-"), teacher = site.NewId("Ted");
             var browser = site.NewBrowser();
+            browser.Post("admin/add1", "name", teacher, "password", "pw");
+            browser.Post("teacher/checkLogin", "name", teacher, "password", "pw");
             browser.Post("admin/add", "roll_no", here, "name", here, "password", "pw");
             browser.Post("admin/add", "roll_no", away, "name", away, "password", "pw");
             Assert.Contains("name=\"" + here + "\"", browser.Get("teacher/markAttendance").Text);

@@ -27,6 +27,16 @@ namespace WebB.Tests
             Assert.Equal("/teacher/teacherLogin", browser.Post("teacher/checkLogin", "name", name + "x", "password", "right").Location);
         }
 
+        [Fact]
+        public void Attendance_is_saved_only_for_a_logged_in_teacher()
+        {
+            string student = site.NewId("Sid"), date = site.NewId("2027-01-");
+            var browser = site.NewBrowser();
+            browser.Post("admin/add", "roll_no", student, "name", student, "password", "pw");
+            Assert.Equal("/teacher/teacherLogin", browser.Post("teacher/attendance1", "date", date, student, "on").Location);
+            Assert.DoesNotContain("<td>" + date + "</td>", browser.Get("student/viewAttendance").Text);
+        }
+
         [Theory]
         [InlineData("")]
         [InlineData("home/login")]
