@@ -74,6 +74,30 @@ namespace WinForms.Tests
             }
         }
 
+        [Fact]
+        public void DistributorshipWhosePhotoIsMissingOnTheServerStillShowsTheRest()
+        {
+            Data.Customer("Missing Photo Traders", "MSPHT1234K", 70000m);
+            long id = DistributorService.GetByPANNo("MSPHT1234K").ID;
+            DistributorService.SaveOrUpdateDocumentInfo(id, "distributor/MSPHT1234K/no-such-photo.jpg", null, null, null, null, null, null, null, null, null, null, null, null);
+            DistributorService.SaveOrUpdateCompanyInfo(id, "North Bengal", 1, DateTime.Now);
+            string area = null;
+            ProgramRunner.Run(Ui.LoginAsAdmin().Concat(new Func<bool>[]
+            {
+                () => Ui.Tool("Approved Customers"),
+                ClickOnRow(id, "uBtnEdit"),
+                () =>
+                {
+                    var editor = Ui.Child<BrandApprovedDistributorshipEditorForm>();
+                    if (editor == null) return false;
+                    area = ProgramRunner.Field<UltraTextEditor>(editor, "uTxtAreaOfOperation").Text;
+                    editor.Close();
+                    return true;
+                },
+            }).ToArray());
+            Assert.Equal("North Bengal", area);
+        }
+
         /// <summary>Selects the customer's row in the Approved Customers list and clicks the button.</summary>
         static Func<bool> ClickOnRow(long id, string button) => () =>
         {

@@ -78,6 +78,25 @@ namespace WinForms.Tests
     
 
         [Fact]
+        public void NonNumericVintageWarnsWhenAddingAPesticideCompany()
+        {
+            string message = null;
+            ProgramRunner.Run(OpenNewEditor().Concat(new Func<bool>[]
+            {
+                () =>
+                {
+                    var f = Ui.Child<BrandDistributorshipEditorForm>();
+                    ProgramRunner.Field<UltraTextEditor>(f, "uTxtCompanyPesticidesExp").Text = "Bayer";
+                    ProgramRunner.Field<UltraTextEditor>(f, "uTxtVintageOfRelationshipPesticidesExp").Text = "5y";
+                    Ui.ShowTabOf(f, "uBtnAddPesticidesExp");
+                    return Ui.Click(f, "uBtnAddPesticidesExp");
+                },
+                () => (message = Ui.Answer("OK")) != null,
+            }).ToArray());
+            Assert.Equal("Please enter valid vintage of relationship.", message);
+        }
+
+        [Fact]
         public void CompleteRequestIsSentForApprovalWithItsFiles()
         {
             string dir = Path.Combine(Path.GetTempPath(), "winforms-tests-files");

@@ -106,5 +106,34 @@ namespace WinForms.Tests
             }).ToArray());
             Assert.Equal("Details Shown Agencies", shown);
         }
+
+        [Fact]
+        public void ReinstatementDetailsShowTheSelradexChecks()
+        {
+            Data.Customer("Reinstated Details Traders", "RNSTD1234K", 60000m, company: 2);
+            long id = DistributorService.GetByPANNo("RNSTD1234K").ID;
+            DistributorService.SaveOrUpdateSELRADEXInfo(id, "Yes", "Yes", "Yes", "Yes", "Yes", "Yes", "Yes", "Yes", "Yes", "State Bank",
+                "Yes", "Yes", "Yes", "Yes", 1, DateTime.Now);
+            DistributorService.SaveOrUpdateAsReinstatement(id, 1, 1, DateTime.Now);
+            string bank = null;
+            bool shown = false;
+            ProgramRunner.Run(OpenRequest(id).Concat(new Func<bool>[]
+            {
+                () => Ui.Click(Ui.Child<BrandDistributorshipApprovalRequestEditorForm>(), "uBtnViewDetails"),
+                () =>
+                {
+                    var details = Ui.Child<BrandDistributorInformationViewForm>();
+                    if (details == null) return false;
+                    Ui.ShowTabOf(details, "uTxtSELRADEXBankNameOfBlankCheque");
+                    bank = ProgramRunner.Field<UltraTextEditor>(details, "uTxtSELRADEXBankNameOfBlankCheque").Text;
+                    shown = ProgramRunner.Field<Control>(details, "uGrpBoxSELRADEX").Visible;
+                    details.Close();
+                    return true;
+                },
+                () => Ui.Child<BrandDistributorInformationViewForm>() == null,
+            }).ToArray());
+            Assert.Equal("State Bank", bank);
+            Assert.True(shown);
+        }
     }
 }
