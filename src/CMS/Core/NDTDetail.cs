@@ -47,6 +47,8 @@ namespace CMS.Core
         /// </summary>
         public void ReadXml(XmlReader reader)
         {
+            int depth = reader.Depth;
+            bool wrapped = reader.NodeType == XmlNodeType.Element && !reader.IsEmptyElement;
             reader.Read();
             if (reader.Name == this.GetType().Name)
             { 
@@ -57,9 +59,12 @@ namespace CMS.Core
                 GuiltyWelder1 = int.Parse(reader.GetAttribute("GuiltyWelder1"));
                 GuiltyWelder2 = int.Parse(reader.GetAttribute("GuiltyWelder2"));
             }
-            // Closing the reader ends its use. The constructor always creates a fresh reader for
-            // each element.
-            reader.Close();
+            if (wrapped)
+            {
+                while (reader.Depth > depth)
+                    reader.Skip();
+                reader.ReadEndElement();
+            }
         }
 
         public void WriteXml(XmlWriter writer)
