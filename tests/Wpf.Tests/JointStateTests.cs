@@ -1,4 +1,9 @@
 using CMS.Core;
+using System;
+using System.Collections.Generic;
+using System.IO;
+using System.Linq;
+using System.Xml.Serialization;
 using Xunit;
 
 namespace Wpf.Tests
@@ -49,6 +54,38 @@ namespace Wpf.Tests
             cut.Result = new Result { Name = "CutOut" };
             joint.NDTPWHTs.Add(cut);
             Assert.Equal(JointState.FitupCutOut, joint.FrontState);
+        }
+
+        public class Details
+        {
+            public List<NDTDetail> NDT;
+            public List<PWHTDetail> PWHT;
+            public List<HardnessDetail> Hardness;
+            public int After;
+        }
+
+        [Fact]
+        public void Details_ReadAsListItemsByTheXmlSerializer()
+        {
+            // Each item as its WriteXml writes it, inside the serializer's wrapper element.
+            Func<string, string, string> item = (name, attributes) => $"<{name}><{name} {attributes} /></{name}>";
+            string xml = "<Details><NDT>"
+                + item("NDTDetail", "DefectNumber='1' DefectName='A' BeginSegment='1' EndSegment='2' GuiltyWelder1='0' GuiltyWelder2='0'")
+                + item("NDTDetail", "DefectNumber='2' DefectName='B' BeginSegment='3' EndSegment='4' GuiltyWelder1='0' GuiltyWelder2='0'")
+                + "</NDT><PWHT>"
+                + item("PWHTDetail", $"RecorderNumber='1' ChartPaint='A' StartTime='{DateTime.Today}' HeatingRate='1' HoldTime='2' CoolingRate='3'")
+                + item("PWHTDetail", $"RecorderNumber='2' ChartPaint='B' StartTime='{DateTime.Today}' HeatingRate='1' HoldTime='2' CoolingRate='3'")
+                + "</PWHT><Hardness>"
+                + item("HardnessDetail", "HardnessNumber='1' Weld='1' Has='2' Base='3'")
+                + item("HardnessDetail", "HardnessNumber='2' Weld='1' Has='2' Base='3'")
+                + "</Hardness><After>5</After></Details>";
+
+            var details = (Details)new XmlSerializer(typeof(Details)).Deserialize(new StringReader(xml));
+
+            Assert.Equal(new[] { 1, 2 }, details.NDT.Select(d => d.DefectNumber));
+            Assert.Equal(new[] { 1, 2 }, details.PWHT.Select(d => d.RecorderNumber));
+            Assert.Equal(new[] { 1, 2 }, details.Hardness.Select(d => d.HardnessNumber));
+            Assert.Equal(5, details.After);
         }
     }
 }
