@@ -169,5 +169,25 @@ namespace WinForms.Tests
                 Assert.Equal(File.ReadAllBytes(form), web.DownloadData(storage + saved.cms_distributor_elvovel.FullFormFile));
             }
         }
+
+        [Fact]
+        public void SalesPlanQuantityThatIsNoNumberGetsAWarning()
+        {
+            string message = null;
+            ProgramRunner.Run(OpenNewEditor().Concat(new Func<bool>[]
+            {
+                () =>
+                {
+                    var f = Ui.Child<BrandDistributorshipEditorForm>();
+                    ProgramRunner.Field<UltraComboEditor>(f, "uCmbProducts").SelectedIndex = 1;
+                    ProgramRunner.Field<UltraTextEditor>(f, "uTxtQuantityYear1").Text = "1..5";
+                    ProgramRunner.Field<UltraTextEditor>(f, "uTxtQuantityYear2").Text = "12";
+                    Ui.ShowTabOf(f, "uBtnAddSalesPlan");
+                    return Ui.Click(f, "uBtnAddSalesPlan");
+                },
+                () => (message = Ui.Answer("OK")) != null,
+            }).ToArray());
+            Assert.Equal("Please enter Quantity (Year1).", message);
+        }
     }
 }

@@ -112,5 +112,100 @@ namespace WinForms.Tests
                     Assert.StartsWith("scan of ", web.DownloadString(storage + stored));
             }
         }
+
+        /// <summary>Opens a new non-brand editor and fills what sending for approval needs, with the three required files picked.</summary>
+        private static List<Func<bool>> OpenAndFill(string organization, string pan, string pin, Action<NonBrandDistributorshipEditorForm> found)
+        {
+            string dir = Path.Combine(Path.GetTempPath(), "winforms-tests-files");
+            Directory.CreateDirectory(dir);
+            NonBrandDistributorshipEditorForm f = null;
+            var steps = new List<Func<bool>>
+            {
+                () => Ui.Tool("Add Non-Brand Distributor"),
+                () => Ui.Child<NonBrandDistributorshipViewForm>() != null && Ui.Click(Ui.Child<NonBrandDistributorshipViewForm>(), "uBtnAdd"),
+                () =>
+                {
+                    if ((f = Ui.Child<NonBrandDistributorshipEditorForm>()) == null) return false;
+                    found(f);
+                    var texts = new Dictionary<string, string> { { "uTxtOrganizationName", organization }, { "uTxtPANNo", pan },
+                        { "uTxtRepresentativeName", "S. Pal" }, { "uTxtMobileNo", "9830033333" }, { "uTxtEmail", "spal@example.com" },
+                        { "uTxtPostalAddressStreet", "2 Mall Road" }, { "uTxtPostalAddressPO", "Dum Dum" }, { "uTxtPostalAddressPIN", pin },
+                        { "uTxtPlantAddressStreet", "Plot 3" }, { "uTxtPlantAddressPO", "Barasat" }, { "uTxtPlantAddressPIN", "700124" },
+                        { "uTxtGSTNo", "19" + pan + "1Z5" }, { "uTxtPrimaryBankName", "State Bank" }, { "uTxtPrimaryBranchNameWithAddress", "Dum Dum" },
+                        { "uTxtPrimaryIFSCode", "SBIN0005678" }, { "uTxtPrimaryAccountNo", "1122334455" } };
+                    foreach (var t in texts) ProgramRunner.Field<UltraTextEditor>(f, t.Key).Text = t.Value;
+                    ProgramRunner.Field<UltraOptionSet>(f, "uOptPrimaryAccountType").Value = "Current";
+                    foreach (var c in new[] { "uCmbPostalAddressDistrict", "uCmbPlantAddressDistrict", "uCmbGIC", "uCmbSNR", "uCmbJNR" })
+                        ProgramRunner.Field<UltraComboEditor>(f, c).SelectedIndex = 1;
+                    return true;
+                },
+            };
+            foreach (var file in new[] { "uTxtPANFile", "uTxtGSTCertificateFile", "uTxtBlankChequeFile" })
+            {
+                string path = Path.Combine(dir, pan + file + ".pdf");
+                File.WriteAllText(path, "scan for " + organization);
+                steps.Add(() => Ui.ClickEditorButton(f, file, "Browse"));
+                steps.Add(() => Ui.ChooseFile(path));
+            }
+            return steps;
+        }
+
+        [Fact]
+        public void RequestOfAnOrganizationWithASlashInItsNameIsSent()
+        {
+            var messages = new List<string>();
+            NonBrandDistributorshipEditorForm f = null;
+            var steps = OpenAndFill("Roy/Sons Agro", "ROYSA1234K", "700028", x => f = x);
+            steps.AddRange(new Func<bool>[]
+            {
+                () => { Ui.ShowTabOf(f, "uTxtRequiredCreditLimit"); return Ui.Click(f, "uBtnSendForApproval"); },
+                () =>
+                {
+                    var verifier = Ui.Child<DistributorVerifierForm>();
+                    if (verifier == null) return false;
+                    verifier.uCmbVrifier.SelectedIndex = 1;
+                    return Ui.Click(verifier, "uBtnSubmit");
+                },
+                Ui.AnswerUntilClosed<NonBrandDistributorshipEditorForm>(messages),
+            });
+            ProgramRunner.Run(Ui.LoginAsAdmin().Concat(steps).ToArray());
+            Assert.Equal(new[] { "Information saved successfully." }, messages);
+            Assert.Equal((int)StatusEnum.Submitted, DistributorService.GetByPANNo("ROYSA1234K").StatusId);
+        }
+
+        [Fact]
+        public void DraftWhoseUploadFailsStaysOpenAndSavesTheSameRecordAgain()
+        {
+            var first = new List<string>();
+            var second = new List<string>();
+            NonBrandDistributorshipEditorForm f = null;
+            ProgramRunner.EnsureDatabase();
+            string url = ConfigurationService.GetValueByKey("CMS_FILEUPLOAD_URL");
+            var steps = OpenAndFill("Retry Upload Traders", "RTRYU1234K", "700030", x => f = x);
+            steps.AddRange(new Func<bool>[]
+            {
+                () => { SetUploadUrl("http://127.0.0.1:9/upload"); Ui.ShowTabOf(f, "uTxtRequiredCreditLimit"); return Ui.Click(f, "uBtnSaveAsDraft"); },
+                // The failed upload's error, then no box while the editor stays open.
+                () => { var m = Ui.Answer("OK"); if (m != null) first.Add(m); return m == null && first.Count > 0; },
+                () => { SetUploadUrl(url); return Ui.Child<NonBrandDistributorshipEditorForm>() == null || Ui.Click(f, "uBtnSaveAsDraft"); },
+                Ui.AnswerUntilClosed<NonBrandDistributorshipEditorForm>(second),
+            });
+            try { ProgramRunner.Run(Ui.LoginAsAdmin().Concat(steps).ToArray()); }
+            finally { SetUploadUrl(url); }
+            Assert.DoesNotContain("Information saved successfully.", first);
+            Assert.Equal(new[] { "Information saved successfully." }, second);
+            var saved = DistributorService.GetByPANNo("RTRYU1234K");
+            Assert.Equal((int)StatusEnum.Draft, saved.StatusId);
+            Assert.False(string.IsNullOrEmpty(saved.cms_distributor_fileinfo.PANFile));
+        }
+
+        private static void SetUploadUrl(string url)
+        {
+            using (var db = new SELRADEX.ServerData.SELRADEXEntities())
+            {
+                db.selradex_configuration.Single(r => r.KeyName == "CMS_FILEUPLOAD_URL").KeyValue = url;
+                db.SaveChanges();
+            }
+        }
     }
 }
