@@ -160,10 +160,18 @@ namespace CMS
                     // the path expects.
                     var uploadUri = bucketName + lCMSFile[0].RemoteFileName;
                     System.Net.WebRequest request = System.Net.WebRequest.Create(uploadUri);
-                    using (var response = request.GetResponse())
-                    using (var stream = response.GetResponseStream())
+                    try
                     {
-                        uPicAuthorizedPersonPhoto.Image = System.Drawing.Image.FromStream(stream);
+                        using (var response = request.GetResponse())
+                        using (var stream = response.GetResponseStream())
+                        using (var image = System.Drawing.Image.FromStream(stream))
+                        {
+                            // A copy, as the image read from the stream needs it open.
+                            uPicAuthorizedPersonPhoto.Image = new System.Drawing.Bitmap(image);
+                        }
+                    }
+                    catch (System.Net.WebException)
+                    {
                     }
                 }
 
