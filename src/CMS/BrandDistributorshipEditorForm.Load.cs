@@ -93,7 +93,7 @@ namespace CMS
                 }
                 // Status 4 is the only status that shows the rejection-reason button. The reason
                 // text is kept in RejectionReason for that button.
-                if (data.StatusId == 4)
+                if (data.StatusId == (int)StatusEnum.Rejected)
                 {
                     uBtnRejectionReason.Visible = true;
                     RejectionReason = data.RejectionReason;

@@ -27,7 +27,7 @@ namespace CMS
             // The Status column is unbound, so its text and the row colour are set here. Only a
             // boxed int of 4 counts as rejected; any other value, or another numeric type, shows
             // as submitted.
-            if (4.Equals(e.Row.Cells["StatusId"].Value))
+            if (((int)StatusEnum.Rejected).Equals(e.Row.Cells["StatusId"].Value))
             {
                 e.Row.Cells["Status"].Value = "REJECTED";
                 e.Row.CellAppearance.BackColor = Color.FromArgb(255, 224, 130);

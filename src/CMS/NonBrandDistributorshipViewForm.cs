@@ -22,7 +22,7 @@ namespace CMS
         {
             // int.Equals(object) is true only for a boxed Int32 equal to 4, so any other value,
             // including null or a long 4, shows as SUBMITTED.
-            if (4.Equals(e.Row.Cells["StatusId"].Value))
+            if (((int)StatusEnum.Rejected).Equals(e.Row.Cells["StatusId"].Value))
             {
                 // Status is not in the bound data, so its text is set here for every row as the
                 // grid initializes it.
