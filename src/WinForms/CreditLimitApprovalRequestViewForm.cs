@@ -5,6 +5,7 @@ using Infragistics.Win.Misc;
 using Infragistics.Win.UltraWinEditors;
 using Infragistics.Win.UltraWinGrid;
 using SELRADEX.Services;
+using SELRADEX.Utils;
 
 namespace CMS
 {
@@ -47,7 +48,7 @@ namespace CMS
         public void BindGridView()
         {
             var creditRequest = CreditLimitService.GetAll()
-                .Where(r => r.StatusId == 1)
+                .Where(r => r.StatusId == (int)CreditLimitStatus.Pending)
                 .Select(r => new
                 {
                     r.ID,
