@@ -173,7 +173,7 @@ namespace CMS
                     // A reinstatement shows the customer's most recent credit-limit record with
                     // StatusId 2, chosen by the latest VerifiedOn. If no such record exists,
                     // FirstOrDefault returns null and every field below stays blank.
-                    var lLatestApprovedCreditLimit = lBrandDistributorMaster.selradex_customer_master.cms_customer_creditlimit.Where(r => r.StatusId == 2).OrderByDescending(r => r.VerifiedOn).FirstOrDefault();
+                    var lLatestApprovedCreditLimit = lBrandDistributorMaster.selradex_customer_master.cms_customer_creditlimit.Where(r => r.StatusId == (int)ApprovalStatus.Approved).OrderByDescending(r => r.VerifiedOn).FirstOrDefault();
 
                     uTxtProposedBusinessVolume.Text = lLatestApprovedCreditLimit?.ProposedBusinessPlan?.ToString("#0.00");
                     uTxtRequiredCreditLimit.Text = lLatestApprovedCreditLimit?.ProposedLimit?.ToString("#0.00");
