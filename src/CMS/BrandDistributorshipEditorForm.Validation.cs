@@ -501,7 +501,7 @@ namespace CMS
             uCmbCompany.SelectedIndex = 0;
 
             // Employee type 1 fills the group incharge list.
-            var lGroupInchargeList = EmployeeService.GetAllActiveByEmployeeTypeId(1);
+            var lGroupInchargeList = EmployeeService.GetAllActiveByEmployeeTypeId((int)EmployeeType.GIC);
             lGroupInchargeList.Insert(0, new Executive() { ID = 0, Name = "--Please Select--" });
             uCmbGIC.DataSource = lGroupInchargeList;
             uCmbGIC.DisplayMember = @"Name";

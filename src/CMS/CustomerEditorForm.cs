@@ -77,7 +77,7 @@ namespace CMS
             uCmbInventory.DataBind();
             uCmbInventory.Value = 0;
 
-            var executives = EmployeeService.GetAllActiveByEmployeeTypeId(3);
+            var executives = EmployeeService.GetAllActiveByEmployeeTypeId((int)EmployeeType.PSO);
             executives.Insert(0, new Executive { ID = 0, Name = "-- Please Select --" });
             uCmbJuniorExecutive.DataSource = executives;
             uCmbJuniorExecutive.DisplayMember = "Name";
