@@ -51,7 +51,10 @@ namespace Wpf.Tests
                     && p.Name != "Packages" && p.Name != "JointReportSources"))
                 {
                     // Fails on a table or column the schema lacks.
-                    ((IEnumerable)set.GetValue(db)).GetEnumerator().MoveNext();
+                    var rows = ((IEnumerable)set.GetValue(db)).GetEnumerator();
+                    rows.MoveNext();
+                    // An open reader would keep its read lock until collected, and a later test's write would wait on it.
+                    ((IDisposable)rows).Dispose();
                 }
             }
         }
