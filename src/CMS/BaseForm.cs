@@ -370,6 +370,28 @@ namespace CMS
 			obj.Show(this);
 		}
 
+		/// <summary>
+		/// Fetches an image over HTTP and returns a copy of it, as an image read from a stream needs
+		/// that stream open. A network or HTTP error gives null.
+		/// </summary>
+		protected static System.Drawing.Image DownloadImage(string url)
+		{
+			try
+			{
+				System.Net.WebRequest request = System.Net.WebRequest.Create(url);
+				using (System.Net.WebResponse response = request.GetResponse())
+				using (System.IO.Stream stream = response.GetResponseStream())
+				using (System.Drawing.Image image = System.Drawing.Image.FromStream(stream))
+				{
+					return new System.Drawing.Bitmap(image);
+				}
+			}
+			catch (System.Net.WebException)
+			{
+				return null;
+			}
+		}
+
 		public class LocalReportSourceAndParams
 		{
 			public string ReportName { get; set; }

@@ -289,26 +289,7 @@ namespace CMS
                     // separator, so the prefix must already end with the path delimiter. For
                     // example, a prefix ending in "/" plus "photos/a.jpg" gives
                     // ".../photos/a.jpg".
-                    try
-                    {
-                        WebRequest request = WebRequest.Create(imgsrc + "" + lCMSFile[0].RemoteFileName);
-                        using (WebResponse response = request.GetResponse())
-                        {
-                            using (Stream stream = response.GetResponseStream())
-                            {
-                                // The image is copied into a bitmap while the response stream is
-                                // still open, so it does not depend on the stream after it closes.
-                                using (Image img = Image.FromStream(stream))
-                                {
-                                    uPicAuthorizedPersonPhoto.Image = new Bitmap(img);
-                                }
-                            }
-                        }
-                    }
-                    catch (WebException)
-                    {
-                        uPicAuthorizedPersonPhoto.Image = null;
-                    }
+                    uPicAuthorizedPersonPhoto.Image = DownloadImage(imgsrc + "" + lCMSFile[0].RemoteFileName);
                 }
 
                 uTxtAreaOfOperation.Text = model.cms_distributor_companyinfo?.AreaOfOperation;

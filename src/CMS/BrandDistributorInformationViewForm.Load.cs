@@ -170,26 +170,9 @@ namespace CMS
                 if (!string.IsNullOrEmpty(lCMSFile[0].RemoteFileName))
                 {
                     var sPath = ConfigurationService.GetValueByKey("CMS_IMAGE_STORAGE") + lCMSFile[0].RemoteFileName;
-                    var request = WebRequest.Create(sPath);
                     // A network or HTTP error leaves the photo empty, and the sections after this
                     // region are still filled.
-                    try
-                    {
-                        using (var response = request.GetResponse())
-                        {
-                            using (var stream = response.GetResponseStream())
-                            {
-                                // A copy, as the image read from the stream needs it open.
-                                using (var image = Image.FromStream(stream))
-                                {
-                                    uPicAuthorizedPersonPhoto.Image = new Bitmap(image);
-                                }
-                            }
-                        }
-                    }
-                    catch (WebException)
-                    {
-                    }
+                    uPicAuthorizedPersonPhoto.Image = DownloadImage(sPath);
                 }
 
                 #endregion

@@ -159,20 +159,7 @@ namespace CMS
                     // the stored path. The configured value must already end with the separator
                     // the path expects.
                     var uploadUri = bucketName + lCMSFile[0].RemoteFileName;
-                    System.Net.WebRequest request = System.Net.WebRequest.Create(uploadUri);
-                    try
-                    {
-                        using (var response = request.GetResponse())
-                        using (var stream = response.GetResponseStream())
-                        using (var image = System.Drawing.Image.FromStream(stream))
-                        {
-                            // A copy, as the image read from the stream needs it open.
-                            uPicAuthorizedPersonPhoto.Image = new System.Drawing.Bitmap(image);
-                        }
-                    }
-                    catch (System.Net.WebException)
-                    {
-                    }
+                    uPicAuthorizedPersonPhoto.Image = DownloadImage(uploadUri);
                 }
 
                 uTxtYearOfEstablishment.Text = data.cms_distributor_companyinfo?.YearOfEstablishment;
