@@ -584,6 +584,12 @@ namespace CMS
             }
         }
 
+        private static bool IsPositiveInt32(string text)
+        {
+            int lValue;
+            return int.TryParse(text, out lValue) && lValue > 0;
+        }
+
         private static bool IsPositiveDecimal(string text)
         {
             decimal lValue;

@@ -176,8 +176,7 @@ namespace CMS
 
             // Reached only with non-empty text. Non-numeric input, for example "5y", zero or a
             // negative value shows a warning.
-            int tPesticideVintage;
-            if (!Int32.TryParse(uTxtVintageOfRelationshipPesticidesExp.Text, out tPesticideVintage) || tPesticideVintage <= 0)
+            if (!IsPositiveInt32(uTxtVintageOfRelationshipPesticidesExp.Text))
             {
                 this.ShowWarning("Please enter valid vintage of relationship.");
                 uTxtVintageOfRelationshipPesticidesExp.Focus();
@@ -200,8 +199,7 @@ namespace CMS
 
             // The turnover has to parse as a decimal greater than zero, so "0", "-10" and text
             // that does not parse are refused.
-            decimal tPesticideTurnover;
-            if (!Decimal.TryParse(uTxtApproxTurnoverPesticidesExp.Text, out tPesticideTurnover) || tPesticideTurnover <= 0)
+            if (!IsPositiveDecimal(uTxtApproxTurnoverPesticidesExp.Text))
             {
                 this.ShowWarning("Please enter valid approx. turnover of last year.");
                 uTxtApproxTurnoverPesticidesExp.Focus();
@@ -281,8 +279,7 @@ namespace CMS
                 return;
             }
 
-            int tMicronutrientVintage;
-            if (!Int32.TryParse(uTxtVintageOfRelationshipMicronutrientsExp.Text, out tMicronutrientVintage) || tMicronutrientVintage <= 0)
+            if (!IsPositiveInt32(uTxtVintageOfRelationshipMicronutrientsExp.Text))
             {
                 this.ShowWarning("Please enter valid vintage of relationship.");
                 uTxtVintageOfRelationshipMicronutrientsExp.Focus();
@@ -303,8 +300,7 @@ namespace CMS
                 return;
             }
 
-            decimal tMicronutrientTurnover;
-            if (!Decimal.TryParse(uTxtApproxTurnoverMicronutrientsExp.Text, out tMicronutrientTurnover) || tMicronutrientTurnover <= 0)
+            if (!IsPositiveDecimal(uTxtApproxTurnoverMicronutrientsExp.Text))
             {
                 this.ShowWarning("Please enter valid approx. turnover of last year.");
                 uTxtApproxTurnoverMicronutrientsExp.Focus();
@@ -371,8 +367,7 @@ namespace CMS
             }
 
             // Only numeric values above zero pass.
-            decimal tMarketTurnover;
-            if (!Decimal.TryParse(uTxtApproxTurnoverMarketExp.Text, out tMarketTurnover) || tMarketTurnover <= 0)
+            if (!IsPositiveDecimal(uTxtApproxTurnoverMarketExp.Text))
             {
                 this.ShowWarning("Please enter valid approx. turnover from the market/region.");
                 uTxtApproxTurnoverMarketExp.Focus();
@@ -388,8 +383,7 @@ namespace CMS
 
             // The retailer count must parse as an int above zero. For example, "0" and
             // "12.5" both warn.
-            int tRetailersNo;
-            if (!Int32.TryParse(uTxtRetailersNoMarketExp.Text, out tRetailersNo) || tRetailersNo <= 0)
+            if (!IsPositiveInt32(uTxtRetailersNoMarketExp.Text))
             {
                 this.ShowWarning("Please enter valid approx. no. of your retailers at the market/region.");
                 uTxtRetailersNoMarketExp.Focus();
