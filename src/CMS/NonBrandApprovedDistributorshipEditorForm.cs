@@ -265,8 +265,7 @@ namespace CMS
                 }
                 if (oDistributor != null)
                 {
-                    SaveOtherInformation(oDistributor.ID, oDistributor.PANNo, CurrentDateTime);
-                    if (lCMSFile.Any(r => !string.IsNullOrEmpty(r.LocalFilePath) && string.IsNullOrEmpty(r.RemoteFileName)))
+                    if (!SaveOtherInformation(oDistributor.ID, oDistributor.PANNo, CurrentDateTime))
                         return;
                     ShowInformation(message);
                     // The latest changes are read after SaveOtherInformation, so the e-mail covers
@@ -708,7 +707,7 @@ namespace CMS
                 ShowError("Email does not send due to some error");
             }
         }
-        private void SaveOtherInformation(long DistributorId, string PANNo, DateTime CurrentDateTime)
+        private bool SaveOtherInformation(long DistributorId, string PANNo, DateTime CurrentDateTime)
         {
             DistributorService.SaveOrUpdateAddressInfo(DistributorId, null, uTxtPlantAddressStreet.Text, uTxtPlantAddressPO.Text, (uCmbPlantAddressDistrict.SelectedIndex > 0) ? (long?)uCmbPlantAddressDistrict.Value : null, (uCmbPlantAddressState.SelectedIndex > 0) ? (long?)uCmbPlantAddressState.Value : null, uTxtPlantAddressPIN.Text, uTxtPostalAddressStreet.Text, uTxtPostalAddressPO.Text, (uCmbPostalAddressDistrict.SelectedIndex > 0) ? (long?)uCmbPostalAddressDistrict.Value : null, (uCmbPostalAddressState.SelectedIndex > 0) ? (long?)uCmbPostalAddressState.Value : null, uTxtPostalAddressPIN.Text, EmployeeId, CurrentDateTime);
             DistributorService.SaveOrUpdateBankingInfo(DistributorId, uTxtPrimaryBankName.Text, uTxtPrimaryBranchNameWithAddress.Text, uTxtPrimaryIFSCode.Text, uTxtPrimaryAccountNo.Text, Convert.ToString(uOptPrimaryAccountType.Value), null, null, null, null, null, null, null,EmployeeId, CurrentDateTime);
@@ -718,10 +717,11 @@ namespace CMS
             DistributorService.SaveOrUpdateContactInfo(DistributorId, uTxtRepresentativeName.Text, uTxtRepresentativeType.Text, null, null,null,uTxtMobileNo.Text,null,uTxtEmail.Text,EmployeeId, CurrentDateTime);
             // Document info is written only when every chosen file uploaded. The address, banking,
             // business and contact saves above have already gone through by this point.
-            if (!UploadFiles(DistributorId, PANNo)) return;
+            if (!UploadFiles(DistributorId, PANNo)) return false;
             // The thirteen remote names go in list order. Keys not shown on this form keep an
             // empty or null name, because Load fills only slots 3, 4 and 8.
             DistributorService.SaveOrUpdateDocumentInfo(DistributorId, lCMSFile[0].RemoteFileName, lCMSFile[1].RemoteFileName, lCMSFile[2].RemoteFileName, lCMSFile[3].RemoteFileName, lCMSFile[4].RemoteFileName, lCMSFile[5].RemoteFileName, lCMSFile[6].RemoteFileName, lCMSFile[7].RemoteFileName, lCMSFile[8].RemoteFileName, lCMSFile[9].RemoteFileName, lCMSFile[10].RemoteFileName, lCMSFile[11].RemoteFileName, lCMSFile[12].RemoteFileName);
+            return true;
         }
         #endregion
     }

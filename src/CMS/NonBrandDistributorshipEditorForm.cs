@@ -324,8 +324,7 @@ namespace CMS
                 Id = distributor.ID;
                 // The PAN passed on is the one returned by the service, and it becomes the target
                 // path for uploads.
-                SaveOtherInformation(distributor.ID, distributor.PANNo, dateTime);
-                if (lCMSFile.Any(r => !string.IsNullOrEmpty(r.LocalFilePath) && string.IsNullOrEmpty(r.RemoteFileName)))
+                if (!SaveOtherInformation(distributor.ID, distributor.PANNo, dateTime))
                     return;
 
                 ShowInformation(information);
@@ -394,8 +393,7 @@ namespace CMS
                 if (distributor != null)
                 {
                     Id = distributor.ID;
-                    SaveOtherInformation(distributor.ID, distributor.PANNo, dateTime);
-                    if (lCMSFile.Any(r => !string.IsNullOrEmpty(r.LocalFilePath) && string.IsNullOrEmpty(r.RemoteFileName)))
+                    if (!SaveOtherInformation(distributor.ID, distributor.PANNo, dateTime))
                         return;
 
                     ShowInformation(information);
@@ -917,7 +915,7 @@ namespace CMS
             }
         }
 
-        private void SaveOtherInformation(long DistributorId, string PANNo, DateTime CurrentDateTime)
+        private bool SaveOtherInformation(long DistributorId, string PANNo, DateTime CurrentDateTime)
         {
             // A combo on its placeholder, index 0, is saved as null rather than ID 0.
             var addressInfo = DistributorService.SaveOrUpdateAddressInfo((long)DistributorId, null, uTxtPlantAddressStreet.Text, uTxtPlantAddressPO.Text, uCmbPlantAddressDistrict.SelectedIndex > 0 ? (long?)uCmbPlantAddressDistrict.Value : null, uCmbPlantAddressState.SelectedIndex > 0 ? (long?)uCmbPlantAddressState.Value : null, uTxtPlantAddressPIN.Text, uTxtPostalAddressStreet.Text, uTxtPostalAddressPO.Text, uCmbPostalAddressDistrict.SelectedIndex > 0 ? (long?)uCmbPostalAddressDistrict.Value : null,
@@ -938,11 +936,12 @@ namespace CMS
             // this point. A failed upload leaves them stored while the document names are not
             // updated.
             if (!UploadFiles((long)DistributorId, PANNo))
-                return;
+                return false;
             // Arguments follow the order of lCMSFile built at load, index 0 to 12. Reordering or
             // inserting an entry there shifts every document column saved here.
             var fileInfo = DistributorService.SaveOrUpdateDocumentInfo((long)DistributorId,
                lCMSFile[0].RemoteFileName, lCMSFile[1].RemoteFileName, lCMSFile[2].RemoteFileName, lCMSFile[3].RemoteFileName, lCMSFile[4].RemoteFileName, lCMSFile[5].RemoteFileName, lCMSFile[6].RemoteFileName, lCMSFile[7].RemoteFileName, lCMSFile[8].RemoteFileName, lCMSFile[9].RemoteFileName, lCMSFile[10].RemoteFileName, lCMSFile[11].RemoteFileName, lCMSFile[12].RemoteFileName);
+            return true;
         }
         #endregion
 
