@@ -27,12 +27,7 @@ namespace CMS
             RSA csp = UserCertificate?.GetRSAPrivateKey();
             if (csp == null)
                 throw new InvalidOperationException("No RSA private key is available for the user certificate.");
-            byte[] signedData;
-            using (MD5 sha512 = MD5.Create())
-            {
-                signedData = csp.SignData(data, HashAlgorithmName.MD5, RSASignaturePadding.Pkcs1);
-            }
-            return signedData;
+            return csp.SignData(data, HashAlgorithmName.MD5, RSASignaturePadding.Pkcs1);
         }
         public bool VerifyData(byte[] signature, byte[] OriginalData)
         {
