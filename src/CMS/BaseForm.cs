@@ -392,6 +392,20 @@ namespace CMS
 			}
 		}
 
+		/// <summary>Whether the text parses as a whole number above zero.</summary>
+		protected static bool IsPositiveInt32(string text)
+		{
+			int value;
+			return int.TryParse(text, out value) && value > 0;
+		}
+
+		/// <summary>Whether the text parses as a decimal above zero.</summary>
+		protected static bool IsPositiveDecimal(string text)
+		{
+			decimal value;
+			return decimal.TryParse(text, out value) && value > 0;
+		}
+
 		public class LocalReportSourceAndParams
 		{
 			public string ReportName { get; set; }

@@ -584,18 +584,6 @@ namespace CMS
             }
         }
 
-        private static bool IsPositiveInt32(string text)
-        {
-            int lValue;
-            return int.TryParse(text, out lValue) && lValue > 0;
-        }
-
-        private static bool IsPositiveDecimal(string text)
-        {
-            decimal lValue;
-            return decimal.TryParse(text, out lValue) && lValue > 0;
-        }
-
         /// <summary>
         /// Cleans up any resources being used.
         /// </summary>

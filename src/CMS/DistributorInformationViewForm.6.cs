@@ -9,18 +9,6 @@ namespace CMS
 {
     public partial class DistributorInformationViewForm : BaseForm
     {
-        private static bool IsPositiveInt32(string text)
-        {
-            int value;
-            return int.TryParse(text, out value) && value > 0;
-        }
-
-        private static bool IsPositiveDecimal(string text)
-        {
-            decimal value;
-            return decimal.TryParse(text, out value) && value > 0;
-        }
-
         #region Fieldcrops Export Form
         /// <summary>
         /// Checks the fields in screen order. The first failure shows a warning and moves focus to

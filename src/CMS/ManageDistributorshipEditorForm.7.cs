@@ -453,8 +453,6 @@ namespace CMS
         /// </summary>
         private void uBtnAddFieldcropsExp_Click(object sender, EventArgs e)
         {
-            int vintage;
-            decimal turnover;
             if (string.IsNullOrEmpty(uTxtCompanyFieldcropsExp.Text))
             {
                 ShowWarning("Please enter company name.");
@@ -465,7 +463,7 @@ namespace CMS
                 ShowWarning("Please enter vintage of relationship.");
                 uTxtVintageOfRelationshipFieldcropsExp.Focus();
             }
-            else if (!int.TryParse(uTxtVintageOfRelationshipFieldcropsExp.Text, out vintage) || !(vintage > 0))
+            else if (!IsPositiveInt32(uTxtVintageOfRelationshipFieldcropsExp.Text))
             {
                 ShowWarning("Please enter valid vintage of relationship.");
                 uTxtVintageOfRelationshipFieldcropsExp.Focus();
@@ -480,7 +478,7 @@ namespace CMS
                 ShowWarning("Please enter approx. turnover of last year.");
                 uTxtApproxTurnoverFieldcropsExp.Focus();
             }
-            else if (!decimal.TryParse(uTxtApproxTurnoverFieldcropsExp.Text, out turnover) || turnover <= 0)
+            else if (!IsPositiveDecimal(uTxtApproxTurnoverFieldcropsExp.Text))
             {
                 ShowWarning("Please enter valid approx. turnover of last year.");
                 uTxtApproxTurnoverFieldcropsExp.Focus();
@@ -538,8 +536,6 @@ namespace CMS
         /// </summary>
         private void uBtnAddVegetableExp_Click(object sender, EventArgs e)
         {
-            int vintage;
-            decimal turnover;
             if (string.IsNullOrEmpty(uTxtCompanyVegetableExp.Text))
             {
                 ShowWarning("Please enter company name.");
@@ -550,7 +546,7 @@ namespace CMS
                 ShowWarning("Please enter vintage of relationship.");
                 uTxtVintageOfRelationshipVegetableExp.Focus();
             }
-            else if (!int.TryParse(uTxtVintageOfRelationshipVegetableExp.Text, out vintage) || !(vintage > 0))
+            else if (!IsPositiveInt32(uTxtVintageOfRelationshipVegetableExp.Text))
             {
                 ShowWarning("Please enter valid vintage of relationship.");
                 uTxtVintageOfRelationshipVegetableExp.Focus();
@@ -565,7 +561,7 @@ namespace CMS
                 ShowWarning("Please enter approx. turnover of last year.");
                 uTxtApproxTurnoverVegetableExp.Focus();
             }
-            else if (!decimal.TryParse(uTxtApproxTurnoverVegetableExp.Text, out turnover) || turnover <= 0)
+            else if (!IsPositiveDecimal(uTxtApproxTurnoverVegetableExp.Text))
             {
                 ShowWarning("Please enter valid approx. turnover of last year.");
                 uTxtApproxTurnoverVegetableExp.Focus();

@@ -14,8 +14,6 @@ namespace CMS
 
         private void uBtnAddCompaniesInArea_Click(object sender, EventArgs e)
         {
-            decimal turnover;
-            int teamSize;
             #region Validations
 
             if (String.IsNullOrEmpty(uTxtCompanyCompaniesInArea.Text))
@@ -36,7 +34,7 @@ namespace CMS
                 uTxtApproxTurnoverCompaniesInArea.Focus();
                 return;
             }
-            else if (!decimal.TryParse(uTxtApproxTurnoverCompaniesInArea.Text, out turnover) || turnover <= 0)
+            else if (!IsPositiveDecimal(uTxtApproxTurnoverCompaniesInArea.Text))
             {
                 ShowWarning("Please enter valid approx. turnover.");
                 uTxtApproxTurnoverCompaniesInArea.Focus();
@@ -48,7 +46,7 @@ namespace CMS
                 uTxtSalesTeamSizeCompaniesInArea.Focus();
                 return;
             }
-            else if (!int.TryParse(uTxtSalesTeamSizeCompaniesInArea.Text, out teamSize) || teamSize <= 0)
+            else if (!IsPositiveInt32(uTxtSalesTeamSizeCompaniesInArea.Text))
             {
                 ShowWarning("Please enter valid sales team size.");
                 uTxtSalesTeamSizeCompaniesInArea.Focus();
@@ -146,13 +144,13 @@ namespace CMS
                 uCmbProducts.Focus();
                 return;
             }
-            else if (ParseQuantity(uTxtQuantityYear1.Text) <= 0)
+            else if (!IsPositiveDecimal(uTxtQuantityYear1.Text))
             {
                 ShowWarning("Please enter Quantity (Year1).");
                 uTxtQuantityYear1.Focus();
                 return;
             }
-            else if (ParseQuantity(uTxtQuantityYear2.Text) <= 0)
+            else if (!IsPositiveDecimal(uTxtQuantityYear2.Text))
             {
                 ShowWarning("Please enter Quantity (Year2).");
                 uTxtQuantityYear2.Focus();
@@ -184,12 +182,6 @@ namespace CMS
             // each new plan row needs a fresh product choice.
             uCmbProducts.SelectedIndex = 0;
             uTxtQuantityYear1.Text = uTxtQuantityYear2.Text = string.Empty;
-        }
-
-        private static decimal ParseQuantity(string text)
-        {
-            decimal d;
-            return decimal.TryParse(text, out d) ? d : 0;
         }
 
         private void uBtnCancelSalesPlan_Click(object sender, EventArgs e)
