@@ -37,8 +37,10 @@ Public Class ArchivingDetails
             CONNECTION.Open()
             ' BETWEEN includes both end days. If FROM is later than TO, no rows come back. In
             ' MySQL a HAVING without GROUP BY filters the selected rows like a second WHERE.
-            Query = "SELECT * FROM table_archiving WHERE DateStamp BETWEEN '" & DateTimePickerFROM.Value.Date.ToString("MM/dd/yyyy") & "' AND '" & DateTimePickerTO.Value.Date.ToString("MM/dd/yyyy") & "' HAVING LogNo LIKE @logno AND DocType LIKE @doctype AND Subject LIKE @subject AND ShelfNo LIKE @shelfno ORDER BY ID"
+            Query = "SELECT * FROM table_archiving WHERE STR_TO_DATE(DateStamp, '%m/%d/%Y') BETWEEN @datefrom AND @dateto HAVING LogNo LIKE @logno AND DocType LIKE @doctype AND Subject LIKE @subject AND ShelfNo LIKE @shelfno ORDER BY ID"
             comm = New MySqlCommand(Query, CONNECTION)
+            comm.Parameters.AddWithValue("@datefrom", DateTimePickerFROM.Value.Date)
+            comm.Parameters.AddWithValue("@dateto", DateTimePickerTO.Value.Date)
             ' The trailing % makes each box a prefix match, and an empty box matches any non-null
             ' value. For example, "12" matches "12" and "123" but not "012". A % or _ typed by the
             ' user also acts as a wildcard.
