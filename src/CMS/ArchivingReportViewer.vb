@@ -19,13 +19,13 @@ Public Class ArchivingReportViewer
             CONNECTION.Close()
             CONNECTION.Open()
             ' The date range applies to DateStamp and includes both end dates.
-            Query = "SELECT * FROM table_archiving WHERE DateStamp BETWEEN @DateFrom AND @DateTo" + _
+            Query = "SELECT * FROM table_archiving WHERE STR_TO_DATE(DateStamp, '%m/%d/%Y') BETWEEN @DateFrom AND @DateTo" + _
                      " HAVING LogNo LIKE @LogNo AND DocType LIKE @DocType" + _
                      " AND Subject LIKE @Subject AND ShelfNo LIKE @ShelfNo ORDER BY ID"
 
             comm = New MySqlCommand(Query, CONNECTION)
-            comm.Parameters.AddWithValue("@DateFrom", ArchivingDetails.DateTimePickerFROM.Value.Date.ToString("MM/dd/yyyy"))
-            comm.Parameters.AddWithValue("@DateTo", ArchivingDetails.DateTimePickerTO.Value.Date.ToString("MM/dd/yyyy"))
+            comm.Parameters.AddWithValue("@DateFrom", ArchivingDetails.DateTimePickerFROM.Value.Date)
+            comm.Parameters.AddWithValue("@DateTo", ArchivingDetails.DateTimePickerTO.Value.Date)
             comm.Parameters.AddWithValue("@LogNo", ArchivingDetails.TextBoxLogNo.Text + "%")
             ' The document type filter is read from TextBoxFromOffice.
             comm.Parameters.AddWithValue("@DocType", ArchivingDetails.TextBoxFromOffice.Text + "%")
