@@ -146,8 +146,8 @@ Public Class CancelCommunication
         Dim DataList As New List(Of String)
         While (Reader.Read)
             DataList.Add(CStr(Reader("LetterSubject")))
-            DataCollection.AddRange(DataList.ToArray)
         End While
+        DataCollection.AddRange(DataList.ToArray)
         With TextBoxSubject
             .AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
             .AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.CustomSource
@@ -160,14 +160,14 @@ Public Class CancelCommunication
         Query = "SELECT FromOffice FROM table_receivedocu WHERE FromOffice LIKE @search AND LogName = 'EXTERNALLogNo' ORDER BY FromOffice asc LIMIT 5"
 
         comm = New MySqlCommand(Query, CONNECTION)
-        comm.Parameters.AddWithValue("@search", "%" & TextBoxSubject.Text & "%")
+        comm.Parameters.AddWithValue("@search", "%" & TextBoxFromOffice.Text & "%")
         Reader = comm.ExecuteReader
         Dim DataCollection As New AutoCompleteStringCollection
         Dim DataList As New List(Of String)
         While (Reader.Read)
             DataList.Add(CStr(Reader("FromOffice")))
-            DataCollection.AddRange(DataList.ToArray)
         End While
+        DataCollection.AddRange(DataList.ToArray)
         With TextBoxFromOffice
             .AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
             .AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.CustomSource
@@ -180,14 +180,14 @@ Public Class CancelCommunication
         Query = "SELECT LogNo FROM table_receivedocu WHERE LogNo LIKE @search AND LogName = 'EXTERNALLogNo' ORDER BY LogNo asc LIMIT 5"
 
         comm = New MySqlCommand(Query, CONNECTION)
-        comm.Parameters.AddWithValue("@search", "%" & TextBoxSubject.Text & "%")
+        comm.Parameters.AddWithValue("@search", "%" & TextBoxLogNo.Text & "%")
         Reader = comm.ExecuteReader
         Dim DataCollection As New AutoCompleteStringCollection
         Dim DataList As New List(Of String)
         While (Reader.Read)
             DataList.Add(CStr(Reader("LogNo")))
-            DataCollection.AddRange(DataList.ToArray)
         End While
+        DataCollection.AddRange(DataList.ToArray)
         With TextBoxLogNo
             .AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
             .AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.CustomSource
