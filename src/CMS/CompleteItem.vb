@@ -123,7 +123,7 @@ Public Class CompleteItem
             While Reader.Read
                 TextBoxNameOfReceiver.Text = CStr(Reader("NameOfReceiver"))
                 TextBoxMessenger.Text = CStr(Reader("NameOfMessenger"))
-                DateTimePickerReceivedDate.Value = CDate(Reader("DateReceived"))
+                DateTimePickerReceivedDate.Value = DateTime.ParseExact(CStr(Reader("DateReceived")), "MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture)
                 ' The picker parses the stored "hh:mm tt" text.
                 TimeInput.Text = CStr(Reader("TimeReceived"))
             End While
