@@ -63,9 +63,9 @@ Public Class CreateUser
         If Check_Details = Windows.Forms.DialogResult.Yes Then
             CONNECTION.Close()
             CONNECTION.Open()
-            Query = "SELECT UserName FROM table_login WHERE UserName LIKE @username"
+            Query = "SELECT UserName FROM table_login WHERE UserName = @username"
             comm = New MySqlCommand(Query, CONNECTION)
-            comm.Parameters.AddWithValue("@username", Textusername.Text)
+            comm.Parameters.AddWithValue("@username", Textusername.Text.Trim())
             Reader = comm.ExecuteReader
             If Reader.HasRows Then
                 While Reader.Read
@@ -122,9 +122,9 @@ Public Class CreateUser
             If Check_Details = Windows.Forms.DialogResult.Yes Then
                 CONNECTION.Close()
                 CONNECTION.Open()
-                Query = "SELECT UserName FROM table_login WHERE UserName LIKE @username"
+                Query = "SELECT UserName FROM table_login WHERE UserName = @username"
                 comm = New MySqlCommand(Query, CONNECTION)
-                comm.Parameters.AddWithValue("@username", Textusername.Text)
+                comm.Parameters.AddWithValue("@username", Textusername.Text.Trim())
                 Reader = comm.ExecuteReader
                 If Reader.HasRows Then
                     While Reader.Read
@@ -185,9 +185,9 @@ Public Class CreateUser
             If Check_User = Windows.Forms.DialogResult.Yes Then
                 CONNECTION.Close()
                 CONNECTION.Open()
-                Query = "SELECT UserName FROM table_login WHERE UserName LIKE @username"
+                Query = "SELECT UserName FROM table_login WHERE UserName = @username"
                 comm = New MySqlCommand(Query, CONNECTION)
-                comm.Parameters.AddWithValue("@username", Textusername.Text)
+                comm.Parameters.AddWithValue("@username", Textusername.Text.Trim())
                 Reader = comm.ExecuteReader
                 If Reader.HasRows Then
                     While Reader.Read
@@ -624,10 +624,10 @@ Public Class CreateUser
     Public Sub Save_To_UserPermission()
         CONNECTION.Close()
         CONNECTION.Open()
-        Query = "SELECT * FROM table_login WHERE Name LIKE @name AND UserName LIKE @username"
+        Query = "SELECT * FROM table_login WHERE Name = @name AND UserName = @username"
         comm = New MySqlCommand(Query.ToString, CONNECTION)
-        comm.Parameters.AddWithValue("@name", TextFirstN.Text)
-        comm.Parameters.AddWithValue("@username", Textusername.Text)
+        comm.Parameters.AddWithValue("@name", TextFirstN.Text.Trim())
+        comm.Parameters.AddWithValue("@username", Textusername.Text.Trim())
         Reader = comm.ExecuteReader
 
         While Reader.Read
@@ -641,7 +641,7 @@ Public Class CreateUser
             Query = "INSERT INTO table_userpermission (User_ID,User_Name,PermissionType,User_Permission) Values (@user_id,@user_name,@perm_type,@user_perm)"
             comm = New MySqlCommand(Query.ToString, CONNECTION)
             comm.Parameters.AddWithValue("@user_id", TextID.Text)
-            comm.Parameters.AddWithValue("@user_name", Textusername.Text)
+            comm.Parameters.AddWithValue("@user_name", Textusername.Text.Trim())
             comm.Parameters.AddWithValue("@perm_type", DB_List.SubItems(0).Text)
             comm.Parameters.AddWithValue("@user_perm", DB_List.SubItems(1).Text)
             comm.ExecuteNonQuery()
