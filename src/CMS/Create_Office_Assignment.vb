@@ -3,7 +3,7 @@ Namespace CMS
 Public Class Create_Office_Assignment
 
     Sub SaveData()
-        If TextboxOfficename.Text = "" Then
+        If TextboxOfficename.Text.Trim = "" Then
             MessageBox.Show("Please Input Office Name")
             TextboxOfficename.Focus()
             Exit Sub
