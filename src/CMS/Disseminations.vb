@@ -13,10 +13,15 @@ Public Class Disseminations
     ''' </summary>
     Private CountDownFrom As TimeSpan = TimeSpan.FromSeconds(60)
     Private TargetDT As DateTime
+    ''' <summary>
+    ''' True while ListView1 shows search results or was cleared, so Timer2 leaves it as it is.
+    ''' </summary>
+    Private ShowingFiltered As Boolean
 
     'FUNCTIONS
     Sub DisplayAllStep4Items()
         ListView1.Items.Clear()
+        ShowingFiltered = False
 
         'DATABASE CONNECTION BEGINS
         CONNECTION.Close()
@@ -46,6 +51,7 @@ Public Class Disseminations
 
     Sub SearchStep4Items()
         ListView1.Items.Clear()
+        ShowingFiltered = True
 
         'DATABASE CONNECTION BEGINS
         CONNECTION.Close()
@@ -282,6 +288,7 @@ Public Class Disseminations
         TextBoxSubject.Clear()
         TextBoxFromOffice.Clear()
         ListView1.Items.Clear()
+        ShowingFiltered = True
     End Sub
 
     Private Sub ButtonCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCancel.Click
@@ -297,14 +304,14 @@ Public Class Disseminations
         Dim TimeLeft = TargetDT.Subtract(DateTime.Now)
 
         ' TargetDT starts at DateTime.MinValue, so the first tick after load refreshes at once and
-        ' then starts the 60-second cycle. Each refresh clears the list, which drops any search
-        ' results.
+        ' then starts the 60-second cycle. The list is not reloaded while it shows search results
+        ' or was cleared.
         If TimeLeft.TotalMilliseconds > 0 Then
         Else
             'Stops the timer from running.
             Timer2.Stop()
             ' refresh data
-            DisplayAllStep4Items()
+            If Not ShowingFiltered Then DisplayAllStep4Items()
 
             Timer2.Enabled = True
             Timer()
