@@ -57,6 +57,7 @@ Public Class ExReceivingReportViewer
                         ClassReceivingReportDatasetBindingSource.Add(classobj)
                     End While
                 End If
+                Reader.Close()
             End With
         Else
 
