@@ -22,7 +22,7 @@ Public Class ForIndorsement
         ' connection fails.
         CONNECTION.Close()
         CONNECTION.Open()
-        Query = "SELECT * FROM table_receivedocu WHERE Status LIKE 'Logged%' OR Status LIKE 'Acted%' AND LogName = 'EXTERNALLogNo' ORDER BY ID"
+        Query = "SELECT * FROM table_receivedocu WHERE (Status LIKE 'Logged%' OR Status LIKE 'Acted%') AND LogName = 'EXTERNALLogNo' ORDER BY ID"
         comm = New MySqlCommand(Query, CONNECTION)
         Reader = comm.ExecuteReader
         Do While Reader.Read
@@ -225,7 +225,7 @@ Public Class ForIndorsement
         For Each item As ListViewItem In ListViewSelectedOffice.SelectedItems
             CONNECTION.Close()
             CONNECTION.Open()
-            Query = "SELECT * FROM table_documentdestinationlog WHERE OfficeDestination = @office1 AND LogNo = @logno"
+            Query = "SELECT * FROM table_documentdestinationlog WHERE OfficeDestination = @office1 AND LogNo = @logno AND LogName = 'EXTERNALLogNo'"
             comm = New MySqlCommand(Query.ToString, CONNECTION)
             comm.Parameters.AddWithValue("@office1", item.SubItems(1).Text)
             comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
@@ -233,7 +233,7 @@ Public Class ForIndorsement
             If Reader.HasRows Then
                 CONNECTION.Close()
                 CONNECTION.Open()
-                Query = "DELETE FROM table_documentdestinationlog WHERE OfficeDestination = @office2 AND LogNo = @logno"
+                Query = "DELETE FROM table_documentdestinationlog WHERE OfficeDestination = @office2 AND LogNo = @logno AND LogName = 'EXTERNALLogNo'"
                 comm = New MySqlCommand(Query.ToString, CONNECTION)
                 comm.Parameters.AddWithValue("@office2", item.SubItems(1).Text)
                 comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
