@@ -102,7 +102,7 @@ Public Class ICCompleteItem
     Public Sub CheckItemsInDestLog()
         CONNECTION.Close()
         CONNECTION.Open()
-        Query = "SELECT * FROM table_documentdestinationlog WHERE LogNo LIKE @logno AND OfficeDestination LIKE @route AND LogName = 'INTERNALLogNoS'"
+        Query = "SELECT * FROM table_documentdestinationlog WHERE LogNo LIKE @logno AND OfficeDestination LIKE @route AND LogName = 'INTERNALLogNo'"
         comm = New MySqlCommand(Query.ToString, CONNECTION)
         comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
         comm.Parameters.AddWithValue("@route", LabelRoute.Text)
