@@ -233,7 +233,11 @@ Public Class IC_CMSadministrator
             'Time have ran out
             Timer2.Stop()
 
-            Call DisplayAllStep3Items()
+            If TextBoxLogNo.Text <> "" OrElse TextBoxDocuTitle.Text <> "" OrElse TextBoxSubject.Text <> "" Then
+                Call SearchStep3Items()
+            Else
+                Call DisplayAllStep3Items()
+            End If
 
             Timer2.Enabled = True
             Timer()
