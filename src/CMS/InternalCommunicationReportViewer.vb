@@ -19,13 +19,13 @@ Public Class InternalCommunicationReportViewer
                 CONNECTION.Open()
                 ' HAVING without GROUP BY filters rows after the inclusive date range; only rows
                 ' logged as 'INTERNALLogNo' are kept.
-                Query = "SELECT * FROM table_receivedinternaldocu WHERE DateReceived BETWEEN @DateFrom AND @DateTo" + _
+                Query = "SELECT * FROM table_receivedinternaldocu WHERE STR_TO_DATE(DateReceived, '%m/%d/%Y') BETWEEN @DateFrom AND @DateTo" + _
                         " HAVING LogNo LIKE @LogNo AND DocuTitle LIKE @DocuTitle" + _
                         " AND DocuSubject LIKE @Subject AND LogName = 'INTERNALLogNo' ORDER BY ID"
 
                 comm = New MySqlCommand(Query, CONNECTION)
-                comm.Parameters.AddWithValue("@DateFrom", SearchInternalComm.DateTimePickerFROM.Value.Date.ToString("MM/dd/yyyy"))
-                comm.Parameters.AddWithValue("@DateTo", SearchInternalComm.DateTimePickerTO.Value.Date.ToString("MM/dd/yyyy"))
+                comm.Parameters.AddWithValue("@DateFrom", SearchInternalComm.DateTimePickerFROM.Value.Date)
+                comm.Parameters.AddWithValue("@DateTo", SearchInternalComm.DateTimePickerTO.Value.Date)
                 ' Log number is a prefix match; title and subject match anywhere. An empty box
                 ' gives "%", which matches any non-null value.
                 comm.Parameters.AddWithValue("@LogNo", SearchInternalComm.TextBoxLogNo.Text + "%")
