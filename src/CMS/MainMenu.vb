@@ -13,7 +13,7 @@ Public Class MainMenu
         'ForIndorsement Counter every 30seconds
         CONNECTION.Close()
         CONNECTION.Open()
-        Query = "SELECT COUNT(*) FROM table_receivedocu WHERE Status = 'Logged'  or Status = 'Acted' AND LogName = 'EXTERNALLogNo'"
+        Query = "SELECT COUNT(*) FROM table_receivedocu WHERE (Status = 'Logged'  or Status = 'Acted') AND LogName = 'EXTERNALLogNo'"
         comm = New MySqlCommand(Query, CONNECTION)
         ' The COUNT(*) object result is converted implicitly to Integer.
         CountIndorse = comm.ExecuteScalar
@@ -54,7 +54,7 @@ Public Class MainMenu
     Sub CountCMSItems() ' COUNT FOR CMS ADMINSTRATOR EVERY 30 SEC
         CONNECTION.Close()
         CONNECTION.Open()
-        Query = "SELECT COUNT(*) FROM table_receivedocu WHERE Status = 'SENT' or Status = 'ForCompletion' AND LogName = 'EXTERNALLogNo'"
+        Query = "SELECT COUNT(*) FROM table_receivedocu WHERE (Status = 'SENT' or Status = 'ForCompletion') AND LogName = 'EXTERNALLogNo'"
         comm = New MySqlCommand(Query, CONNECTION)
         CountCMS = comm.ExecuteScalar
         LabelCMSnotif.Text = CountCMS
@@ -186,6 +186,7 @@ Public Class MainMenu
                 ListPermission = ListViewPermission.Items.Add(Convert.ToString(Reader.Item("PermissionType")))
                 ListPermission.SubItems.Add(Convert.ToString(Reader.Item("User_Permission")))
             End While
+            Reader.Close()
             For Each ListPermission1 In ListViewPermission.Items
                 ' Only the PermissionType text in column 0 is compared. User_Permission is stored
                 ' but not tested, so having the row is enough to grant the step.
