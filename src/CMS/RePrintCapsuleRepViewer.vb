@@ -35,6 +35,8 @@ Public Class RePrintCapsuleRepViewer
 
             ClassPrintReceiveDocuLogBindingSource.Add(Data)
         End While
+        Reader.Close()
+        CONNECTION.Close()
     End Sub
 
     Private Sub RePrintCapsuleRepViewer_Load(sender As Object, e As EventArgs) Handles Me.Load
