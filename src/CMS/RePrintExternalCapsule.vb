@@ -54,19 +54,19 @@ Public Class RePrintExternalCapsule
         LabelLogNo.Text = ListView1.SelectedItems(0).SubItems(1).Text
         CONNECTION.Close()
         CONNECTION.Open()
-        Query = "SELECT * FROM table_receivedocu WHERE Status LIKE 'Logged' AND LogNo LIKE @LogNo AND LogName = 'EXTERNALLogNo' ORDER BY ID"
+        Query = "SELECT * FROM table_receivedocu WHERE Status LIKE 'Logged' AND LogNo = @LogNo AND LogName = 'EXTERNALLogNo' ORDER BY ID"
         comm = New MySqlCommand(Query, CONNECTION)
-        ' The entry is reloaded by log number prefix, not by ID; if several rows match, the last
+        ' The entry is reloaded by exact log number, not by ID; if several rows match, the last
         ' one in ID order fills the fields.
-        comm.Parameters.AddWithValue("@LogNo", LabelLogNo.Text & "%")
+        comm.Parameters.AddWithValue("@LogNo", LabelLogNo.Text)
         Reader = comm.ExecuteReader
         While Reader.Read
-            TextBoxFrom.Text = Reader.Item("FromOffice")
-            TextBoxSubject.Text = Reader.Item("LetterSubject")
-            TextBoxNameOfReceiver.Text = Reader.Item("NameOfReceiver")
-            DateTimePickerReceivedDate.Text = Reader.Item("DateReceived")
-            TimeInput.Text = Reader.Item("TimeReceived")
-            TextBoxInternalRemarks.Text = Reader.Item("InternalRemarks")
+            TextBoxFrom.Text = Reader.Item("FromOffice") & ""
+            TextBoxSubject.Text = Reader.Item("LetterSubject") & ""
+            TextBoxNameOfReceiver.Text = Reader.Item("NameOfReceiver") & ""
+            DateTimePickerReceivedDate.Text = Reader.Item("DateReceived") & ""
+            TimeInput.Text = Reader.Item("TimeReceived") & ""
+            TextBoxInternalRemarks.Text = Reader.Item("InternalRemarks") & ""
             Panel1.Hide() : Panel2.Show()
         End While
     End Sub
