@@ -34,12 +34,12 @@ Public Class CancelCommunication
             CONNECTION.Open()
             ' With no GROUP BY, MySQL applies HAVING to each row. The LIKE tests therefore filter
             ' rows just as extra WHERE conditions would.
-            Query = "SELECT * FROM table_receivedocu WHERE DateReceived BETWEEN @datefrom AND @dateto HAVING LogNo LIKE @logno AND FromOffice LIKE @fromoffice AND LetterSubject LIKE @subject AND LogName = 'EXTERNALLogNo' ORDER BY ID"
+            Query = "SELECT * FROM table_receivedocu WHERE STR_TO_DATE(DateReceived, '%m/%d/%Y') BETWEEN @datefrom AND @dateto HAVING LogNo LIKE @logno AND FromOffice LIKE @fromoffice AND LetterSubject LIKE @subject AND LogName = 'EXTERNALLogNo' ORDER BY ID"
             comm = New MySqlCommand(Query, CONNECTION)
-            ' The time part is dropped and the date is sent as MM/dd/yyyy text. BETWEEN includes
-            ' both ends.
-            comm.Parameters.AddWithValue("@datefrom", DateTimePickerFROM.Value.Date.ToString("MM/dd/yyyy"))
-            comm.Parameters.AddWithValue("@dateto", DateTimePickerTO.Value.Date.ToString("MM/dd/yyyy"))
+            ' The time part is dropped, and the stored MM/dd/yyyy text is compared as a date.
+            ' BETWEEN includes both ends.
+            comm.Parameters.AddWithValue("@datefrom", DateTimePickerFROM.Value.Date)
+            comm.Parameters.AddWithValue("@dateto", DateTimePickerTO.Value.Date)
             ' The log number is matched as a prefix, while office and subject are matched anywhere
             ' in the text. An empty box becomes "%", which matches every non-null value.
             comm.Parameters.AddWithValue("@logno", TextBoxLogNo.Text & "%")

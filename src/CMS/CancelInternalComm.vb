@@ -32,12 +32,12 @@ Public Class CancelInternalComm
             CONNECTION.Open()
             ' The date bounds go in WHERE and the text filters in HAVING. With no GROUP BY, MySQL
             ' applies HAVING to each selected row.
-            Query = "SELECT * FROM table_receivedinternaldocu WHERE DateReceived BETWEEN @datefrom AND @dateto HAVING LogNo LIKE @logno AND DocuTitle LIKE @docutitle  AND DocuSubject LIKE @docusubject AND LogName = 'INTERNALLogNo' ORDER BY ID"
+            Query = "SELECT * FROM table_receivedinternaldocu WHERE STR_TO_DATE(DateReceived, '%m/%d/%Y') BETWEEN @datefrom AND @dateto HAVING LogNo LIKE @logno AND DocuTitle LIKE @docutitle  AND DocuSubject LIKE @docusubject AND LogName = 'INTERNALLogNo' ORDER BY ID"
             comm = New MySqlCommand(Query, CONNECTION)
-            ' Value.Date drops the time of day. BETWEEN includes both ends, and both bounds are
-            ' sent as MM/dd/yyyy text.
-            comm.Parameters.AddWithValue("@datefrom", DateTimePickerFROM.Value.Date.ToString("MM/dd/yyyy"))
-            comm.Parameters.AddWithValue("@dateto", DateTimePickerTO.Value.Date.ToString("MM/dd/yyyy"))
+            ' Value.Date drops the time of day. BETWEEN includes both ends, and the stored
+            ' MM/dd/yyyy text is compared as a date.
+            comm.Parameters.AddWithValue("@datefrom", DateTimePickerFROM.Value.Date)
+            comm.Parameters.AddWithValue("@dateto", DateTimePickerTO.Value.Date)
             ' The log number is a prefix match, while title and subject are substring matches. An
             ' empty box becomes '%', which matches any non-null value.
             comm.Parameters.AddWithValue("@logno", TextBoxLogNo.Text & "%")

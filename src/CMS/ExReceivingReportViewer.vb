@@ -22,13 +22,13 @@ Public Class ExReceivingReportViewer
                 CONNECTION.Open()
                 ' MySQL accepts HAVING without GROUP BY; here it acts as a second row filter.
                 ' BETWEEN includes both end dates.
-                Query = "SELECT * FROM table_receivedocu WHERE DateReceived BETWEEN @DateFrom AND @DateTo" + _
+                Query = "SELECT * FROM table_receivedocu WHERE STR_TO_DATE(DateReceived, '%m/%d/%Y') BETWEEN @DateFrom AND @DateTo" + _
                         " HAVING LogNo LIKE @LogNo AND FromOffice LIKE @FromOffice" + _
                         " AND LetterSubject LIKE @Subject AND LogName = 'EXTERNALLogNo' ORDER BY ID"
 
                 comm = New MySqlCommand(Query, CONNECTION)
-                comm.Parameters.AddWithValue("@DateFrom", SearchCommunication.DateTimePickerFROM.Value.Date.ToString("MM/dd/yyyy"))
-                comm.Parameters.AddWithValue("@DateTo", SearchCommunication.DateTimePickerTO.Value.Date.ToString("MM/dd/yyyy"))
+                comm.Parameters.AddWithValue("@DateFrom", SearchCommunication.DateTimePickerFROM.Value.Date)
+                comm.Parameters.AddWithValue("@DateTo", SearchCommunication.DateTimePickerTO.Value.Date)
                 ' Log number matches as a prefix, office and subject anywhere in the text. An
                 ' empty box becomes "%" and matches any non-null value; "12" matches "123" but not
                 ' "A12".
