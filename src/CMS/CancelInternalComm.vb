@@ -141,8 +141,8 @@ Public Class CancelInternalComm
 
         Do While (Reader.Read)
             NewSub.Add(Reader("DocuSubject"))
-            AutoSub.AddRange(NewSub.ToArray())
         Loop
+        AutoSub.AddRange(NewSub.ToArray())
         With TextBoxSubject
             .AutoCompleteMode = AutoCompleteMode.SuggestAppend
             .AutoCompleteSource = AutoCompleteSource.CustomSource
@@ -155,15 +155,15 @@ Public Class CancelInternalComm
         CONNECTION.Open()
         Query = "SELECT DocuTitle FROM table_receivedinternaldocu WHERE DocuTitle LIKE @search AND LogName = 'INTERNALLogNo' ORDER BY DocuTitle asc LIMIT 5"
         comm = New MySqlCommand(Query, CONNECTION)
-        comm.Parameters.AddWithValue("@search", "%" & TextBoxSubject.Text & "%")
+        comm.Parameters.AddWithValue("@search", "%" & TextBoxFromOffice.Text & "%")
         Reader = comm.ExecuteReader
         Dim AutoSub As AutoCompleteStringCollection = New AutoCompleteStringCollection()
         Dim NewSub As List(Of String) = New List(Of String)
 
         Do While (Reader.Read)
             NewSub.Add(Reader("DocuTitle"))
-            AutoSub.AddRange(NewSub.ToArray())
         Loop
+        AutoSub.AddRange(NewSub.ToArray())
         With TextBoxFromOffice
             .AutoCompleteMode = AutoCompleteMode.SuggestAppend
             .AutoCompleteSource = AutoCompleteSource.CustomSource
@@ -176,15 +176,15 @@ Public Class CancelInternalComm
         CONNECTION.Open()
         Query = "SELECT LogNo FROM table_receivedinternaldocu WHERE LogNo LIKE @search AND LogName = 'INTERNALLogNo' ORDER BY LogNo asc LIMIT 5"
         comm = New MySqlCommand(Query, CONNECTION)
-        comm.Parameters.AddWithValue("@search", "%" & TextBoxSubject.Text & "%")
+        comm.Parameters.AddWithValue("@search", "%" & TextBoxLogNo.Text & "%")
         Reader = comm.ExecuteReader
         Dim AutoSub As AutoCompleteStringCollection = New AutoCompleteStringCollection()
         Dim NewSub As List(Of String) = New List(Of String)
 
         Do While (Reader.Read)
             NewSub.Add(Reader("LogNo"))
-            AutoSub.AddRange(NewSub.ToArray())
         Loop
+        AutoSub.AddRange(NewSub.ToArray())
         With TextBoxLogNo
             .AutoCompleteMode = AutoCompleteMode.SuggestAppend
             .AutoCompleteSource = AutoCompleteSource.CustomSource
