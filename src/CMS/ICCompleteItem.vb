@@ -96,8 +96,8 @@ Public Class ICCompleteItem
 
     ''' <summary>
     ''' Fills the entry fields from saved receipt details for this log number and route. No match
-    ''' leaves them unchanged; with several matches the last row read wins. CStr and CDate throw if
-    ''' a column is NULL.
+    ''' leaves them unchanged; with several matches the last row read wins. CStr throws if a column
+    ''' is NULL.
     ''' </summary>
     Public Sub CheckItemsInDestLog()
         CONNECTION.Close()
@@ -111,7 +111,7 @@ Public Class ICCompleteItem
             While Reader.Read
                 TextBoxNameOfReceiver.Text = CStr(Reader("NameOfReceiver"))
                 TextBoxMessenger.Text = CStr(Reader("NameOfMessenger"))
-                DateTimePickerReceivedDate.Value = CDate(Reader("DateReceived"))
+                DateTimePickerReceivedDate.Value = DateTime.ParseExact(CStr(Reader("DateReceived")), "MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture)
                 ' The stored "hh:mm tt" text is parsed back through the picker's Text.
                 TimeInput.Text = CStr(Reader("TimeReceived"))
             End While

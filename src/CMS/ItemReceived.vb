@@ -110,7 +110,7 @@ Public Class ItemReceived
             While Reader.Read
                 TextBoxNameOfReceiver.Text = Reader.Item("NameOfReceiver")
                 TextBoxMessenger.Text = Reader.Item("NameOfMessenger")
-                DateTimePickerReceivedDate.Value = Reader.Item("DateReceived")
+                DateTimePickerReceivedDate.Value = DateTime.ParseExact(CStr(Reader.Item("DateReceived")), "MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture)
                 ' This sets the time as text, so it must match the "hh:mm tt" custom format.
                 TimeInput.Text = Reader.Item("TimeReceived")
             End While

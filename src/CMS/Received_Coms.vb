@@ -130,7 +130,7 @@ Public Class Received_Coms
             While ConnString.Reader.Read()
                 TextBoxNameOfReceiver.Text = ConnString.Reader("NameOfReceiver")
                 TextBoxMessenger.Text = ConnString.Reader("NameOfMessenger")
-                DateTimePickerReceivedDate.Value = ConnString.Reader("DateReceived")
+                DateTimePickerReceivedDate.Value = DateTime.ParseExact(CStr(ConnString.Reader("DateReceived")), "MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture)
                 TimeInput.Text = ConnString.Reader("TimeReceived")
             End While
         End If
