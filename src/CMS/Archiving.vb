@@ -230,7 +230,11 @@ Public Class Archiving
             'Do Nothing
         Else
             Timer2.Stop()
-            DisplayAllStep6Items()
+            If TextBoxLogNo.Text <> "" OrElse TextBoxFromOffice.Text <> "" OrElse TextBoxSubject.Text <> "" Then
+                SearchStep6Items()
+            Else
+                DisplayAllStep6Items()
+            End If
             ' Stop clears Enabled, so it is set again before Timer restarts the countdown.
             Timer2.Enabled = True
             Timer()

@@ -264,7 +264,11 @@ Public Class CMSAdministrator
         If TargetDT.Subtract(Date.Now).TotalMilliseconds > 0 Then
         Else
             Timer2.Stop()
-            DisplayAllStep5Items()
+            If TextBoxLogNo.Text <> "" OrElse TextBoxFromOffice.Text <> "" OrElse TextBoxSubject.Text <> "" Then
+                SearchStep5Items()
+            Else
+                DisplayAllStep5Items()
+            End If
             Timer2.Enabled = True
             Timer()
         End If

@@ -236,13 +236,17 @@ Public Class ExecutiveAction
 
     Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
         ' TargetDT starts at DateTime.MinValue, so the first tick reloads at once and arms the
-        ' countdown. After that the list reloads about every 60 seconds and replaces any search
-        ' results.
+        ' countdown. After that the list reloads about every 60 seconds, through the search while
+        ' a search box holds text.
         If TargetDT.Subtract(Date.Now).TotalMilliseconds > 0 Then
             Exit Sub
         Else
             Timer2.Stop()
-            DisplayAllStep3Items()
+            If TextBoxLogNo.Text <> "" OrElse TextBoxFromOffice.Text <> "" OrElse TextBoxSubject.Text <> "" Then
+                SearchStep3Items()
+            Else
+                DisplayAllStep3Items()
+            End If
 
             Timer2.Enabled = True
             Timer()

@@ -438,7 +438,11 @@ Public Class ForIndorsement
 
         Else
             Timer2.Stop()
-            DisplayAllStep1Items()
+            If TextBoxLogNo.Text <> "" OrElse TextBoxFromOffice.Text <> "" OrElse TextBoxSubject.Text <> "" Then
+                SearchStep1Items()
+            Else
+                DisplayAllStep1Items()
+            End If
             Timer2.Enabled = True
             Timer()
         End If

@@ -179,7 +179,11 @@ Public Class IC_Archiving
     Private Sub Timer2_Tick(sender As System.Object, e As System.EventArgs) Handles Timer2.Tick
         If TargetDT.Subtract(DateTime.Now).TotalMilliseconds <= 0 Then
             Timer2.Stop()
-            DisplayAllStep4Items()
+            If TextBoxLogNo.Text <> "" OrElse TextBoxDocuTitle.Text <> "" OrElse TextBoxSubject.Text <> "" Then
+                SearchStep4Items()
+            Else
+                DisplayAllStep4Items()
+            End If
             Timer2.Enabled = True
             Timer()
         End If

@@ -175,7 +175,11 @@ Public Class InternalDoc_Dissemination
     Private Sub Timer2_Tick(sender As System.Object, e As System.EventArgs) Handles Timer2.Tick
         If TargetDT.Subtract(Date.Now).TotalMilliseconds <= 0 Then
             Timer2.Stop()
-            Call DisplayAllStep2Items()
+            If TextBoxLogNo.Text <> "" OrElse TextBoxDocuTitle.Text <> "" OrElse TextBoxSubject.Text <> "" Then
+                Call SearchStep2Items()
+            Else
+                Call DisplayAllStep2Items()
+            End If
             Timer2.Enabled = True
             Timer()
         End If
