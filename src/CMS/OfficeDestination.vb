@@ -3,7 +3,7 @@ Public Class OfficeDestination
 
     Sub SaveData()
 
-        If TextboxOfficename.Text = "" Then
+        If TextboxOfficename.Text.Trim = "" Then
             MessageBox.Show("Please Input Office Name")
             TextboxOfficename.Focus()
             Exit Sub
