@@ -6,7 +6,8 @@ Imports D = JobsDriver
 
 ''' <summary>
 ''' The rules the jobs rest on: the permissions that enable MainMenu's buttons, required fields,
-''' and the status steps that refuse to move on while a route is still open.
+''' the status steps that refuse to move on while a route is still open, and the lookups that
+''' pick a user, a date range or a letter.
 ''' </summary>
 <Collection("VB program UI")>
 Public Class RulesTests
@@ -123,5 +124,69 @@ Public Class RulesTests
 
         Assert.Equal({"There are still communications in LOG NUMBER: " & logNo & " not marked as COMPLETED"}, D.Messages)
         Assert.Equal("COMPLETED", D.Scalar("SELECT Status FROM table_receivedocu WHERE LogNo = @p0", logNo))
+    End Sub
+
+    <Fact>
+    Public Sub CreateUser_TakenUserNameTypedWithATrailingSpace_Refused()
+        Dim userName = D.Unique("taken")
+        D.Exec("INSERT INTO table_login (Name, UserName, Password, OfficeAssignment, Role) VALUES ('First Holder', @p0, 'x', '', 'Administrator')", userName)
+
+        D.Run(Sub() D.Click(D.ShowMainMenu(), "CREATEUSERToolStripMenuItem"),
+              D.OnForm("CreateUser", Sub(f)
+                                         D.SetText(f, "TextFirstN", "Second Holder")
+                                         D.SetText(f, "Textusername", userName & " ")
+                                         D.SetText(f, "Textpass", "pw")
+                                         D.SetText(f, "TextCpass", "pw")
+                                         D.Member(Of ComboBox)(f, "ComboBoxRole").SelectedItem = "Administrator"
+                                         D.Click(f, "BtnAdd")
+                                     End Sub),
+              D.Answer(DialogResult.Yes),
+              D.Answer(DialogResult.OK),
+              D.OnForm("CreateUser", Sub(f) D.Click(f, "BtnCancel")))
+
+        Assert.Equal({"Save User Login?", "Username already exist!"}, D.Messages)
+        Assert.Equal("First Holder", D.Scalar("SELECT GROUP_CONCAT(Name) FROM table_login WHERE UserName = @p0", userName))
+    End Sub
+
+    <Fact>
+    Public Sub ArchiveSearch_DateRangeOverAYearEnd_FindsTheEntriesOfBothYears()
+        Dim logNo = D.Unique("AR")
+        For Each day In {"12/20/2024", "01/10/2025", "02/01/2025"}
+            D.Exec("INSERT INTO table_archiving (LogNo, LogName, ShelfNo, DocType, Subject, Encoder, DateStamp, TimeStamp, Remarks) VALUES (@p0, 'EXTERNALLogNo', 'A-1', 'Treasury', 'Receipts', 'Seeder', @p1, '10:00 AM', '')", logNo, day)
+        Next
+        Dim found As List(Of String) = Nothing
+
+        D.Run(Sub() D.Click(D.ShowMainMenu(), "ArchiveToolStripMenuItem"),
+              D.OnForm("ArchivingDetails", Sub(f)
+                                               D.Member(Of CheckBox)(f, "CheckBoxFilterByDate").Checked = True
+                                               D.Member(Of DateTimePicker)(f, "DateTimePickerFROM").Value = New Date(2024, 12, 15)
+                                               D.Member(Of DateTimePicker)(f, "DateTimePickerTO").Value = New Date(2025, 1, 15)
+                                               D.SetText(f, "TextBoxLogNo", logNo)
+                                               D.Click(f, "ButtonSearch")
+                                               found = D.Rows(f, "ListView1", 4)
+                                               f.Close()
+                                           End Sub))
+
+        Assert.Equal({"12/20/2024 10:00 AM", "01/10/2025 10:00 AM"}, found)
+    End Sub
+
+    <Fact>
+    Public Sub ReprintExternalCapsule_LogNumberThatBeginsAnotherOne_OpensItsOwnLetter()
+        Dim logNo = D.Unique("EX")
+        For Each entry In {logNo, logNo & "0"}
+            D.Exec("INSERT INTO table_receivedocu (LogName, LogNo, FromOffice, LetterSubject, DateReceived, TimeReceived, InternalRemarks, Status) VALUES ('EXTERNALLogNo', @p0, CONCAT('Office of ', @p0), 'Request', '02/03/2025', '08:15 AM', '', 'Logged')", entry)
+        Next
+        Dim shown As String = Nothing
+
+        D.Run(Sub() D.Click(D.ShowMainMenu(), "RePrintExternalCapsuleToolStripMenuItem"),
+              D.OnForm("RePrintExternalCapsule", Sub(f)
+                                                     D.SetText(f, "TextBoxLogNo", logNo)
+                                                     D.Click(f, "ButtonSearch")
+                                                     D.DoubleClickRow(f, "ListView1", 1, logNo)
+                                                     shown = D.GetText(f, "TextBoxFrom")
+                                                     f.Close()
+                                                 End Sub))
+
+        Assert.Equal("Office of " & logNo, shown)
     End Sub
 End Class
