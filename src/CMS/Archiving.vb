@@ -88,7 +88,7 @@ Public Class Archiving
             CONNECTION.Close()
             CONNECTION.Open()
             Query = "SELECT * FROM table_documentdestinationlog WHERE LogNo LIKE @logno AND OfficeDestination LIKE @office AND Status = 'SENT' AND LogName = 'EXTERNALLogNo'"
-            comm = New MySqlCommand(Query.ToString, CONNECTION)
+            comm = New MySqlCommand(Query, CONNECTION)
             comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
             comm.Parameters.AddWithValue("@office", item.SubItems(1).Text)
             Reader = comm.ExecuteReader
@@ -109,7 +109,7 @@ Public Class Archiving
             ' Each of these writes commits on its own. A failure partway leaves the earlier writes
             ' in place.
             Query = "Update table_receivedocu SET InternalRemarks = @intremarks, Status = 'FILED' WHERE LogNo LIKE @logno AND LogName = 'EXTERNALLogNo'"
-            comm = New MySqlCommand(Query.ToString, CONNECTION)
+            comm = New MySqlCommand(Query, CONNECTION)
             comm.Parameters.AddWithValue("@intremarks", TextBoxInternalRemarks.Text)
             comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
             comm.ExecuteNonQuery()
@@ -137,7 +137,7 @@ Public Class Archiving
         CONNECTION.Open()
         'START QUERY
         Query = "INSERT INTO table_doculog (LogNo, ReceivedBy, TimeStamp, Status, Remarks, LogName) VALUES (@logno, @receivedby, @timestamp, 'FILED', @intremarks, 'EXTERNALLogNo')"
-        comm = New MySqlCommand(Query.ToString, CONNECTION)
+        comm = New MySqlCommand(Query, CONNECTION)
         comm.Parameters.AddWithValue("@logno", LabelLogNo.Text.Trim)
         comm.Parameters.AddWithValue("@receivedby", MainMenu.LblWelcome.Text)
         comm.Parameters.AddWithValue("@timestamp", LabelDateTime.Text.Trim)
@@ -149,7 +149,7 @@ Public Class Archiving
         CONNECTION.Open()
         'START QUERY
         Query = "INSERT INTO table_archiving (LogNo, LogName, ShelfNo, DocType, Subject, Encoder, DateStamp, TimeStamp, Remarks) VALUES (@logno, @logname, @shelfno, @doctype, @subject, @encoder, @date, @time, @remarks)"
-        comm = New MySqlCommand(Query.ToString, CONNECTION)
+        comm = New MySqlCommand(Query, CONNECTION)
         comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
         comm.Parameters.AddWithValue("@logname", "EXTERNALLogNo")
         comm.Parameters.AddWithValue("@shelfno", TextBoxShelfNo.Text)

@@ -136,7 +136,7 @@ Public Class ArchivingDetails
             CONNECTION.Close()
             CONNECTION.Open()
             Query = "UPDATE table_archiving SET ShelfNo = @shelfno, Remarks = @remarks WHERE ID  = @id"
-            comm = New MySqlCommand(Query.ToString, CONNECTION)
+            comm = New MySqlCommand(Query, CONNECTION)
             comm.Parameters.AddWithValue("@shelfno", Me.TextBoxShelf.Text)
             comm.Parameters.AddWithValue("@remarks", Me.TextBoxInternalRemarks.Text)
             comm.Parameters.AddWithValue("@id", ItemID)

@@ -113,7 +113,7 @@ Public Class CMSAdministrator
             ' LIKE with no wildcard added matches the log number exactly, unless the text itself
             ' contains % or _.
             Query = "SELECT * FROM table_documentdestinationlog WHERE LogNo LIKE @logno AND OfficeDestination LIKE @officedes AND Status = 'Pending' AND LogName = 'EXTERNALLogNo'"
-            comm = New MySqlCommand(Query.ToString, CONNECTION)
+            comm = New MySqlCommand(Query, CONNECTION)
             comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
             comm.Parameters.AddWithValue("@officedes", item.SubItems(1).Text)
             Reader = comm.ExecuteReader
@@ -132,7 +132,7 @@ Public Class CMSAdministrator
             CONNECTION.Close()
             CONNECTION.Open()
             Query = "Update table_receivedocu SET InternalRemarks = @intremarks, Status = 'COMPLETED' WHERE LogNo LIKE @logno AND LogName = 'EXTERNALLogNo'"
-            comm = New MySqlCommand(Query.ToString, CONNECTION)
+            comm = New MySqlCommand(Query, CONNECTION)
             comm.Parameters.AddWithValue("@intremarks", TextBoxInternalRemarks.Text)
             comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
             comm.ExecuteNonQuery()
@@ -159,7 +159,7 @@ Public Class CMSAdministrator
         ' Every route row for this log number becomes COMPLETED, including rows that were never
         ' marked received.
         Query = "Update table_documentdestinationlog SET Status = 'COMPLETED' WHERE LogNo LIKE @logno AND LogName = 'EXTERNALLogNo'"
-        comm = New MySqlCommand(Query.ToString, CONNECTION)
+        comm = New MySqlCommand(Query, CONNECTION)
         comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
         comm.ExecuteNonQuery()
     End Sub
@@ -168,7 +168,7 @@ Public Class CMSAdministrator
         CONNECTION.Close()
         CONNECTION.Open()
         Query = "INSERT INTO table_doculog (LogNo, ReceivedBy, TimeStamp, Status, Remarks, LogName) VALUES (@logno, @receivedby, @timestamp, 'COMPLETED', @intremarks, 'EXTERNALLogNo')"
-        comm = New MySqlCommand(Query.ToString, CONNECTION)
+        comm = New MySqlCommand(Query, CONNECTION)
         comm.Parameters.AddWithValue("@logno", LabelLogNo.Text.Trim)
         ' The logged user is whatever text MainMenu's welcome label holds.
         comm.Parameters.AddWithValue("@receivedby", MainMenu.LblWelcome.Text)

@@ -221,7 +221,7 @@ Public Class CancelCommunication
                 ' inside the number would act as a wildcard. Every external row that matches is
                 ' updated.
                 Query = "Update table_receivedocu SET InternalRemarks = @intremarks, Status = @status WHERE LogNo LIKE @logno AND LogName = 'EXTERNALLogNo'"
-                comm = New MySqlCommand(Query.ToString, CONNECTION)
+                comm = New MySqlCommand(Query, CONNECTION)
                 comm.Parameters.AddWithValue("@intremarks", TextBoxInternalRemarks.Text)
                 comm.Parameters.AddWithValue("@status", LabelAction.Text)
                 comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
@@ -247,7 +247,7 @@ Public Class CancelCommunication
             CONNECTION.Close()
             CONNECTION.Open()
             Query = "Update table_documentdestinationlog SET Status = @status WHERE LogNo LIKE @logno AND LogName = 'EXTERNALLogNo'"
-            comm = New MySqlCommand(Query.ToString, CONNECTION)
+            comm = New MySqlCommand(Query, CONNECTION)
             comm.Parameters.AddWithValue("@status", LabelAction.Text)
             comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
             comm.ExecuteNonQuery()
@@ -262,7 +262,7 @@ Public Class CancelCommunication
         CONNECTION.Close()
         CONNECTION.Open()
         Query = "INSERT INTO table_doculog (LogNo, ReceivedBy, TimeStamp, Status, Remarks, LogName) VALUES (@logno, @receivedby, @timestamp, @status, @intremarks, 'EXTERNALLogNo')"
-        comm = New MySqlCommand(Query.ToString, CONNECTION)
+        comm = New MySqlCommand(Query, CONNECTION)
         comm.Parameters.AddWithValue("@logno", LabelLogNo.Text.Trim)
         comm.Parameters.AddWithValue("@receivedby", My.Forms.MainMenu.LblWelcome.Text)
         comm.Parameters.AddWithValue("@timestamp", LabelDateTime.Text.Trim)

@@ -211,7 +211,7 @@ Public Class CancelInternalComm
             ' Every row whose LogNo matches is updated, not just the double-clicked ID. The new
             ' Status is whatever UpdateOption last put in LabelAction.
             Query = "Update table_receivedinternaldocu SET InternalRemarks = @intremarks, Status = @status WHERE LogNo LIKE @logno AND LogName = 'INTERNALLogNo'"
-            comm = New MySqlCommand(Query.ToString(), CONNECTION)
+            comm = New MySqlCommand(Query, CONNECTION)
             comm.Parameters.AddWithValue("@intremarks", TextBoxInternalRemarks.Text)
             comm.Parameters.AddWithValue("@status", LabelAction.Text)
             comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
@@ -236,7 +236,7 @@ Public Class CancelInternalComm
             CONNECTION.Close()
             CONNECTION.Open()
             Query = "Update table_documentdestinationlog SET Status = @status WHERE LogNo LIKE @logno AND LogName = 'INTERNALLogNo'"
-            comm = New MySqlCommand(Query.ToString(), CONNECTION)
+            comm = New MySqlCommand(Query, CONNECTION)
             comm.Parameters.AddWithValue("@status", LabelAction.Text)
             comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
             comm.ExecuteNonQuery()
@@ -247,7 +247,7 @@ Public Class CancelInternalComm
         CONNECTION.Close()
         CONNECTION.Open()
         Query = "INSERT INTO table_doculog (LogNo, ReceivedBy, TimeStamp, Status, Remarks, LogName) VALUES (@logno, @receivedby, @timestamp, @status, @intremarks, 'INTERNALLogNo')"
-        comm = New MySqlCommand(Query.ToString, CONNECTION)
+        comm = New MySqlCommand(Query, CONNECTION)
         comm.Parameters.AddWithValue("@logno", LabelLogNo.Text.Trim)
         ' The acting user is recorded as the exact text shown in the main menu's welcome label.
         comm.Parameters.AddWithValue("@receivedby", MainMenu.LblWelcome.Text)

@@ -29,7 +29,7 @@ Public Class CompleteItem
                             CONNECTION.Close()
                             CONNECTION.Open()
                             Query = "SELECT * FROM table_documentdestinationlog WHERE OfficeDestination = @office AND LogNo = @logno AND LogName = 'EXTERNALLogNo' AND Status = 'COMPLETED'"
-                            comm = New MySqlCommand(Query.ToString, CONNECTION)
+                            comm = New MySqlCommand(Query, CONNECTION)
                             comm.Parameters.AddWithValue("@office", item.SubItems(1).Text)
                             comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
                             Reader = comm.ExecuteReader
@@ -43,7 +43,7 @@ Public Class CompleteItem
                                 CONNECTION.Close()
                                 CONNECTION.Open()
                                 Query = "Update table_documentdestinationlog SET Status = 'COMPLETED', DateReceived = @datereceived, TimeReceived = @timereceived, NameOfReceiver = @nameofreceiver, NameOfMessenger = @nameofmessenger WHERE LogNo LIKE @logno AND LogName = 'EXTERNALLogNo' AND OfficeDestination = @officedes"
-                                comm = New MySqlCommand(Query.ToString, CONNECTION)
+                                comm = New MySqlCommand(Query, CONNECTION)
                                 ' Date and time are stored as separate text columns, e.g. a
                                 ' quarter past two in the afternoon is saved as "02:15 PM".
                                 ' CheckItemsInDestLog reads them back, so both formats must stay
@@ -87,7 +87,7 @@ Public Class CompleteItem
                         CONNECTION.Close()
                         CONNECTION.Open()
                         Query = "Update table_documentdestinationlog SET Status = 'COMPLETED', DateReceived = @datereceived, TimeReceived = @timereceived, NameOfReceiver = @nameofreceiver, NameOfMessenger = @messenger WHERE LogNo LIKE @logno AND OfficeDestination LIKE @route AND LogName = 'EXTERNALLogNo'"
-                        comm = New MySqlCommand(Query.ToString, CONNECTION)
+                        comm = New MySqlCommand(Query, CONNECTION)
                         comm.Parameters.AddWithValue("@datereceived", DateTimePickerReceivedDate.Value.Date.ToString("MM/dd/yyyy"))
                         comm.Parameters.AddWithValue("@timereceived", TimeInput.Value.ToString("hh:mm tt"))
                         comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
@@ -115,7 +115,7 @@ Public Class CompleteItem
         CONNECTION.Close()
         CONNECTION.Open()
         Query = "SELECT * FROM table_documentdestinationlog WHERE LogNo LIKE @logno AND OfficeDestination LIKE @route AND LogName = 'EXTERNALLogNo'"
-        comm = New MySqlCommand(Query.ToString, CONNECTION)
+        comm = New MySqlCommand(Query, CONNECTION)
         comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
         comm.Parameters.AddWithValue("@route", LabelRoute.Text)
         Reader = comm.ExecuteReader

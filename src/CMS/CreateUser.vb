@@ -248,7 +248,7 @@ Public Class CreateUser
                 CONNECTION.Close()
                 CONNECTION.Open()
                 Query = "SELECT * FROM table_userpermission WHERE USER_ID = @user_id AND PermissionType = @perm_type"
-                comm = New MySqlCommand(Query.ToString, CONNECTION)
+                comm = New MySqlCommand(Query, CONNECTION)
                 comm.Parameters.AddWithValue("@user_id", TextID.Text)
                 comm.Parameters.AddWithValue("@perm_type", EC1_Name)
                 Reader = comm.ExecuteReader
@@ -257,7 +257,7 @@ Public Class CreateUser
                         CONNECTION.Close()
                         CONNECTION.Open()
                         Query = "DELETE FROM table_userpermission WHERE USER_ID = @user_id AND PermissionType = @perm_type"
-                        comm = New MySqlCommand(Query.ToString, CONNECTION)
+                        comm = New MySqlCommand(Query, CONNECTION)
                         comm.Parameters.AddWithValue("@user_id", TextID.Text)
                         comm.Parameters.AddWithValue("@perm_type", EC1_Name)
                         comm.ExecuteNonQuery()
@@ -298,7 +298,7 @@ Public Class CreateUser
                 CONNECTION.Close()
                 CONNECTION.Open()
                 Query = "SELECT * FROM table_userpermission WHERE USER_ID = @user_id AND PermissionType = @perm_type"
-                comm = New MySqlCommand(Query.ToString, CONNECTION)
+                comm = New MySqlCommand(Query, CONNECTION)
                 comm.Parameters.AddWithValue("@user_id", TextID.Text)
                 comm.Parameters.AddWithValue("@perm_type", EC2_Name)
                 Reader = comm.ExecuteReader
@@ -307,7 +307,7 @@ Public Class CreateUser
                         CONNECTION.Close()
                         CONNECTION.Open()
                         Query = "DELETE FROM table_userpermission WHERE USER_ID = @user_id AND PermissionType = @perm_type"
-                        comm = New MySqlCommand(Query.ToString, CONNECTION)
+                        comm = New MySqlCommand(Query, CONNECTION)
                         comm.Parameters.AddWithValue("@user_id", TextID.Text)
                         comm.Parameters.AddWithValue("@perm_type", EC2_Name)
                         comm.ExecuteNonQuery()
@@ -348,7 +348,7 @@ Public Class CreateUser
                 CONNECTION.Close()
                 CONNECTION.Open()
                 Query = "SELECT * FROM table_userpermission WHERE USER_ID = @user_id AND PermissionType = @perm_type"
-                comm = New MySqlCommand(Query.ToString, CONNECTION)
+                comm = New MySqlCommand(Query, CONNECTION)
                 comm.Parameters.AddWithValue("@user_id", TextID.Text)
                 comm.Parameters.AddWithValue("@perm_type", EC3_Name)
                 Reader = comm.ExecuteReader
@@ -357,7 +357,7 @@ Public Class CreateUser
                         CONNECTION.Close()
                         CONNECTION.Open()
                         Query = "DELETE FROM table_userpermission WHERE USER_ID = @user_id AND PermissionType = @perm_type"
-                        comm = New MySqlCommand(Query.ToString, CONNECTION)
+                        comm = New MySqlCommand(Query, CONNECTION)
                         comm.Parameters.AddWithValue("@user_id", TextID.Text)
                         comm.Parameters.AddWithValue("@perm_type", EC3_Name)
                         comm.ExecuteNonQuery()
@@ -398,7 +398,7 @@ Public Class CreateUser
                 CONNECTION.Close()
                 CONNECTION.Open()
                 Query = "SELECT * FROM table_userpermission WHERE USER_ID = @user_id AND PermissionType = @perm_type"
-                comm = New MySqlCommand(Query.ToString, CONNECTION)
+                comm = New MySqlCommand(Query, CONNECTION)
                 comm.Parameters.AddWithValue("@user_id", TextID.Text)
                 comm.Parameters.AddWithValue("@perm_type", EC5_Name)
                 Reader = comm.ExecuteReader
@@ -407,7 +407,7 @@ Public Class CreateUser
                         CONNECTION.Close()
                         CONNECTION.Open()
                         Query = "DELETE FROM table_userpermission WHERE USER_ID = @user_id AND PermissionType = @perm_type"
-                        comm = New MySqlCommand(Query.ToString, CONNECTION)
+                        comm = New MySqlCommand(Query, CONNECTION)
                         comm.Parameters.AddWithValue("@user_id", TextID.Text)
                         comm.Parameters.AddWithValue("@perm_type", EC5_Name)
                         comm.ExecuteNonQuery()
@@ -448,7 +448,7 @@ Public Class CreateUser
                 CONNECTION.Close()
                 CONNECTION.Open()
                 Query = "SELECT * FROM table_userpermission WHERE USER_ID = @user_id AND PermissionType = @perm_type"
-                comm = New MySqlCommand(Query.ToString, CONNECTION)
+                comm = New MySqlCommand(Query, CONNECTION)
                 comm.Parameters.AddWithValue("@user_id", TextID.Text)
                 comm.Parameters.AddWithValue("@perm_type", EC6_Name)
                 Reader = comm.ExecuteReader
@@ -457,7 +457,7 @@ Public Class CreateUser
                         CONNECTION.Close()
                         CONNECTION.Open()
                         Query = "DELETE FROM table_userpermission WHERE USER_ID = @user_id AND PermissionType = @perm_type"
-                        comm = New MySqlCommand(Query.ToString, CONNECTION)
+                        comm = New MySqlCommand(Query, CONNECTION)
                         comm.Parameters.AddWithValue("@user_id", TextID.Text)
                         comm.Parameters.AddWithValue("@perm_type", EC6_Name)
                         comm.ExecuteNonQuery()
@@ -498,7 +498,7 @@ Public Class CreateUser
                 CONNECTION.Close()
                 CONNECTION.Open()
                 Query = "SELECT * FROM table_userpermission WHERE USER_ID = @user_id AND PermissionType = @perm_type"
-                comm = New MySqlCommand(Query.ToString, CONNECTION)
+                comm = New MySqlCommand(Query, CONNECTION)
                 comm.Parameters.AddWithValue("@user_id", TextID.Text)
                 comm.Parameters.AddWithValue("@perm_type", IC1_Name)
                 Reader = comm.ExecuteReader
@@ -507,7 +507,7 @@ Public Class CreateUser
                         CONNECTION.Close()
                         CONNECTION.Open()
                         Query = "DELETE FROM table_userpermission WHERE USER_ID = @user_id AND PermissionType = @perm_type"
-                        comm = New MySqlCommand(Query.ToString, CONNECTION)
+                        comm = New MySqlCommand(Query, CONNECTION)
                         comm.Parameters.AddWithValue("@user_id", TextID.Text)
                         comm.Parameters.AddWithValue("@perm_type", IC1_Name)
                         comm.ExecuteNonQuery()
@@ -548,7 +548,7 @@ Public Class CreateUser
                 CONNECTION.Close()
                 CONNECTION.Open()
                 Query = "SELECT * FROM table_userpermission WHERE USER_ID = @user_id AND PermissionType = @perm_type"
-                comm = New MySqlCommand(Query.ToString, CONNECTION)
+                comm = New MySqlCommand(Query, CONNECTION)
                 comm.Parameters.AddWithValue("@user_id", TextID.Text)
                 comm.Parameters.AddWithValue("@perm_type", IC2_Name)
                 Reader = comm.ExecuteReader
@@ -557,7 +557,7 @@ Public Class CreateUser
                         CONNECTION.Close()
                         CONNECTION.Open()
                         Query = "DELETE FROM table_userpermission WHERE USER_ID = @user_id AND PermissionType = @perm_type"
-                        comm = New MySqlCommand(Query.ToString, CONNECTION)
+                        comm = New MySqlCommand(Query, CONNECTION)
                         comm.Parameters.AddWithValue("@user_id", TextID.Text)
                         comm.Parameters.AddWithValue("@perm_type", IC2_Name)
                         comm.ExecuteNonQuery()
@@ -598,7 +598,7 @@ Public Class CreateUser
                 CONNECTION.Close()
                 CONNECTION.Open()
                 Query = "SELECT * FROM table_userpermission WHERE USER_ID = @user_id AND PermissionType = @perm_type"
-                comm = New MySqlCommand(Query.ToString, CONNECTION)
+                comm = New MySqlCommand(Query, CONNECTION)
                 comm.Parameters.AddWithValue("@user_id", TextID.Text)
                 comm.Parameters.AddWithValue("@perm_type", IC4_Name)
                 Reader = comm.ExecuteReader
@@ -607,7 +607,7 @@ Public Class CreateUser
                         CONNECTION.Close()
                         CONNECTION.Open()
                         Query = "DELETE FROM table_userpermission WHERE USER_ID = @user_id AND PermissionType = @perm_type"
-                        comm = New MySqlCommand(Query.ToString, CONNECTION)
+                        comm = New MySqlCommand(Query, CONNECTION)
                         comm.Parameters.AddWithValue("@user_id", TextID.Text)
                         comm.Parameters.AddWithValue("@perm_type", IC4_Name)
                         comm.ExecuteNonQuery()
@@ -625,7 +625,7 @@ Public Class CreateUser
         CONNECTION.Close()
         CONNECTION.Open()
         Query = "SELECT * FROM table_login WHERE Name = @name AND UserName = @username"
-        comm = New MySqlCommand(Query.ToString, CONNECTION)
+        comm = New MySqlCommand(Query, CONNECTION)
         comm.Parameters.AddWithValue("@name", TextFirstN.Text.Trim())
         comm.Parameters.AddWithValue("@username", Textusername.Text.Trim())
         Reader = comm.ExecuteReader
@@ -639,7 +639,7 @@ Public Class CreateUser
             CONNECTION.Close()
             CONNECTION.Open()
             Query = "INSERT INTO table_userpermission (User_ID,User_Name,PermissionType,User_Permission) Values (@user_id,@user_name,@perm_type,@user_perm)"
-            comm = New MySqlCommand(Query.ToString, CONNECTION)
+            comm = New MySqlCommand(Query, CONNECTION)
             comm.Parameters.AddWithValue("@user_id", TextID.Text)
             comm.Parameters.AddWithValue("@user_name", Textusername.Text.Trim())
             comm.Parameters.AddWithValue("@perm_type", DB_List.SubItems(0).Text)
@@ -726,7 +726,7 @@ Public Class CreateUser
                     CONNECTION.Close()
                     CONNECTION.Open()
                     Query = "SELECT * FROM table_userpermission WHERE USER_ID = @user_id AND PermissionType = @perm_type"
-                    comm = New MySqlCommand(Query.ToString, CONNECTION)
+                    comm = New MySqlCommand(Query, CONNECTION)
                     comm.Parameters.AddWithValue("@user_id", TextID.Text)
                     comm.Parameters.AddWithValue("@perm_type", DB_List.SubItems(0).Text)
                     Reader = comm.ExecuteReader()
@@ -743,7 +743,7 @@ Public Class CreateUser
                         CONNECTION.Close()
                         CONNECTION.Open()
                         Query = "INSERT INTO table_userpermission (User_ID,User_Name,PermissionType,User_Permission) Values (@user_id,@user_name,@perm_type,@user_perm)"
-                        comm = New MySqlCommand(Query.ToString, CONNECTION)
+                        comm = New MySqlCommand(Query, CONNECTION)
                         comm.Parameters.AddWithValue("@user_id", TextID.Text)
                         comm.Parameters.AddWithValue("@user_name", Textusername.Text)
                         comm.Parameters.AddWithValue("@perm_type", DB_List.SubItems(0).Text)

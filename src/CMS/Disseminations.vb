@@ -151,7 +151,7 @@ Public Class Disseminations
             CONNECTION.Open()
 
             Query = "SELECT * FROM table_documentdestinationlog WHERE LogNo LIKE @logno AND OfficeDestination LIKE @officed AND Status = 'Pending' AND LogName = 'EXTERNALLogNo'"
-            comm = New MySqlCommand(Query.ToString, CONNECTION)
+            comm = New MySqlCommand(Query, CONNECTION)
             comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
             comm.Parameters.AddWithValue("@officed", item.SubItems(1).Text)
 
@@ -173,7 +173,7 @@ Public Class Disseminations
 
             'UPDATES INTERNAL REMARKS AND TAGS THIS TABLE AS SENT
             Query = "Update table_receivedocu SET InternalRemarks = @intremarks, Status = 'SENT' WHERE LogNo LIKE @logno AND LogName = 'EXTERNALLogNo'"
-            comm = New MySqlCommand(Query.ToString, CONNECTION)
+            comm = New MySqlCommand(Query, CONNECTION)
             comm.Parameters.AddWithValue("@intremarks", TextBoxInternalRemarks.Text)
             comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
             ' Sets every row of this log number to SENT, so the letter drops out of the Signed
@@ -203,7 +203,7 @@ Public Class Disseminations
         CONNECTION.Open()
 
         Query = "INSERT INTO table_doculog (LogNo, ReceivedBy, TimeStamp, Status, Remarks, LogName) VALUES (@logno, @receivedby, @timestamp, 'SENT', @intremarks, 'EXTERNALLogNo')"
-        comm = New MySqlCommand(Query.ToString, CONNECTION)
+        comm = New MySqlCommand(Query, CONNECTION)
         comm.Parameters.AddWithValue("@logno", LabelLogNo.Text.Trim)
         comm.Parameters.AddWithValue("@receivedby", MainMenu.LblWelcome.Text)
         ' This is the label text Timer1 writes, precise to the minute in MM/dd/yyyy, hh:mm tt

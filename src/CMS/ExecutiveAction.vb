@@ -90,7 +90,7 @@ Public Class ExecutiveAction
                     ' row with this log number changes. Leaving 'ForSignature' drops the letter
                     ' from the list reloaded below.
                     Query = "Update table_receivedocu SET InternalRemarks = @intremarks, Status = 'Acted' WHERE LogNo LIKE @logno AND LogName = 'EXTERNALLogNo'"
-                    comm = New MySqlCommand(Query.ToString, CONNECTION)
+                    comm = New MySqlCommand(Query, CONNECTION)
                     comm.Parameters.AddWithValue("@intremarks", TextBoxInternalRemarks.Text)
                     comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
                     comm.ExecuteNonQuery()
@@ -106,7 +106,7 @@ Public Class ExecutiveAction
                     CONNECTION.Close()
                     CONNECTION.Open()
                     Query = "Update table_receivedocu SET InternalRemarks = @intremarks, Status = 'Signed' WHERE LogNo LIKE @logno AND LogName = 'EXTERNALLogNo'"
-                    comm = New MySqlCommand(Query.ToString, CONNECTION)
+                    comm = New MySqlCommand(Query, CONNECTION)
                     comm.Parameters.AddWithValue("@intremarks", TextBoxInternalRemarks.Text)
                     comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
                     comm.ExecuteNonQuery()
@@ -131,7 +131,7 @@ Public Class ExecutiveAction
         CONNECTION.Close()
         CONNECTION.Open()
         Query = "INSERT INTO table_doculog (LogNo, ReceivedBy, TimeStamp, Status, Remarks, LogName) VALUES (@logno, @receivedby, @timestamp, 'Acted', @intremarks, 'EXTERNALLogNo')"
-        comm = New MySqlCommand(Query.ToString, CONNECTION)
+        comm = New MySqlCommand(Query, CONNECTION)
         comm.Parameters.AddWithValue("@logno", LabelLogNo.Text.Trim)
         comm.Parameters.AddWithValue("@receivedby", MainMenu.LblWelcome.Text)
         ' Taken from the clock label that Timer1 fills, so the stored time has minute precision on
@@ -145,7 +145,7 @@ Public Class ExecutiveAction
         CONNECTION.Close()
         CONNECTION.Open()
         Query = "INSERT INTO table_doculog (LogNo, ReceivedBy, TimeStamp, Status, Remarks, LogName) VALUES (@logno, @receivedby, @timestamp, 'Signed', @intremarks, 'EXTERNALLogNo')"
-        comm = New MySqlCommand(Query.ToString, CONNECTION)
+        comm = New MySqlCommand(Query, CONNECTION)
         comm.Parameters.AddWithValue("@logno", LabelLogNo.Text.Trim)
         comm.Parameters.AddWithValue("@receivedby", MainMenu.LblWelcome.Text)
         comm.Parameters.AddWithValue("@timestamp", LabelDateTime.Text.Trim)

@@ -95,7 +95,7 @@ Public Class ForIndorsement
                 CONNECTION.Close()
                 CONNECTION.Open()
                 Query = "SELECT * FROM table_documentdestinationlog WHERE OfficeDestination = @officeDes AND LogNo = @logno AND LogName = 'EXTERNALLogNo'"
-                comm = New MySqlCommand(Query.ToString, CONNECTION)
+                comm = New MySqlCommand(Query, CONNECTION)
                 comm.Parameters.AddWithValue("@officeDes", item.SubItems(1).Text)
                 comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
                 Reader = comm.ExecuteReader
@@ -108,7 +108,7 @@ Public Class ForIndorsement
                     CONNECTION.Close()
                     CONNECTION.Open()
                     Query = ("INSERT INTO table_documentdestinationlog (LogNo, OfficeDestination, Status, LogName, DateReceived, TimeReceived, NameOfReceiver, NameOfMessenger) VALUES (@logno, @officeD, 'Pending', 'EXTERNALLogNo', '', '', '', '')")
-                    comm = New MySqlCommand(Query.ToString, CONNECTION)
+                    comm = New MySqlCommand(Query, CONNECTION)
                     comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
                     comm.Parameters.AddWithValue("@officeD", item.SubItems(1).Text)
                     comm.ExecuteNonQuery()
@@ -130,7 +130,7 @@ Public Class ForIndorsement
                 CONNECTION.Close()
                 CONNECTION.Open()
                 Query = "Update table_receivedocu SET InternalRemarks = @intremarks, Status = 'ForCompletion' WHERE LogNo LIKE @logno AND LogName = 'EXTERNALLogNo'"
-                comm = New MySqlCommand(Query.ToString, CONNECTION)
+                comm = New MySqlCommand(Query, CONNECTION)
                 comm.Parameters.AddWithValue("@intremarks", TextBoxInternalRemarks.Text)
                 comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
                 comm.ExecuteNonQuery()
@@ -155,7 +155,7 @@ Public Class ForIndorsement
                     CONNECTION.Close()
                     CONNECTION.Open()
                     Query = "Update table_receivedocu SET InternalRemarks = @intremarks, Status = 'ForSignature' WHERE LogNo LIKE @logno AND LogName = 'EXTERNALLogNo'"
-                    comm = New MySqlCommand(Query.ToString, CONNECTION)
+                    comm = New MySqlCommand(Query, CONNECTION)
                     comm.Parameters.AddWithValue("@intremarks", TextBoxInternalRemarks.Text)
                     comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
                     comm.ExecuteNonQuery()
@@ -176,7 +176,7 @@ Public Class ForIndorsement
             CONNECTION.Close()
             CONNECTION.Open()
             Query = "INSERT INTO table_doculog (LogName, LogNo, ReceivedBy, TimeStamp, Status, Remarks) VALUES ('EXTERNALLogNo', @logno, @receivedby, @timestamp, 'ForCompletion', @intremarks)"
-            comm = New MySqlCommand(Query.ToString, CONNECTION)
+            comm = New MySqlCommand(Query, CONNECTION)
             comm.Parameters.AddWithValue("@logno", LabelLogNo.Text.Trim())
             comm.Parameters.AddWithValue("@receivedby", MainMenu.LblWelcome.Text)
             ' The timestamp is the text of LabelDateTime in "MM/dd/yyyy, hh:mm tt" form, so it is
@@ -188,7 +188,7 @@ Public Class ForIndorsement
             CONNECTION.Close()
             CONNECTION.Open()
             Query = "INSERT INTO table_doculog (LogName, LogNo, ReceivedBy, TimeStamp, Status, Remarks) VALUES ('EXTERNALLogNo', @logno, @receivedby, @timestamp, 'ForSignature', @intremarks)"
-            comm = New MySqlCommand(Query.ToString, CONNECTION)
+            comm = New MySqlCommand(Query, CONNECTION)
             comm.Parameters.AddWithValue("@logno", LabelLogNo.Text.Trim())
             comm.Parameters.AddWithValue("@receivedby", MainMenu.LblWelcome.Text)
             comm.Parameters.AddWithValue("@timestamp", LabelDateTime.Text.Trim())
@@ -226,7 +226,7 @@ Public Class ForIndorsement
             CONNECTION.Close()
             CONNECTION.Open()
             Query = "SELECT * FROM table_documentdestinationlog WHERE OfficeDestination = @office1 AND LogNo = @logno AND LogName = 'EXTERNALLogNo'"
-            comm = New MySqlCommand(Query.ToString, CONNECTION)
+            comm = New MySqlCommand(Query, CONNECTION)
             comm.Parameters.AddWithValue("@office1", item.SubItems(1).Text)
             comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
             Reader = comm.ExecuteReader
@@ -234,7 +234,7 @@ Public Class ForIndorsement
                 CONNECTION.Close()
                 CONNECTION.Open()
                 Query = "DELETE FROM table_documentdestinationlog WHERE OfficeDestination = @office2 AND LogNo = @logno AND LogName = 'EXTERNALLogNo'"
-                comm = New MySqlCommand(Query.ToString, CONNECTION)
+                comm = New MySqlCommand(Query, CONNECTION)
                 comm.Parameters.AddWithValue("@office2", item.SubItems(1).Text)
                 comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
                 comm.ExecuteNonQuery()

@@ -26,7 +26,7 @@ Public Class ICCompleteItem
                     CONNECTION.Close()
                     CONNECTION.Open()
                     Query = "SELECT * FROM table_documentdestinationlog WHERE OfficeDestination = @office AND LogNo = @logno AND LogName = 'INTERNALLogNo' AND Status = 'COMPLETED'"
-                    comm = New MySqlCommand(Query.ToString, CONNECTION)
+                    comm = New MySqlCommand(Query, CONNECTION)
                     ' Column 1 of each selected-office row holds the office name matched against
                     ' OfficeDestination.
                     comm.Parameters.AddWithValue("@office", Item.SubItems(1).Text)
@@ -38,7 +38,7 @@ Public Class ICCompleteItem
                         CONNECTION.Close()
                         CONNECTION.Open()
                         Query = "Update table_documentdestinationlog SET Status = 'COMPLETED', DateReceived = @datereceived, TimeReceived = @timereceived, NameOfReceiver = @nameofreceiver, NameOfMessenger = @nameofmessenger WHERE LogNo LIKE @logno AND LogName = 'INTERNALLogNo' AND OfficeDestination = @officedes"
-                        comm = New MySqlCommand(Query.ToString, CONNECTION)
+                        comm = New MySqlCommand(Query, CONNECTION)
                         ' Date and time are stored as separate text columns, e.g. 14:05 is saved
                         ' as "02:05 PM" in TimeReceived.
                         comm.Parameters.AddWithValue("@datereceived", DateTimePickerReceivedDate.Value.Date.ToString("MM/dd/yyyy"))
@@ -77,7 +77,7 @@ Public Class ICCompleteItem
                 CONNECTION.Close()
                 CONNECTION.Open()
                 Query = "Update table_documentdestinationlog SET Status = 'COMPLETED', DateReceived = @datereceived, TimeReceived = @timereceived, NameOfReceiver = @nameofreceiver, NameOfMessenger = @messenger WHERE LogNo LIKE @logno AND OfficeDestination LIKE @route AND LogName = 'INTERNALLogNo'"
-                comm = New MySqlCommand(Query.ToString, CONNECTION)
+                comm = New MySqlCommand(Query, CONNECTION)
                 comm.Parameters.AddWithValue("@datereceived", DateTimePickerReceivedDate.Value.Date.ToString("MM/dd/yyyy"))
                 comm.Parameters.AddWithValue("@timereceived", TimeInput.Value.ToString("hh:mm tt"))
                 comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
@@ -103,7 +103,7 @@ Public Class ICCompleteItem
         CONNECTION.Close()
         CONNECTION.Open()
         Query = "SELECT * FROM table_documentdestinationlog WHERE LogNo LIKE @logno AND OfficeDestination LIKE @route AND LogName = 'INTERNALLogNo'"
-        comm = New MySqlCommand(Query.ToString, CONNECTION)
+        comm = New MySqlCommand(Query, CONNECTION)
         comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
         comm.Parameters.AddWithValue("@route", LabelRoute.Text)
         Reader = comm.ExecuteReader

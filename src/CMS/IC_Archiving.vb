@@ -92,7 +92,7 @@ Public Class IC_Archiving
             CONNECTION.Close()
             CONNECTION.Open()
             Query = "SELECT * FROM table_documentdestinationlog WHERE LogNo LIKE @logno AND OfficeDestination LIKE @office AND Status = 'SENT' AND LogName = 'INTERNALLogNo'"
-            comm = New MySqlCommand(Query.ToString, CONNECTION)
+            comm = New MySqlCommand(Query, CONNECTION)
             comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
             comm.Parameters.AddWithValue("@office", item.SubItems(1).Text)
             Reader = comm.ExecuteReader
@@ -110,7 +110,7 @@ Public Class IC_Archiving
             CONNECTION.Close()
             CONNECTION.Open()
             Query = "Update table_receivedinternaldocu SET InternalRemarks = @intremarks, Status = 'FILED' WHERE LogNo LIKE @logno AND LogName = 'INTERNALLogNo'"
-            comm = New MySqlCommand(Query.ToString, CONNECTION)
+            comm = New MySqlCommand(Query, CONNECTION)
             comm.Parameters.AddWithValue("@intremarks", TextBoxInternalRemarks.Text)
             comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
             comm.ExecuteNonQuery()
@@ -139,7 +139,7 @@ Public Class IC_Archiving
         CONNECTION.Close()
         CONNECTION.Open()
         Query = "INSERT INTO table_doculog (LogNo, ReceivedBy, TimeStamp, Status, Remarks, LogName) VALUES (@logno, @receivedby, @timestamp, 'FILED', @intremarks, 'INTERNALLogNo')"
-        comm = New MySqlCommand(Query.ToString, CONNECTION)
+        comm = New MySqlCommand(Query, CONNECTION)
         comm.Parameters.AddWithValue("@logno", LabelLogNo.Text.Trim)
         comm.Parameters.AddWithValue("@receivedby", MainMenu.LblWelcome.Text)
         comm.Parameters.AddWithValue("@timestamp", LabelDateTime.Text.Trim)
@@ -151,7 +151,7 @@ Public Class IC_Archiving
         CONNECTION.Close()
         CONNECTION.Open()
         Query = "INSERT INTO table_archiving (LogNo, LogName, ShelfNo, DocType, Subject, Encoder, DateStamp, TimeStamp, Remarks) VALUES (@logno, @logname, @shelfno, @doctype, @subject, @encoder, @date, @time, @remarks)"
-        comm = New MySqlCommand(Query.ToString, CONNECTION)
+        comm = New MySqlCommand(Query, CONNECTION)
         comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
         comm.Parameters.AddWithValue("@logname", "INTERNALLogNo")
         comm.Parameters.AddWithValue("@shelfno", TextBoxShelfNo.Text)

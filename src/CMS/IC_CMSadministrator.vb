@@ -106,7 +106,7 @@ Public Class IC_CMSadministrator
             ' the confirmation prompt, so nothing is updated. With no route rows the loop is
             ' skipped and the prompt appears at once.
             Query = "SELECT * FROM table_documentdestinationlog WHERE LogNo LIKE @logno AND OfficeDestination LIKE @officedes AND Status = 'Pending' AND LogName = 'INTERNALLogNo'"
-            comm = New MySqlCommand(Query.ToString, CONNECTION)
+            comm = New MySqlCommand(Query, CONNECTION)
             comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
             comm.Parameters.AddWithValue("@officedes", ListViewItem.SubItems(1).Text)
             Reader = comm.ExecuteReader
@@ -124,7 +124,7 @@ Public Class IC_CMSadministrator
             ' No wildcard is added to the log number here, unlike the search, so this targets the
             ' shown log number rather than a prefix.
             Query = "Update table_receivedinternaldocu SET InternalRemarks = @intremarks, Status = 'COMPLETED' WHERE LogNo LIKE @logno AND LogName = 'INTERNALLogNo'"
-            comm = New MySqlCommand(Query.ToString, CONNECTION)
+            comm = New MySqlCommand(Query, CONNECTION)
             comm.Parameters.AddWithValue("@intremarks", TextBoxInternalRemarks.Text)
             comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
 
@@ -160,7 +160,7 @@ Public Class IC_CMSadministrator
         CONNECTION.Close()
         CONNECTION.Open()
         Query = "INSERT INTO table_doculog (LogNo, ReceivedBy, TimeStamp, Status, Remarks, LogName) VALUES (@logno, @receivedby, @timestamp, 'COMPLETED', @intremarks, 'INTERNALLogNo')"
-        comm = New MySqlCommand(Query.ToString, CONNECTION)
+        comm = New MySqlCommand(Query, CONNECTION)
         comm.Parameters.AddWithValue("@logno", LabelLogNo.Text.Trim)
         ' The receiver name comes from the main menu's welcome label text as shown.
         comm.Parameters.AddWithValue("@receivedby", MainMenu.LblWelcome.Text)

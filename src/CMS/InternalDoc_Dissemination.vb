@@ -95,7 +95,7 @@ Public Class InternalDoc_Dissemination
             CONNECTION.Close()
             CONNECTION.Open()
             Query = "SELECT * FROM table_documentdestinationlog WHERE LogNo LIKE @logno AND OfficeDestination LIKE @officed AND Status = 'Pending' AND LogName = 'INTERNALLogNo'"
-            comm = New MySqlCommand(Query.ToString, CONNECTION)
+            comm = New MySqlCommand(Query, CONNECTION)
             comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
             comm.Parameters.AddWithValue("@officed", item.SubItems(1).Text)
             Reader = comm.ExecuteReader
@@ -110,7 +110,7 @@ Public Class InternalDoc_Dissemination
             CONNECTION.Close()
             CONNECTION.Open()
             Query = "Update table_receivedinternaldocu SET InternalRemarks = @intremarks, Status = 'SENT' WHERE LogNo LIKE @logno AND LogName = 'INTERNALLogNo'"
-            comm = New MySqlCommand(Query.ToString, CONNECTION)
+            comm = New MySqlCommand(Query, CONNECTION)
             comm.Parameters.AddWithValue("@intremarks", TextBoxInternalRemarks.Text)
             comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
             comm.ExecuteNonQuery()
@@ -130,7 +130,7 @@ Public Class InternalDoc_Dissemination
         CONNECTION.Close()
         CONNECTION.Open()
         Query = "INSERT INTO table_doculog (LogNo, ReceivedBy, TimeStamp, Status, Remarks, LogName) VALUES (@logno, @receivedby, @timestamp, 'SENT', @intremarks, 'INTERNALLogNo')"
-        comm = New MySqlCommand(Query.ToString, CONNECTION)
+        comm = New MySqlCommand(Query, CONNECTION)
         comm.Parameters.AddWithValue("@logno", LabelLogNo.Text.Trim)
         comm.Parameters.AddWithValue("@receivedby", MainMenu.LblWelcome.Text)
         comm.Parameters.AddWithValue("@timestamp", LabelDateTime.Text.Trim)

@@ -23,7 +23,7 @@ Public Class ItemReceived
                         CONNECTION.Close()
                         CONNECTION.Open()
                         Query = "SELECT * FROM table_documentdestinationlog WHERE OfficeDestination = @office AND LogNo = @logno AND LogName = 'EXTERNALLogNo' AND Status = 'SENT'"
-                        comm = New MySqlCommand(Query.ToString, CONNECTION)
+                        comm = New MySqlCommand(Query, CONNECTION)
                         ' The office name comes from the second column of each selected-office
                         ' row.
                         comm.Parameters.AddWithValue("@office", li.SubItems(1).Text)
@@ -38,7 +38,7 @@ Public Class ItemReceived
                             CONNECTION.Open()
                             ' With LIKE, any % or _ in the log number acts as a wildcard.
                             Query = "Update table_documentdestinationlog SET Status = 'SENT', DateReceived = @datereceived, TimeReceived = @timereceived, NameOfReceiver = @nameofreceiver, NameOfMessenger = @nameofmessenger WHERE LogNo LIKE @logno AND LogName = 'EXTERNALLogNo' AND OfficeDestination = @officedes"
-                            comm = New MySqlCommand(Query.ToString, CONNECTION)
+                            comm = New MySqlCommand(Query, CONNECTION)
                             ' Date and time are stored as text in the same formats the pickers
                             ' use, for example "02:05 PM", so CheckItemsInDestLog can load them
                             ' back.
@@ -75,7 +75,7 @@ Public Class ItemReceived
                     CONNECTION.Close()
                     CONNECTION.Open()
                     Query = "Update table_documentdestinationlog SET Status = 'SENT', DateReceived = @datereceived, TimeReceived = @timereceived, NameOfReceiver = @nameofreceiver, NameOfMessenger = @nameofmessenger WHERE LogNo LIKE @logno AND OfficeDestination LIKE @route AND LogName = 'EXTERNALLogNo'"
-                    comm = New MySqlCommand(Query.ToString, CONNECTION)
+                    comm = New MySqlCommand(Query, CONNECTION)
                     comm.Parameters.AddWithValue("@datereceived", DateTimePickerReceivedDate.Value.Date.ToString("MM/dd/yyyy"))
                     comm.Parameters.AddWithValue("@timereceived", TimeInput.Value.ToString("hh:mm tt"))
                     comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
@@ -102,7 +102,7 @@ Public Class ItemReceived
         CONNECTION.Close()
         CONNECTION.Open()
         Query = "SELECT * FROM table_documentdestinationlog WHERE LogNo LIKE @logno AND OfficeDestination LIKE @route AND Status = 'SENT' AND LogName = 'EXTERNALLogNo'"
-        comm = New MySqlCommand(Query.ToString, CONNECTION)
+        comm = New MySqlCommand(Query, CONNECTION)
         comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
         comm.Parameters.AddWithValue("@route", LabelRoute.Text)
         Reader = comm.ExecuteReader

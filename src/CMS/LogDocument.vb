@@ -93,7 +93,7 @@ Public Class LogDocument
                 CONNECTION.Open()
 
                 Query = "INSERT INTO table_receivedinternaldocu (LogName, LogNo, DocuTitle, DocuSubject, DateReceived, TimeReceived, NameOfReceiver, InternalRemarks, Status, Encoder, TimeStamp, SeqYear, SeqNo) VALUES (@logname, @logno, @docutitle, @docsubject, @datereceived, @timereceived, @nameofreceiver, @remarks, @status, @encoder, @timestamp, @seqyear, @seqno)"
-                comm = New MySqlCommand(Query.ToString, CONNECTION)
+                comm = New MySqlCommand(Query, CONNECTION)
                 comm.Parameters.AddWithValue("@logname", SeqName)
                 comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
                 comm.Parameters.AddWithValue("@docutitle", TextBoxTitle.Text)
@@ -140,7 +140,7 @@ Public Class LogDocument
         Dim timeString = DateTimePickerReceivedDate.Value.Date.ToString("MM/dd/yyyy") & ", " & TimeInput.Text
 
         Query = "INSERT INTO table_doculog (LogName, LogNo, ReceivedBy, TimeStamp, Status, Remarks) VALUES (@seqname, @logno, @receivedby, @timestamp, @status, @remarks)"
-        comm = New MySqlCommand(Query.ToString, CONNECTION)
+        comm = New MySqlCommand(Query, CONNECTION)
         comm.Parameters.AddWithValue("@seqname", SeqName)
         comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
         comm.Parameters.AddWithValue("@receivedby", TextBoxNameOfReceiver.Text)
@@ -161,7 +161,7 @@ Public Class LogDocument
 
             'CHECK IF RECEIVING OFFICE ALREADY EXIST
             Query = "SELECT * FROM table_documentdestinationlog WHERE OfficeDestination = @officedes AND LogNo = @logno AND LogName = 'INTERNALLogNo'"
-            comm = New MySqlCommand(Query.ToString, CONNECTION)
+            comm = New MySqlCommand(Query, CONNECTION)
             ' Matching is on office name rather than ID, because offices typed under Others have
             ' no table ID.
             comm.Parameters.AddWithValue("@officedes", item.SubItems(1).Text)
@@ -178,7 +178,7 @@ Public Class LogDocument
                 CONNECTION.Open()
 
                 Query = "INSERT INTO table_documentdestinationlog (LogNo, OfficeDestination, Status, LogName, DateReceived, TimeReceived, NameOfReceiver, NameOfMessenger) VALUES (@logno, @officeD, 'Pending', 'INTERNALLogNo', '', '', '', '')"
-                comm = New MySqlCommand(Query.ToString, CONNECTION)
+                comm = New MySqlCommand(Query, CONNECTION)
                 comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
                 comm.Parameters.AddWithValue("@officeD", item.SubItems(1).Text)
                 comm.ExecuteNonQuery()

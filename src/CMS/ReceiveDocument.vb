@@ -67,7 +67,7 @@ Public Class ReceiveDocument
                 CONNECTION.Close()
                 CONNECTION.Open()
                 Query = "INSERT INTO table_receivedocu (LogName, LogNo, FromOffice, LetterSubject, DateReceived, ExecAxn, InternalRemarks, Status, Encoder, TimeStamp, TimeReceived, NameOfReceiver, SeqYear, SeqNo) VALUES (@seqname, @logno, @fromoffice, @subj, @datereceived, @exec, @remarks, @status, @encoder, @timestamp, @timereceived, @nameofreceiver, @seqyear, @seqno)"
-                comm = New MySqlCommand(Query.ToString, CONNECTION)
+                comm = New MySqlCommand(Query, CONNECTION)
                 comm.Parameters.AddWithValue("@seqname", SeqName)
                 ' Both inserts take the log number from this label, so it must stay set until
                 ' SaveToTable_docuLog has run.
@@ -114,7 +114,7 @@ Public Class ReceiveDocument
         TimeStampToTable = DateTimePickerReceivedDate.Value.Date.ToString("MM/dd/yyyy") & ", " & TimeInput.Text
 
         Query = "INSERT INTO table_doculog (LogName, LogNo, ReceivedBy, TimeStamp, Status, Remarks) VALUES (@seqname, @logno, @receivedby, @timestamp, @status, @remarks)"
-        comm = New MySqlCommand(Query.ToString, CONNECTION)
+        comm = New MySqlCommand(Query, CONNECTION)
         comm.Parameters.AddWithValue("@seqname", SeqName)
         comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
         comm.Parameters.AddWithValue("@receivedby", TextBoxNameOfReceiver.Text)

@@ -30,7 +30,7 @@ Public Class Received_Coms
                     ConnString.CONNECTION.Close()
                     ConnString.CONNECTION.Open()
                     ConnString.Query = ("SELECT * FROM table_documentdestinationlog WHERE OfficeDestination LIKE @officedes AND LogNo = @logno AND LogName = 'INTERNALLogNo' AND Status = 'SENT'")
-                    ConnString.comm = New MySql.Data.MySqlClient.MySqlCommand(ConnString.Query.ToString, ConnString.CONNECTION)
+                    ConnString.comm = New MySql.Data.MySqlClient.MySqlCommand(ConnString.Query, ConnString.CONNECTION)
                     ' Column 1 of each selected-office row holds the office name that is matched
                     ' against OfficeDestination.
                     ConnString.comm.Parameters.AddWithValue("@officedes", item.SubItems(1).Text)
@@ -47,7 +47,7 @@ Public Class Received_Coms
                         ConnString.CONNECTION.Close()
                         ConnString.CONNECTION.Open()
                         ConnString.Query = ("Update table_documentdestinationlog SET Status = 'SENT', DateReceived = @datereceived, TimeReceived = @timereceived, NameOfReceiver = @receiver, NameOfMessenger = @messenger WHERE LogNo LIKE @logno AND OfficeDestination LIKE @office AND LogName = 'INTERNALLogNo'")
-                        ConnString.comm = New MySql.Data.MySqlClient.MySqlCommand(ConnString.Query.ToString, ConnString.CONNECTION)
+                        ConnString.comm = New MySql.Data.MySqlClient.MySqlCommand(ConnString.Query, ConnString.CONNECTION)
                         ' Date and time are stored as separate text, e.g. a time of 14:05 is saved
                         ' as "02:05 PM".
                         ConnString.comm.Parameters.AddWithValue("@datereceived", DateTimePickerReceivedDate.Value.Date.ToString("MM/dd/yyyy"))
@@ -94,7 +94,7 @@ Public Class Received_Coms
                 ConnString.CONNECTION.Open()
 
                 ConnString.Query = ("Update table_documentdestinationlog SET Status = 'SENT', DateReceived = @datereceived, TimeReceived = @timereceived, NameOfReceiver = @receiver, NameOfMessenger = @messenger WHERE LogNo LIKE @logno AND OfficeDestination LIKE @officeroute AND LogName = 'INTERNALLogNo'")
-                ConnString.comm = New MySql.Data.MySqlClient.MySqlCommand(ConnString.Query.ToString, ConnString.CONNECTION)
+                ConnString.comm = New MySql.Data.MySqlClient.MySqlCommand(ConnString.Query, ConnString.CONNECTION)
                 ConnString.comm.Parameters.AddWithValue("@datereceived", DateTimePickerReceivedDate.Value.Date.ToString("MM/dd/yyyy"))
                 ConnString.comm.Parameters.AddWithValue("@timereceived", TimeInput.Value.ToString("hh:mm tt"))
                 ConnString.comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
@@ -122,7 +122,7 @@ Public Class Received_Coms
         ConnString.CONNECTION.Open()
 
         ConnString.Query = ("SELECT * FROM table_documentdestinationlog WHERE LogNo LIKE @logno AND OfficeDestination LIKE @route AND Status = 'SENT' AND LogName = 'INTERNALLogNo'")
-        ConnString.comm = New MySql.Data.MySqlClient.MySqlCommand(ConnString.Query.ToString, ConnString.CONNECTION)
+        ConnString.comm = New MySql.Data.MySqlClient.MySqlCommand(ConnString.Query, ConnString.CONNECTION)
         ConnString.comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
         ConnString.comm.Parameters.AddWithValue("@route", LabelRoute.Text)
         ConnString.Reader = ConnString.comm.ExecuteReader()
