@@ -236,8 +236,8 @@ Public Class CreateUser
             Next
 
             If bol_go = False Then
-                itm = ListViewPermission.Items.Add(Convert.ToString("" & EC1_Name & ""))
-                itm.SubItems.Add(Convert.ToString("" & EC1_Perm & ""))
+                itm = ListViewPermission.Items.Add(EC1_Name)
+                itm.SubItems.Add(EC1_Perm)
             End If
         Else
             EC1_Name = "EC_Step1"
@@ -286,8 +286,8 @@ Public Class CreateUser
             Next
 
             If bol_go = False Then
-                itm = ListViewPermission.Items.Add(Convert.ToString("" & EC2_Name & ""))
-                itm.SubItems.Add(Convert.ToString("" & EC2_Perm & ""))
+                itm = ListViewPermission.Items.Add(EC2_Name)
+                itm.SubItems.Add(EC2_Perm)
             End If
         Else
             EC2_Name = "EC_Step2"
@@ -336,8 +336,8 @@ Public Class CreateUser
             Next
 
             If bol_go = False Then
-                itm = ListViewPermission.Items.Add(Convert.ToString("" & EC3_Name & ""))
-                itm.SubItems.Add(Convert.ToString("" & EC3_Perm & ""))
+                itm = ListViewPermission.Items.Add(EC3_Name)
+                itm.SubItems.Add(EC3_Perm)
             End If
         Else
             EC3_Name = "EC_Step3"
@@ -386,8 +386,8 @@ Public Class CreateUser
             Next
 
             If bol_go = False Then
-                itm = ListViewPermission.Items.Add(Convert.ToString("" & EC5_Name & ""))
-                itm.SubItems.Add(Convert.ToString("" & EC5_Perm & ""))
+                itm = ListViewPermission.Items.Add(EC5_Name)
+                itm.SubItems.Add(EC5_Perm)
             End If
         Else
             EC5_Name = "EC_Step5"
@@ -436,8 +436,8 @@ Public Class CreateUser
             Next
 
             If bol_go = False Then
-                itm = ListViewPermission.Items.Add(Convert.ToString("" & EC6_Name & ""))
-                itm.SubItems.Add(Convert.ToString("" & EC6_Perm & ""))
+                itm = ListViewPermission.Items.Add(EC6_Name)
+                itm.SubItems.Add(EC6_Perm)
             End If
         Else
             EC6_Name = "EC_Step6"
@@ -486,8 +486,8 @@ Public Class CreateUser
             Next
 
             If bol_go = False Then
-                itm = ListViewPermission.Items.Add(Convert.ToString("" & IC1_Name & ""))
-                itm.SubItems.Add(Convert.ToString("" & IC1_Perm & ""))
+                itm = ListViewPermission.Items.Add(IC1_Name)
+                itm.SubItems.Add(IC1_Perm)
             End If
         Else
             IC1_Name = "IC_Step1"
@@ -536,8 +536,8 @@ Public Class CreateUser
             Next
 
             If bol_go = False Then
-                itm = ListViewPermission.Items.Add(Convert.ToString("" & IC2_Name & ""))
-                itm.SubItems.Add(Convert.ToString("" & IC2_Perm & ""))
+                itm = ListViewPermission.Items.Add(IC2_Name)
+                itm.SubItems.Add(IC2_Perm)
             End If
         Else
             IC2_Name = "IC_Step2"
@@ -586,8 +586,8 @@ Public Class CreateUser
             Next
 
             If bol_go = False Then
-                itm = ListViewPermission.Items.Add(Convert.ToString("" & IC4_Name & ""))
-                itm.SubItems.Add(Convert.ToString("" & IC4_Perm & ""))
+                itm = ListViewPermission.Items.Add(IC4_Name)
+                itm.SubItems.Add(IC4_Perm)
             End If
         Else
             IC4_Name = "IC_Step4"
