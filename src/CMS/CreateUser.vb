@@ -154,9 +154,7 @@ Public Class CreateUser
             End If
 
         ElseIf ComboBoxRole.Text = "Encoder" Then
-            Dim x As Integer
-            x = ListViewPermission.Items.Count
-            If x = 0 Then
+            If ListViewPermission.Items.Count = 0 Then
                 MessageBox.Show("Please select at least ONE (1) USER PERMISSION")
                 Exit Sub
             End If
@@ -692,9 +690,7 @@ Public Class CreateUser
 
     Sub Update_User()
         If ComboBoxRole.Text = "Encoder" Then
-            Dim x As Integer
-            x = ListViewPermission.Items.Count
-            If x = 0 Then
+            If ListViewPermission.Items.Count = 0 Then
                 MessageBox.Show("Please select at least ONE (1) USER PERMISSION")
                 Exit Sub
             End If

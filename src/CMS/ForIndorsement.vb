@@ -146,8 +146,7 @@ Public Class ForIndorsement
                 DisplayAllStep1Items()
             End If
         Else
-            Dim OwDestination As Integer = ListViewSelectedOffice.Items.Count
-            If OwDestination = 0 Then
+            If ListViewSelectedOffice.Items.Count = 0 Then
                 MessageBox.Show("Please specify document destination")
             Else
                 Dim dr As DialogResult = MessageBox.Show("Update Record?", "Message", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
@@ -433,8 +432,7 @@ Public Class ForIndorsement
     ''' the 60 second countdown starts from there.
     ''' </summary>
     Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
-        Dim d As TimeSpan = TargetDT.Subtract(DateTime.Now)
-        If d.TotalMilliseconds > 0 Then
+        If TargetDT.Subtract(DateTime.Now).TotalMilliseconds > 0 Then
 
         Else
             Timer2.Stop()

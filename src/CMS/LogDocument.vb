@@ -64,9 +64,7 @@ Public Class LogDocument
     ''' Only an exact empty string fails these checks, so text made only of spaces passes.
     ''' </summary>
     Sub SaveTransaction()
-        Dim res As Integer = ListViewSelectedOffice.Items.Count
-
-        If res = 0 Then
+        If ListViewSelectedOffice.Items.Count = 0 Then
             MessageBox.Show("Please specify document destination")
             Exit Sub
         ElseIf TextBoxTitle.Text = "" Then
