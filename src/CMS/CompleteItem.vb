@@ -38,8 +38,6 @@ Public Class CompleteItem
                             If Reader.HasRows Then
 
                             Else
-                                Dim DateTimeReceived As String = DateTimePickerReceivedDate.Value.Date.ToString("MM/dd/yyyy") & " " & TimeInput.Value.ToString("hh:mm tt")
-
                                 CONNECTION.Close()
                                 CONNECTION.Open()
                                 Query = "Update table_documentdestinationlog SET Status = 'COMPLETED', DateReceived = @datereceived, TimeReceived = @timereceived, NameOfReceiver = @nameofreceiver, NameOfMessenger = @nameofmessenger WHERE LogNo LIKE @logno AND LogName = 'EXTERNALLogNo' AND OfficeDestination = @officedes"
@@ -82,8 +80,6 @@ Public Class CompleteItem
                 Else
                     Dim ChangeRouteStatus As DialogResult = MessageBox.Show("Mark item as received?", "Message", MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
                     If ChangeRouteStatus = Windows.Forms.DialogResult.Yes Then
-                        Dim DateTimeReceived As String = DateTimePickerReceivedDate.Value.Date.ToString("MM/dd/yyyy") & " " & TimeInput.Value.ToString("hh:mm tt")
-
                         CONNECTION.Close()
                         CONNECTION.Open()
                         Query = "Update table_documentdestinationlog SET Status = 'COMPLETED', DateReceived = @datereceived, TimeReceived = @timereceived, NameOfReceiver = @nameofreceiver, NameOfMessenger = @messenger WHERE LogNo LIKE @logno AND OfficeDestination LIKE @route AND LogName = 'EXTERNALLogNo'"

@@ -34,7 +34,6 @@ Public Class ICCompleteItem
                     Reader = comm.ExecuteReader
                     If Reader.HasRows Then
                     Else
-                        Dim myDateTime As String = DateTimePickerReceivedDate.Value.Date.ToString("MM/dd/yyyy") + " " + TimeInput.Value.ToString("hh:mm tt")
                         CONNECTION.Close()
                         CONNECTION.Open()
                         Query = "Update table_documentdestinationlog SET Status = 'COMPLETED', DateReceived = @datereceived, TimeReceived = @timereceived, NameOfReceiver = @nameofreceiver, NameOfMessenger = @nameofmessenger WHERE LogNo LIKE @logno AND LogName = 'INTERNALLogNo' AND OfficeDestination = @officedes"
@@ -73,7 +72,6 @@ Public Class ICCompleteItem
             Dim answer As DialogResult
             answer = MessageBox.Show("Mark item as received?", "Message", MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
             If (answer = Windows.Forms.DialogResult.Yes) Then
-                Dim myDateTime As String = DateTimePickerReceivedDate.Value.Date.ToString("MM/dd/yyyy") + " " + TimeInput.Value.ToString("hh:mm tt")
                 CONNECTION.Close()
                 CONNECTION.Open()
                 Query = "Update table_documentdestinationlog SET Status = 'COMPLETED', DateReceived = @datereceived, TimeReceived = @timereceived, NameOfReceiver = @nameofreceiver, NameOfMessenger = @messenger WHERE LogNo LIKE @logno AND OfficeDestination LIKE @route AND LogName = 'INTERNALLogNo'"

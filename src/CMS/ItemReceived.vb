@@ -33,7 +33,6 @@ Public Class ItemReceived
                         ' messenger and time stay unchanged.
                         If Reader.HasRows Then
                         Else
-                            Dim datetime As String = DateTimePickerReceivedDate.Value.Date.ToString("MM/dd/yyyy") & " " & TimeInput.Value.ToString("hh:mm tt")
                             CONNECTION.Close()
                             CONNECTION.Open()
                             ' With LIKE, any % or _ in the log number acts as a wildcard.
@@ -71,7 +70,6 @@ Public Class ItemReceived
                 Dim dialog As DialogResult
                 dialog = MessageBox.Show("Mark item as received?", "Message", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
                 If dialog = DialogResult.Yes Then
-                    Dim datetime As String = DateTimePickerReceivedDate.Value.Date.ToString("MM/dd/yyyy") & " " & TimeInput.Value.ToString("hh:mm tt")
                     CONNECTION.Close()
                     CONNECTION.Open()
                     Query = "Update table_documentdestinationlog SET Status = 'SENT', DateReceived = @datereceived, TimeReceived = @timereceived, NameOfReceiver = @nameofreceiver, NameOfMessenger = @nameofmessenger WHERE LogNo LIKE @logno AND OfficeDestination LIKE @route AND LogName = 'EXTERNALLogNo'"

@@ -135,8 +135,6 @@ Public Class LogDocument
         CONNECTION.Close()
         CONNECTION.Open()
 
-        Dim timeString = DateTimePickerReceivedDate.Value.Date.ToString("MM/dd/yyyy") & ", " & TimeInput.Text
-
         Query = "INSERT INTO table_doculog (LogName, LogNo, ReceivedBy, TimeStamp, Status, Remarks) VALUES (@seqname, @logno, @receivedby, @timestamp, @status, @remarks)"
         comm = New MySqlCommand(Query, CONNECTION)
         comm.Parameters.AddWithValue("@seqname", SeqName)

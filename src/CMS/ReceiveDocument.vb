@@ -110,9 +110,6 @@ Public Class ReceiveDocument
         CONNECTION.Close()
         CONNECTION.Open()
 
-        Dim TimeStampToTable As String
-        TimeStampToTable = DateTimePickerReceivedDate.Value.Date.ToString("MM/dd/yyyy") & ", " & TimeInput.Text
-
         Query = "INSERT INTO table_doculog (LogName, LogNo, ReceivedBy, TimeStamp, Status, Remarks) VALUES (@seqname, @logno, @receivedby, @timestamp, @status, @remarks)"
         comm = New MySqlCommand(Query, CONNECTION)
         comm.Parameters.AddWithValue("@seqname", SeqName)

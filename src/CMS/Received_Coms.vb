@@ -21,8 +21,6 @@ Public Class Received_Coms
             answer = MessageBox.Show("Mark all item as received?", "Message", MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
             If answer = Windows.Forms.DialogResult.Yes Then
 
-                Dim Today As String
-
                 For Each item As ListViewItem In InternalDoc_Dissemination.ListViewSelectedOffice.Items
                     ' The connection is shared, and only one reader may be open on it. Closing it
                     ' ends the reader left by the previous office's query before a new command
@@ -41,7 +39,6 @@ Public Class Received_Coms
                     If ConnString.Reader.HasRows Then
                         'already received
                     Else
-                        Today = DateTimePickerReceivedDate.Value.Date.ToString("MM/dd/yyyy") & " " & TimeInput.Value.ToString("hh:mm tt")
                         ' The reader from the check above is still open, so the connection is
                         ' reset before the update can run.
                         ConnString.CONNECTION.Close()
@@ -82,13 +79,10 @@ Public Class Received_Coms
             End If
 
             Dim answer As DialogResult
-            Dim remarksdate As String
 
             answer = MessageBox.Show("Mark item as received?", "Message", _
         MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
             If answer = Windows.Forms.DialogResult.Yes Then
-
-                remarksdate = DateTimePickerReceivedDate.Value.Date.ToString("MM/dd/yyyy") & " " & TimeInput.Value.ToString("hh:mm tt")
 
                 ConnString.CONNECTION.Close()
                 ConnString.CONNECTION.Open()
