@@ -304,19 +304,19 @@ Public Class MainMenu
         ForIndorsement.ShowDialog()
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonEA.Click
+    Private Sub ButtonEA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonEA.Click
         ExecutiveAction.ShowDialog()
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonECD.Click
+    Private Sub ButtonECD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonECD.Click
         Disseminations.ShowDialog()
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonECCMS.Click
+    Private Sub ButtonECCMS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonECCMS.Click
         CMSAdministrator.ShowDialog()
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonECArch.Click
+    Private Sub ButtonECArch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonECArch.Click
         Archiving.ShowDialog()
     End Sub
 
@@ -325,19 +325,19 @@ Public Class MainMenu
         LabelDateTime.Text = DateTime.Now.ToString("MM/dd/yyyy, hh:mm tt")
     End Sub
 
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonLogD.Click
+    Private Sub ButtonLogD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonLogD.Click
         LogDocument.ShowDialog()
     End Sub
 
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonICD.Click
+    Private Sub ButtonICD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonICD.Click
         InternalDoc_Dissemination.ShowDialog()
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonICCMS.Click
+    Private Sub ButtonICCMS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonICCMS.Click
         IC_CMSadministrator.ShowDialog()
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonICArch.Click
+    Private Sub ButtonICArch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonICArch.Click
         IC_Archiving.ShowDialog()
     End Sub
 

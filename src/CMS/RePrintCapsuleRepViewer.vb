@@ -49,7 +49,7 @@ Public Class RePrintCapsuleRepViewer
     ''' <summary>
     ''' Load appends rows, so clearing stops a reused form reprinting old slips.
     ''' </summary>
-    Private Sub RePrintCapsuleRepViewer_FormlLosed(sender As Object, e As EventArgs) Handles Me.FormClosed
+    Private Sub RePrintCapsuleRepViewer_FormClosed(sender As Object, e As EventArgs) Handles Me.FormClosed
         ClassPrintReceiveDocuLogBindingSource.Clear()
     End Sub
 End Class
