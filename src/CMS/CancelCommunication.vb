@@ -211,10 +211,10 @@ Public Class CancelCommunication
             Exit Sub
 
         Else
-            Dim CancelThisInvoice As DialogResult
+            Dim Check_Update As DialogResult
 
-            CancelThisInvoice = MessageBox.Show("Update LOG NUMBER: " & LabelLogNo.Text & "?", "Message", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
-            If CancelThisInvoice = DialogResult.Yes Then
+            Check_Update = MessageBox.Show("Update LOG NUMBER: " & LabelLogNo.Text & "?", "Message", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
+            If Check_Update = DialogResult.Yes Then
                 CONNECTION.Close()
                 CONNECTION.Open()
                 ' LIKE with the plain log number acts as an equality test, except that a % or _

@@ -204,8 +204,8 @@ Public Class CancelInternalComm
             MessageBox.Show("Please select action")
             Exit Sub
         End If
-        Dim x As DialogResult = MessageBox.Show("UPDATE LOG NUMBER: " & LabelLogNo.Text & "?", "Message", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
-        If x = Windows.Forms.DialogResult.Yes Then
+        Dim Check_Update As DialogResult = MessageBox.Show("UPDATE LOG NUMBER: " & LabelLogNo.Text & "?", "Message", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
+        If Check_Update = Windows.Forms.DialogResult.Yes Then
             CONNECTION.Close()
             CONNECTION.Open()
             ' Every row whose LogNo matches is updated, not just the double-clicked ID. The new

@@ -224,16 +224,16 @@ Public Class CreateUser
             EC1_Name = "EC_Step1"
             EC1_Perm = "1"
 
-            Dim bol_go As Boolean
+            Dim alreadyListed As Boolean
             Dim itm As ListViewItem
             For Each itm In ListViewPermission.Items
                 If EC1_Name = itm.SubItems.Item(0).Text Then
-                    bol_go = True
+                    alreadyListed = True
                     Exit For
                 End If
             Next
 
-            If bol_go = False Then
+            If alreadyListed = False Then
                 itm = ListViewPermission.Items.Add(EC1_Name)
                 itm.SubItems.Add(EC1_Perm)
             End If
@@ -274,16 +274,16 @@ Public Class CreateUser
             EC2_Name = "EC_Step2"
             EC2_Perm = "1"
 
-            Dim bol_go As Boolean
+            Dim alreadyListed As Boolean
             Dim itm As ListViewItem
             For Each itm In ListViewPermission.Items
                 If EC2_Name = itm.SubItems.Item(0).Text Then
-                    bol_go = True
+                    alreadyListed = True
                     Exit For
                 End If
             Next
 
-            If bol_go = False Then
+            If alreadyListed = False Then
                 itm = ListViewPermission.Items.Add(EC2_Name)
                 itm.SubItems.Add(EC2_Perm)
             End If
@@ -324,16 +324,16 @@ Public Class CreateUser
             EC3_Name = "EC_Step3"
             EC3_Perm = "1"
 
-            Dim bol_go As Boolean
+            Dim alreadyListed As Boolean
             Dim itm As ListViewItem
             For Each itm In ListViewPermission.Items
                 If EC3_Name = itm.SubItems.Item(0).Text Then
-                    bol_go = True
+                    alreadyListed = True
                     Exit For
                 End If
             Next
 
-            If bol_go = False Then
+            If alreadyListed = False Then
                 itm = ListViewPermission.Items.Add(EC3_Name)
                 itm.SubItems.Add(EC3_Perm)
             End If
@@ -374,16 +374,16 @@ Public Class CreateUser
             EC5_Name = "EC_Step5"
             EC5_Perm = "1"
 
-            Dim bol_go As Boolean
+            Dim alreadyListed As Boolean
             Dim itm As ListViewItem
             For Each itm In ListViewPermission.Items
                 If EC5_Name = itm.SubItems.Item(0).Text Then
-                    bol_go = True
+                    alreadyListed = True
                     Exit For
                 End If
             Next
 
-            If bol_go = False Then
+            If alreadyListed = False Then
                 itm = ListViewPermission.Items.Add(EC5_Name)
                 itm.SubItems.Add(EC5_Perm)
             End If
@@ -424,16 +424,16 @@ Public Class CreateUser
             EC6_Name = "EC_Step6"
             EC6_Perm = "1"
 
-            Dim bol_go As Boolean
+            Dim alreadyListed As Boolean
             Dim itm As ListViewItem
             For Each itm In ListViewPermission.Items
                 If EC6_Name = itm.SubItems.Item(0).Text Then
-                    bol_go = True
+                    alreadyListed = True
                     Exit For
                 End If
             Next
 
-            If bol_go = False Then
+            If alreadyListed = False Then
                 itm = ListViewPermission.Items.Add(EC6_Name)
                 itm.SubItems.Add(EC6_Perm)
             End If
@@ -474,16 +474,16 @@ Public Class CreateUser
             IC1_Name = "IC_Step1"
             IC1_Perm = "1"
 
-            Dim bol_go As Boolean
+            Dim alreadyListed As Boolean
             Dim itm As ListViewItem
             For Each itm In ListViewPermission.Items
                 If IC1_Name = itm.SubItems.Item(0).Text Then
-                    bol_go = True
+                    alreadyListed = True
                     Exit For
                 End If
             Next
 
-            If bol_go = False Then
+            If alreadyListed = False Then
                 itm = ListViewPermission.Items.Add(IC1_Name)
                 itm.SubItems.Add(IC1_Perm)
             End If
@@ -524,16 +524,16 @@ Public Class CreateUser
             IC2_Name = "IC_Step2"
             IC2_Perm = "1"
 
-            Dim bol_go As Boolean
+            Dim alreadyListed As Boolean
             Dim itm As ListViewItem
             For Each itm In ListViewPermission.Items
                 If IC2_Name = itm.SubItems.Item(0).Text Then
-                    bol_go = True
+                    alreadyListed = True
                     Exit For
                 End If
             Next
 
-            If bol_go = False Then
+            If alreadyListed = False Then
                 itm = ListViewPermission.Items.Add(IC2_Name)
                 itm.SubItems.Add(IC2_Perm)
             End If
@@ -574,16 +574,16 @@ Public Class CreateUser
             IC4_Name = "IC_Step4"
             IC4_Perm = "1"
 
-            Dim bol_go As Boolean
+            Dim alreadyListed As Boolean
             Dim itm As ListViewItem
             For Each itm In ListViewPermission.Items
                 If IC4_Name = itm.SubItems.Item(0).Text Then
-                    bol_go = True
+                    alreadyListed = True
                     Exit For
                 End If
             Next
 
-            If bol_go = False Then
+            If alreadyListed = False Then
                 itm = ListViewPermission.Items.Add(IC4_Name)
                 itm.SubItems.Add(IC4_Perm)
             End If

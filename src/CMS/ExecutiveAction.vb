@@ -15,12 +15,12 @@ Public Class ExecutiveAction
             ' The zero-width ID column holds the row key. Sub-item order (1 log no, 2 office, 3
             ' subject, 4 date/time) must match the indexes read in TransferText. Joining with ""
             ' turns DBNull into an empty string.
-            Dim builds As ListViewItem = ListView1.Items.Add(Convert.ToString(Reader("ID") & ""))
-            builds.SubItems.Add(Convert.ToString(Reader("LogNo") & ""))
-            builds.SubItems.Add(Convert.ToString(Reader("FromOffice") & ""))
-            builds.SubItems.Add(Convert.ToString(Reader("LetterSubject") & ""))
-            builds.SubItems.Add(Convert.ToString(Reader("DateReceived") & " " & Reader("TimeReceived")))
-            builds.SubItems.Add(Convert.ToString(Reader("InternalRemarks") & ""))
+            Dim item As ListViewItem = ListView1.Items.Add(Convert.ToString(Reader("ID") & ""))
+            item.SubItems.Add(Convert.ToString(Reader("LogNo") & ""))
+            item.SubItems.Add(Convert.ToString(Reader("FromOffice") & ""))
+            item.SubItems.Add(Convert.ToString(Reader("LetterSubject") & ""))
+            item.SubItems.Add(Convert.ToString(Reader("DateReceived") & " " & Reader("TimeReceived")))
+            item.SubItems.Add(Convert.ToString(Reader("InternalRemarks") & ""))
         Loop
     End Sub
 
@@ -37,12 +37,12 @@ Public Class ExecutiveAction
         comm.Parameters.AddWithValue("@subject", TextBoxSubject.Text & "%")
         Reader = comm.ExecuteReader
         Do While Reader.Read
-            Dim builds As ListViewItem = ListView1.Items.Add(Convert.ToString(Reader("ID") & ""))
-            builds.SubItems.Add(Convert.ToString(Reader("LogNo") & ""))
-            builds.SubItems.Add(Convert.ToString(Reader("FromOffice") & ""))
-            builds.SubItems.Add(Convert.ToString(Reader("LetterSubject") & ""))
-            builds.SubItems.Add(Convert.ToString(Reader("DateReceived") & " " & Reader("TimeReceived")))
-            builds.SubItems.Add(Convert.ToString(Reader("InternalRemarks") & ""))
+            Dim item As ListViewItem = ListView1.Items.Add(Convert.ToString(Reader("ID") & ""))
+            item.SubItems.Add(Convert.ToString(Reader("LogNo") & ""))
+            item.SubItems.Add(Convert.ToString(Reader("FromOffice") & ""))
+            item.SubItems.Add(Convert.ToString(Reader("LetterSubject") & ""))
+            item.SubItems.Add(Convert.ToString(Reader("DateReceived") & " " & Reader("TimeReceived")))
+            item.SubItems.Add(Convert.ToString(Reader("InternalRemarks") & ""))
         Loop
     End Sub
 
@@ -70,8 +70,8 @@ Public Class ExecutiveAction
         comm.Parameters.AddWithValue("@logno", LabelLogNo.Text)
         Reader = comm.ExecuteReader
         Do While Reader.Read
-            Dim builds As ListViewItem = ListViewSelectedOffice.Items.Add(Convert.ToString(Reader("ID") & ""))
-            builds.SubItems.Add(Convert.ToString(Reader("OfficeDestination") & ""))
+            Dim item As ListViewItem = ListViewSelectedOffice.Items.Add(Convert.ToString(Reader("ID") & ""))
+            item.SubItems.Add(Convert.ToString(Reader("OfficeDestination") & ""))
         Loop
     End Sub
 

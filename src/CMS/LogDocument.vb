@@ -193,7 +193,7 @@ Public Class LogDocument
 
         Dim selected_itemcount As Integer = ListViewSelectedOffice.Items.Count
         Dim selected_item As String = TextBoxOthers.Text
-        Dim listviewid As ListViewItem
+        Dim newItem As ListViewItem
 
         Dim ifExist As Boolean = False
 
@@ -209,8 +209,8 @@ Public Class LogDocument
         If Not (ifExist) Then
             ' A typed office gets the current list count as its hidden ID, not a table ID. Only
             ' the name column is ever saved.
-            listviewid = ListViewSelectedOffice.Items.Add(Convert.ToString(selected_itemcount & ""))
-            listviewid.SubItems.Add(Convert.ToString(selected_item & ""))
+            newItem = ListViewSelectedOffice.Items.Add(Convert.ToString(selected_itemcount & ""))
+            newItem.SubItems.Add(Convert.ToString(selected_item & ""))
 
             TextBoxOthers.Clear()
             TextBoxOthers.Focus()
@@ -223,7 +223,7 @@ Public Class LogDocument
         Dim ifExist As Boolean = False
         Dim selected_id As Integer = ListViewListOfOffice.SelectedItems.Item(0).Text
         Dim selected_item As String = ListViewListOfOffice.SelectedItems.Item(0).SubItems(1).Text
-        Dim listviewid As ListViewItem
+        Dim newItem As ListViewItem
 
         For Each item As ListViewItem In ListViewSelectedOffice.Items
 
@@ -237,8 +237,8 @@ Public Class LogDocument
         Next
 
         If Not (ifExist) Then
-            listviewid = ListViewSelectedOffice.Items.Add(Convert.ToString(selected_id & ""))
-            listviewid.SubItems.Add(Convert.ToString(selected_item & ""))
+            newItem = ListViewSelectedOffice.Items.Add(Convert.ToString(selected_id & ""))
+            newItem.SubItems.Add(Convert.ToString(selected_item & ""))
         Else
             MessageBox.Show("Item already exist")
         End If
