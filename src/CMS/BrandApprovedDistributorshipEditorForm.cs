@@ -9,6 +9,7 @@ using System.Text;
 using System.Windows.Forms;
 using SELRADEX.ServerData;
 using SELRADEX.Services;
+using SELRADEX.Utils;
 using System.Net;
 using System.IO;
 using System.Drawing;
@@ -375,7 +376,7 @@ namespace CMS
         {
             // The first three arguments are passed through as the service defines them. Setting
             // uCmbGIC to a null value would make this unboxing cast throw.
-            var seinior = EmployeeService.GetAllActiveByEmployeeId(2, 2, 1, (long)uCmbGIC.Value);
+            var seinior = EmployeeService.GetAllActiveByEmployeeId((int)EmployeeType.TSO, (int)AccessTypes.CMS, (int)EmployeeType.GIC, (long)uCmbGIC.Value);
             // The placeholder row with ID 0 is put at index 0, so selecting index 0 means nothing
             // is chosen. Selecting it also fires uCmbSNR_ValueChanged, which cascades to the
             // junior list.
@@ -391,7 +392,7 @@ namespace CMS
         {
             // This is reached with ID 0 whenever the senior picker falls back to its placeholder
             // row, so the junior list is then loaded for employee 0.
-            var junior = EmployeeService.GetAllActiveByEmployeeId(3, 2, 2, (long)uCmbSNR.Value);
+            var junior = EmployeeService.GetAllActiveByEmployeeId((int)EmployeeType.PSO, (int)AccessTypes.CMS, (int)EmployeeType.TSO, (long)uCmbSNR.Value);
             junior.Insert(0, new Executive() { ID = 0, Name = "--Please Select--" });
             uCmbJNR.DataSource = junior;
             uCmbJNR.DisplayMember = "Name";

@@ -117,7 +117,7 @@ namespace CMS
             // Rebuilding the SNR list resets its selection to the placeholder, which fires
             // uCmbSNR_ValueChanged and so also reloads the JNR list, keeping the hierarchy
             // consistent downward.
-            var executives = EmployeeService.GetAllActiveByEmployeeId(2, 2, 1, (long) uCmbGIC.Value);
+            var executives = EmployeeService.GetAllActiveByEmployeeId((int)EmployeeType.TSO, (int)AccessTypes.CMS, (int)EmployeeType.GIC, (long) uCmbGIC.Value);
             // The placeholder with ID 0 sits at index 0, so "SelectedIndex > 0" elsewhere means a
             // real person was chosen.
             executives.Insert(0, new Executive() { ID = 0, Name = "--Please Select--" });
@@ -130,7 +130,7 @@ namespace CMS
 
         private void uCmbSNR_ValueChanged(object sender, EventArgs e)
         {
-            var executives = EmployeeService.GetAllActiveByEmployeeId(3, 2, 2, (long)uCmbSNR.Value);
+            var executives = EmployeeService.GetAllActiveByEmployeeId((int)EmployeeType.PSO, (int)AccessTypes.CMS, (int)EmployeeType.TSO, (long)uCmbSNR.Value);
             executives.Insert(0, new Executive() { ID = 0, Name = "--Please Select--" });
             uCmbJNR.DataSource = executives;
             uCmbJNR.DisplayMember = "Name";

@@ -42,15 +42,15 @@ namespace CMS
             // Maps StatusId to the Last Status text: 3 is rejected, 2 or 0 approved, 1 pending.
             // Any other value leaves the cell unset. Each check matches only when the cell holds a
             // boxed Int32.
-            if (3.Equals(e.Row.Cells["StatusId"].Value))
+            if (((int)CreditLimitStatus.Rejected).Equals(e.Row.Cells["StatusId"].Value))
             {
                 e.Row.Cells["LastStatus"].Value = "REJECTED";
             }
-            else if (2.Equals(e.Row.Cells["StatusId"].Value) || 0.Equals(e.Row.Cells["StatusId"].Value))
+            else if (((int)CreditLimitStatus.Approved).Equals(e.Row.Cells["StatusId"].Value) || 0.Equals(e.Row.Cells["StatusId"].Value))
             {
                 e.Row.Cells["LastStatus"].Value = "APPROVED";
             }
-            else if (1.Equals(e.Row.Cells["StatusId"].Value))
+            else if (((int)CreditLimitStatus.Pending).Equals(e.Row.Cells["StatusId"].Value))
             {
                 e.Row.Cells["LastStatus"].Value = "PENDING";
             }
@@ -73,7 +73,7 @@ namespace CMS
             if (this.ugResult.Selected.Rows.Count > 0)
             {
                 // A pending request (status 1) blocks another request for that customer.
-                if (1.Equals(this.ugResult.Selected.Rows[0].Cells["StatusId"].Value))
+                if (((int)CreditLimitStatus.Pending).Equals(this.ugResult.Selected.Rows[0].Cells["StatusId"].Value))
                 {
                     ShowWarning("You have already send request for this customer.");
                     return;
@@ -117,7 +117,7 @@ namespace CMS
             if (this.ugResult.Selected.Rows.Count > 0)
             {
                 // Pending requests cannot be opened here either.
-                if (1.Equals(this.ugResult.Selected.Rows[0].Cells["StatusId"].Value))
+                if (((int)CreditLimitStatus.Pending).Equals(this.ugResult.Selected.Rows[0].Cells["StatusId"].Value))
                 {
                     ShowWarning("You have already send request for this customer.");
                     return;

@@ -126,7 +126,7 @@ namespace CMS
         }
         private void uCmbGIC_ValueChanged(object sender, EventArgs e)
         {
-            List<Executive> lExecutives = EmployeeService.GetAllActiveByEmployeeId(2, 2, 1, Convert.ToInt64(uCmbGIC.Value));
+            List<Executive> lExecutives = EmployeeService.GetAllActiveByEmployeeId((int)EmployeeType.TSO, (int)AccessTypes.CMS, (int)EmployeeType.GIC, Convert.ToInt64(uCmbGIC.Value));
             // Index 0 is always the "--Please Select--" row with ID 0. Validation treats
             // SelectedIndex <= 0 as "not chosen".
             lExecutives.Insert(0, new Executive() { ID = 0, Name = "--Please Select--" });
@@ -138,7 +138,7 @@ namespace CMS
         }
         private void uCmbSNR_ValueChanged(object sender, EventArgs e)
         {
-            List<Executive> lExecutives = EmployeeService.GetAllActiveByEmployeeId(3, 2, 2, Convert.ToInt64(uCmbSNR.Value));
+            List<Executive> lExecutives = EmployeeService.GetAllActiveByEmployeeId((int)EmployeeType.PSO, (int)AccessTypes.CMS, (int)EmployeeType.TSO, Convert.ToInt64(uCmbSNR.Value));
             lExecutives.Insert(0, new Executive() { ID = 0, Name = "--Please Select--" });
             uCmbJNR.DataSource = lExecutives;
             uCmbJNR.DisplayMember = "Name";
@@ -536,7 +536,7 @@ namespace CMS
         #region ----------------------------- METHOD -----------------------------
         private void LoadAllCombo()
         {
-            List<Executive> lExecutives = EmployeeService.GetAllActiveByEmployeeTypeId(1);
+            List<Executive> lExecutives = EmployeeService.GetAllActiveByEmployeeTypeId((int)EmployeeType.GIC);
             lExecutives.Insert(0, new Executive() { ID = 0, Name = "--Please Select--" });
             uCmbGIC.DataSource = lExecutives;
             uCmbGIC.DisplayMember = "Name";

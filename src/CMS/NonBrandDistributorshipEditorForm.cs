@@ -159,7 +159,7 @@ namespace CMS
             // Rebinding SNR and resetting it to index 0 raises its ValueChanged, which in turn
             // rebinds JNR. Changing the group incharge therefore always clears both lower levels.
             // The placeholder has ID 0, so 0 is what the lookup receives when nothing is selected.
-            var lSenoirs = EmployeeService.GetAllActiveByEmployeeId(2, 2, 1, (long)uCmbGIC.Value);
+            var lSenoirs = EmployeeService.GetAllActiveByEmployeeId((int)EmployeeType.TSO, (int)AccessTypes.CMS, (int)EmployeeType.GIC, (long)uCmbGIC.Value);
             lSenoirs.Insert(0, new Executive { ID = 0, Name = "--Please Select--" });
 
             uCmbSNR.DataSource = lSenoirs;
@@ -171,7 +171,7 @@ namespace CMS
 
         private void uCmbSNR_ValueChanged(object sender, EventArgs e)
         {
-            var lJuniors = EmployeeService.GetAllActiveByEmployeeId(3, 2, 2, (long)uCmbSNR.Value);
+            var lJuniors = EmployeeService.GetAllActiveByEmployeeId((int)EmployeeType.PSO, (int)AccessTypes.CMS, (int)EmployeeType.TSO, (long)uCmbSNR.Value);
             lJuniors.Insert(0, new Executive { ID = 0, Name = "--Please Select--" });
 
             uCmbJNR.DataSource = lJuniors;
@@ -721,7 +721,7 @@ namespace CMS
         #region Methods
         private void LoadAllCombo()
         {
-            var lGICs = EmployeeService.GetAllActiveByEmployeeTypeId(1);
+            var lGICs = EmployeeService.GetAllActiveByEmployeeTypeId((int)EmployeeType.GIC);
             lGICs.Insert(0, new Executive { ID = 0, Name = "--Please Select--" });
             uCmbGIC.DataSource = lGICs;
             uCmbGIC.DisplayMember = "Name";

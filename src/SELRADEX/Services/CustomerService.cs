@@ -2,6 +2,7 @@ using System;
 using System.Collections.Generic;
 using System.Linq;
 using SELRADEX.ServerData;
+using SELRADEX.Utils;
 
 namespace SELRADEX.Services
 {
@@ -100,8 +101,8 @@ namespace SELRADEX.Services
         internal static List<long> JuniorsUnder(SELRADEXEntities db, int level, long[] employeeIds)
         {
             var view = db.selradex_uvw_junior_sales_executive;
-            if (level == 1) return view.Where(r => r.GroupInchargeID.HasValue && employeeIds.Contains(r.GroupInchargeID.Value)).Select(r => r.JuniorID).ToList();
-            if (level == 2) return view.Where(r => r.SeniorID.HasValue && employeeIds.Contains(r.SeniorID.Value)).Select(r => r.JuniorID).ToList();
+            if (level == (int)EmployeeType.GIC) return view.Where(r => r.GroupInchargeID.HasValue && employeeIds.Contains(r.GroupInchargeID.Value)).Select(r => r.JuniorID).ToList();
+            if (level == (int)EmployeeType.TSO) return view.Where(r => r.SeniorID.HasValue && employeeIds.Contains(r.SeniorID.Value)).Select(r => r.JuniorID).ToList();
             return employeeIds.ToList();
         }
 
