@@ -224,7 +224,7 @@ namespace CMS
 			_Form.Opener = _OwnerForm;
 			// The new form joins the same MDI parent as the owner, which must therefore already be
 			// an MDI child.
-			_Form.MdiParent = (Form)(_OwnerForm.MdiParent);
+			_Form.MdiParent = _OwnerForm.MdiParent;
 			_Form.Show();
 		}
 

@@ -180,7 +180,7 @@ namespace CMS
             foreach (cms_usp_distributor_lastchange_Result Change in Changes)
             {
                 string strBody = string.Format("<p><h3>{0}</h3><hr/><b>Previous Value: </b>{1}<br/><br/><b>Current Value: </b>{2}<br/><br/><b>Changed By: </b>{3}",
-                                            Change.Field, Change.OldValue, Change.NewValue, Convert.ToString(Change.ChangedBy));
+                                            Change.Field, Change.OldValue, Change.NewValue, Change.ChangedBy);
 
                 sbBody.Append(strBody);
 

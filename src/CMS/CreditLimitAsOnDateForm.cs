@@ -126,7 +126,7 @@ namespace CMS
 
         private void uBtnPreview_Click(object sender, EventArgs e)
         {
-            var date = Common.ConvertToDate(uTxtDate.Text.ToString());
+            var date = Common.ConvertToDate(uTxtDate.Text);
 
             // Get the Distributor Ids from the Grid
             var customerIds = ugDistributors.Rows.Where(r => (bool)r.Cells["Check"].Value && !r.Hidden).Select(r => Convert.ToString(r.Cells["ID"].Value)).ToArray();

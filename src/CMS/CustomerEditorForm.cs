@@ -327,7 +327,7 @@ namespace CMS
             // The saved map is built fresh from item text and the current name, not from Tag. E.g.
             // "PESTICIDES" maps to "ABC-P". ToDictionary throws if two checked items share a text.
             var ledgers = uLvLedgers.CheckedItems
-                .Select(i => new KeyValuePair<string, string>(i.Text, Convert.ToString(uTxtName.Text + "-" + i.Key)));
+                .Select(i => new KeyValuePair<string, string>(i.Text, uTxtName.Text + "-" + i.Key));
 
             var ledgers1 = ledgers.ToDictionary(r => r.Key, r => r.Value);
 

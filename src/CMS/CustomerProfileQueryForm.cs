@@ -196,7 +196,7 @@ namespace CMS
             // duplicates. Every field is sent, ticked or not.
             var Parameters = (from UltraGridRow r in this.ugColumns.Rows
                               select r)
-                              .ToDictionary(x => ((object)x.Cells["Key"].Value).ToString(),
+                              .ToDictionary(x => x.Cells["Key"].Value.ToString(),
                               x => (bool)x.Cells["Check"].Value);
 
             // Disabling Preview keeps a second click from calling RunWorkerAsync while the worker

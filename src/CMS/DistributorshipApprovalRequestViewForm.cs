@@ -66,7 +66,7 @@ namespace CMS
             // still sees hidden rows. An empty search text matches every row, so Find with a blank
             // box shows the whole list again.
             var newrows = ugResult.Rows.Where(
-              r => ((object)r.Cells["OrganizationName"].Value)
+              r => r.Cells["OrganizationName"].Value
                       .ToString()
                       .StartsWith(uTxtSearch.Text, StringComparison.OrdinalIgnoreCase)
             );

@@ -697,7 +697,7 @@ namespace CMS
             {
                 // Each changed field becomes one HTML block with old value, new value and who
                 // changed it, in the order returned.
-                string msg = string.Format("<p><h3>{0}</h3><hr/><b>Previous Value: </b>{1}<br/><br/><b>Current Value: </b>{2}<br/><br/><b>Changed By: </b>{3}", c.Field, c.OldValue, c.NewValue, Convert.ToString(c.ChangedBy));
+                string msg = string.Format("<p><h3>{0}</h3><hr/><b>Previous Value: </b>{1}<br/><br/><b>Current Value: </b>{2}<br/><br/><b>Changed By: </b>{3}", c.Field, c.OldValue, c.NewValue, c.ChangedBy);
                 body.Append(msg);
             }
             bool b = EmailHelper.SendMail(server, port, ssl, user, password, from, to, sub, body.ToString());

@@ -918,28 +918,28 @@ namespace CMS
         private bool SaveOtherInformation(long DistributorId, string PANNo, DateTime CurrentDateTime)
         {
             // A combo on its placeholder, index 0, is saved as null rather than ID 0.
-            var addressInfo = DistributorService.SaveOrUpdateAddressInfo((long)DistributorId, null, uTxtPlantAddressStreet.Text, uTxtPlantAddressPO.Text, uCmbPlantAddressDistrict.SelectedIndex > 0 ? (long?)uCmbPlantAddressDistrict.Value : null, uCmbPlantAddressState.SelectedIndex > 0 ? (long?)uCmbPlantAddressState.Value : null, uTxtPlantAddressPIN.Text, uTxtPostalAddressStreet.Text, uTxtPostalAddressPO.Text, uCmbPostalAddressDistrict.SelectedIndex > 0 ? (long?)uCmbPostalAddressDistrict.Value : null,
+            var addressInfo = DistributorService.SaveOrUpdateAddressInfo(DistributorId, null, uTxtPlantAddressStreet.Text, uTxtPlantAddressPO.Text, uCmbPlantAddressDistrict.SelectedIndex > 0 ? (long?)uCmbPlantAddressDistrict.Value : null, uCmbPlantAddressState.SelectedIndex > 0 ? (long?)uCmbPlantAddressState.Value : null, uTxtPlantAddressPIN.Text, uTxtPostalAddressStreet.Text, uTxtPostalAddressPO.Text, uCmbPostalAddressDistrict.SelectedIndex > 0 ? (long?)uCmbPostalAddressDistrict.Value : null,
                 uCmbPostalAddressState.SelectedIndex > 0 ? (long?)uCmbPostalAddressState.Value : null, uTxtPostalAddressPIN.Text, EmployeeId, CurrentDateTime);
 
-            var bankInfo = DistributorService.SaveOrUpdateBankingInfo((long)DistributorId,
+            var bankInfo = DistributorService.SaveOrUpdateBankingInfo(DistributorId,
                 uTxtPrimaryBankName.Text, uTxtPrimaryBranchNameWithAddress.Text, uTxtPrimaryIFSCode.Text, uTxtPrimaryAccountNo.Text,
                 Convert.ToString(uOptPrimaryAccountType.Value), null, null, null, null, null, null, null, EmployeeId, CurrentDateTime);
 
-            var businessInfo = DistributorService.SaveOrUpdateBusinessInfo((long)DistributorId, null, null, uTxtGSTNo.Text, null,
+            var businessInfo = DistributorService.SaveOrUpdateBusinessInfo(DistributorId, null, null, uTxtGSTNo.Text, null,
                null, null, null, null, null, null, null, null, null, EmployeeId, CurrentDateTime);
 
-            var contactInfo = DistributorService.SaveOrUpdateContactInfo((long)DistributorId, uTxtRepresentativeName.Text, uTxtRepresentativeType.Text, null, null, null, uTxtMobileNo.Text, null, uTxtEmail.Text, EmployeeId, CurrentDateTime);
+            var contactInfo = DistributorService.SaveOrUpdateContactInfo(DistributorId, uTxtRepresentativeName.Text, uTxtRepresentativeType.Text, null, null, null, uTxtMobileNo.Text, null, uTxtEmail.Text, EmployeeId, CurrentDateTime);
 
-            var creditlimitInfo = DistributorService.SaveOrUpdateCreditlimitInfo((long)DistributorId, Convert.ToDecimal(uTxtProposedBusinessVolume.Value), Convert.ToDecimal(uTxtRequiredCreditLimit.Value), uTxtRequesterJustification.Text);
+            var creditlimitInfo = DistributorService.SaveOrUpdateCreditlimitInfo(DistributorId, Convert.ToDecimal(uTxtProposedBusinessVolume.Value), Convert.ToDecimal(uTxtRequiredCreditLimit.Value), uTxtRequesterJustification.Text);
 
             // Address, banking, business, contact and credit-limit records are already saved at
             // this point. A failed upload leaves them stored while the document names are not
             // updated.
-            if (!UploadFiles((long)DistributorId, PANNo))
+            if (!UploadFiles(DistributorId, PANNo))
                 return false;
             // Arguments follow the order of lCMSFile built at load, index 0 to 12. Reordering or
             // inserting an entry there shifts every document column saved here.
-            var fileInfo = DistributorService.SaveOrUpdateDocumentInfo((long)DistributorId,
+            var fileInfo = DistributorService.SaveOrUpdateDocumentInfo(DistributorId,
                lCMSFile[0].RemoteFileName, lCMSFile[1].RemoteFileName, lCMSFile[2].RemoteFileName, lCMSFile[3].RemoteFileName, lCMSFile[4].RemoteFileName, lCMSFile[5].RemoteFileName, lCMSFile[6].RemoteFileName, lCMSFile[7].RemoteFileName, lCMSFile[8].RemoteFileName, lCMSFile[9].RemoteFileName, lCMSFile[10].RemoteFileName, lCMSFile[11].RemoteFileName, lCMSFile[12].RemoteFileName);
             return true;
         }
