@@ -152,8 +152,7 @@ namespace CMS
 			{
 				// This is valid only once the form is an MDI child of MDIForm. Without a parent,
 				// the member access throws.
-				MDIForm _MdiParent = (MDIForm)MdiParent;
-				return _MdiParent.EmployeeID;
+				return ((MDIForm)MdiParent).EmployeeID;
 			}
 		}
 
@@ -161,8 +160,7 @@ namespace CMS
 		{
 			get
 			{
-				MDIForm _MdiParent = (MDIForm)MdiParent;
-				return _MdiParent.AccessType;
+				return ((MDIForm)MdiParent).AccessType;
 			}
 		}
 
@@ -170,8 +168,7 @@ namespace CMS
 		{
 			get
 			{
-				MDIForm _MdiParent = (MDIForm)MdiParent;
-				return _MdiParent.EmployeeTypeID;
+				return ((MDIForm)MdiParent).EmployeeTypeID;
 			}
 		}
 
@@ -205,8 +202,7 @@ namespace CMS
 				MDIForm _MdiParent = MdiParent != null ? (MDIForm)MdiParent : (MDIForm)Owner.MdiParent;
 				TextBoxTool _LoginUserTextBox = (TextBoxTool)_MdiParent.mainToolBarManager.Tools["lblLoggedInUser"];
 
-				long _LoginUserId = (long)_LoginUserTextBox.Tag;
-				return _LoginUserId;
+				return (long)_LoginUserTextBox.Tag;
 			}
 		}
 

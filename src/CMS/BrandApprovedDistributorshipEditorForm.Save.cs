@@ -613,8 +613,7 @@ namespace CMS
                 client.Headers.Add("Content-Type: multipart/form-data;boundary=" + boundary);
                 byte[] resBytes = client.UploadData(url, "POST", formData);
                 var response = Encoding.UTF8.GetString(resBytes);
-                var res = JsonConvert.DeserializeObject<UploadFileResponse>(response);
-                return res;
+                return JsonConvert.DeserializeObject<UploadFileResponse>(response);
             }
         }
         private byte[] GetMultipartFormData(Dictionary<string, object> postParameters, string boundary, string newFileName)

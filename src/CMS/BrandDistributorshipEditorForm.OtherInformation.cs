@@ -24,7 +24,6 @@ namespace CMS
         {
             // The state and district ids are always null here. Only the postal district and postal
             // state come from the form.
-            Int64 tDistributorId = DistributorId;
             String tTypeOfLocation = Convert.ToString(uOptTypeOfLocation.Value);
             Int64? tStateId = null, tDistrictId = null;
             String tAddressStreet = this.uTxtPostalAddressStreet.Text;
@@ -39,7 +38,7 @@ namespace CMS
             if (uCmbPostalAddressState.SelectedIndex <= 0) tPostalStateId = null;
             else tPostalStateId = (Int64)uCmbPostalAddressState.Value;
             //Save Postal Address
-            DistributorService.SaveOrUpdateAddressInfo(tDistributorId, tTypeOfLocation, null, null, tStateId, tDistrictId, null
+            DistributorService.SaveOrUpdateAddressInfo(DistributorId, tTypeOfLocation, null, null, tStateId, tDistrictId, null
                 , tAddressStreet, tAddressPO, tPostalDistrictId, tPostalStateId, this.uTxtPostalAddressPIN.Text,
                 EmployeeId, CurrentDateTime);
 

@@ -597,8 +597,7 @@ namespace CMS
                 var response = client.UploadData(url, "POST", formData);
                 var result = System.Text.Encoding.UTF8.GetString(response);
                 // The server is expected to reply in JSON with success, path and message fields.
-                var uploadFileResponse = JsonConvert.DeserializeObject<UploadFileResponse>(result);
-                return uploadFileResponse;
+                return JsonConvert.DeserializeObject<UploadFileResponse>(result);
             }
         }
 

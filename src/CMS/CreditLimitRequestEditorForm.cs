@@ -305,7 +305,6 @@ namespace CMS
             string SMTP_USER = ConfigurationService.GetValueByKey("SMTP_USER");
             string SMTP_PASSWORD = ConfigurationService.GetValueByKey("SMTP_PASSWORD");
             string SMTP_MAIL_FROM = ConfigurationService.GetValueByKey("SMTP_MAIL_FROM");
-            string _to = SendTo;
 
             string Subject = ConfigurationService.GetValueByKey("CMS_CREDITLIMIT_REQUEST_SUBJECT");
             string Body = ConfigurationService.GetValueByKey("CMS_CREDITLIMIT_REQUEST_MAILBODY");
@@ -316,9 +315,9 @@ namespace CMS
             bool status = false;
             // An empty attachment path selects the overload without an attachment.
             if (String.IsNullOrEmpty(AttachmentFile))
-                status = EmailHelper.SendMail(SMTP_SERVER, SMTP_PORT, SMTP_SSL, SMTP_USER, SMTP_PASSWORD, SMTP_MAIL_FROM, _to, Subject, Body);
+                status = EmailHelper.SendMail(SMTP_SERVER, SMTP_PORT, SMTP_SSL, SMTP_USER, SMTP_PASSWORD, SMTP_MAIL_FROM, SendTo, Subject, Body);
             else
-                status = EmailHelper.SendMail(SMTP_SERVER, SMTP_PORT, SMTP_SSL, SMTP_USER, SMTP_PASSWORD, SMTP_MAIL_FROM, new string[] { _to }, Subject, Body, AttachmentFile);
+                status = EmailHelper.SendMail(SMTP_SERVER, SMTP_PORT, SMTP_SSL, SMTP_USER, SMTP_PASSWORD, SMTP_MAIL_FROM, new string[] { SendTo }, Subject, Body, AttachmentFile);
 
             if (!status)
             {

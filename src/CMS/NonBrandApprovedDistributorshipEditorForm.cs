@@ -629,8 +629,7 @@ namespace CMS
                 {
                     byte[] responseBytes = wc.UploadData(url, "POST", formData);
                     string responseString = Encoding.UTF8.GetString(responseBytes);
-                    UploadFileResponse o = JsonConvert.DeserializeObject<UploadFileResponse>(responseString);
-                    return o;
+                    return JsonConvert.DeserializeObject<UploadFileResponse>(responseString);
                 }
                 catch (WebException ex)
                 {

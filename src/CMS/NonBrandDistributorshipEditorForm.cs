@@ -820,8 +820,7 @@ namespace CMS
 
                     // The response must be JSON carrying success, message and path; a body that is not
                     // JSON throws here.
-                    var result = JsonConvert.DeserializeObject<UploadFileResponse>(response);
-                    return result;
+                    return JsonConvert.DeserializeObject<UploadFileResponse>(response);
                 }
                 catch (WebException ex)
                 {
