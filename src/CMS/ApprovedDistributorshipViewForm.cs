@@ -101,14 +101,14 @@ namespace CMS
                 return;
             }
 
-            var CustId = (long)ugResult.Selected.Rows[0].Cells["ID"].Value;
+            var distributorshipId = (long)ugResult.Selected.Rows[0].Cells["ID"].Value;
 
             // Activate
             uaiLoader.Visible = true;
             uaiLoader.AnimationEnabled = true;
             uaiLoader.Start();
 
-            object[] arguments = { CustId };
+            object[] arguments = { distributorshipId };
             bgWorker.RunWorkerAsync(arguments);
         }
 
@@ -186,9 +186,9 @@ namespace CMS
             rptViewer.Show(this);
         }
 
-        protected LocalReportSourceAndParams GetReportObjects(long CustomerId)
+        protected LocalReportSourceAndParams GetReportObjects(long distributorshipId)
         {
-            var dataRsR1 =  CMSReportingService.GetDistributorshipInfo(CustomerId);
+            var dataRsR1 =  CMSReportingService.GetDistributorshipInfo(distributorshipId);
             // "dsR1" and "rptParam" must match the names used in the main report definition.
             var dataSrR1 = new ReportDataSource("dsR1", dataRsR1);            
 

@@ -525,19 +525,19 @@ namespace CMS
 
             // The selected item's ListObject is cast to the product type. If it is null, the cast
             // yields null rather than throwing.
-            var f = (selradex_product_master)uCmbProducts.SelectedItem.ListObject;
+            var product = (selradex_product_master)uCmbProducts.SelectedItem.ListObject;
 
             // With no product object behind the selection, nothing is added and no warning is
             // shown.
-            if (f == null) return;
+            if (product == null) return;
 
             // Category is read through the product's selradex_product_category_master reference, so
             // that reference must be populated on the listed products.
             var lDistributorshipSalesPlanNew = new DistributorshipSalesPlan
             {
-                Category = f.selradex_product_category_master.Name,
-                ProductId = f.ID,
-                Product = f.Name,
+                Category = product.selradex_product_category_master.Name,
+                ProductId = product.ID,
+                Product = product.Name,
                 QuantityYear1 = Convert.ToDecimal(uTxtQuantityYear1.Text),
                 QuantityYear2 = Convert.ToDecimal(uTxtQuantityYear2.Text)
             };

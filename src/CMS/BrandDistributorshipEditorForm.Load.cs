@@ -154,12 +154,12 @@ namespace CMS
                 // or fails.
                 if(!string.IsNullOrEmpty(lCMSFile[0].RemoteFileName))
                 {
-                    var bucketName = ConfigurationService.GetValueByKey("CMS_IMAGE_STORAGE");
+                    var imageStorageUrl = ConfigurationService.GetValueByKey("CMS_IMAGE_STORAGE");
                     // The full address is a plain concatenation of the configured storage base and
                     // the stored path. The configured value must already end with the separator
                     // the path expects.
-                    var uploadUri = bucketName + lCMSFile[0].RemoteFileName;
-                    uPicAuthorizedPersonPhoto.Image = DownloadImage(uploadUri);
+                    var photoUrl = imageStorageUrl + lCMSFile[0].RemoteFileName;
+                    uPicAuthorizedPersonPhoto.Image = DownloadImage(photoUrl);
                 }
 
                 uTxtYearOfEstablishment.Text = data.cms_distributor_companyinfo?.YearOfEstablishment;

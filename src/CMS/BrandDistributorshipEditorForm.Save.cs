@@ -495,8 +495,8 @@ namespace CMS
                     ShowInformation(msg);
                     
                     string OrganizationName = r.OrganizationName;
-                    string Area = r.cms_distributor_addressinfo?.selradex_district_master_postaladdress?.Name;
-                    string Zone = r.cms_distributor_addressinfo?.selradex_state_master_postaladdress?.Name;
+                    string District = r.cms_distributor_addressinfo?.selradex_district_master_postaladdress?.Name;
+                    string State = r.cms_distributor_addressinfo?.selradex_state_master_postaladdress?.Name;
                     
                     string GroupIncharge = string.Empty, SeniorSalesExecutive = string.Empty, JuniorSalesExecutive = string.Empty;
 
@@ -531,7 +531,7 @@ namespace CMS
                         String[] streams;
 
                         Microsoft.Reporting.WinForms.Warning[] warnings;
-                        byte[] byteViewer = report.Render("PDF", null, out mimeType, out encoding, out extension, out streams, out warnings);
+                        byte[] pdfBytes = report.Render("PDF", null, out mimeType, out encoding, out extension, out streams, out warnings);
                         
                         // The PDF is written to the working directory as organization name plus
                         // today's date (e.g. "Acme-20240131.pdf" style), so a second send on the
@@ -540,7 +540,7 @@ namespace CMS
                         string tempFileName = Path.Combine(Environment.CurrentDirectory, string.Format("{0}-{1}.pdf", string.Join("_", (OrganizationName ?? string.Empty).Split(Path.GetInvalidFileNameChars())), DateTime.Today.ToString("yyyyMMdd")));
                         using (FileStream fs = new FileStream(tempFileName, FileMode.Create))
                         {
-                            fs.Write(byteViewer, 0, byteViewer.Length);
+                            fs.Write(pdfBytes, 0, pdfBytes.Length);
                             fs.Close();
                         }
 
@@ -548,7 +548,7 @@ namespace CMS
                         // path.
                         if (File.Exists(tempFileName))
                         {
-                            SendMail(OrganizationName, Area, Zone, GroupIncharge, SeniorSalesExecutive, JuniorSalesExecutive, tempFileName);
+                            SendMail(OrganizationName, District, State, GroupIncharge, SeniorSalesExecutive, JuniorSalesExecutive, tempFileName);
                         }
                     }
 

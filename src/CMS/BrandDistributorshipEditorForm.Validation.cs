@@ -604,16 +604,16 @@ namespace CMS
         private byte[] GetMultipartFormData(Dictionary<string, object> postParameters, string boundary, string newFileName)
         {
             Stream formDataStream = new System.IO.MemoryStream();
-            bool needsCLRF = false;
+            bool needsCRLF = false;
 
             foreach (var param in postParameters)
             {
                 // A CRLF goes before every part except the first, and ends the previous part's
                 // content.
-                if (needsCLRF)
+                if (needsCRLF)
                     formDataStream.Write(encoding.GetBytes("\r\n"), 0, encoding.GetByteCount("\r\n"));
 
-                needsCLRF = true;
+                needsCRLF = true;
 
                 // Only the "file" entry is sent as file content. Its value is read as a local
                 // path, and the server sees newFileName, not the local name.

@@ -124,10 +124,10 @@ namespace CMS
 
             // Only customers that are ticked and not hidden by the name search are sent. With none
             // selected, the joined string is empty.
-            string[] ig = (from r in ugCustomers.Rows where ((bool)r.Cells["Check"].Value) && r.Hidden == false select Convert.ToString(r.Cells["ID"].Value)).ToArray();
+            string[] selectedCustomerIds = (from r in ugCustomers.Rows where ((bool)r.Cells["Check"].Value) && r.Hidden == false select Convert.ToString(r.Cells["ID"].Value)).ToArray();
 
             // The ID list is pipe-separated, for example IDs 12 and 40 become "12|40".
-            string CustomerIds = string.Join("|", ig);
+            string CustomerIds = string.Join("|", selectedCustomerIds);
 
             object[] Params = { Date, CustomerIds };
             bgWorker.RunWorkerAsync(Params);
@@ -214,11 +214,11 @@ namespace CMS
             // Date must have a value. The caller always passes today's date.
             paramList.Add(new ReportParameter("rptParam", string.Format("Date: {0}", Date.Value.ToString("dd/MM/yyyy"))));
 
-            LocalReportSourceAndParams l = new LocalReportSourceAndParams();
-            l.ReportDataSources = new[] { reportDataSource };
-            l.ReportParameters = paramList;
+            LocalReportSourceAndParams sourceAndParams = new LocalReportSourceAndParams();
+            sourceAndParams.ReportDataSources = new[] { reportDataSource };
+            sourceAndParams.ReportParameters = paramList;
 
-            return l;
+            return sourceAndParams;
         }
 
         protected override void Dispose(bool disposing)

@@ -181,9 +181,9 @@ namespace CMS
                 ShowInformation("Information saved successfully.");
 
                 selradex_employee_master approver = EmployeeService.GetById((Int64)uCmbVrifier.Value);
-                string vtoemail = String.Empty;
+                string approverEmail = String.Empty;
                 if (approver != null)
-                    vtoemail = approver.Email;
+                    approverEmail = approver.Email;
 
                 // This is the same query the preview uses. With no rows, the email goes out
                 // without an attachment.
@@ -217,12 +217,12 @@ namespace CMS
 
                     if (File.Exists(AttachmentFile))
                     {
-                        SendMail(uTxtName.Text, Convert.ToDecimal(uTxtProposedCreditLimit.Value).ToString("#0.00"), uTxtSenior.Text, StateName, vtoemail, AttachmentFile);
+                        SendMail(uTxtName.Text, Convert.ToDecimal(uTxtProposedCreditLimit.Value).ToString("#0.00"), uTxtSenior.Text, StateName, approverEmail, AttachmentFile);
                     }
                 }
                 else
                 {
-                    SendMail(uTxtName.Text, Convert.ToDecimal(uTxtProposedCreditLimit.Value).ToString("#0.00"), uTxtSenior.Text, StateName, vtoemail, String.Empty);
+                    SendMail(uTxtName.Text, Convert.ToDecimal(uTxtProposedCreditLimit.Value).ToString("#0.00"), uTxtSenior.Text, StateName, approverEmail, String.Empty);
                 }
 
                 // The list form is refreshed before this form closes, so the new request shows

@@ -40,15 +40,15 @@ namespace CMS
 
         private void CustomerDetailsForm_Load(object sender, EventArgs e)
         {
-            var CustomerDetail = SELRADEX.Services.StateService.GetAllActive();
+            var states = SELRADEX.Services.StateService.GetAllActive();
             // The placeholder always goes at index 0. BindDistributorsByState treats index 0 or
             // lower as no state.
-            CustomerDetail.Insert(0, new SELRADEX.ServerData.selradex_state_master()
+            states.Insert(0, new SELRADEX.ServerData.selradex_state_master()
             {
                 ID = 0,
                 Name = "--Please Select--"
             });
-            uCmbState.DataSource = CustomerDetail;
+            uCmbState.DataSource = states;
             uCmbState.DisplayMember = "Name";
             uCmbState.ValueMember = "ID";
             uCmbState.DataBind();
@@ -165,12 +165,12 @@ namespace CMS
             // The option and the ID are read here on the UI thread and passed in as arguments,
             // because DoWork runs on a worker thread and must not touch controls.
             var ReportOption = Convert.ToString(uOptReportOption.Value);
-            var CustomerId = (long)selectedRow.Cells["ID"].Value;
+            var distributorshipId = (long)selectedRow.Cells["ID"].Value;
             // Disabling Preview keeps RunWorkerAsync from being called again while the worker is
             // busy, which would throw. RunWorkerCompleted enables it again.
             uBtnPreview.Enabled = false;
             pictureBoxLoader.Visible = lblLoaderMsg.Visible = true;
-            object[] myArg = { ReportOption, CustomerId };
+            object[] myArg = { ReportOption, distributorshipId };
             bgWorker.RunWorkerAsync(myArg);
         }
 
@@ -206,9 +206,9 @@ namespace CMS
             }
         }
 
-        protected LocalReportSourceAndParams GetReportObjects(string ReportOption, long CustomerId)
+        protected LocalReportSourceAndParams GetReportObjects(string ReportOption, long distributorshipId)
         {
-            var DistributorInfoResult = CMSReportingService.GetDistributorshipInfo(CustomerId);
+            var DistributorInfoResult = CMSReportingService.GetDistributorshipInfo(distributorshipId);
             // "dsR1" must match the dataset name in the main report definitions.
             ReportDataSource reportDataSource1 = new ReportDataSource("dsR1", DistributorInfoResult);
             IList<ReportParameter> reportParameters = new List<ReportParameter>();

@@ -36,10 +36,10 @@ namespace CMS
                 // The owner must be set to an MDIForm before this dialog is shown, or this cast
                 // throws.
                 MDIForm frm = (MDIForm)this.Owner;
-                TextBoxTool i = (TextBoxTool)frm.mainToolBarManager.Tools["lblLoggedInUser"];
+                TextBoxTool loggedInUserTool = (TextBoxTool)frm.mainToolBarManager.Tools["lblLoggedInUser"];
 
-                i.Tag = user.ID;
-                i.Text = user.Name;
+                loggedInUserTool.Tag = user.ID;
+                loggedInUserTool.Text = user.Name;
                 frm.AccessType = user.AccessType;
                 List<selradex_inventory_master> inventoris = new List<selradex_inventory_master>();
                 // Type 2 takes the first linked employee's inventories with duplicates removed,
@@ -61,7 +61,7 @@ namespace CMS
                 }
                 frm.Inventoris = inventoris;
 
-                i.SharedProps.Enabled = false;
+                loggedInUserTool.SharedProps.Enabled = false;
                 // Only privileges whose menu belongs to a module named exactly like the main
                 // window's caption count, so renaming that caption changes what is matched.
                 var userMenuPrivilege = user.selradex_user_menu_priviledge.Where(r => r.selradex_menu_master.selradex_module_master.ModuleName == frm.Text).ToList();

@@ -647,11 +647,11 @@ namespace CMS
         {
             using (Stream formDataStream = new MemoryStream())
             {
-                bool needsCLRF = false;
+                bool needsCRLF = false;
                 foreach (var param in postParameters)
                 {
-                    if (needsCLRF) formDataStream.Write(encoding.GetBytes("\r\n"), 0, encoding.GetByteCount("\r\n"));
-                    needsCLRF = true;
+                    if (needsCRLF) formDataStream.Write(encoding.GetBytes("\r\n"), 0, encoding.GetByteCount("\r\n"));
+                    needsCRLF = true;
 
                     if (param.Key == "file")
                     {
@@ -699,9 +699,9 @@ namespace CMS
                 string msg = string.Format("<p><h3>{0}</h3><hr/><b>Previous Value: </b>{1}<br/><br/><b>Current Value: </b>{2}<br/><br/><b>Changed By: </b>{3}", c.Field, c.OldValue, c.NewValue, c.ChangedBy);
                 body.Append(msg);
             }
-            bool b = EmailHelper.SendMail(server, port, ssl, user, password, from, to, sub, body.ToString());
+            bool sent = EmailHelper.SendMail(server, port, ssl, user, password, from, to, sub, body.ToString());
             // A mail failure is only reported. The data has already been saved by then.
-            if (!b)
+            if (!sent)
             {
                 ShowError("Email does not send due to some error");
             }

@@ -188,13 +188,13 @@ namespace CMS
                 string Key = Convert.ToString(((Infragistics.Win.Misc.UltraLabel)sender).Tag);
                 CMSFile existExtFile = lCMSFile.FirstOrDefault(r => r.Key == Key);
 
-                string attachmentFileName = ConfigurationService.GetValueByKey("CMS_IMAGE_STORAGE");
+                string imageStorageUrl = ConfigurationService.GetValueByKey("CMS_IMAGE_STORAGE");
 
                 if (existExtFile != null && !string.IsNullOrEmpty(existExtFile.RemoteFileName))
                 {
                     // No separator is added, so the configured storage value must already end with
                     // one.
-                    string url = attachmentFileName + existExtFile.RemoteFileName;
+                    string url = imageStorageUrl + existExtFile.RemoteFileName;
                     WebViewerForm webViewerForm = new WebViewerForm();
                     webViewerForm.Text = this.Text;
                     webViewerForm.Url = url;

@@ -189,11 +189,11 @@ namespace CMS
 
             if (uCmbPostalAddressDistrict.SelectedIndex > 0)
             {
-                var lstDistrict = DistrictService.GetById((long)uCmbPostalAddressDistrict.Value);
+                var district = DistrictService.GetById((long)uCmbPostalAddressDistrict.Value);
 
-                if (lstDistrict != null)
+                if (district != null)
                 {
-                    uCmbPostalAddressState.Value = lstDistrict.StateID.Value;
+                    uCmbPostalAddressState.Value = district.StateID.Value;
                 }
             }
         }
@@ -204,11 +204,11 @@ namespace CMS
 
             if (uCmbPlantAddressDistrict.SelectedIndex > 0)
             {
-                var lstDistrict = DistrictService.GetById((long)uCmbPlantAddressDistrict.Value);
+                var district = DistrictService.GetById((long)uCmbPlantAddressDistrict.Value);
 
-                if (lstDistrict != null)
+                if (district != null)
                 {
-                    uCmbPlantAddressState.Value = lstDistrict.StateID.Value;
+                    uCmbPlantAddressState.Value = district.StateID.Value;
                 }
             }
         }
@@ -839,14 +839,14 @@ namespace CMS
         {
             using (Stream formDataStream = new MemoryStream())
             {
-                bool needsCLRF = false;
+                bool needsCRLF = false;
                 foreach (var param in postParameters)
                 {
                     // No CRLF goes before the first part. Every later part is preceded by one,
                     // which also ends the previous part's content.
-                    if (needsCLRF)
+                    if (needsCRLF)
                         formDataStream.Write(encoding.GetBytes("\r\n"), 0, encoding.GetByteCount("\r\n"));
-                    needsCLRF = true;
+                    needsCRLF = true;
 
                     if (param.Key == "file")
                     {
