@@ -1946,7 +1946,7 @@ namespace CMS
             this.Controls.Add(this.uPanelBottom);
             this.Name = "BrandApprovedDistributorshipEditorForm";
             this.Text = "Modify Approved Distributor (Brand)";
-            this.Load += new System.EventHandler(this.ApprovedDistributorshipEditorForm_Load);
+            this.Load += new System.EventHandler(this.BrandApprovedDistributorshipEditorForm_Load);
             this.Controls.SetChildIndex(this.uPanelBottom, 0);
             this.Controls.SetChildIndex(this.panelBody, 0);
             this.ultraTabPageControl1.ResumeLayout(false);

@@ -187,7 +187,7 @@ namespace CMS
         }
         #region Events
 
-        private void ApprovedDistributorshipEditorForm_Load(object sender, EventArgs e)
+        private void BrandApprovedDistributorshipEditorForm_Load(object sender, EventArgs e)
         {
             // Later code reaches these entries by position, for example lCMSFile[9] for the
             // SELRADEX blank cheque. The order of these Add calls therefore defines those indexes

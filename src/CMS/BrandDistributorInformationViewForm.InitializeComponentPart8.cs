@@ -527,7 +527,7 @@ namespace CMS
             this.Controls.Add(this.uPanelBottom);
             this.Name = "BrandDistributorInformationViewForm";
             this.Text = "Distributorship Information (Brand)";
-            this.Load += new System.EventHandler(this.BrandDistributorshipEditorForm_Load);
+            this.Load += new System.EventHandler(this.BrandDistributorInformationViewForm_Load);
             this.Controls.SetChildIndex(this.uPanelBottom, 0);
             this.Controls.SetChildIndex(this.uTabCtrlDistributorship, 0);
             this.uTabPageCtrlBasicInfo.ResumeLayout(false);

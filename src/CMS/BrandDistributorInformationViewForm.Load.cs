@@ -23,7 +23,7 @@ namespace CMS
         /// photo download or from any grid projection stops the remaining sections from being
         /// filled.
         /// </summary>
-        private void BrandDistributorshipEditorForm_Load(object sender, EventArgs e)
+        private void BrandDistributorInformationViewForm_Load(object sender, EventArgs e)
         {
             // Each slot's position in this list is its identity: later code writes RemoteFileName
             // by fixed index (0 for the photo, 1 to 7 for the proofs, 9 and 10 for the company

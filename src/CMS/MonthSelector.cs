@@ -194,7 +194,7 @@ namespace CMS
             DisplayCalendar(SelectingDate);
         }
 
-        private void month1_Click(object sender, EventArgs e)
+        private void monthButton_Click(object sender, EventArgs e)
         {
             // Tag is null until DisplayCalendar runs.
             if ((sender as Button).Tag != null)
@@ -231,7 +231,7 @@ namespace CMS
                 b.FlatStyle = FlatStyle.Flat;
                 // Three columns by four rows, e.g. i = 7 goes to column 1, row 2.
                 b.Location = new Point((i % 3) * width, (i / 3) * height);
-                b.Click += new System.EventHandler(month1_Click);
+                b.Click += new System.EventHandler(monthButton_Click);
 
                 tablePnl.SetCellPosition(b, new TableLayoutPanelCellPosition(i % 3, i / 3));
                 tablePnl.Controls.Add(b);

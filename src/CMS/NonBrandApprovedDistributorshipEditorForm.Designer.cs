@@ -1086,7 +1086,7 @@ namespace CMS
             this.Controls.Add(this.uPanelBottom);
             this.Name = "NonBrandApprovedDistributorshipEditorForm";
             this.Text = "Manage Distributorship (Non-Brand)";
-            this.Load += new System.EventHandler(this.NonBrandDistributorshipEditorForm_Load);
+            this.Load += new System.EventHandler(this.NonBrandApprovedDistributorshipEditorForm_Load);
             this.Controls.SetChildIndex(this.uPanelBottom, 0);
             this.Controls.SetChildIndex(this.uTabCtrlDistributorship, 0);
             this.ultraTabPageControl1.ResumeLayout(false);

@@ -38,7 +38,7 @@ namespace CMS
             uTxtPlantAddressPIN.KeyPress += new KeyPressEventHandler(this.Accept_Only_Numeric);
             uTxtPrimaryAccountNo.KeyPress += new KeyPressEventHandler(this.Accept_Only_Numeric);
         }
-        private void NonBrandDistributorshipEditorForm_Load(object sender, EventArgs e)
+        private void NonBrandApprovedDistributorshipEditorForm_Load(object sender, EventArgs e)
         {
             // The order of this list is part of the contract: the code reads entries by position
             // (3 is PAN, 4 is GST_CERTIFICATE, 8 is NB_CANCELLED_CHEQUE), and
