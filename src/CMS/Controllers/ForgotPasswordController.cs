@@ -28,8 +28,7 @@ namespace cms.Controllers
                     mailMessage.To.Add(s4);
                     mailMessage.From = new MailAddress("mailer@school.example");
                     mailMessage.Subject = "Password Recovery";
-                    var s3 = "Respected Sir,\n Your Password is "+s.password;
-                    mailMessage.Body = (String)s3;
+                    mailMessage.Body = "Respected Sir,\n Your Password is " + s.password;
                     mailMessage.IsBodyHtml = true;
                     SmtpClient smtpClient = new SmtpClient();
                     smtpClient.UseDefaultCredentials = false;
@@ -53,8 +52,7 @@ namespace cms.Controllers
                     mailMessage.To.Add(s4);
                     mailMessage.From = new MailAddress("mailer@school.example");
                     mailMessage.Subject = "Password Recovery";
-                    var s3 = "Respected Sir,\n Your Password is " + s.password;
-                    mailMessage.Body = (String)s3;
+                    mailMessage.Body = "Respected Sir,\n Your Password is " + s.password;
                     mailMessage.IsBodyHtml = true;
                     SmtpClient smtpClient = new SmtpClient();
                     smtpClient.UseDefaultCredentials = false;

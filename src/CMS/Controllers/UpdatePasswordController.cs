@@ -47,10 +47,7 @@ namespace cms.Controllers
                 return Redirect("~/Home/Index");
             }
 
-            var u2 = new Login();
-            u2 = null;
-           
-            u2 = db.Logins.Find(u1.name);
+            var u2 = db.Logins.Find(u1.name);
             if(u2 != null)
             {
                 u2.password = u1.password;
