@@ -36,22 +36,22 @@ namespace cms.Controllers
             {
                 return Redirect("~/Home/Index");
             }
-            u2.datee = Convert.ToString(m["datee"]);
+            u2.datee = m["datee"];
             if (u2.datee == "mm/dd/yyyy")
             {
                 System.Web.HttpContext.Current.Session["date"] = "date";
                 return Redirect(Url.Content("~/MarkAttendance/Index") + "?name=" + Url.Encode(m["subject"]) + "&password=" + Url.Encode(m["claass"]));
             }
-            u2.subject = Convert.ToString(m["subject"]);
-            u2.ids = Convert.ToString(m["ids"]);
-            u2.claass = Convert.ToString(m["claass"]);
+            u2.subject = m["subject"];
+            u2.ids = m["ids"];
+            u2.claass = m["claass"];
             int check = (int)(System.Web.HttpContext.Current.Session["index"]);
             int f = 0;
             int s1 = 0;
             for (int i = 0; i < check; i++)
             {
-                u2.ids = Convert.ToString(m["Student[" + i + "].Id"]);
-                u2.attendancee = Convert.ToString(m["Student[" + i + "].Attendance"]);
+                u2.ids = m["Student[" + i + "].Id"];
+                u2.attendancee = m["Student[" + i + "].Attendance"];
                 if (u2.attendancee == "on")
                 {
                     u2.attendancee = "P";
