@@ -242,8 +242,7 @@ namespace CMS.Controllers
             {
                 return RedirectToAction("Index", "Home");
             }     
-            List<StudentMarks> s = new List<StudentMarks>();
-            s = teacherDB.GetSessionalMarks(sessionalId);
+            List<StudentMarks> s = teacherDB.GetSessionalMarks(sessionalId);
             ViewBag.Sessional = teacherDB.GetSessional(sessionalId);
 
             return View(s);
@@ -254,8 +253,7 @@ namespace CMS.Controllers
             {
                 return RedirectToAction("Index", "Home");
             }
-            List<StudentMarks> s = new List<StudentMarks>();
-            s = teacherDB.GetSessionalMarks(sessionalId);
+            List<StudentMarks> s = teacherDB.GetSessionalMarks(sessionalId);
             List<Mark> l = new List<Mark>();
             foreach (StudentMarks item in s)
             {
