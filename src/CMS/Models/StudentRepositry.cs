@@ -61,18 +61,18 @@ namespace CMS.Models
 
         public List<Attendance> GetAttendance(int sId,int courseId)
         {
-            List<Attendance> p = new List<Attendance>();
-            foreach (Attendance count in db.Attendances)
+            List<Attendance> attendances = new List<Attendance>();
+            foreach (Attendance attendance in db.Attendances)
             {
-                if (count.StudentId == sId && count.CourseId == courseId)
+                if (attendance.StudentId == sId && attendance.CourseId == courseId)
                 {
-                    p.Add(count);
+                    attendances.Add(attendance);
                 }
             }
 
-            p = p.OrderBy(Attendance => Attendance.Date).ToList();
+            attendances = attendances.OrderBy(a => a.Date).ToList();
            
-            return p;
+            return attendances;
         }
         public Course GetCourse(int cid)
         {
