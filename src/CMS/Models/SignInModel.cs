@@ -18,8 +18,7 @@ namespace CMS.Models
             {
                 tbluser u = context.tblusers.Single(x => x.email == email);
                 id = u.id;
-                string userpassword = u.password;
-                if (userpassword == password)
+                if (u.password == password)
                 {
                     signin = true;
                     message = "login successfull";
