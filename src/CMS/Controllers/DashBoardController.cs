@@ -909,7 +909,7 @@ namespace CMS.Controllers
             ae.setConference_id(conf_id);
             ae.title = (collection["title"]);
             ae.discription = (collection["discription"]);
-            ae.ed_phd();
+            ae.ed_extraEvent();
             return RedirectToAction("Extra_Events", "DashBoard", new { id = conf_id });
         }
 

@@ -2,7 +2,7 @@ using System.Linq;
 
 namespace CMS.Models
 {
-    // Loads an extra event submission for editing; ed_phd saves its title and description.
+    // Loads an extra event submission for editing; ed_extraEvent saves its title and description.
     public class edit_ExtraEvent
     {
         public static int conference_id;
@@ -28,7 +28,7 @@ namespace CMS.Models
             conference_id = i;
         }
 
-        public void ed_phd()
+        public void ed_extraEvent()
         {
             context.update_extraEvent(extra_id, title, discription);
         }
