@@ -171,7 +171,7 @@ namespace CMS.Core
             var container = objectContext.MetadataWorkspace.GetEntityContainer(
                     objectContext.DefaultContainerName, DataSpace.CSpace);
             var set = container.BaseEntitySets.FirstOrDefault(es =>
-                ((System.Data.Entity.Core.Metadata.Edm.EdmType)es.ElementType).Name == Set.ElementType.Name);
+                es.ElementType.Name == Set.ElementType.Name);
             // Only the first key member is used, so a composite key is looked up by its first part
             // alone.
             string KeyPropertyName = set.ElementType.KeyMembers
@@ -267,7 +267,7 @@ namespace CMS.Core
             var container = objectContext.MetadataWorkspace.GetEntityContainer(
                     objectContext.DefaultContainerName, DataSpace.CSpace);
             var set = container.BaseEntitySets.FirstOrDefault(es =>
-                ((System.Data.Entity.Core.Metadata.Edm.EdmType)es.ElementType).Name == typeof(T).Name);
+                es.ElementType.Name == typeof(T).Name);
             string KeyPropertyName = set.ElementType.KeyMembers
                                       .Select(k => k.Name)
                                       .ToArray().First();
@@ -333,7 +333,7 @@ namespace CMS.Core
             var container = objectContext.MetadataWorkspace.GetEntityContainer(
                     objectContext.DefaultContainerName, DataSpace.CSpace);
             var set = container.BaseEntitySets.FirstOrDefault(es =>
-                ((System.Data.Entity.Core.Metadata.Edm.EdmType)es.ElementType).Name == Set.ElementType.Name);
+                es.ElementType.Name == Set.ElementType.Name);
             string KeyPropertyName = set.ElementType.KeyMembers
                                       .Select(k => k.Name)
                                       .ToArray().First();
@@ -381,7 +381,7 @@ namespace CMS.Core
             var container = objectContext.MetadataWorkspace.GetEntityContainer(
                     objectContext.DefaultContainerName, DataSpace.CSpace);
             var set = container.BaseEntitySets.FirstOrDefault(es =>
-                ((System.Data.Entity.Core.Metadata.Edm.EdmType)es.ElementType).Name == Set.ElementType.Name);
+                es.ElementType.Name == Set.ElementType.Name);
             string KeyPropertyName = set.ElementType.KeyMembers
                                       .Select(k => k.Name)
                                       .ToArray().First();
@@ -420,7 +420,7 @@ namespace CMS.Core
             var container = objectContext.MetadataWorkspace.GetEntityContainer(
                     objectContext.DefaultContainerName, DataSpace.CSpace);
             var set = container.EntitySets.First(s =>
-                ((System.Data.Entity.Core.Metadata.Edm.EdmType)s.ElementType).Name == tablename);
+                s.ElementType.Name == tablename);
             var navProperty = set.ElementType.NavigationProperties.FirstOrDefault(np => np.Name == navprop);
             string foreignKeyName = string.Empty;
             if (navProperty != null)
@@ -444,7 +444,7 @@ namespace CMS.Core
             var container = objectContext.MetadataWorkspace.GetEntityContainer(
                     objectContext.DefaultContainerName, DataSpace.CSpace);
             var set = container.EntitySets.First(s =>
-                ((System.Data.Entity.Core.Metadata.Edm.EdmType)s.ElementType).Name == tablename);
+                s.ElementType.Name == tablename);
             var navProperty = set.ElementType.NavigationProperties.FirstOrDefault(np => np.Name == navprop);
             string primKeyName = string.Empty;
             if (navProperty != null)
@@ -475,9 +475,9 @@ namespace CMS.Core
             // GetObjectType maps a proxy type to its entity type, so proxies resolve to their own
             // set.
             var set = container.EntitySets.First(s =>
-                ((System.Data.Entity.Core.Metadata.Edm.EdmType)s.ElementType).Name ==
+                s.ElementType.Name ==
                 ObjectContext.GetObjectType(ent.GetType()).Name);
-            string KeyPropertyName = ((EntityTypeBase)set.ElementType).KeyProperties
+            string KeyPropertyName = set.ElementType.KeyProperties
                                       .Select(k => k.Name)
                                       .ToArray().First();
             #endregion Initial Setting
@@ -857,7 +857,7 @@ namespace CMS.Core
                                     joint.FitupReportID = report.ReportID;
                                     // The in-memory joint changes before the commit; the catch
                                     // block puts it back from the store if a later step fails.
-                                    joint.Fitup = (Report)report;
+                                    joint.Fitup = report;
                                     joint.OnPropertyChanged("Fitup");
                                 }
                                 else throw exception;
@@ -896,7 +896,7 @@ namespace CMS.Core
                                 if (excute > default(int))
                                 {
                                     joint.WeldReportID = report.ReportID;
-                                    joint.Weld = (Report)report;
+                                    joint.Weld = report;
                                     joint.OnPropertyChanged("Weld");
                                 }
                                 else throw exception;
@@ -908,7 +908,7 @@ namespace CMS.Core
                                 int xx = Database.ExecuteSqlCommand("update WeldingRepair set WeldReportID=@ReportId where NDTRejID=@NDTID", ReportIDParam, NDTID);
                                 if (xx > default(int))
                                 {
-                                    joint.FrontRepair.WeldingRepair.Weld = (Report)report;
+                                    joint.FrontRepair.WeldingRepair.Weld = report;
                                     joint.FrontRepair.WeldingRepair.OnPropertyChanged("Weld");
                                 }
                                 // else Report has not related fitupcutout repair
@@ -923,7 +923,7 @@ namespace CMS.Core
                                 if (excute > default(int))
                                 {
                                     joint.FitupReportID = report.ReportID;
-                                    joint.Fitup = (Report)report;
+                                    joint.Fitup = report;
                                     joint.OnPropertyChanged("Fitup");
                                 }
                                 else throw exception;
@@ -938,7 +938,7 @@ namespace CMS.Core
                                 if (excute > default(int))
                                 {
                                     joint.WeldReportID = report.ReportID;
-                                    joint.Weld = (Report)report;
+                                    joint.Weld = report;
                                     joint.OnPropertyChanged("Weld");
                                 }
                                 else throw exception;
@@ -953,7 +953,7 @@ namespace CMS.Core
                                 if (excute > default(int))
                                 {
                                     joint.FrontID = report.ReportID;
-                                    joint.Front = (Report)report;
+                                    joint.Front = report;
                                     joint.OnPropertyChanged("Front");
                                 }
                                 else throw exception;
@@ -1001,7 +1001,7 @@ namespace CMS.Core
                                     int PNNdtResult = Database.ExecuteSqlCommand("update NDTPWHT set ReportID=@ReportId where NDTID=@NDTID", ReportIDParam, NDTID);
                                     if (PNNdtResult > default(int))
                                     {
-                                        Firstndt.First().Report = (Report)report;
+                                        Firstndt.First().Report = report;
                                         Firstndt.First().ReportID = report.ReportID;
                                         Firstndt.First().OnPropertyChanged("Report");
                                     }

@@ -99,7 +99,7 @@ namespace CMS.Core {
         /// </summary>
         public override string ToString() {
             if(this.BaseDocument != null) {
-                if((object)RevSufix != null && RevSufix != string.Empty) {
+                if(RevSufix != null && RevSufix != string.Empty) {
                     return $"{this.BaseDocument.DocNo}-{Rev.ToString()}_{RevSufix}";
                 }
                 else {

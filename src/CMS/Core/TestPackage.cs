@@ -51,7 +51,7 @@ namespace CMS.Core
                 // Joints whose cut-out has no accepted re-fit-up count as remaining even if
                 // deleted or punched, because the first half skips those filters. Union with
                 // Distinct keeps a joint that matches both halves from being counted twice.
-                IEnumerable<JointHistory> jhs = JointHistories.Cast<JointHistory>().Where(jh => jh.NDTPWHTs.Any(m => m.Result != null && m.Result.Name == "CutOut" && (!(m.WeldingRepair != null && m.WeldingRepair.FitupResult != null) || m.WeldingRepair.FitupResult.Name != "Accept"))).Union(JointHistories.Cast<JointHistory>().Where(jhori => (jhori.SupportID == null || jhori.Support.PunchB != true) && (jhori.DeleteRemark == null || jhori.DeleteRemark == string.Empty) && (jhori.FitupResult == null || jhori.FitupResult.Name != "Accept"))).Distinct().ToList();
+                IEnumerable<JointHistory> jhs = JointHistories.Where(jh => jh.NDTPWHTs.Any(m => m.Result != null && m.Result.Name == "CutOut" && (!(m.WeldingRepair != null && m.WeldingRepair.FitupResult != null) || m.WeldingRepair.FitupResult.Name != "Accept"))).Union(JointHistories.Where(jhori => (jhori.SupportID == null || jhori.Support.PunchB != true) && (jhori.DeleteRemark == null || jhori.DeleteRemark == string.Empty) && (jhori.FitupResult == null || jhori.FitupResult.Name != "Accept"))).Distinct().ToList();
                 return jhs;
             }
         }
@@ -61,7 +61,7 @@ namespace CMS.Core
                 // A cut-out or repair without an accepted re-weld puts the joint back among welds
                 // to do, whatever its original weld result. Distinct removes joints that match
                 // both halves.
-                IEnumerable<JointHistory> jhs = JointHistories.Cast<JointHistory>().Where(jh => jh.NDTPWHTs.Any(m => (m.Result != null && (m.Result.Name == "CutOut" || m.Result.Name == "Repair")) && (!(m.WeldingRepair != null && m.WeldingRepair.WeldResult != null) || m.WeldingRepair.WeldResult.Name != "Accept"))).Union(JointHistories.Cast<JointHistory>().Where(jhori => (jhori.SupportID == null || jhori.Support.PunchB != true) && (jhori.DeleteRemark == null || jhori.DeleteRemark == string.Empty) && (jhori.WeldResult == null || jhori.WeldResult.Name != "Accept"))).Distinct().ToList();
+                IEnumerable<JointHistory> jhs = JointHistories.Where(jh => jh.NDTPWHTs.Any(m => (m.Result != null && (m.Result.Name == "CutOut" || m.Result.Name == "Repair")) && (!(m.WeldingRepair != null && m.WeldingRepair.WeldResult != null) || m.WeldingRepair.WeldResult.Name != "Accept"))).Union(JointHistories.Where(jhori => (jhori.SupportID == null || jhori.Support.PunchB != true) && (jhori.DeleteRemark == null || jhori.DeleteRemark == string.Empty) && (jhori.WeldResult == null || jhori.WeldResult.Name != "Accept"))).Distinct().ToList();
                 return jhs;
             }
         }
@@ -70,11 +70,11 @@ namespace CMS.Core
         /// no result yet also counts. Unlike fit-up and weld, joints on punched supports are not
         /// excluded here.
         /// </summary>
-        public IEnumerable<JointHistory> RTRemain => JointHistories.Cast<JointHistory>().Where(jh => jh.NDTPWHTs.Any(m => m.Request.ReportType.Name.StartsWith("RT") && (m.Result == null || m.Result.Name != "Accept")) && (jh.DeleteRemark == null || jh.DeleteRemark == string.Empty));
-        public IEnumerable<JointHistory> PTRemain => JointHistories.Cast<JointHistory>().Where(jh => jh.NDTPWHTs.Any(m => m.Request.ReportType.Name.StartsWith("PT") && (m.Result == null || m.Result.Name != "Accept")) && (jh.DeleteRemark == null || jh.DeleteRemark == string.Empty));
-        public IEnumerable<JointHistory> UTRemain => JointHistories.Cast<JointHistory>().Where(jh => jh.NDTPWHTs.Any(m => m.Request.ReportType.Name.StartsWith("UT") && (m.Result == null || m.Result.Name != "Accept")) && (jh.DeleteRemark == null || jh.DeleteRemark == string.Empty));
-        public IEnumerable<JointHistory> MTRemain => JointHistories.Cast<JointHistory>().Where(jh => jh.NDTPWHTs.Any(m => m.Request.ReportType.Name.StartsWith("MT") && (m.Result == null || m.Result.Name != "Accept")) && (jh.DeleteRemark == null || jh.DeleteRemark == string.Empty));
-        public IEnumerable<JointHistory> PWHTRemain => JointHistories.Cast<JointHistory>().Where(jh => jh.NDTPWHTs.Any(m => m.Request.ReportType.Name.StartsWith("PWHT") && (m.Result == null || m.Result.Name != "Accept")) && (jh.DeleteRemark == null || jh.DeleteRemark == string.Empty));
+        public IEnumerable<JointHistory> RTRemain => JointHistories.Where(jh => jh.NDTPWHTs.Any(m => m.Request.ReportType.Name.StartsWith("RT") && (m.Result == null || m.Result.Name != "Accept")) && (jh.DeleteRemark == null || jh.DeleteRemark == string.Empty));
+        public IEnumerable<JointHistory> PTRemain => JointHistories.Where(jh => jh.NDTPWHTs.Any(m => m.Request.ReportType.Name.StartsWith("PT") && (m.Result == null || m.Result.Name != "Accept")) && (jh.DeleteRemark == null || jh.DeleteRemark == string.Empty));
+        public IEnumerable<JointHistory> UTRemain => JointHistories.Where(jh => jh.NDTPWHTs.Any(m => m.Request.ReportType.Name.StartsWith("UT") && (m.Result == null || m.Result.Name != "Accept")) && (jh.DeleteRemark == null || jh.DeleteRemark == string.Empty));
+        public IEnumerable<JointHistory> MTRemain => JointHistories.Where(jh => jh.NDTPWHTs.Any(m => m.Request.ReportType.Name.StartsWith("MT") && (m.Result == null || m.Result.Name != "Accept")) && (jh.DeleteRemark == null || jh.DeleteRemark == string.Empty));
+        public IEnumerable<JointHistory> PWHTRemain => JointHistories.Where(jh => jh.NDTPWHTs.Any(m => m.Request.ReportType.Name.StartsWith("PWHT") && (m.Result == null || m.Result.Name != "Accept")) && (jh.DeleteRemark == null || jh.DeleteRemark == string.Empty));
         public int FitupRemainCount => FitupRemain.Count();
         public int WeldRemainCount => WeldRemain.Count();
         public int RTRemainCount => RTRemain.Count();

@@ -102,7 +102,7 @@ namespace CMS.Views.Piping {
             (JointDetailPanel.Children[0] as WrapPanel).DataContext = joint;
 
             // گرفتن تمام پروپرتی
-            foreach (EdmMember member in (entitySet.ElementType as StructuralType).Members)
+            foreach (EdmMember member in entitySet.ElementType.Members)
             {
                 // Raises PropertyChanged for every mapped member so the panel's bindings pick up
                 // the values that Reload just read.
@@ -289,7 +289,7 @@ namespace CMS.Views.Piping {
             (RepairPanel.Children[0] as WrapPanel).DataContext = rep;
 
             // گرفتن تمام پروپرتی
-            foreach (EdmMember member in (entitySet.ElementType as StructuralType).Members)
+            foreach (EdmMember member in entitySet.ElementType.Members)
             {
                 rep.OnPropertyChanged(member.Name);
             }
