@@ -769,8 +769,7 @@ namespace CMS.Core
         {
             foreach (var property in ObjectType.GetProperties())
             {
-                var keyAttribute = property.GetCustomAttributes(typeof(KeyAttribute), false).Any();
-                if (keyAttribute)
+                if (property.GetCustomAttributes(typeof(KeyAttribute), false).Any())
                     return property;
             }
 

@@ -42,9 +42,7 @@ namespace CMS.Core
         {
             get
             {
-                bool us = false;
-                us = _crypto.VerifyData(this);
-                return us;
+                return _crypto.VerifyData(this);
             }
         }
 

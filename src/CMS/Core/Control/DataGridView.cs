@@ -744,10 +744,9 @@ namespace CMS.Core.Control
                     {
 
                         string paramName = '@' + cell.CollumnName;
-                        string paramValue = cell.CollumnName;
 
                         this.UpdateParameters.Add(new SqlParameter(paramName, cell.NewData ?? DBNull.Value));
-                        this.UpdateQurey += paramValue + "=" + paramName + ",";
+                        this.UpdateQurey += cell.CollumnName + "=" + paramName + ",";
                     }
                     else
                     {
