@@ -866,8 +866,8 @@ namespace CMS.Core
                                 var NDTID = new SqlParameter("@NDTID", joint.FrontRepair.NDTID);
                                 // Parameters are matched by name, so their order in the call does
                                 // not matter.
-                                int xx = Database.ExecuteSqlCommand("insert into WeldingRepair(NDTRejID,FitupReportID) values(@NDTID,@ReportId)", ReportIDParam, NDTID);
-                                if (xx > default(int))
+                                int rowsAffected = Database.ExecuteSqlCommand("insert into WeldingRepair(NDTRejID,FitupReportID) values(@NDTID,@ReportId)", ReportIDParam, NDTID);
+                                if (rowsAffected > default(int))
                                 {
                                     // Loads the new WeldingRepair row into the context.
                                     WeldingRepairs.Load();
@@ -882,8 +882,8 @@ namespace CMS.Core
                                 var NDTID = new SqlParameter("@NDTID", joint.FrontRepair.NDTID);
                                 // The same report is recorded as both the fit-up and the weld of
                                 // the repair.
-                                int xx = Database.ExecuteSqlCommand("insert into WeldingRepair(NDTRejID,FitupReportID,WeldReportID) values(@NDTID,@ReportId,@ReportId)", ReportIDParam, NDTID);
-                                if (xx > default(int)) WeldingRepairs.Load();
+                                int rowsAffected = Database.ExecuteSqlCommand("insert into WeldingRepair(NDTRejID,FitupReportID,WeldReportID) values(@NDTID,@ReportId,@ReportId)", ReportIDParam, NDTID);
+                                if (rowsAffected > default(int)) WeldingRepairs.Load();
                             }
                             else throw ReportJointAsync(joint, report);
                             break;
@@ -904,8 +904,8 @@ namespace CMS.Core
                             {
                                 // Needs FrontRepair and its WeldingRepair already loaded.
                                 var NDTID = new SqlParameter("@NDTID", joint.FrontRepair.NDTID);
-                                int xx = Database.ExecuteSqlCommand("update WeldingRepair set WeldReportID=@ReportId where NDTRejID=@NDTID", ReportIDParam, NDTID);
-                                if (xx > default(int))
+                                int rowsAffected = Database.ExecuteSqlCommand("update WeldingRepair set WeldReportID=@ReportId where NDTRejID=@NDTID", ReportIDParam, NDTID);
+                                if (rowsAffected > default(int))
                                 {
                                     joint.FrontRepair.WeldingRepair.Weld = report;
                                     joint.FrontRepair.WeldingRepair.OnPropertyChanged("Weld");
@@ -967,8 +967,8 @@ namespace CMS.Core
                                 // exists. Otherwise the exception below is thrown.
                                 if (newResult == "Acc" && !joint.NDTPWHTs.Where(M => M.Request.ReportType == report.ReportType && M.Result == null).Any())
                                 {
-                                    int xx = Database.ExecuteSqlCommand("insert into NDTPWHT(JointID,RequestID) values(@JointId,@ReportId)", JointIDParam, ReportIDParam);
-                                    if (xx > default(int))
+                                    int rowsAffected = Database.ExecuteSqlCommand("insert into NDTPWHT(JointID,RequestID) values(@JointId,@ReportId)", JointIDParam, ReportIDParam);
+                                    if (rowsAffected > default(int))
                                     {
                                         NDTPWHTs.Load();
                                     }
@@ -977,14 +977,14 @@ namespace CMS.Core
                             }
                             else if (report.ReportType.Name.EndsWith("Report"))
                             {
-                                bool breakshwich = false;
+                                bool userDeclined = false;
                                 if (joint.Weld != null && joint.Weld.ReportDate > report.ReportDate)
                                 {
-                                    RadWindow.Confirm("Weld date is after of NDT.do you add this?", (s, e) => { if (!e.DialogResult.GetValueOrDefault()) { breakshwich = true; } });
+                                    RadWindow.Confirm("Weld date is after of NDT.do you add this?", (s, e) => { if (!e.DialogResult.GetValueOrDefault()) { userDeclined = true; } });
                                 }
                                 // When the user declines, leaving the switch still reaches the
                                 // commit, with nothing written.
-                                if (breakshwich) { break; }
+                                if (userDeclined) { break; }
                                 IEnumerable<NDTPWHT> Firstndt = new List<NDTPWHT>();
                                 // Request and report types are paired by name stem. "Request" is 7
                                 // characters and "Report" is 6, so a request type "RTRequest" and

@@ -816,18 +816,18 @@ namespace CMS.Core.Control
                 expressionEditor.Item = (System.Activator.CreateInstance(objtype));
 
 
-                Style test = new Style(typeof(RadConfirm));
+                Style confirmStyle = new Style(typeof(RadConfirm));
 
 
-                test.Setters.Add(new Setter(FrameworkElement.WidthProperty, (double)600));
-                test.Setters.Add(new Setter(FrameworkElement.MaxHeightProperty, (double)600));
+                confirmStyle.Setters.Add(new Setter(FrameworkElement.WidthProperty, (double)600));
+                confirmStyle.Setters.Add(new Setter(FrameworkElement.MaxHeightProperty, (double)600));
 
                 Telerik.Windows.Controls.DialogParameters dialogParameters = new Telerik.Windows.Controls.DialogParameters()
                 {
 
 
                     Content = expressionEditor,
-                    ContentStyle = test,
+                    ContentStyle = confirmStyle,
                     Closed = delegate (object sender, Telerik.Windows.Controls.WindowClosedEventArgs closedArgs)
                     {
                         if (closedArgs.DialogResult == true)

@@ -189,19 +189,19 @@ namespace CMS.Views.Material
 
         private void AddMatInReportBtn_Click(object sender, RoutedEventArgs e)
         {
-            CMS.Core.Report x = (this.DataContext as ViewModel).AddNewReportDialog(null, null);
+            CMS.Core.Report newReport = (this.DataContext as ViewModel).AddNewReportDialog(null, null);
 
             // A null report leaves the current selection as it is.
-            if (x != null)
-                MatInReportBox.SelectedItem = x;
+            if (newReport != null)
+                MatInReportBox.SelectedItem = newReport;
         }
 
         private void AddMatOutReportBtn_Click(object sender, RoutedEventArgs e)
         {
-            CMS.Core.Report x = (this.DataContext as ViewModel).AddNewReportDialog(null, null);
+            CMS.Core.Report newReport = (this.DataContext as ViewModel).AddNewReportDialog(null, null);
 
-            if (x != null)
-                MatOutReportBox.SelectedItem = x;
+            if (newReport != null)
+                MatOutReportBox.SelectedItem = newReport;
         }
     }
 }

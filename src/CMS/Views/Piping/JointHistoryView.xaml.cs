@@ -362,19 +362,19 @@ namespace CMS.Views.Piping {
                         // null.
                         foreach (var item in typeof(WeldingRepair).GetProperties())
                         {
-                            var res = !CMSDBEntities.simpleTypes.Contains(item.PropertyType);
-                            if (res & item.GetValue(rep) != item.GetValue(firstrp))
+                            var isNavigation = !CMSDBEntities.simpleTypes.Contains(item.PropertyType);
+                            if (isNavigation & item.GetValue(rep) != item.GetValue(firstrp))
                             {
-                                string str = JointGrid.InstantRowSaver.GetPrimKeyForNavProp("WeldingRepair", item.Name);
-                                string strt = JointGrid.InstantRowSaver.GetforeignKeyForNavProp("WeldingRepair", item.Name);
+                                string primKeyName = JointGrid.InstantRowSaver.GetPrimKeyForNavProp("WeldingRepair", item.Name);
+                                string foreignKeyName = JointGrid.InstantRowSaver.GetforeignKeyForNavProp("WeldingRepair", item.Name);
                                 if (item.GetValue(rep) != null)
                                 {
-                                    JointGrid.InstantRowSaver.Entry(rep).Member(strt).CurrentValue = item.GetValue(rep).GetType().GetProperty(str).GetValue(item.GetValue(rep));
+                                    JointGrid.InstantRowSaver.Entry(rep).Member(foreignKeyName).CurrentValue = item.GetValue(rep).GetType().GetProperty(primKeyName).GetValue(item.GetValue(rep));
 
                                 }
                                 else
                                 {
-                                    JointGrid.InstantRowSaver.Entry(rep).Member(strt).CurrentValue = null;
+                                    JointGrid.InstantRowSaver.Entry(rep).Member(foreignKeyName).CurrentValue = null;
 
                                 }
                             }
@@ -667,10 +667,10 @@ namespace CMS.Views.Piping {
 
         private void AddReportBtn_Click(object sender, RoutedEventArgs e)
         {
-            Report rppr = (this.DataContext as ViewModel).AddNewReportDialog();
-            if(rppr != null)
+            Report newReport = (this.DataContext as ViewModel).AddNewReportDialog();
+            if(newReport != null)
             {
-                ReportCombo.SelectedItem = rppr;
+                ReportCombo.SelectedItem = newReport;
             }
         }
 
