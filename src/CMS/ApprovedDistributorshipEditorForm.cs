@@ -414,15 +414,15 @@ namespace CMS
         {
             using (Stream formDataStream = new MemoryStream())
             {
-                bool needsCLRF = false;
+                bool needsCRLF = false;
                 foreach (var param in postParameters)
                 {
                     // Every part after the first is preceded by CRLF, which ends the previous
                     // part's body. The footer starts with CRLF for the same reason.
-                    if (needsCLRF)
+                    if (needsCRLF)
                         formDataStream.Write(encoding.GetBytes("\r\n"), 0, encoding.GetByteCount("\r\n"));
 
-                    needsCLRF = true;
+                    needsCRLF = true;
                     if (param.Key == "file")
                     {
                         // The file name sent to the server is the CMSFile key plus the local

@@ -365,15 +365,15 @@ namespace CMS
         {
             using (Stream formDataStream = new System.IO.MemoryStream())
             {
-                bool needsCLRF = false;
+                bool needsCRLF = false;
                 foreach (var param in postParameters)
                 {
                     // The CRLF goes before every part except the first. The part text itself does
                     // not end with one.
-                    if (needsCLRF)
+                    if (needsCRLF)
                         formDataStream.Write(encoding.GetBytes("\r\n"), 0, encoding.GetByteCount("\r\n"));
 
-                    needsCLRF = true;
+                    needsCRLF = true;
 
                     if (param.Key == "file")
                     {
