@@ -22,6 +22,7 @@ namespace WebA.Tests
             var browser = site.NewBrowser();
             Assert.Equal("/Home/Index", browser.Post("Home/Index1", "name", "admin", "password", "wrong").Location);
             Assert.Contains("Wrong user name or password", browser.Get("Home/Index").Text);
+            Assert.Equal("/Home/Index", browser.Get("MarkAttendance/Index").Location);
             Assert.Equal("/Admin/Admin", browser.Post("Home/Index1", "name", "admin", "password", "admin").Location);
             Assert.Contains("Sign up a student", browser.Get("Admin/Admin").Text);
         }

@@ -14,12 +14,12 @@ namespace cms.Controllers
         [HttpPost]
         public ActionResult Index1(Login u1)
         {
-            System.Web.HttpContext.Current.Session["id"] = u1.name;
             var s = db.Logins.Find(u1.name);
             if (s != null)
             {
                 if (u1.password == s.password)
                 {
+                    System.Web.HttpContext.Current.Session["id"] = u1.name;
                     if (s.status == "admin     ")
                     {
                         System.Web.HttpContext.Current.Session["status"] = s.status;
