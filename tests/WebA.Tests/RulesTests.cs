@@ -48,7 +48,7 @@ namespace WebA.Tests
             string teacher = site.NewId("t"), student = site.NewId("s");
             site.Enrol(teacher, "Name" + teacher, student, "Music", "BS10");
             var asStudent = site.LogIn(student, site.Password(student));
-            foreach (string path in new[] { "Admin/Admin", "Teacher/Teacher", "StudentSignUp/Index", "UpdatePassword/Index", "a/a", "UpdateMarks/Index" })
+            foreach (string path in new[] { "Admin/Admin", "Teacher/Teacher", "StudentSignUp/Index", "UpdatePassword/Index", "Show/Show", "a/a", "UpdateMarks/Index" })
                 Assert.Equal("/Home/Index", asStudent.Get(path).Location);
             var asTeacher = site.LogIn(teacher, site.Password(teacher));
             foreach (string path in new[] { "Admin/Admin", "Student/Student", "Search/Index", "ViewResult/Index", "ViewNotice/Index" })

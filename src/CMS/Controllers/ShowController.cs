@@ -18,6 +18,11 @@ namespace cms.Controllers
             {
                 return Redirect("~/Home/Index");
             }
+            string chk2 = (string)Session["status"];
+            if (chk2 != "admin     ")
+            {
+                return Redirect("~/Home/Index");
+            }
             return View(db.Logins.ToList());
         }
     }
