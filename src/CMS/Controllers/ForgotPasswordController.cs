@@ -1,5 +1,6 @@
 using cms.Models;
 using System;
+using System.Configuration;
 using System.Net;
 using System.Net.Mail;
 using System.Web;
@@ -32,7 +33,7 @@ namespace cms.Controllers
                     mailMessage.IsBodyHtml = true;
                     SmtpClient smtpClient = new SmtpClient();
                     smtpClient.UseDefaultCredentials = false;
-                    smtpClient.Credentials = new NetworkCredential("mailer@school.example", "<SMTP_PASSWORD>");
+                    smtpClient.Credentials = new NetworkCredential("mailer@school.example", ConfigurationManager.AppSettings["RecoveryMailPassword"]);
                     smtpClient.Send(mailMessage);
                     System.Web.HttpContext.Current.Session["TeacherForgotPassword"] = "TeacherForgotPassword";
                     return Redirect("~/Home/Index");
@@ -56,7 +57,7 @@ namespace cms.Controllers
                     mailMessage.IsBodyHtml = true;
                     SmtpClient smtpClient = new SmtpClient();
                     smtpClient.UseDefaultCredentials = false;
-                    smtpClient.Credentials = new NetworkCredential("mailer@school.example", "<SMTP_PASSWORD>");
+                    smtpClient.Credentials = new NetworkCredential("mailer@school.example", ConfigurationManager.AppSettings["RecoveryMailPassword"]);
                     smtpClient.Send(mailMessage);
                     System.Web.HttpContext.Current.Session["StudentForgotPassword"] = "StudentForgotPassword";
                     return Redirect("~/Home/Index");

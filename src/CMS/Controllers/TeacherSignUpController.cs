@@ -1,6 +1,7 @@
 using cms.Models;
 using System;
 using System.Collections.Generic;
+using System.Configuration;
 using System.Linq;
 using System.Net;
 using System.Net.Mail;
@@ -70,7 +71,7 @@ namespace cms.Controllers
                 msgObj.IsBodyHtml = true;
                 SmtpClient smtp = new SmtpClient();
                 smtp.UseDefaultCredentials = false;
-                smtp.Credentials = new NetworkCredential("noreply@college.example", "SMTP_PASSWORD_PLACEHOLDER");// username and  password
+                smtp.Credentials = new NetworkCredential("noreply@college.example", ConfigurationManager.AppSettings["SignUpMailPassword"]);// username and  password
                 smtp.Send(msgObj);
 
 
