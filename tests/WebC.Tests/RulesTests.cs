@@ -1,3 +1,5 @@
+using System.Net;
+using System.Text;
 using Xunit;
 
 namespace WebC.Tests
@@ -44,6 +46,13 @@ namespace WebC.Tests
         {
             Assert.Equal("/", site.LogIn("student", "student").Get("Teacher/Attendance?courseId=1").Location);
             Assert.Equal("/", site.LogIn("teacher", "teacher").Get("Student/Attendance?courseId=1").Location);
+        }
+
+        [Fact]
+        public void A_course_file_is_had_only_through_the_students_download_page()
+        {
+            site.LogIn("teacher", "teacher").Upload("Teacher/AddFile", "attachment", "outline.txt", Encoding.UTF8.GetBytes("Week 1"), "courseId", "1", "Title", "Outline");
+            Assert.Equal(HttpStatusCode.NotFound, site.NewBrowser().Get("Content/Files/1/1/outline.txt").Status);
         }
 
         [Theory]

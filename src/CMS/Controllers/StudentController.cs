@@ -164,7 +164,7 @@ namespace CMS.Controllers
                 return RedirectToAction("Index", "Home");
             }
             CMS.Models.File f = studentDB.GetFile(fid);
-            string filepath = "~/Content/Files";
+            string filepath = "~/App_Data/Files";
             filepath = Path.Combine(filepath, cid.ToString());
             filepath = Path.Combine(filepath, tid.ToString());
             filepath = Path.Combine(filepath, f.Name);

@@ -123,7 +123,7 @@ namespace CMS.Controllers
             f.Name = fileName;
             teacherDB.AddFile(f);
 
-            string path = "~/Content/Files";             
+            string path = "~/App_Data/Files";             
             path = System.IO.Path.Combine(path,courseId.ToString());
             path = System.IO.Path.Combine(path,tid.ToString());
             System.IO.Directory.CreateDirectory(Server.MapPath(path));
