@@ -618,8 +618,8 @@ namespace CMS.Controllers
         {
             foreach (string key in collection.AllKeys)
             {
-                Response.Write("key=" + key + " ");
-                Response.Write(collection[key]);
+                Response.Write("key=" + Server.HtmlEncode(key) + " ");
+                Response.Write(Server.HtmlEncode(collection[key]));
                 Response.Write("<br/>");
             }
 
@@ -733,8 +733,8 @@ namespace CMS.Controllers
         {
             foreach (string key in collection.AllKeys)
             {
-                Response.Write("key=" + key + " ");
-                Response.Write(collection[key]);
+                Response.Write("key=" + Server.HtmlEncode(key) + " ");
+                Response.Write(Server.HtmlEncode(collection[key]));
                 Response.Write("<br/>");
             }
 
@@ -808,8 +808,8 @@ namespace CMS.Controllers
         {
             foreach (string key in collection.AllKeys)
             {
-                Response.Write("key=" + key + " ");
-                Response.Write(collection[key]);
+                Response.Write("key=" + Server.HtmlEncode(key) + " ");
+                Response.Write(Server.HtmlEncode(collection[key]));
                 Response.Write("<br/>");
             }
 
@@ -877,8 +877,8 @@ namespace CMS.Controllers
         {
             foreach (string key in collection.AllKeys)
             {
-                Response.Write("key=" + key + " ");
-                Response.Write(collection[key]);
+                Response.Write("key=" + Server.HtmlEncode(key) + " ");
+                Response.Write(Server.HtmlEncode(collection[key]));
                 Response.Write("<br/>");
             }
 
@@ -1018,8 +1018,8 @@ namespace CMS.Controllers
         {
             foreach (string key in collection.AllKeys)
             {
-                Response.Write("key=" + key + " ");
-                Response.Write(collection[key]);
+                Response.Write("key=" + Server.HtmlEncode(key) + " ");
+                Response.Write(Server.HtmlEncode(collection[key]));
                 Response.Write("<br/>");
             }
 
@@ -1135,8 +1135,8 @@ namespace CMS.Controllers
         {
             foreach (string key in collection.AllKeys)
             {
-                Response.Write("key=" + key + " ");
-                Response.Write(collection[key]);
+                Response.Write("key=" + Server.HtmlEncode(key) + " ");
+                Response.Write(Server.HtmlEncode(collection[key]));
                 Response.Write("<br/>");
             }
 
