@@ -400,7 +400,7 @@ namespace CMS.Controllers
                     //user exists
                     u = db.tblusers.Where(x => x.id == user_id).First();
                     db.add_speaker(u.id, conf_id);
-                    Response.Write(email + "Has been invited to your conference");
+                    Response.Write(Server.HtmlEncode(email) + "Has been invited to your conference");
                 }
                 catch (Exception e)
                 {
@@ -412,7 +412,7 @@ namespace CMS.Controllers
                                 //Autogenrated mail
                             se.send(email, conf_name);
                         }
-                        Response.Write("Invitation email has been sent to " + email);
+                        Response.Write("Invitation email has been sent to " + Server.HtmlEncode(email));
                     }
                     else if (e.Message.StartsWith("An error occurred while executing the command definition."))
                     {
@@ -533,7 +533,7 @@ namespace CMS.Controllers
                     //user exists
                     u=db.tblusers.Where(x => x.id ==user_id).First();
                     db.add_participant(u.id, conf_id);
-                    Response.Write(email + "Has been invited to your conference");
+                    Response.Write(Server.HtmlEncode(email) + "Has been invited to your conference");
                 }
                 catch (Exception e)
                 {
@@ -545,7 +545,7 @@ namespace CMS.Controllers
                                 //Autogeenate mail
                             se.send(email, conf_name);
                         }
-                        Response.Write("Invitation email has been sent to " + email);
+                        Response.Write("Invitation email has been sent to " + Server.HtmlEncode(email));
                     }
                     else if (e.Message.StartsWith("An error occurred while executing the command definition."))
                     {
