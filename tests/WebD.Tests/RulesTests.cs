@@ -92,6 +92,19 @@ namespace WebD.Tests
         }
 
         [Fact]
+        public void A_paper_title_and_an_invited_email_are_shown_as_typed()
+        {
+            string name = site.NewId("Typed conference ");
+            int id = site.Conference(name);
+            var organizer = site.NewBrowser();
+            organizer.Get("DashBoard/Add_AcceptedPapers/" + id);
+            Assert.Contains("key=title n&lt;m", organizer.Post("DashBoard/Add_AcceptedPapers", "title", "n<m", "authors", "Ann").Text);
+            string email = "Ann <" + site.NewId("typed") + "@example.org>";
+            organizer.Get("DashBoard/SUserList?id=" + id + "&n=" + System.Uri.EscapeDataString(name));
+            Assert.Contains("Invitation email has been sent to Ann &lt;", organizer.Post("DashBoard/SUserList", "email", email).Text);
+        }
+
+        [Fact]
         public void An_invitation_list_that_is_not_an_Excel_file_is_refused()
         {
             string name = site.NewId("Csv conference ");
