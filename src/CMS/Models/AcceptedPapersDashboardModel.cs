@@ -46,7 +46,7 @@ namespace CMS.Models
         {
             db_CMSEntities context = new db_CMSEntities();
             context.add_AcceptedPapers(this.title, this.author, this.conference_id);
-            submission query = context.submissions.OrderByDescending(x => x.id).FirstOrDefault();
+            submission query = context.submissions.Where(x => x.conference == conference_id && x.subtype == 5 && x.title == title).OrderByDescending(x => x.id).FirstOrDefault();
             paperid = query.id;
             if (author != ""){
                 tokanise();

@@ -43,7 +43,7 @@ namespace CMS.Models
         {
             db_CMSEntities d = new db_CMSEntities();
            d.add_tutorials(this.title, this.description, conference_id);
-            var lastInsertedRow = (from u in d.submissions orderby u.id descending select u).FirstOrDefault();
+            var lastInsertedRow = (from u in d.submissions where u.conference == conference_id && u.subtype == 1 && u.title == title orderby u.id descending select u).FirstOrDefault();
             return lastInsertedRow.id;
         }
         public void Add_speakers(int sub, string s)

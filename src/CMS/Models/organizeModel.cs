@@ -31,7 +31,7 @@ namespace CMS.Models
             try
             {
                 context.store_conference(name, DateTime.Parse(sdate), DateTime.Parse(edate), country, city, venue, sub_link, agenda, authenticated,discipline,website);
-                c_id = context.tblConferences.OrderByDescending(x => x.id).FirstOrDefault().id;
+                c_id = context.tblConferences.Where(x => x.name == name).OrderByDescending(x => x.id).FirstOrDefault().id;
             }
             catch(Exception)
             {
