@@ -1,3 +1,4 @@
+using System.Configuration;
 using System.Linq;
 using System.Net;
 using System.Net.Mail;
@@ -16,7 +17,7 @@ namespace CMS.Models
                 mailMessage.Body = "You have been inveited to the conference " + conf_name;
                 mailMessage.IsBodyHtml = false;
                 SmtpClient smtp = new SmtpClient();
-                NetworkCredential networkCredential = new NetworkCredential("invitations@mail.example", "<SMTP_PASSWORD>");
+                NetworkCredential networkCredential = new NetworkCredential("invitations@mail.example", ConfigurationManager.AppSettings["SmtpPassword"]);
                 smtp.UseDefaultCredentials = false;
                 smtp.Credentials = networkCredential;
                 smtp.Send(mailMessage);
@@ -32,7 +33,7 @@ namespace CMS.Models
                 mailMessage.Body = "You have been inveited to the conference " + conf_name+".\nWe have created your account you can login by providing your email and the default password is password.\n The link for our website http://conference-site.example/. \n it highly recommeneded that you change your password link to change your password \n http://conference-site.example/Home/ChangePassword \n And donot forget to update your profile \n login to CMS and click on your email to see your profile.";
                 mailMessage.IsBodyHtml = false;
                 SmtpClient smtp = new SmtpClient();
-                NetworkCredential networkCredential = new NetworkCredential("team@mail.example", "<SMTP_PASSWORD>");
+                NetworkCredential networkCredential = new NetworkCredential("team@mail.example", ConfigurationManager.AppSettings["SmtpPassword"]);
                 smtp.UseDefaultCredentials = false;
                 smtp.Credentials = networkCredential;
                 smtp.Send(mailMessage);
@@ -48,7 +49,7 @@ namespace CMS.Models
                 mailMessage.Body = "You Requested to change your password the link to change password \n http://conference-site.example/Home/ChangePassword";
                 mailMessage.IsBodyHtml = false;
                 SmtpClient smtp = new SmtpClient();
-                NetworkCredential networkCredential = new NetworkCredential("team@mail.example", "<SMTP_PASSWORD>");
+                NetworkCredential networkCredential = new NetworkCredential("team@mail.example", ConfigurationManager.AppSettings["SmtpPassword"]);
                 smtp.UseDefaultCredentials = false;
                 smtp.Credentials = networkCredential;
                 smtp.Send(mailMessage);
