@@ -267,10 +267,13 @@ namespace WebD.Tests
             organizer.Upload("DashBoard/UserList", "list", "guests.xlsx", SiteFixture.Xlsx(new[] { "Email" }, new[] { listed }), "email", "");
             string user = System.Text.RegularExpressions.Regex.Match(users, "<td>" + chosen + "</td><td><a href=\"/DashBoard/Add_participant\\?id=(\\d+)").Groups[1].Value;
             Assert.StartsWith("/DashBoard/UserList/" + id + "?n=", organizer.Get("DashBoard/Add_participant?id=" + user + "&a=" + id).Location);
+            string typed = site.NewId("typed") + "@example.org";
+            organizer.Post("DashBoard/UserList", "email", typed);
 
             string participants = organizer.Get("DashBoard/ListofParticipant/" + id).Text;
             Assert.Contains(listed, participants);
             Assert.Contains(chosen, participants);
+            Assert.Contains(typed, participants);
             Assert.Contains("participant", site.SignIn(chosen, "pw").Get("Home/myEvents").Text);
         }
 

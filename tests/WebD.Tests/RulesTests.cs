@@ -89,6 +89,7 @@ namespace WebD.Tests
             Assert.Contains("User already invited to your conferennce", organizer.Post("DashBoard/SUserList", "email", known).Text);
             Assert.Contains("Invitation email has been sent to " + unknown, organizer.Post("DashBoard/SUserList", "email", unknown).Text);
             Assert.Contains(site.Mail.Messages, m => m.Contains("<" + unknown + ">") && m.Contains(name));
+            Assert.Contains(unknown, organizer.Get("DashBoard/InvitedSpeaker/" + id).Text);
         }
 
         [Fact]

@@ -411,6 +411,8 @@ namespace CMS.Controllers
                         {
                                 //Autogenrated mail
                             se.send(email, conf_name);
+                            db.store_user("name", email, "", "", "", "", "", "password");
+                            db.add_speaker(db.tblusers.Where(x => x.email == email).Single().id, conf_id);
                         }
                         Response.Write("Invitation email has been sent to " + Server.HtmlEncode(email));
                     }
@@ -544,6 +546,8 @@ namespace CMS.Controllers
                         {
                                 //Autogeenate mail
                             se.send(email, conf_name);
+                            db.store_user("name", email, "", "", "", "", "", "password");
+                            db.add_participant(db.tblusers.Where(x => x.email == email).Single().id, conf_id);
                         }
                         Response.Write("Invitation email has been sent to " + Server.HtmlEncode(email));
                     }
