@@ -139,7 +139,7 @@ namespace WebD.Tests
             organizer.Post("DashBoard/AddWorkshop", "title", "Robotics", "dis", "Labs", "speakers", unknown, "organizers", "");
             string workshop = System.Text.RegularExpressions.Regex.Match(organizer.Get("DashBoard/Workshop/" + id).Text, "Edit_Workshop\\?id=(\\d+)").Groups[1].Value;
             Assert.Contains(">" + unknown + "</a>", site.NewBrowser().Get("Home/Workshops/" + id + "?sub=" + workshop).Text);
-            Assert.Contains("invited speaker", site.SignIn(unknown, "password").Get("Home/myEvents").Text);
+            Assert.Contains("invited speaker", site.SignIn(unknown, site.MailedPassword(unknown)).Get("Home/myEvents").Text);
         }
 
         [Fact]
@@ -251,7 +251,7 @@ namespace WebD.Tests
             string speakers = organizer.Get("DashBoard/InvitedSpeaker/" + id).Text;
             Assert.Contains(known, speakers);
             Assert.Contains(listed, speakers);
-            Assert.Contains("invited speaker", site.SignIn(listed, "password").Get("Home/myEvents").Text);
+            Assert.Contains("invited speaker", site.SignIn(listed, site.MailedPassword(listed)).Get("Home/myEvents").Text);
         }
 
         [Fact]
@@ -299,7 +299,7 @@ namespace WebD.Tests
             string organizers = site.NewBrowser().Get("Home/Organizers/" + id).Text;
             Assert.Contains("Name " + other, organizers);
             Assert.Contains(name, site.SignIn(other, "pw").Get("Home/OraganizingEevents").Text);
-            Assert.Contains(name, site.SignIn(fresh, "password").Get("Home/OraganizingEevents").Text);
+            Assert.Contains(name, site.SignIn(fresh, site.MailedPassword(fresh)).Get("Home/OraganizingEevents").Text);
         }
 
         [Fact]

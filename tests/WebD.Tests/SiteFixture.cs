@@ -34,6 +34,13 @@ namespace WebD.Tests
             return browser;
         }
 
+        // The password that the invitation mail gave the account made for this email.
+        public string MailedPassword(string email)
+        {
+            var mail = Mail.Messages.Find(m => m.Contains("<" + email + ">") && m.Contains("your password is "));
+            return mail == null ? null : System.Text.RegularExpressions.Regex.Match(mail, "your password is (\\w+)").Groups[1].Value;
+        }
+
         // A user organizes a conference (DashBoard/organize) and the administrator approves it; returns its id.
         public int Conference(string name)
         {

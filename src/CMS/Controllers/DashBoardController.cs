@@ -174,9 +174,10 @@ namespace CMS.Controllers
                 {
                     //new user
                     Send_email se = new Send_email();
-                    db.store_user("name", inputemail, "", "", "", "", "", "password");
+                    string password = Guid.NewGuid().ToString("N").Substring(0, 8);
+                    db.store_user("name", inputemail, "", "", "", "", "", password);
                     //Autogenrated mail
-                    se.send(inputemail, conf_name);
+                    se.send(inputemail, conf_name, password);
 
                     int u_id = db.tblusers.Where(x => x.email == inputemail).Single().id;
                     db.store_organizer(u_id, conf_id);
@@ -373,8 +374,9 @@ namespace CMS.Controllers
                             {
                                 if (email != null)
                                 {
-                                    db.store_user("name", email, "", "", "", "", "", "password");
-                                    se.send(email, conf_name);
+                                    string password = Guid.NewGuid().ToString("N").Substring(0, 8);
+                                    db.store_user("name", email, "", "", "", "", "", password);
+                                    se.send(email, conf_name, password);
                                 }
                                 int u_id = db.tblusers.Where(x => x.email == email).Single().id;
                                 db.add_speaker(u_id, conf_id);
@@ -410,8 +412,9 @@ namespace CMS.Controllers
                         if (email != null)
                         {
                                 //Autogenrated mail
-                            se.send(email, conf_name);
-                            db.store_user("name", email, "", "", "", "", "", "password");
+                            string password = Guid.NewGuid().ToString("N").Substring(0, 8);
+                            se.send(email, conf_name, password);
+                            db.store_user("name", email, "", "", "", "", "", password);
                             db.add_speaker(db.tblusers.Where(x => x.email == email).Single().id, conf_id);
                         }
                         Response.Write("Invitation email has been sent to " + Server.HtmlEncode(email));
@@ -509,9 +512,10 @@ namespace CMS.Controllers
                             {
                                 if (email != null)
                                 {
-                                    db.store_user("name", email, "", "", "", "", "", "password");
+                                    string password = Guid.NewGuid().ToString("N").Substring(0, 8);
+                                    db.store_user("name", email, "", "", "", "", "", password);
                                     //Autogeenate Mail
-                                    se.send(email, conf_name);
+                                    se.send(email, conf_name, password);
 
                                     int u_id = db.tblusers.Where(x => x.email == email).Single().id;
                                     db.add_participant(u_id, conf_id);
@@ -545,8 +549,9 @@ namespace CMS.Controllers
                         if (email != null)
                         {
                                 //Autogeenate mail
-                            se.send(email, conf_name);
-                            db.store_user("name", email, "", "", "", "", "", "password");
+                            string password = Guid.NewGuid().ToString("N").Substring(0, 8);
+                            se.send(email, conf_name, password);
+                            db.store_user("name", email, "", "", "", "", "", password);
                             db.add_participant(db.tblusers.Where(x => x.email == email).Single().id, conf_id);
                         }
                         Response.Write("Invitation email has been sent to " + Server.HtmlEncode(email));

@@ -24,13 +24,13 @@ namespace CMS.Models
                 return true;
             }
         }
-        public bool send(string email, string conf_name)
+        public bool send(string email, string conf_name, string password)
         {
             string from = "team@mail.example"; //<<Sender’s email address 
             using (MailMessage mailMessage = new MailMessage(from, email))
             {
                 mailMessage.Subject = "Invitation to the conference";
-                mailMessage.Body = "You have been inveited to the conference " + conf_name+".\nWe have created your account you can login by providing your email and the default password is password.\n The link for our website http://conference-site.example/. \n it highly recommeneded that you change your password link to change your password \n http://conference-site.example/Home/ChangePassword \n And donot forget to update your profile \n login to CMS and click on your email to see your profile.";
+                mailMessage.Body = "You have been inveited to the conference " + conf_name+".\nWe have created your account you can login by providing your email and your password is " + password + ".\n The link for our website http://conference-site.example/. \n it highly recommeneded that you change your password link to change your password \n http://conference-site.example/Home/ChangePassword \n And donot forget to update your profile \n login to CMS and click on your email to see your profile.";
                 mailMessage.IsBodyHtml = false;
                 SmtpClient smtp = new SmtpClient();
                 NetworkCredential networkCredential = new NetworkCredential("team@mail.example", ConfigurationManager.AppSettings["SmtpPassword"]);

@@ -74,12 +74,13 @@ namespace CMS.Models
                         if (e.Message.Contains("Sequence contains no elements"))
                         {
                             Send_email se = new Send_email();
-                            d.store_user(speaker, speaker, "", "", "", "", "", "password");
+                            string password = Guid.NewGuid().ToString("N").Substring(0, 8);
+                            d.store_user(speaker, speaker, "", "", "", "", "", password);
                             int newUser = d.tblusers.Single(x => x.email == speaker).id;
                             d.add_wt_speaker(newUser, sub);
                             d.add_speaker(newUser, conference_id);
                             conference_name = d.tblConferences.Single(x => x.id == conference_id).name;
-                            se.send(speaker, conference_name);
+                            se.send(speaker, conference_name, password);
                         }
                     }
                 
@@ -127,12 +128,13 @@ namespace CMS.Models
                         {
                             Send_email se = new Send_email();
 
-                            d.store_user(organizer, organizer, "", "", "", "", "", "password");
+                            string password = Guid.NewGuid().ToString("N").Substring(0, 8);
+                            d.store_user(organizer, organizer, "", "", "", "", "", password);
                             int newOrganizer = d.tblusers.Single(x => x.email == organizer).id;
                             d.add_wt_oragnizer(newOrganizer, sub);
                             d.store_organizer(newOrganizer, conference_id);
                             conference_name = d.tblConferences.Single(x => x.id == conference_id).name;
-                            se.send(organizer, conference_name);
+                            se.send(organizer, conference_name, password);
                         }
                     }
                     
