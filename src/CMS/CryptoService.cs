@@ -1,5 +1,6 @@
 using CMS.Core;
 using System;
+using System.Configuration;
 using System.IO;
 using System.Security.Cryptography.X509Certificates;
 using System.Text;
@@ -93,9 +94,10 @@ namespace CMS
         }
         public static void ExportCertificate(X509Certificate2 cert)
         {
-            File.WriteAllBytes(@"d:\temp\mycert.pfx", cert.Export(X509ContentType.Pfx, "PFX_PASSWORD_PLACEHOLDER"));
+            string folder = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData);
+            File.WriteAllBytes(Path.Combine(folder, "mycert.pfx"), cert.Export(X509ContentType.Pfx, ConfigurationManager.AppSettings["CertificatePassword"]));
 
-            File.WriteAllText(@"d:\temp\mycert.cer", "-----BEGIN CERTIFICATE-----\r\n" + Convert.ToBase64String(cert.Export(X509ContentType.Cert), Base64FormattingOptions.InsertLineBreaks) + "\r\n-----END CERTIFICATE-----");
+            File.WriteAllText(Path.Combine(folder, "mycert.cer"), "-----BEGIN CERTIFICATE-----\r\n" + Convert.ToBase64String(cert.Export(X509ContentType.Cert), Base64FormattingOptions.InsertLineBreaks) + "\r\n-----END CERTIFICATE-----");
         }
 
         public static byte[] EncryptData(string plainText, string cerFilePath)
