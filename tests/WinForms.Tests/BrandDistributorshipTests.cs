@@ -67,11 +67,20 @@ namespace WinForms.Tests
             bool stays = false;
             ProgramRunner.Run(OpenNewEditor().Concat(new Func<bool>[]
             {
-                () => { Fill("Half Filled Traders", "HLFFT1234K"); return Ui.Click(Ui.Child<BrandDistributorshipEditorForm>(), "uBtnSendForApproval"); },
+                () =>
+                {
+                    Fill("Half Filled Traders", "HLFFT1234K");
+                    var f = Ui.Child<BrandDistributorshipEditorForm>();
+                    // 4-wheelers with no usage chosen; the 2-wheeler usage is chosen.
+                    ProgramRunner.Field<UltraOptionSet>(f, "uOptHas4Wheelers").Value = "Yes";
+                    ProgramRunner.Field<UltraOptionSet>(f, "uOptUsedFor2Wheelers").Value = "Business";
+                    return Ui.Click(f, "uBtnSendForApproval");
+                },
                 () => (message = Ui.Answer("OK")) != null,
                 () => { stays = Ui.Child<BrandDistributorshipEditorForm>() != null; return true; },
             }).ToArray());
             Assert.Contains("Please enter mobile number.", message);
+            Assert.Contains("Please select used for 4-wheeler.", message);
             Assert.True(stays);
             Assert.Null(DistributorService.GetByPANNo("HLFFT1234K"));
         }
