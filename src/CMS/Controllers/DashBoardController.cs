@@ -174,7 +174,7 @@ namespace CMS.Controllers
                 {
                     //new user
                     Send_email se = new Send_email();
-                    string password = Guid.NewGuid().ToString("N").Substring(0, 8);
+                    string password = Send_email.NewPassword();
                     db.store_user("name", inputemail, "", "", "", "", "", password);
                     //Autogenrated mail
                     se.send(inputemail, conf_name, password);
@@ -374,7 +374,7 @@ namespace CMS.Controllers
                             {
                                 if (email != null)
                                 {
-                                    string password = Guid.NewGuid().ToString("N").Substring(0, 8);
+                                    string password = Send_email.NewPassword();
                                     db.store_user("name", email, "", "", "", "", "", password);
                                     se.send(email, conf_name, password);
                                 }
@@ -412,7 +412,7 @@ namespace CMS.Controllers
                         if (email != null)
                         {
                                 //Autogenrated mail
-                            string password = Guid.NewGuid().ToString("N").Substring(0, 8);
+                            string password = Send_email.NewPassword();
                             se.send(email, conf_name, password);
                             db.store_user("name", email, "", "", "", "", "", password);
                             db.add_speaker(db.tblusers.Where(x => x.email == email).Single().id, conf_id);
@@ -512,7 +512,7 @@ namespace CMS.Controllers
                             {
                                 if (email != null)
                                 {
-                                    string password = Guid.NewGuid().ToString("N").Substring(0, 8);
+                                    string password = Send_email.NewPassword();
                                     db.store_user("name", email, "", "", "", "", "", password);
                                     //Autogeenate Mail
                                     se.send(email, conf_name, password);
@@ -549,7 +549,7 @@ namespace CMS.Controllers
                         if (email != null)
                         {
                                 //Autogeenate mail
-                            string password = Guid.NewGuid().ToString("N").Substring(0, 8);
+                            string password = Send_email.NewPassword();
                             se.send(email, conf_name, password);
                             db.store_user("name", email, "", "", "", "", "", password);
                             db.add_participant(db.tblusers.Where(x => x.email == email).Single().id, conf_id);

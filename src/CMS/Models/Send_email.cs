@@ -8,6 +8,12 @@ namespace CMS.Models
 {
     public class Send_email
     {
+        // The password of an account made for an invited address; its invitation mail gives it.
+        public static string NewPassword()
+        {
+            return System.Guid.NewGuid().ToString("N").Substring(0, 8);
+        }
+
         public bool send(MyMailModel objModelMail,string conf_name)
         {
             string from = "invitations@mail.example"; //<<Sender’s email address 

@@ -74,7 +74,7 @@ namespace CMS.Models
                         if (e.Message.Contains("Sequence contains no elements"))
                         {
                             Send_email se = new Send_email();
-                            string password = Guid.NewGuid().ToString("N").Substring(0, 8);
+                            string password = Send_email.NewPassword();
                             d.store_user(speaker, speaker, "", "", "", "", "", password);
                             int newUser = d.tblusers.Single(x => x.email == speaker).id;
                             d.add_wt_speaker(newUser, sub);
@@ -128,7 +128,7 @@ namespace CMS.Models
                         {
                             Send_email se = new Send_email();
 
-                            string password = Guid.NewGuid().ToString("N").Substring(0, 8);
+                            string password = Send_email.NewPassword();
                             d.store_user(organizer, organizer, "", "", "", "", "", password);
                             int newOrganizer = d.tblusers.Single(x => x.email == organizer).id;
                             d.add_wt_oragnizer(newOrganizer, sub);
