@@ -148,6 +148,26 @@ namespace Wpf.Tests
             Assert.All(rows, r => Assert.Equal("Chosen", r.Welder.Name));
         }
 
+        [Fact]
+        public void EditCommand_WritesOnlyTheItemsChangedColumnsToItsTable()
+        {
+            using (var db = new CMSDBEntities())
+            {
+                db.Database.ExecuteSqlCommand("insert into DocTransmital(ReportID,DocID,Remark) values(1,1,'Edited')");
+                DocTransmital item = db.DocTransmitals.Single(t => t.Remark == "Edited");
+                // Another user's change to a column this item leaves alone.
+                db.Database.ExecuteSqlCommand("update DocTransmital set Remark='Kept' where DocTransID={0}", item.DocTransID);
+                item.RecieveDate = DateTime.Today;
+
+                Assert.Equal(1, db.ExecuteEditCommandForItem(item));
+            }
+            using (var db = new CMSDBEntities())
+            {
+                DocTransmital stored = db.DocTransmitals.Single(t => t.Remark == "Kept");
+                Assert.Equal(DateTime.Today, stored.RecieveDate);
+            }
+        }
+
         private static Report NewReport(CMSDBEntities db, string type)
         {
             return db.Reports.Add(new Report

@@ -792,9 +792,9 @@ namespace CMS.Core
             int exectResult;
             if (key != null)
             {
-                string sqlCommand = "Update " + Set(Item.GetType()).Sql + " Set ";
+                string sqlCommand = "Update " + (GetTableName(Item.GetType()) ?? ObjectContext.GetObjectType(Item.GetType()).Name) + " Set ";
                 var parList = new List<SqlParameter>();
-                var propList = Item.GetType().GetProperties(BindingFlags.Public | BindingFlags.Instance).Where(p => simpleTypes.Contains(p.PropertyType) || Nullable.GetUnderlyingType(p.PropertyType) != null && simpleTypes.Contains(Nullable.GetUnderlyingType(p.PropertyType)) && Entry(Item).Property(p.Name).IsModified).ToList();
+                var propList = Item.GetType().GetProperties(BindingFlags.Public | BindingFlags.Instance).Where(p => (simpleTypes.Contains(p.PropertyType) || Nullable.GetUnderlyingType(p.PropertyType) != null && simpleTypes.Contains(Nullable.GetUnderlyingType(p.PropertyType))) && Entry(Item).Property(p.Name).IsModified).ToList();
                 foreach (var prop in propList)
                 {
                     // Parameters are named after the properties and the key is @KeyValue, so a
