@@ -180,6 +180,7 @@ namespace CMS.Core
             string Name = Set.ElementType.Name;
             #endregion Initial Setting
             var LastRefresh = DateTime.Now;
+            var refreshed = new List<object>();
             #region Update Local Data
             foreach (KeyValuePair<string, DateTime> col in setReloads)
             {
@@ -200,6 +201,7 @@ namespace CMS.Core
 
                         if (currow != null)
                         {
+                            refreshed.Add(currow);
                             var tp = Set.ElementType;
                             foreach (DataColumn prop in ndttable.Columns)
                             {
@@ -243,14 +245,14 @@ namespace CMS.Core
                 }
                 #endregion
             }
-            // This runs synchronously on the WPF dispatcher and needs a running Application. Every
-            // tracked entry in the whole context becomes Unchanged, not just those of this set, so
-            // pending edits and deletions elsewhere are no longer sent by SaveChanges.
+            // This runs synchronously on the WPF dispatcher and needs a running Application. Only
+            // the entities refreshed above become Unchanged; pending inserts, edits and deletions
+            // of other entities are still sent by SaveChanges.
             System.Windows.Application.Current.Dispatcher.Invoke(System.Windows.Threading.DispatcherPriority.Loaded, (Action)(() =>
             {
-                foreach (DbEntityEntry entry in ChangeTracker.Entries())
+                foreach (object entity in refreshed)
                 {
-                    entry.State = EntityState.Unchanged;
+                    Entry(entity).State = EntityState.Unchanged;
                 }
             }));
             #endregion Update Local Data
