@@ -237,7 +237,7 @@ namespace CMS.Core
                             }
                         }
                     }
-                    setReloads[col.Key] = DateTime.Now;
+                    setReloads[col.Key] = LastRefresh;
                     // The break must stay straight after the write above. On .NET Framework,
                     // assigning to an existing key bumps the dictionary's version, so another step
                     // of this foreach would throw InvalidOperationException.
@@ -353,7 +353,7 @@ namespace CMS.Core
                     // SqlQuery is lazy, so the key query runs when the foreach below enumerates
                     // it, after the max query on the next line. Keys must be int.
                     var ndtIDs = Database.SqlQuery<int>("Select " + KeyPropertyName + " from " + Name + " Where DataEntryDate >'" + LastRefresh.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "'");
-                    LastRefresh = (DateTime)Database.ExecuteScalar("select max(DataEntryDate) from " + Name);
+                    LastRefresh = Database.ExecuteScalar("select max(DataEntryDate) from " + Name) as DateTime? ?? LastRefresh;
                     foreach (var ndtID in ndtIDs)
                     {
                         var currow = Set.Find(ndtID);
@@ -361,7 +361,7 @@ namespace CMS.Core
                         // discarding any local edits to that entity.
                         Entry(currow).Reload();
                     }
-                    setReloads[col.Key] = DateTime.Now;
+                    setReloads[col.Key] = LastRefresh;
                     // The break must follow the write to setReloads, because continuing the
                     // foreach after changing the dictionary would throw.
                     break;
@@ -397,9 +397,9 @@ namespace CMS.Core
                 {
                     #region refresh
                     LastRefresh = col.Value;
-                    LastRefresh = (DateTime)Database.ExecuteScalar("select max(DataEntryDate) from " + Name);
+                    LastRefresh = Database.ExecuteScalar("select max(DataEntryDate) from " + Name) as DateTime? ?? LastRefresh;
                     Set.AsNoTracking();
-                    setReloads[col.Key] = DateTime.Now;
+                    setReloads[col.Key] = LastRefresh;
                     // The write to setReloads must be the last step before leaving the foreach,
                     // for the same reason as in the other refresh loops.
                     break;
