@@ -398,7 +398,10 @@ namespace CMS.Core
                     #region refresh
                     LastRefresh = col.Value;
                     LastRefresh = Database.ExecuteScalar("select max(DataEntryDate) from " + Name) as DateTime? ?? LastRefresh;
-                    Set.AsNoTracking();
+                    // Reload replaces the values of each loaded row with the stored ones; rows added
+                    // here and not yet saved have nothing stored to reload.
+                    foreach (var entity in Set.Local.Cast<object>().Where(e => Entry(e).State != EntityState.Added).ToList())
+                        Entry(entity).Reload();
                     setReloads[col.Key] = LastRefresh;
                     // The write to setReloads must be the last step before leaving the foreach,
                     // for the same reason as in the other refresh loops.
