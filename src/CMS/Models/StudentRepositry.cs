@@ -127,11 +127,11 @@ namespace CMS.Models
         {
             try
             {
+                Take temp = db.Takes.First(x => x.StudentId == sid && x.CourseId == cid);
                 Student student = db.Students.First(x => x.Id == sid);
                 student.CreditHour = student.CreditHour - db.Courses.First(x => x.Id == cid).CrdeitHour;
                 db.Entry(student).State = EntityState.Modified;                
                 db.SaveChanges();
-                Take temp = db.Takes.First(x => x.StudentId == sid && x.CourseId == cid);
                 int teacherId = temp.TeacherId;
                 db.Takes.Remove(temp);
                 
