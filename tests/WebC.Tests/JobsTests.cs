@@ -81,6 +81,18 @@ namespace WebC.Tests
         }
 
         [Fact]
+        public void Teacher_edits_a_day_of_attendance_taken_before_a_student_joined_the_course()
+        {
+            // In Data Structures (course 2) with Ahmed Khan: Omar Farooq before the day, a new student after it.
+            var teacher = site.LogIn("teacher", "teacher");
+            site.Execute("INSERT INTO Takes (StudentId, TeacherId, CourseId) VALUES (2, 1, 2);");
+            teacher.Post("Teacher/PostAttendance", "courseId", "2", "date", "2026-11-05", "chk_2", "on");
+            site.Execute("INSERT INTO Users (Id, UserName, Password, Type) VALUES (5, 'student3', 'student3', 'Student'); INSERT INTO Students (Id, UID, Name, RollNo, CreditHour) VALUES (3, 5, 'Hina Tariq', 'BCS-003', 3); INSERT INTO Takes (StudentId, TeacherId, CourseId) VALUES (3, 1, 2);");
+            Assert.Equal("/Teacher/Attendance?courseId=2", teacher.Post("Teacher/UpdateAttendance", "courseId", "2", "date", "2026-11-05", "chk_3", "on").Location);
+            Assert.Contains("<td>2026-11-05</td><td>Absent</td>", site.LogIn("student2", "student2").Get("Student/Attendance?courseId=2").Text);
+        }
+
+        [Fact]
         public void Teacher_deletes_a_day_of_attendance()
         {
             var teacher = site.LogIn("teacher", "teacher");

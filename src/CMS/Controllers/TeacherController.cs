@@ -185,7 +185,11 @@ namespace CMS.Controllers
             Attendance a;
             foreach (var student in q)
             {
-                a = db.Attendances.Where(x => x.StudentId == student.StudentId &&x.CourseId == courseId && x.TeacherId == teacherId && x.Date.Equals(date)).First();
+                a = db.Attendances.Where(x => x.StudentId == student.StudentId &&x.CourseId == courseId && x.TeacherId == teacherId && x.Date.Equals(date)).FirstOrDefault();
+                if (a == null)
+                {
+                    continue;
+                }
                 a.Status = Request["chk_" + student.StudentId] == "on" ? true : false;
                 db.Entry(a).State = System.Data.Entity.EntityState.Modified;
             }
