@@ -1,5 +1,4 @@
 // Test helper: a copy of web app C's site with a fresh database from App_Data/CMS.sql, served by stubs/WebHost on a free loopback port.
-using System.Diagnostics;
 using System.IO;
 using WebShared;
 using Xunit;
@@ -23,12 +22,8 @@ namespace WebC.Tests
         // Runs SQL on the site's database, for a change no page of this site makes (such as the admin's enrolling of a student).
         public void Execute(string sql)
         {
-            using (var process = Process.Start(new ProcessStartInfo("/usr/bin/python3", "-c \"import sqlite3, sys; db = sqlite3.connect(sys.argv[1]); db.executescript(sys.argv[2]); db.close()\" \""
-                + Path.Combine(Site, "App_Data", "CMS.db") + "\" \"" + sql + "\"") { UseShellExecute = false }))
-            {
-                process.WaitForExit();
-                Assert.Equal(0, process.ExitCode);
-            }
+            Run("/usr/bin/python3", "-c \"import sqlite3, sys; db = sqlite3.connect(sys.argv[1]); db.executescript(sys.argv[2]); db.close()\" \""
+                + Path.Combine(Site, "App_Data", "CMS.db") + "\" \"" + sql + "\"");
         }
     }
 

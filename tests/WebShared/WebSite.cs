@@ -88,7 +88,7 @@ namespace WebShared
             foreach (string dir in Directory.GetDirectories(from)) Copy(dir, Path.Combine(to, Path.GetFileName(dir)));
         }
 
-        private static void Run(string file, string arguments)
+        protected static void Run(string file, string arguments)
         {
             using (var process = Process.Start(new ProcessStartInfo(file, arguments) { UseShellExecute = false }))
             {
